@@ -1,0 +1,92 @@
+Public Class FrmCCe
+
+#Region "Route Nova CCe"
+    Private Sub NovaCCe()
+        CCe_NFeBindingSource.AddNew()
+        CCe_NFeBindingSource.EndEdit()
+
+        ' The "NFe" prefix is stripped so only the key digits remain.
+        ChaveNFeCCeTextBox.Text = FrmNotaFiscal.IdNFeCabTextBox.Text.Replace("NFe", "")
+
+        ' Every new correction starts with sequence 1.
+        SeqEventoCCeTextBox.Text = 1
+        CNPJEmpresaCCeTextBox.Text = FrmNotaFiscal.CnpjEmitenteTextBox.Text
+    End Sub
+
+#End Region
+
+#Region "Rotina Gravar CCe"
+    Private Sub GravarCCe()
+        ' Validate pushes pending edits from the focused box into the row before EndEdit and
+        ' Update write it.
+        Me.Validate()
+        CCe_NFeBindingSource.EndEdit()
+        CCe_NFeTableAdapter.Update(DadosNFeDataSet.CCe_NFe)
+    End Sub
+    Private Sub excluirCCe()
+        ' Only marks the row as deleted in the DataSet; the database row goes on the next Gravar.
+        CCe_NFeBindingSource.RemoveCurrent()
+    End Sub
+#End Region
+
+#Region "Evento Load do FormulÃrio"
+    Private Sub FrmCCe_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
+        If FrmNotaFiscal.Visible = True Then
+            ' Loads only the header of the invoice open in FrmNotaFiscal. CCe_NFeBindingSource
+            ' follows the Cabecalho_NFe_CCe_NFe relation, so both grids list only that invoice's
+            ' corrections.
+            Me.Cabecalho_NFeTableAdapter.FillControleNFeCab(Me.DadosNFeDataSet.Cabecalho_NFe, CInt(FrmNotaFiscal.ControleNFeCabTextBox.Text))
+        End If
+        Me.CCe_NFeTableAdapter.Fill(Me.DadosNFeDataSet.CCe_NFe)
+
+        ' Writes into the current correction row, if one is listed.
+        ChaveNFeCCeTextBox.Text = FrmNotaFiscal.ChaveNFeInfoProtTextBox.Text
+        CNPJEmpresaCCeTextBox.Text = FrmNotaFiscal.CnpjEmitenteTextBox.Text
+
+    End Sub
+#End Region
+
+#Region "Botoes do Formularios"
+    Private Sub BtnEnviar_Click(sender As Object, e As EventArgs) Handles BtnEnviar.Click
+        FrmNotaFiscal.ProcessarEventoNFe40("CCE")
+    End Sub
+    Private Sub ButtonNovaNFe_Click(sender As Object, e As EventArgs) Handles ButtonNovaNFe.Click
+        NovaCCe()
+    End Sub
+
+    Private Sub BtnGravar_Click(sender As Object, e As EventArgs) Handles BtnGravar.Click
+        GravarCCe()
+    End Sub
+    Private Sub BtnExcluir_Click(sender As Object, e As EventArgs) Handles BtnExcluir.Click
+        excluirCCe()
+    End Sub
+
+    Private Sub BtnSair_Click(sender As System.Object, e As System.EventArgs) Handles BtnSair.Click
+        Me.Close()
+    End Sub
+
+    Private Sub SairToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SairToolStripMenuItem.Click
+        Me.Close()
+
+    End Sub
+#End Region
+
+#Region "Teclas Atalho do Formulário"
+    Private Sub FrmCCe_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.Escape Then
+            Me.Close()
+        End If
+    End Sub
+#End Region
+
+#Region "Evento Fechamento Formulário"
+    Private Sub FrmCCe_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        FrmPrincipalNFe.Show()
+    End Sub
+#End Region
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        FrmCCeImpressao.ShowDialog()
+        FrmCCeImpressao.Close()
+    End Sub
+End Class

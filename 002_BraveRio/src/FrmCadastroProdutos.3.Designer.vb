@@ -1,0 +1,4 @@
+Partial Class FrmCadastroProdutos
+    Inherits System.Windows.Forms.Form
+
+End Class

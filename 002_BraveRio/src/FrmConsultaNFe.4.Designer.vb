@@ -1,0 +1,4 @@
+Partial Class FrmConsultaNFe
+    Inherits System.Windows.Forms.Form
+
+End Class

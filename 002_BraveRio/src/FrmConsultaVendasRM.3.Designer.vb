@@ -1,0 +1,4 @@
+Partial Class FrmConsultaVendasRM
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,30 @@
+Partial Public Class FrmConsultaVendasRM
+    Inherits System.Windows.Forms.Form
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        ' Closing does not save: edits not yet written by the save button are dropped.
+        Close()
+    End Sub
+
+    Private Sub TAB_VENDABindingNavigatorSaveItem_Click(sender As Object, e As EventArgs)
+        ' Validate commits the value still being typed in the focused cell, so it reaches the
+        ' bound row before the save.
+        Me.Validate()
+        ' EndEdit pushes the current row's pending edit into the table; without it, the last
+        ' edited sale would be left out of UpdateAll.
+        Me.TAB_VENDABindingSource.EndEdit()
+        ' Writes the inserted, changed and deleted rows of every table in the dataset in one call.
+        ' Any database error is raised to the caller, since nothing here catches it.
+        Me.TableAdapterManager.UpdateAll(Me.DadosNFeDataSet)
+
+    End Sub
+
+    Private Sub FrmConsultaVendasRM_Load(sender As Object, e As EventArgs)
+        ' Sold items are filled before the sales, so both tables in the dataset are loaded by the
+        ' time the grid shows the sales.
+        Me.TAB_VENDA_PRODUTOSTableAdapter.Fill(Me.DadosNFeDataSet.TAB_VENDA_PRODUTOS)
+        Me.TAB_VENDATableAdapter.Fill(Me.DadosNFeDataSet.TAB_VENDA)
+
+    End Sub
+
+End Class

@@ -1,0 +1,64 @@
+Partial Class FrmNotaFiscal
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents QBaseCalcProdCofinsImpItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VCofinsImpItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PCofinsImpItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VBaseCalcCofinsImpItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CSTCofinsImpItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TabPageISSQNitens As System.Windows.Forms.TabPage
+    Friend WithEvents CSitTribSSQNImpItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CLisServSSQNImpItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CMunFGSSQNImpItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VAliqSSQNImpItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VBaseCalcISSQNImpItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TabPageInfoAdprod As System.Windows.Forms.TabPage
+    Friend WithEvents InfoAdicionalProdItensNFeRichTextBox As System.Windows.Forms.RichTextBox
+    Friend WithEvents BtnConsultaItens As System.Windows.Forms.Button
+    Friend WithEvents TextBoxProdutoFB As System.Windows.Forms.TextBox
+    Friend WithEvents VDescontoItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VSeguroItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VFreteItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents NCMItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VProdutosItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents BtnExcluirItem As System.Windows.Forms.Button
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents VOutrosItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+    Friend WithEvents CFOPItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VUnComercializacaoItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents QComercializacaoItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents PanelItens As System.Windows.Forms.Panel
+    Friend WithEvents ControleItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ControleNFeCabItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents NumeroNFeCabItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents NItemNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CProdutoItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CEANItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents NomeProdutoItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents NveOpcItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents EXTIPEItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents UComercializacaoItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CEANTributacaoItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents UTributacaoItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents QTributacaoItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VUnTributacaoItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DadosImportacaoItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetExportacaoOpcItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetEspecificoItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents XPedidoItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents NItemPedidoItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents NFCIOpcItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VeiculoProdItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents MedicamentoItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ArmamentosItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CombustiveisItensNFeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents NRECOPITextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CNPJCadDestMaskedTextBox As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents Destinatario_NFeBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents BairroDestNFeCabTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CNPJDestNFeCabMaskedTextBox As MaskedTextBox
+
+End Class

@@ -1,0 +1,53 @@
+Partial Class FrmNotaFiscal
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ClienteHomologaçãoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EmailToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LabelImpostoNFeNCM As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents VTotalTribItensNFeTextBox As TextBox
+    Friend WithEvents CalcularTributosToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents NomeEmitNFeCabTextBox As TextBox
+    Friend WithEvents ControleEmitNFeCabTextBox As TextBox
+    Friend WithEvents EmitenteToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents LabelEmpresa As Label
+    Friend WithEvents ButtonMudarEmpresa As Button
+    Friend WithEvents IndInscEstadualDestNFeCabTextBox As ComboBox
+    Friend WithEvents InscricaoEstadualCadDestTextBox As TextBox
+    Friend WithEvents DanfeNFeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CodBarraChaveAcessoPictureBox As PictureBox
+    Friend WithEvents ImprimirDanfeOnlineToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ButtonDanfeOnline As Button
+    Friend WithEvents LabelProdutosNota As Label
+    Friend WithEvents Label2 As Label
+    Friend WithEvents LabelValorNotaFiscal As Label
+    Friend WithEvents Label12 As Label
+    Friend WithEvents AtualizaImpostosToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CartaDeCorreçãoToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents BtnAtualiza As Button
+    Friend WithEvents Button1 As Button
+    Friend WithEvents RenomearArquivoToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TextBox2LiquidoTrans As TextBox
+    Friend WithEvents TextBox1PesoTrans As TextBox
+    Friend WithEvents CheckBoxCSToutros As CheckBox
+    Friend WithEvents CheckBoxGeraTributo As CheckBox
+    Friend WithEvents MunicipioDestNFeCabTextBox As ComboBox
+    Friend WithEvents CadCidadeIBGEBindingSource As BindingSource
+    Friend WithEvents Cad_Cidade_IBGETableAdapter As DadosNFeDataSetTableAdapters.Cad_Cidade_IBGETableAdapter
+    Friend WithEvents CodigoTextBox1 As TextBox
+    Friend WithEvents Button2 As Button
+    Friend WithEvents Button3 As Button
+    Friend WithEvents CheckBoxCPF As RadioButton
+    Friend WithEvents CheckBoxCnpj As RadioButton
+    Friend WithEvents Button4 As Button
+    Friend WithEvents ItensReportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents AtualizaTotaisToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents RadioButtonCPFTransNulo As RadioButton
+    Friend WithEvents CheckBoxcalculaPeso As CheckBox
+    Friend WithEvents AtualizaTotalNFeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Button5 As Button
+    Friend WithEvents Button6 As Button
+    Friend WithEvents ButtonBuscarVendas As Button
+    Friend WithEvents CheckBoxNT As CheckBox
+    Friend WithEvents StatusServiçoNFeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CancelarSVRSToolStripMenuItem As ToolStripMenuItem
+End Class

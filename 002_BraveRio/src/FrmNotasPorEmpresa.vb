@@ -1,0 +1,28 @@
+Public Class FrmNotasPorEmpresa
+
+    Sub AplicaEmpresa()
+        For Each rows As DataGridViewRow In Cabecalho_NFeDataGridView.Rows()
+            ' Cell 15 is the NomeEmitNFeCab column; reordering the grid's columns changes which
+            ' field receives the name.
+            rows.Cells(15).Value = NomeEmitenteTextBox.Text
+        Next
+
+        SalvarempresaCab()
+    End Sub
+    Private Sub SalvarempresaCab()
+        Validate()
+        ' Commits the pending row edit so Update sees it.
+        Cabecalho_NFeBindingSource.EndEdit()
+        Cabecalho_NFeTableAdapter.Update(DadosNFeDataSet.Cabecalho_NFe)
+    End Sub
+
+    Private Sub FrmNotasPorEmpresa_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Emitente_NFeTableAdapter.Fill(DadosNFeDataSet.Emitente_NFe)
+        Cabecalho_NFeTableAdapter.Fill(DadosNFeDataSet.Cabecalho_NFe)
+        Itens_NFeTableAdapter.Fill(DadosNFeDataSet.Itens_NFe)
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        AplicaEmpresa()
+    End Sub
+End Class

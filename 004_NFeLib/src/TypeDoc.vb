@@ -1,0 +1,8 @@
+''' <summary>
+''' CNPJ is 0, the default for an unset TypeDoc.
+''' </summary>
+Public Enum TypeDoc
+    CNPJ
+    CPF
+    IE
+End Enum
