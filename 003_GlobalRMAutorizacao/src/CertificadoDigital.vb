@@ -5,6 +5,8 @@ Imports System.Xml
 Imports System.Security.Cryptography
 Imports System.Security.Cryptography.Xml
 
+Namespace Global.RM.Autorizacao
+
 ''' <summary>
 ''' Classe para assinatura digital e seleçào do certificado digital.
 ''' </summary>
@@ -124,3 +126,5 @@ Public Module CertificadoDigital
   End Function
 
 End Module
+
+End Namespace

@@ -1,3 +1,5 @@
+Namespace Global.RM.Autorizacao
+
 ''' <summary>
 ''' Web service settings for one state, environment, document model and service.
 ''' </summary>
@@ -111,3 +113,5 @@ Public Class ConfigWsUrls
   End Function
 
 End Class
+
+End Namespace
