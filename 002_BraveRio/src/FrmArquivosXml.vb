@@ -1,6 +1,6 @@
 Imports System.IO
 Imports RM.MontarXml
-Imports Ionic.Utils.Zip
+Imports Ionic.Zip
 Imports System.Net.Mail
 
 Public Class FrmArquivosXml

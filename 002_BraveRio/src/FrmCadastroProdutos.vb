@@ -25,7 +25,7 @@ Partial Public Class FrmCadastroProdutos
         BtnGravar.Enabled = True
     End Sub
 
-    Private Sub FrmCadastroProdutos_Load(sender As Object, e As EventArgs)
+    Private Sub FrmCadastroProdutos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'Carrega Dataset
         Me.CadastroItens_NFeTableAdapter.FillDesc(Me.DadosNFeDataSet.CadastroItens_NFe)
 
@@ -150,7 +150,7 @@ Partial Public Class FrmCadastroProdutos
         Me.Close()
     End Sub
 
-    Private Sub FrmCadastroProdutos_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub FrmCadastroProdutos_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
         ' Keys pressed inside child controls reach this handler only when the form's KeyPreview is
         ' on.
         If e.KeyCode = Keys.Escape Then

@@ -19,7 +19,7 @@ Partial Public Class FrmConsultaVendasRM
 
     End Sub
 
-    Private Sub FrmConsultaVendasRM_Load(sender As Object, e As EventArgs)
+    Private Sub FrmConsultaVendasRM_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Sold items are filled before the sales, so both tables in the dataset are loaded by the
         ' time the grid shows the sales.
         Me.TAB_VENDA_PRODUTOSTableAdapter.Fill(Me.DadosNFeDataSet.TAB_VENDA_PRODUTOS)

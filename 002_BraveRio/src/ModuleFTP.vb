@@ -42,7 +42,7 @@ Module ModuleFTP
     End Sub
 
     Public Sub GetSizeFileZipExe()
-        Dim dr As FtpWebRequest = WebRequest.Create(ftp_root & "/ExtrairZipRM.exe")
+        Dim dr As FtpWebRequest = WebRequest.Create(ftp_root & "/ExtrairZipRMNFe.exe")
 
         '-----------------------------------------------------------------------------------------------------
         'Coloca dados de Login
