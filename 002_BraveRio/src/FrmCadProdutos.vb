@@ -7,10 +7,12 @@ Public Class FrmCadProdutos
 
     Private Sub BtnNovo_Click(sender As Object, e As EventArgs) Handles BtnNovo.Click
         TABESTOQUEBindingSource.AddNew()
+        ' Mono's AddNew leaves the binding on the record shown before; the new row is the last one.
+        TABESTOQUEBindingSource.MoveLast()
         NomeProdutoCadItensNFeTextBox.Focus()
         ' Label3 holds the last saved code, and VB adds a numeric string arithmetically, so "41"
         ' becomes 42.
-        CProdutoCadItensNFeTextBox.Text = Label3.Text + 1
+        CProdutoCadItensNFeTextBox.Text = Val(Label3.Text) + 1
         NCMCadItensNFeTextBox.Text = "00000000"
         UComercializacaoCadItensNFeComboBox.Text = "UN"
         CFOPCadItensNFeTextBox.Text = "5405"

@@ -59,6 +59,8 @@ Partial Public Class FrmCadastroProdutos
 
         'Adiciona Registro
         Me.CadastroItensNFeBindingSource.AddNew()
+        ' Mono's AddNew leaves the binding on the record shown before; the new row is the last one.
+        Me.CadastroItensNFeBindingSource.MoveLast()
 
         'Preenche Campos do Produto
         CProdutoCadItensNFeTextBox.Text = CodigoTemporario

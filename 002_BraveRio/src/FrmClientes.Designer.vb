@@ -699,7 +699,7 @@ Partial Class FrmClientes
         '
         'FisicaClienteCheckBox
         '
-        Me.FisicaClienteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TABCLIENTEBindingSource, "FisicaCliente", True))
+        Me.FisicaClienteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TABCLIENTEBindingSource, "FisicaCliente", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Indeterminate))
         Me.FisicaClienteCheckBox.Location = New System.Drawing.Point(869, 108)
         Me.FisicaClienteCheckBox.Name = "FisicaClienteCheckBox"
         Me.FisicaClienteCheckBox.Size = New System.Drawing.Size(72, 24)
@@ -709,7 +709,7 @@ Partial Class FrmClientes
         '
         'JuridicaClienteCheckBox
         '
-        Me.JuridicaClienteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TABCLIENTEBindingSource, "JuridicaCliente", True))
+        Me.JuridicaClienteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TABCLIENTEBindingSource, "JuridicaCliente", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Indeterminate))
         Me.JuridicaClienteCheckBox.Location = New System.Drawing.Point(869, 126)
         Me.JuridicaClienteCheckBox.Name = "JuridicaClienteCheckBox"
         Me.JuridicaClienteCheckBox.Size = New System.Drawing.Size(104, 24)

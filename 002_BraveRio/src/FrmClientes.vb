@@ -9,6 +9,8 @@ Public Class FrmClientes
             ' AddNew moves the bound controls onto the new row, so the defaults below land on it
             ' and not on the record shown before.
             TABCLIENTEBindingSource.AddNew()
+            ' Mono's AddNew leaves the binding on the record shown before; the new row is the last one.
+            TABCLIENTEBindingSource.MoveLast()
             LogradouroCadDestTextBox.Text = "--"
             BairroCadDestTextBox.Text = "--"
             UFCadDestComboBox.Text = "PA"

@@ -121,7 +121,7 @@ Partial Class FrmConsultaClientes
         '
         'ControleClienteTextBox
         '
-        Me.ControleClienteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_CLIENTEBindingSource, "ControleCliente", True))
+        Me.ControleClienteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_CLIENTEBindingSource, "ControleCliente", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.ControleClienteTextBox.Location = New System.Drawing.Point(0, 0)
         Me.ControleClienteTextBox.Name = "ControleClienteTextBox"
         Me.ControleClienteTextBox.Size = New System.Drawing.Size(100, 20)
@@ -129,7 +129,7 @@ Partial Class FrmConsultaClientes
         '
         'CGCClienteTextBox
         '
-        Me.CGCClienteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_CLIENTEBindingSource, "CGCCliente", True))
+        Me.CGCClienteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_CLIENTEBindingSource, "CGCCliente", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CGCClienteTextBox.Location = New System.Drawing.Point(0, 0)
         Me.CGCClienteTextBox.Name = "CGCClienteTextBox"
         Me.CGCClienteTextBox.Size = New System.Drawing.Size(100, 20)
@@ -137,7 +137,7 @@ Partial Class FrmConsultaClientes
         '
         'CpfClienteTextBox
         '
-        Me.CpfClienteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_CLIENTEBindingSource, "CpfCliente", True))
+        Me.CpfClienteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_CLIENTEBindingSource, "CpfCliente", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CpfClienteTextBox.Location = New System.Drawing.Point(0, 0)
         Me.CpfClienteTextBox.Name = "CpfClienteTextBox"
         Me.CpfClienteTextBox.Size = New System.Drawing.Size(100, 20)
@@ -145,7 +145,7 @@ Partial Class FrmConsultaClientes
         '
         'NomeClienteTextBox
         '
-        Me.NomeClienteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_CLIENTEBindingSource, "NomeCliente", True))
+        Me.NomeClienteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_CLIENTEBindingSource, "NomeCliente", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.NomeClienteTextBox.Location = New System.Drawing.Point(0, 0)
         Me.NomeClienteTextBox.Name = "NomeClienteTextBox"
         Me.NomeClienteTextBox.Size = New System.Drawing.Size(100, 20)
@@ -153,7 +153,7 @@ Partial Class FrmConsultaClientes
         '
         'EnderecoClienteTextBox
         '
-        Me.EnderecoClienteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_CLIENTEBindingSource, "EnderecoCliente", True))
+        Me.EnderecoClienteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_CLIENTEBindingSource, "EnderecoCliente", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.EnderecoClienteTextBox.Location = New System.Drawing.Point(0, 0)
         Me.EnderecoClienteTextBox.Name = "EnderecoClienteTextBox"
         Me.EnderecoClienteTextBox.Size = New System.Drawing.Size(100, 20)
@@ -161,7 +161,7 @@ Partial Class FrmConsultaClientes
         '
         'BairroClienteTextBox
         '
-        Me.BairroClienteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_CLIENTEBindingSource, "BairroCliente", True))
+        Me.BairroClienteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_CLIENTEBindingSource, "BairroCliente", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.BairroClienteTextBox.Location = New System.Drawing.Point(0, 0)
         Me.BairroClienteTextBox.Name = "BairroClienteTextBox"
         Me.BairroClienteTextBox.Size = New System.Drawing.Size(100, 20)
@@ -169,7 +169,7 @@ Partial Class FrmConsultaClientes
         '
         'CodMunicipioClienteTextBox
         '
-        Me.CodMunicipioClienteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_CLIENTEBindingSource, "CodMunicipioCliente", True))
+        Me.CodMunicipioClienteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_CLIENTEBindingSource, "CodMunicipioCliente", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CodMunicipioClienteTextBox.Location = New System.Drawing.Point(0, 0)
         Me.CodMunicipioClienteTextBox.Name = "CodMunicipioClienteTextBox"
         Me.CodMunicipioClienteTextBox.Size = New System.Drawing.Size(100, 20)
@@ -177,7 +177,7 @@ Partial Class FrmConsultaClientes
         '
         'CidadeClienteTextBox
         '
-        Me.CidadeClienteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_CLIENTEBindingSource, "CidadeCliente", True))
+        Me.CidadeClienteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_CLIENTEBindingSource, "CidadeCliente", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CidadeClienteTextBox.Location = New System.Drawing.Point(0, 0)
         Me.CidadeClienteTextBox.Name = "CidadeClienteTextBox"
         Me.CidadeClienteTextBox.Size = New System.Drawing.Size(100, 20)
@@ -185,7 +185,7 @@ Partial Class FrmConsultaClientes
         '
         'EstadoClienteTextBox
         '
-        Me.EstadoClienteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_CLIENTEBindingSource, "EstadoCliente", True))
+        Me.EstadoClienteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_CLIENTEBindingSource, "EstadoCliente", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.EstadoClienteTextBox.Location = New System.Drawing.Point(0, 0)
         Me.EstadoClienteTextBox.Name = "EstadoClienteTextBox"
         Me.EstadoClienteTextBox.Size = New System.Drawing.Size(100, 20)
@@ -193,7 +193,7 @@ Partial Class FrmConsultaClientes
         '
         'InscricaoEstadClienteTextBox
         '
-        Me.InscricaoEstadClienteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_CLIENTEBindingSource, "InscricaoEstadCliente", True))
+        Me.InscricaoEstadClienteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_CLIENTEBindingSource, "InscricaoEstadCliente", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.InscricaoEstadClienteTextBox.Location = New System.Drawing.Point(0, 0)
         Me.InscricaoEstadClienteTextBox.Name = "InscricaoEstadClienteTextBox"
         Me.InscricaoEstadClienteTextBox.Size = New System.Drawing.Size(100, 20)
@@ -201,7 +201,7 @@ Partial Class FrmConsultaClientes
         '
         'CepClienteTextBox
         '
-        Me.CepClienteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_CLIENTEBindingSource, "CepCliente", True))
+        Me.CepClienteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_CLIENTEBindingSource, "CepCliente", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CepClienteTextBox.Location = New System.Drawing.Point(0, 0)
         Me.CepClienteTextBox.Name = "CepClienteTextBox"
         Me.CepClienteTextBox.Size = New System.Drawing.Size(100, 20)
@@ -209,7 +209,7 @@ Partial Class FrmConsultaClientes
         '
         'TelefoneClienteTextBox
         '
-        Me.TelefoneClienteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_CLIENTEBindingSource, "TelefoneCliente", True))
+        Me.TelefoneClienteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_CLIENTEBindingSource, "TelefoneCliente", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TelefoneClienteTextBox.Location = New System.Drawing.Point(0, 0)
         Me.TelefoneClienteTextBox.Name = "TelefoneClienteTextBox"
         Me.TelefoneClienteTextBox.Size = New System.Drawing.Size(100, 20)
@@ -217,7 +217,7 @@ Partial Class FrmConsultaClientes
         '
         'EMailClienteTextBox
         '
-        Me.EMailClienteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_CLIENTEBindingSource, "eMailCliente", True))
+        Me.EMailClienteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_CLIENTEBindingSource, "eMailCliente", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.EMailClienteTextBox.Location = New System.Drawing.Point(0, 0)
         Me.EMailClienteTextBox.Name = "EMailClienteTextBox"
         Me.EMailClienteTextBox.Size = New System.Drawing.Size(100, 20)
@@ -225,7 +225,7 @@ Partial Class FrmConsultaClientes
         '
         'FisicaClienteCheckBox
         '
-        Me.FisicaClienteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TAB_CLIENTEBindingSource, "FisicaCliente", True))
+        Me.FisicaClienteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TAB_CLIENTEBindingSource, "FisicaCliente", True, System.Windows.Forms.DataSourceUpdateMode.Never, System.Windows.Forms.CheckState.Indeterminate))
         Me.FisicaClienteCheckBox.Location = New System.Drawing.Point(0, 0)
         Me.FisicaClienteCheckBox.Name = "FisicaClienteCheckBox"
         Me.FisicaClienteCheckBox.Size = New System.Drawing.Size(100, 24)
@@ -234,7 +234,7 @@ Partial Class FrmConsultaClientes
         '
         'JuridicaClienteCheckBox
         '
-        Me.JuridicaClienteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TAB_CLIENTEBindingSource, "JuridicaCliente", True))
+        Me.JuridicaClienteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TAB_CLIENTEBindingSource, "JuridicaCliente", True, System.Windows.Forms.DataSourceUpdateMode.Never, System.Windows.Forms.CheckState.Indeterminate))
         Me.JuridicaClienteCheckBox.Location = New System.Drawing.Point(0, 0)
         Me.JuridicaClienteCheckBox.Name = "JuridicaClienteCheckBox"
         Me.JuridicaClienteCheckBox.Size = New System.Drawing.Size(100, 24)

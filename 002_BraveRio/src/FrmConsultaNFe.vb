@@ -204,6 +204,8 @@ Partial Public Class FrmConsultaNFe
     Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem1.Click
         ' This adds a new header row through the binding source.
         Me.Cabecalho_NFeBindingSource.AddNew()
+        ' Mono's AddNew leaves the binding on the record shown before; the new row is the last one.
+        Me.Cabecalho_NFeBindingSource.MoveLast()
         ' Validate runs the focused control's validation. EndEdit then commits the pending row to
         ' the DataTable before Update sends it to the database. Without EndEdit the new row would
         ' not be saved.

@@ -1299,7 +1299,7 @@ Partial Class FrmConsultaProdutos
         '
         'ControleCadItensNFeTextBox
         '
-        Me.ControleCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "ControleCadItensNFe", True))
+        Me.ControleCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "ControleCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.ControleCadItensNFeTextBox.Location = New System.Drawing.Point(248, 29)
         Me.ControleCadItensNFeTextBox.Name = "ControleCadItensNFeTextBox"
         Me.ControleCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1317,7 +1317,7 @@ Partial Class FrmConsultaProdutos
         '
         'CProdutoCadItensNFeTextBox
         '
-        Me.CProdutoCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "cProdutoCadItensNFe", True))
+        Me.CProdutoCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "cProdutoCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CProdutoCadItensNFeTextBox.Location = New System.Drawing.Point(248, 58)
         Me.CProdutoCadItensNFeTextBox.Name = "CProdutoCadItensNFeTextBox"
         Me.CProdutoCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1325,7 +1325,7 @@ Partial Class FrmConsultaProdutos
         '
         'CEANCadItensNFeTextBox
         '
-        Me.CEANCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "cEANCadItensNFe", True))
+        Me.CEANCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "cEANCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CEANCadItensNFeTextBox.Location = New System.Drawing.Point(248, 87)
         Me.CEANCadItensNFeTextBox.Name = "CEANCadItensNFeTextBox"
         Me.CEANCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1333,7 +1333,7 @@ Partial Class FrmConsultaProdutos
         '
         'NomeProdutoCadItensNFeTextBox
         '
-        Me.NomeProdutoCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "NomeProdutoCadItensNFe", True))
+        Me.NomeProdutoCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "NomeProdutoCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.NomeProdutoCadItensNFeTextBox.Location = New System.Drawing.Point(248, 116)
         Me.NomeProdutoCadItensNFeTextBox.Name = "NomeProdutoCadItensNFeTextBox"
         Me.NomeProdutoCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1341,7 +1341,7 @@ Partial Class FrmConsultaProdutos
         '
         'NCMCadItensNFeTextBox
         '
-        Me.NCMCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "NCMCadItensNFe", True))
+        Me.NCMCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "NCMCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.NCMCadItensNFeTextBox.Location = New System.Drawing.Point(248, 145)
         Me.NCMCadItensNFeTextBox.Name = "NCMCadItensNFeTextBox"
         Me.NCMCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1349,7 +1349,7 @@ Partial Class FrmConsultaProdutos
         '
         'NveOpcCadItensNFeTextBox
         '
-        Me.NveOpcCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "NveOpcCadItensNFe", True))
+        Me.NveOpcCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "NveOpcCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.NveOpcCadItensNFeTextBox.Location = New System.Drawing.Point(248, 174)
         Me.NveOpcCadItensNFeTextBox.Name = "NveOpcCadItensNFeTextBox"
         Me.NveOpcCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1357,7 +1357,7 @@ Partial Class FrmConsultaProdutos
         '
         'EXTIPECadItensNFeTextBox
         '
-        Me.EXTIPECadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "EXTIPECadItensNFe", True))
+        Me.EXTIPECadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "EXTIPECadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.EXTIPECadItensNFeTextBox.Location = New System.Drawing.Point(248, 203)
         Me.EXTIPECadItensNFeTextBox.Name = "EXTIPECadItensNFeTextBox"
         Me.EXTIPECadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1365,7 +1365,7 @@ Partial Class FrmConsultaProdutos
         '
         'CFOPCadItensNFeTextBox
         '
-        Me.CFOPCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "CFOPCadItensNFe", True))
+        Me.CFOPCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "CFOPCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CFOPCadItensNFeTextBox.Location = New System.Drawing.Point(248, 232)
         Me.CFOPCadItensNFeTextBox.Name = "CFOPCadItensNFeTextBox"
         Me.CFOPCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1373,7 +1373,7 @@ Partial Class FrmConsultaProdutos
         '
         'UComercializacaoCadItensNFeComboBox
         '
-        Me.UComercializacaoCadItensNFeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "uComercializacaoCadItensNFe", True))
+        Me.UComercializacaoCadItensNFeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "uComercializacaoCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.UComercializacaoCadItensNFeComboBox.FormattingEnabled = True
         Me.UComercializacaoCadItensNFeComboBox.Location = New System.Drawing.Point(248, 261)
         Me.UComercializacaoCadItensNFeComboBox.Name = "UComercializacaoCadItensNFeComboBox"
@@ -1382,7 +1382,7 @@ Partial Class FrmConsultaProdutos
         '
         'QComercializacaoCadItensNFeTextBox
         '
-        Me.QComercializacaoCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "qComercializacaoCadItensNFe", True))
+        Me.QComercializacaoCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "qComercializacaoCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.QComercializacaoCadItensNFeTextBox.Location = New System.Drawing.Point(248, 290)
         Me.QComercializacaoCadItensNFeTextBox.Name = "QComercializacaoCadItensNFeTextBox"
         Me.QComercializacaoCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1390,7 +1390,7 @@ Partial Class FrmConsultaProdutos
         '
         'VUnComercializacaoCadItensNFeTextBox
         '
-        Me.VUnComercializacaoCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vUnComercializacaoCadItensNFe", True))
+        Me.VUnComercializacaoCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vUnComercializacaoCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VUnComercializacaoCadItensNFeTextBox.Location = New System.Drawing.Point(248, 319)
         Me.VUnComercializacaoCadItensNFeTextBox.Name = "VUnComercializacaoCadItensNFeTextBox"
         Me.VUnComercializacaoCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1398,7 +1398,7 @@ Partial Class FrmConsultaProdutos
         '
         'CEANTributacaoCadItensNFeTextBox
         '
-        Me.CEANTributacaoCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "cEANTributacaoCadItensNFe", True))
+        Me.CEANTributacaoCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "cEANTributacaoCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CEANTributacaoCadItensNFeTextBox.Location = New System.Drawing.Point(248, 377)
         Me.CEANTributacaoCadItensNFeTextBox.Name = "CEANTributacaoCadItensNFeTextBox"
         Me.CEANTributacaoCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1406,7 +1406,7 @@ Partial Class FrmConsultaProdutos
         '
         'UTributacaoCadItensNFeComboBox
         '
-        Me.UTributacaoCadItensNFeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "uTributacaoCadItensNFe", True))
+        Me.UTributacaoCadItensNFeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "uTributacaoCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.UTributacaoCadItensNFeComboBox.FormattingEnabled = True
         Me.UTributacaoCadItensNFeComboBox.Location = New System.Drawing.Point(248, 406)
         Me.UTributacaoCadItensNFeComboBox.Name = "UTributacaoCadItensNFeComboBox"
@@ -1415,7 +1415,7 @@ Partial Class FrmConsultaProdutos
         '
         'QTributacaoCadItensNFeTextBox
         '
-        Me.QTributacaoCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "qTributacaoCadItensNFe", True))
+        Me.QTributacaoCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "qTributacaoCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.QTributacaoCadItensNFeTextBox.Location = New System.Drawing.Point(248, 435)
         Me.QTributacaoCadItensNFeTextBox.Name = "QTributacaoCadItensNFeTextBox"
         Me.QTributacaoCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1423,7 +1423,7 @@ Partial Class FrmConsultaProdutos
         '
         'VUnTributacaoCadItensNFeTextBox
         '
-        Me.VUnTributacaoCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vUnTributacaoCadItensNFe", True))
+        Me.VUnTributacaoCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vUnTributacaoCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VUnTributacaoCadItensNFeTextBox.Location = New System.Drawing.Point(248, 464)
         Me.VUnTributacaoCadItensNFeTextBox.Name = "VUnTributacaoCadItensNFeTextBox"
         Me.VUnTributacaoCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1431,7 +1431,7 @@ Partial Class FrmConsultaProdutos
         '
         'OrigemImpCadItensNFeTextBox
         '
-        Me.OrigemImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "OrigemImpCadItensNFe", True))
+        Me.OrigemImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "OrigemImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.OrigemImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 493)
         Me.OrigemImpCadItensNFeTextBox.Name = "OrigemImpCadItensNFeTextBox"
         Me.OrigemImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1439,7 +1439,7 @@ Partial Class FrmConsultaProdutos
         '
         'CSTImpCadItensNFeTextBox
         '
-        Me.CSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "CSTImpCadItensNFe", True))
+        Me.CSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "CSTImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CSTImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 522)
         Me.CSTImpCadItensNFeTextBox.Name = "CSTImpCadItensNFeTextBox"
         Me.CSTImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1447,7 +1447,7 @@ Partial Class FrmConsultaProdutos
         '
         'CSOSNImpCadItensNFeTextBox
         '
-        Me.CSOSNImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "CSOSNImpCadItensNFe", True))
+        Me.CSOSNImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "CSOSNImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CSOSNImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 551)
         Me.CSOSNImpCadItensNFeTextBox.Name = "CSOSNImpCadItensNFeTextBox"
         Me.CSOSNImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1455,7 +1455,7 @@ Partial Class FrmConsultaProdutos
         '
         'ModBaseCalcImpCadItensNFeTextBox
         '
-        Me.ModBaseCalcImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "ModBaseCalcImpCadItensNFe", True))
+        Me.ModBaseCalcImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "ModBaseCalcImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.ModBaseCalcImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 580)
         Me.ModBaseCalcImpCadItensNFeTextBox.Name = "ModBaseCalcImpCadItensNFeTextBox"
         Me.ModBaseCalcImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1463,7 +1463,7 @@ Partial Class FrmConsultaProdutos
         '
         'PRedBCImpCadItensNFeTextBox
         '
-        Me.PRedBCImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "pRedBCImpCadItensNFe", True))
+        Me.PRedBCImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "pRedBCImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.PRedBCImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 609)
         Me.PRedBCImpCadItensNFeTextBox.Name = "PRedBCImpCadItensNFeTextBox"
         Me.PRedBCImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1471,7 +1471,7 @@ Partial Class FrmConsultaProdutos
         '
         'VBaseCalcImpCadItensNFeTextBox
         '
-        Me.VBaseCalcImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vBaseCalcImpCadItensNFe", True))
+        Me.VBaseCalcImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vBaseCalcImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VBaseCalcImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 638)
         Me.VBaseCalcImpCadItensNFeTextBox.Name = "VBaseCalcImpCadItensNFeTextBox"
         Me.VBaseCalcImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1479,7 +1479,7 @@ Partial Class FrmConsultaProdutos
         '
         'PICMSImpCadItensNFeTextBox
         '
-        Me.PICMSImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "pICMSImpCadItensNFe", True))
+        Me.PICMSImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "pICMSImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.PICMSImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 667)
         Me.PICMSImpCadItensNFeTextBox.Name = "PICMSImpCadItensNFeTextBox"
         Me.PICMSImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1487,7 +1487,7 @@ Partial Class FrmConsultaProdutos
         '
         'VICMSImpCadItensNFeTextBox
         '
-        Me.VICMSImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vICMSImpCadItensNFe", True))
+        Me.VICMSImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vICMSImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VICMSImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 696)
         Me.VICMSImpCadItensNFeTextBox.Name = "VICMSImpCadItensNFeTextBox"
         Me.VICMSImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1495,7 +1495,7 @@ Partial Class FrmConsultaProdutos
         '
         'ModBaseCalcSTImpCadItensNFeTextBox
         '
-        Me.ModBaseCalcSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "ModBaseCalcSTImpCadItensNFe", True))
+        Me.ModBaseCalcSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "ModBaseCalcSTImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.ModBaseCalcSTImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 725)
         Me.ModBaseCalcSTImpCadItensNFeTextBox.Name = "ModBaseCalcSTImpCadItensNFeTextBox"
         Me.ModBaseCalcSTImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1503,7 +1503,7 @@ Partial Class FrmConsultaProdutos
         '
         'PMVASTImpCadItensNFeTextBox
         '
-        Me.PMVASTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "pMVASTImpCadItensNFe", True))
+        Me.PMVASTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "pMVASTImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.PMVASTImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 754)
         Me.PMVASTImpCadItensNFeTextBox.Name = "PMVASTImpCadItensNFeTextBox"
         Me.PMVASTImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1511,7 +1511,7 @@ Partial Class FrmConsultaProdutos
         '
         'PRedBCSTImpCadItensNFeTextBox
         '
-        Me.PRedBCSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "pRedBCSTImpCadItensNFe", True))
+        Me.PRedBCSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "pRedBCSTImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.PRedBCSTImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 783)
         Me.PRedBCSTImpCadItensNFeTextBox.Name = "PRedBCSTImpCadItensNFeTextBox"
         Me.PRedBCSTImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1519,7 +1519,7 @@ Partial Class FrmConsultaProdutos
         '
         'VBaseCalcSTImpCadItensNFeTextBox
         '
-        Me.VBaseCalcSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vBaseCalcSTImpCadItensNFe", True))
+        Me.VBaseCalcSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vBaseCalcSTImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VBaseCalcSTImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 812)
         Me.VBaseCalcSTImpCadItensNFeTextBox.Name = "VBaseCalcSTImpCadItensNFeTextBox"
         Me.VBaseCalcSTImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1527,7 +1527,7 @@ Partial Class FrmConsultaProdutos
         '
         'PICMSSTImpCadItensNFeTextBox
         '
-        Me.PICMSSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "pICMSSTImpCadItensNFe", True))
+        Me.PICMSSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "pICMSSTImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.PICMSSTImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 841)
         Me.PICMSSTImpCadItensNFeTextBox.Name = "PICMSSTImpCadItensNFeTextBox"
         Me.PICMSSTImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1535,7 +1535,7 @@ Partial Class FrmConsultaProdutos
         '
         'VICMSSTImpCadItensNFeTextBox
         '
-        Me.VICMSSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vICMSSTImpCadItensNFe", True))
+        Me.VICMSSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vICMSSTImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VICMSSTImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 870)
         Me.VICMSSTImpCadItensNFeTextBox.Name = "VICMSSTImpCadItensNFeTextBox"
         Me.VICMSSTImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1543,7 +1543,7 @@ Partial Class FrmConsultaProdutos
         '
         'VBaseCalcSTRetImpCadItensNFeTextBox
         '
-        Me.VBaseCalcSTRetImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vBaseCalcSTRetImpCadItensNFe", True))
+        Me.VBaseCalcSTRetImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vBaseCalcSTRetImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VBaseCalcSTRetImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 899)
         Me.VBaseCalcSTRetImpCadItensNFeTextBox.Name = "VBaseCalcSTRetImpCadItensNFeTextBox"
         Me.VBaseCalcSTRetImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1551,7 +1551,7 @@ Partial Class FrmConsultaProdutos
         '
         'VICMSRetImpCadItensNFeTextBox
         '
-        Me.VICMSRetImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vICMSRetImpCadItensNFe", True))
+        Me.VICMSRetImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vICMSRetImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VICMSRetImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 928)
         Me.VICMSRetImpCadItensNFeTextBox.Name = "VICMSRetImpCadItensNFeTextBox"
         Me.VICMSRetImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1559,7 +1559,7 @@ Partial Class FrmConsultaProdutos
         '
         'VBCSTDestImpCadItensNFeTextBox
         '
-        Me.VBCSTDestImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vBCSTDestImpCadItensNFe", True))
+        Me.VBCSTDestImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vBCSTDestImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VBCSTDestImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 957)
         Me.VBCSTDestImpCadItensNFeTextBox.Name = "VBCSTDestImpCadItensNFeTextBox"
         Me.VBCSTDestImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1567,7 +1567,7 @@ Partial Class FrmConsultaProdutos
         '
         'VICMSSTDestImpCadItensNFeTextBox
         '
-        Me.VICMSSTDestImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vICMSSTDestImpCadItensNFe", True))
+        Me.VICMSSTDestImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vICMSSTDestImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VICMSSTDestImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 986)
         Me.VICMSSTDestImpCadItensNFeTextBox.Name = "VICMSSTDestImpCadItensNFeTextBox"
         Me.VICMSSTDestImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1575,7 +1575,7 @@ Partial Class FrmConsultaProdutos
         '
         'MotDestICMSImpCadItensNFeTextBox
         '
-        Me.MotDestICMSImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "MotDestICMSImpCadItensNFe", True))
+        Me.MotDestICMSImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "MotDestICMSImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.MotDestICMSImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1015)
         Me.MotDestICMSImpCadItensNFeTextBox.Name = "MotDestICMSImpCadItensNFeTextBox"
         Me.MotDestICMSImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1583,7 +1583,7 @@ Partial Class FrmConsultaProdutos
         '
         'PBCOpImpCadItensNFeTextBox
         '
-        Me.PBCOpImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "pBCOpImpCadItensNFe", True))
+        Me.PBCOpImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "pBCOpImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.PBCOpImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1044)
         Me.PBCOpImpCadItensNFeTextBox.Name = "PBCOpImpCadItensNFeTextBox"
         Me.PBCOpImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1591,7 +1591,7 @@ Partial Class FrmConsultaProdutos
         '
         'UFSTImpCadItensNFeTextBox
         '
-        Me.UFSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "UFSTImpCadItensNFe", True))
+        Me.UFSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "UFSTImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.UFSTImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1073)
         Me.UFSTImpCadItensNFeTextBox.Name = "UFSTImpCadItensNFeTextBox"
         Me.UFSTImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1599,7 +1599,7 @@ Partial Class FrmConsultaProdutos
         '
         'PCredSNImpCadItensNFeTextBox
         '
-        Me.PCredSNImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "pCredSNImpCadItensNFe", True))
+        Me.PCredSNImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "pCredSNImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.PCredSNImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1102)
         Me.PCredSNImpCadItensNFeTextBox.Name = "PCredSNImpCadItensNFeTextBox"
         Me.PCredSNImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1607,7 +1607,7 @@ Partial Class FrmConsultaProdutos
         '
         'VCredICMSSNImpCadItensNFeTextBox
         '
-        Me.VCredICMSSNImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vCredICMSSNImpCadItensNFe", True))
+        Me.VCredICMSSNImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vCredICMSSNImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VCredICMSSNImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1131)
         Me.VCredICMSSNImpCadItensNFeTextBox.Name = "VCredICMSSNImpCadItensNFeTextBox"
         Me.VCredICMSSNImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1615,7 +1615,7 @@ Partial Class FrmConsultaProdutos
         '
         'VICMSDesonImpCadItensNFeTextBox
         '
-        Me.VICMSDesonImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vICMSDesonImpCadItensNFe", True))
+        Me.VICMSDesonImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vICMSDesonImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VICMSDesonImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1160)
         Me.VICMSDesonImpCadItensNFeTextBox.Name = "VICMSDesonImpCadItensNFeTextBox"
         Me.VICMSDesonImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1623,7 +1623,7 @@ Partial Class FrmConsultaProdutos
         '
         'VICMSOpImpCadItensNFeTextBox
         '
-        Me.VICMSOpImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vICMSOpImpCadItensNFe", True))
+        Me.VICMSOpImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vICMSOpImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VICMSOpImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1189)
         Me.VICMSOpImpCadItensNFeTextBox.Name = "VICMSOpImpCadItensNFeTextBox"
         Me.VICMSOpImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1631,7 +1631,7 @@ Partial Class FrmConsultaProdutos
         '
         'PDifImpCadItensNFeTextBox
         '
-        Me.PDifImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "pDifImpCadItensNFe", True))
+        Me.PDifImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "pDifImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.PDifImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1218)
         Me.PDifImpCadItensNFeTextBox.Name = "PDifImpCadItensNFeTextBox"
         Me.PDifImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1639,7 +1639,7 @@ Partial Class FrmConsultaProdutos
         '
         'VICMSDIFImpCadItensNFeTextBox
         '
-        Me.VICMSDIFImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vICMSDIFImpCadItensNFe", True))
+        Me.VICMSDIFImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vICMSDIFImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VICMSDIFImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1247)
         Me.VICMSDIFImpCadItensNFeTextBox.Name = "VICMSDIFImpCadItensNFeTextBox"
         Me.VICMSDIFImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1647,7 +1647,7 @@ Partial Class FrmConsultaProdutos
         '
         'ClEnqImpCadItensNFeTextBox
         '
-        Me.ClEnqImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "clEnqImpCadItensNFe", True))
+        Me.ClEnqImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "clEnqImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.ClEnqImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1276)
         Me.ClEnqImpCadItensNFeTextBox.Name = "ClEnqImpCadItensNFeTextBox"
         Me.ClEnqImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1655,7 +1655,7 @@ Partial Class FrmConsultaProdutos
         '
         'CNPJProdImpCadItensNFeTextBox
         '
-        Me.CNPJProdImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "CNPJProdImpCadItensNFe", True))
+        Me.CNPJProdImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "CNPJProdImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CNPJProdImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1305)
         Me.CNPJProdImpCadItensNFeTextBox.Name = "CNPJProdImpCadItensNFeTextBox"
         Me.CNPJProdImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1663,7 +1663,7 @@ Partial Class FrmConsultaProdutos
         '
         'CSeloImpCadItensNFeTextBox
         '
-        Me.CSeloImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "cSeloImpCadItensNFe", True))
+        Me.CSeloImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "cSeloImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CSeloImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1334)
         Me.CSeloImpCadItensNFeTextBox.Name = "CSeloImpCadItensNFeTextBox"
         Me.CSeloImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1671,7 +1671,7 @@ Partial Class FrmConsultaProdutos
         '
         'CEnqImpCadItensNFeTextBox
         '
-        Me.CEnqImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "cEnqImpCadItensNFe", True))
+        Me.CEnqImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "cEnqImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CEnqImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1363)
         Me.CEnqImpCadItensNFeTextBox.Name = "CEnqImpCadItensNFeTextBox"
         Me.CEnqImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1679,7 +1679,7 @@ Partial Class FrmConsultaProdutos
         '
         'CSTIPIImpCadItensNFeTextBox
         '
-        Me.CSTIPIImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "CSTIPIImpCadItensNFe", True))
+        Me.CSTIPIImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "CSTIPIImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CSTIPIImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1392)
         Me.CSTIPIImpCadItensNFeTextBox.Name = "CSTIPIImpCadItensNFeTextBox"
         Me.CSTIPIImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1687,7 +1687,7 @@ Partial Class FrmConsultaProdutos
         '
         'VBaseCalcIPIImpCadItensNFeTextBox
         '
-        Me.VBaseCalcIPIImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vBaseCalcIPIImpCadItensNFe", True))
+        Me.VBaseCalcIPIImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vBaseCalcIPIImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VBaseCalcIPIImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1421)
         Me.VBaseCalcIPIImpCadItensNFeTextBox.Name = "VBaseCalcIPIImpCadItensNFeTextBox"
         Me.VBaseCalcIPIImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1695,7 +1695,7 @@ Partial Class FrmConsultaProdutos
         '
         'PIPIImpCadItensNFeTextBox
         '
-        Me.PIPIImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "pIPIImpCadItensNFe", True))
+        Me.PIPIImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "pIPIImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.PIPIImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1450)
         Me.PIPIImpCadItensNFeTextBox.Name = "PIPIImpCadItensNFeTextBox"
         Me.PIPIImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1703,7 +1703,7 @@ Partial Class FrmConsultaProdutos
         '
         'VIPIImpCadItensNFeTextBox
         '
-        Me.VIPIImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vIPIImpCadItensNFe", True))
+        Me.VIPIImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vIPIImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VIPIImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1479)
         Me.VIPIImpCadItensNFeTextBox.Name = "VIPIImpCadItensNFeTextBox"
         Me.VIPIImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1711,7 +1711,7 @@ Partial Class FrmConsultaProdutos
         '
         'QUnidImpCadItensNFeTextBox
         '
-        Me.QUnidImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "qUnidImpCadItensNFe", True))
+        Me.QUnidImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "qUnidImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.QUnidImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1508)
         Me.QUnidImpCadItensNFeTextBox.Name = "QUnidImpCadItensNFeTextBox"
         Me.QUnidImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1719,7 +1719,7 @@ Partial Class FrmConsultaProdutos
         '
         'VUnidImpCadItensNFeTextBox
         '
-        Me.VUnidImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vUnidImpCadItensNFe", True))
+        Me.VUnidImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vUnidImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VUnidImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1537)
         Me.VUnidImpCadItensNFeTextBox.Name = "VUnidImpCadItensNFeTextBox"
         Me.VUnidImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1727,7 +1727,7 @@ Partial Class FrmConsultaProdutos
         '
         'VBaseCalcIInfoImpCadItensNFeTextBox
         '
-        Me.VBaseCalcIInfoImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vBaseCalcIInfoImpCadItensNFe", True))
+        Me.VBaseCalcIInfoImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vBaseCalcIInfoImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VBaseCalcIInfoImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1566)
         Me.VBaseCalcIInfoImpCadItensNFeTextBox.Name = "VBaseCalcIInfoImpCadItensNFeTextBox"
         Me.VBaseCalcIInfoImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1735,7 +1735,7 @@ Partial Class FrmConsultaProdutos
         '
         'VDespAduImpCadItensNFeTextBox
         '
-        Me.VDespAduImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vDespAduImpCadItensNFe", True))
+        Me.VDespAduImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vDespAduImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VDespAduImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1595)
         Me.VDespAduImpCadItensNFeTextBox.Name = "VDespAduImpCadItensNFeTextBox"
         Me.VDespAduImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1743,7 +1743,7 @@ Partial Class FrmConsultaProdutos
         '
         'VIInfoImpCadItensNFeTextBox
         '
-        Me.VIInfoImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vIInfoImpCadItensNFe", True))
+        Me.VIInfoImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vIInfoImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VIInfoImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1624)
         Me.VIInfoImpCadItensNFeTextBox.Name = "VIInfoImpCadItensNFeTextBox"
         Me.VIInfoImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1751,7 +1751,7 @@ Partial Class FrmConsultaProdutos
         '
         'VIOFImpCadItensNFeTextBox
         '
-        Me.VIOFImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vIOFImpCadItensNFe", True))
+        Me.VIOFImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vIOFImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VIOFImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1653)
         Me.VIOFImpCadItensNFeTextBox.Name = "VIOFImpCadItensNFeTextBox"
         Me.VIOFImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1759,7 +1759,7 @@ Partial Class FrmConsultaProdutos
         '
         'CSTPISImpCadItensNFeTextBox
         '
-        Me.CSTPISImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "CSTPISImpCadItensNFe", True))
+        Me.CSTPISImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "CSTPISImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CSTPISImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1682)
         Me.CSTPISImpCadItensNFeTextBox.Name = "CSTPISImpCadItensNFeTextBox"
         Me.CSTPISImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1767,7 +1767,7 @@ Partial Class FrmConsultaProdutos
         '
         'VBaseCalcPISImpCadItensNFeTextBox
         '
-        Me.VBaseCalcPISImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vBaseCalcPISImpCadItensNFe", True))
+        Me.VBaseCalcPISImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vBaseCalcPISImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VBaseCalcPISImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1711)
         Me.VBaseCalcPISImpCadItensNFeTextBox.Name = "VBaseCalcPISImpCadItensNFeTextBox"
         Me.VBaseCalcPISImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1775,7 +1775,7 @@ Partial Class FrmConsultaProdutos
         '
         'PPISImpCadItensNFeTextBox
         '
-        Me.PPISImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "pPISImpCadItensNFe", True))
+        Me.PPISImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "pPISImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.PPISImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1740)
         Me.PPISImpCadItensNFeTextBox.Name = "PPISImpCadItensNFeTextBox"
         Me.PPISImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1783,7 +1783,7 @@ Partial Class FrmConsultaProdutos
         '
         'VPISImpCadItensNFeTextBox
         '
-        Me.VPISImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vPISImpCadItensNFe", True))
+        Me.VPISImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vPISImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VPISImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1769)
         Me.VPISImpCadItensNFeTextBox.Name = "VPISImpCadItensNFeTextBox"
         Me.VPISImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1791,7 +1791,7 @@ Partial Class FrmConsultaProdutos
         '
         'QBaseCalcProdPISImpCadItensNFeTextBox
         '
-        Me.QBaseCalcProdPISImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "qBaseCalcProdPISImpCadItensNFe", True))
+        Me.QBaseCalcProdPISImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "qBaseCalcProdPISImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.QBaseCalcProdPISImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1798)
         Me.QBaseCalcProdPISImpCadItensNFeTextBox.Name = "QBaseCalcProdPISImpCadItensNFeTextBox"
         Me.QBaseCalcProdPISImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1799,7 +1799,7 @@ Partial Class FrmConsultaProdutos
         '
         'VAliqProdPISImpCadItensNFeTextBox
         '
-        Me.VAliqProdPISImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vAliqProdPISImpCadItensNFe", True))
+        Me.VAliqProdPISImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vAliqProdPISImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VAliqProdPISImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1827)
         Me.VAliqProdPISImpCadItensNFeTextBox.Name = "VAliqProdPISImpCadItensNFeTextBox"
         Me.VAliqProdPISImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1807,7 +1807,7 @@ Partial Class FrmConsultaProdutos
         '
         'VBaseCalcPISSTImpCadItensNFeTextBox
         '
-        Me.VBaseCalcPISSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vBaseCalcPISSTImpCadItensNFe", True))
+        Me.VBaseCalcPISSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vBaseCalcPISSTImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VBaseCalcPISSTImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1856)
         Me.VBaseCalcPISSTImpCadItensNFeTextBox.Name = "VBaseCalcPISSTImpCadItensNFeTextBox"
         Me.VBaseCalcPISSTImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1815,7 +1815,7 @@ Partial Class FrmConsultaProdutos
         '
         'PPISSTImpCadItensNFeTextBox
         '
-        Me.PPISSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "pPISSTImpCadItensNFe", True))
+        Me.PPISSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "pPISSTImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.PPISSTImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1885)
         Me.PPISSTImpCadItensNFeTextBox.Name = "PPISSTImpCadItensNFeTextBox"
         Me.PPISSTImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1823,7 +1823,7 @@ Partial Class FrmConsultaProdutos
         '
         'VPISSTImpCadItensNFeTextBox
         '
-        Me.VPISSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vPISSTImpCadItensNFe", True))
+        Me.VPISSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vPISSTImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VPISSTImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1914)
         Me.VPISSTImpCadItensNFeTextBox.Name = "VPISSTImpCadItensNFeTextBox"
         Me.VPISSTImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1831,7 +1831,7 @@ Partial Class FrmConsultaProdutos
         '
         'QBaseCalcProdPISSTImpCadItensNFeTextBox
         '
-        Me.QBaseCalcProdPISSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "qBaseCalcProdPISSTImpCadItensNFe", True))
+        Me.QBaseCalcProdPISSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "qBaseCalcProdPISSTImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.QBaseCalcProdPISSTImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1943)
         Me.QBaseCalcProdPISSTImpCadItensNFeTextBox.Name = "QBaseCalcProdPISSTImpCadItensNFeTextBox"
         Me.QBaseCalcProdPISSTImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1839,7 +1839,7 @@ Partial Class FrmConsultaProdutos
         '
         'VAliqProdPISSTImpCadItensNFeTextBox
         '
-        Me.VAliqProdPISSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vAliqProdPISSTImpCadItensNFe", True))
+        Me.VAliqProdPISSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vAliqProdPISSTImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VAliqProdPISSTImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 1972)
         Me.VAliqProdPISSTImpCadItensNFeTextBox.Name = "VAliqProdPISSTImpCadItensNFeTextBox"
         Me.VAliqProdPISSTImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1847,7 +1847,7 @@ Partial Class FrmConsultaProdutos
         '
         'CSTCofinsImpCadItensNFeTextBox
         '
-        Me.CSTCofinsImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "CSTCofinsImpCadItensNFe", True))
+        Me.CSTCofinsImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "CSTCofinsImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CSTCofinsImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 2001)
         Me.CSTCofinsImpCadItensNFeTextBox.Name = "CSTCofinsImpCadItensNFeTextBox"
         Me.CSTCofinsImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1855,7 +1855,7 @@ Partial Class FrmConsultaProdutos
         '
         'VBaseCalcCofinsImpCadItensNFeTextBox
         '
-        Me.VBaseCalcCofinsImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vBaseCalcCofinsImpCadItensNFe", True))
+        Me.VBaseCalcCofinsImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vBaseCalcCofinsImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VBaseCalcCofinsImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 2030)
         Me.VBaseCalcCofinsImpCadItensNFeTextBox.Name = "VBaseCalcCofinsImpCadItensNFeTextBox"
         Me.VBaseCalcCofinsImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1863,7 +1863,7 @@ Partial Class FrmConsultaProdutos
         '
         'PCofinsImpCadItensNFeTextBox
         '
-        Me.PCofinsImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "pCofinsImpCadItensNFe", True))
+        Me.PCofinsImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "pCofinsImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.PCofinsImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 2059)
         Me.PCofinsImpCadItensNFeTextBox.Name = "PCofinsImpCadItensNFeTextBox"
         Me.PCofinsImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1871,7 +1871,7 @@ Partial Class FrmConsultaProdutos
         '
         'VCofinsImpCadItensNFeTextBox
         '
-        Me.VCofinsImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vCofinsImpCadItensNFe", True))
+        Me.VCofinsImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vCofinsImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VCofinsImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 2088)
         Me.VCofinsImpCadItensNFeTextBox.Name = "VCofinsImpCadItensNFeTextBox"
         Me.VCofinsImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1879,7 +1879,7 @@ Partial Class FrmConsultaProdutos
         '
         'QBaseCalcProdCofinsImpCadItensNFeTextBox
         '
-        Me.QBaseCalcProdCofinsImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "qBaseCalcProdCofinsImpCadItensNFe", True))
+        Me.QBaseCalcProdCofinsImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "qBaseCalcProdCofinsImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.QBaseCalcProdCofinsImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 2117)
         Me.QBaseCalcProdCofinsImpCadItensNFeTextBox.Name = "QBaseCalcProdCofinsImpCadItensNFeTextBox"
         Me.QBaseCalcProdCofinsImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1887,7 +1887,7 @@ Partial Class FrmConsultaProdutos
         '
         'VAliqProdCofinsImpCadItensNFeTextBox
         '
-        Me.VAliqProdCofinsImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vAliqProdCofinsImpCadItensNFe", True))
+        Me.VAliqProdCofinsImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vAliqProdCofinsImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VAliqProdCofinsImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 2146)
         Me.VAliqProdCofinsImpCadItensNFeTextBox.Name = "VAliqProdCofinsImpCadItensNFeTextBox"
         Me.VAliqProdCofinsImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1895,7 +1895,7 @@ Partial Class FrmConsultaProdutos
         '
         'VBaseCalcCofinsSTImpCadItensNFeTextBox
         '
-        Me.VBaseCalcCofinsSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vBaseCalcCofinsSTImpCadItensNFe", True))
+        Me.VBaseCalcCofinsSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vBaseCalcCofinsSTImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VBaseCalcCofinsSTImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 2175)
         Me.VBaseCalcCofinsSTImpCadItensNFeTextBox.Name = "VBaseCalcCofinsSTImpCadItensNFeTextBox"
         Me.VBaseCalcCofinsSTImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1903,7 +1903,7 @@ Partial Class FrmConsultaProdutos
         '
         'PCofinsSTImpCadItensNFeTextBox
         '
-        Me.PCofinsSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "pCofinsSTImpCadItensNFe", True))
+        Me.PCofinsSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "pCofinsSTImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.PCofinsSTImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 2204)
         Me.PCofinsSTImpCadItensNFeTextBox.Name = "PCofinsSTImpCadItensNFeTextBox"
         Me.PCofinsSTImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1911,7 +1911,7 @@ Partial Class FrmConsultaProdutos
         '
         'VCofinsSTImpCadItensNFeTextBox
         '
-        Me.VCofinsSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vCofinsSTImpCadItensNFe", True))
+        Me.VCofinsSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vCofinsSTImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VCofinsSTImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 2233)
         Me.VCofinsSTImpCadItensNFeTextBox.Name = "VCofinsSTImpCadItensNFeTextBox"
         Me.VCofinsSTImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1919,7 +1919,7 @@ Partial Class FrmConsultaProdutos
         '
         'QBaseCalcCofinsSTImpCadItensNFeTextBox
         '
-        Me.QBaseCalcCofinsSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "qBaseCalcCofinsSTImpCadItensNFe", True))
+        Me.QBaseCalcCofinsSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "qBaseCalcCofinsSTImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.QBaseCalcCofinsSTImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 2262)
         Me.QBaseCalcCofinsSTImpCadItensNFeTextBox.Name = "QBaseCalcCofinsSTImpCadItensNFeTextBox"
         Me.QBaseCalcCofinsSTImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1927,7 +1927,7 @@ Partial Class FrmConsultaProdutos
         '
         'VAliqProdCofinsSTImpCadItensNFeTextBox
         '
-        Me.VAliqProdCofinsSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vAliqProdCofinsSTImpCadItensNFe", True))
+        Me.VAliqProdCofinsSTImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vAliqProdCofinsSTImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VAliqProdCofinsSTImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 2291)
         Me.VAliqProdCofinsSTImpCadItensNFeTextBox.Name = "VAliqProdCofinsSTImpCadItensNFeTextBox"
         Me.VAliqProdCofinsSTImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1935,7 +1935,7 @@ Partial Class FrmConsultaProdutos
         '
         'VBaseCalcISSQNImpCadItensNFeTextBox
         '
-        Me.VBaseCalcISSQNImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vBaseCalcISSQNImpCadItensNFe", True))
+        Me.VBaseCalcISSQNImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vBaseCalcISSQNImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VBaseCalcISSQNImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 2320)
         Me.VBaseCalcISSQNImpCadItensNFeTextBox.Name = "VBaseCalcISSQNImpCadItensNFeTextBox"
         Me.VBaseCalcISSQNImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1943,7 +1943,7 @@ Partial Class FrmConsultaProdutos
         '
         'VAliqSSQNImpCadItensNFeTextBox
         '
-        Me.VAliqSSQNImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vAliqSSQNImpCadItensNFe", True))
+        Me.VAliqSSQNImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "vAliqSSQNImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VAliqSSQNImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 2349)
         Me.VAliqSSQNImpCadItensNFeTextBox.Name = "VAliqSSQNImpCadItensNFeTextBox"
         Me.VAliqSSQNImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1951,7 +1951,7 @@ Partial Class FrmConsultaProdutos
         '
         'CMunFGSSQNImpCadItensNFeTextBox
         '
-        Me.CMunFGSSQNImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "cMunFGSSQNImpCadItensNFe", True))
+        Me.CMunFGSSQNImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "cMunFGSSQNImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CMunFGSSQNImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 2378)
         Me.CMunFGSSQNImpCadItensNFeTextBox.Name = "CMunFGSSQNImpCadItensNFeTextBox"
         Me.CMunFGSSQNImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1959,7 +1959,7 @@ Partial Class FrmConsultaProdutos
         '
         'CLisServSSQNImpCadItensNFeTextBox
         '
-        Me.CLisServSSQNImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "cLisServSSQNImpCadItensNFe", True))
+        Me.CLisServSSQNImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "cLisServSSQNImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CLisServSSQNImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 2407)
         Me.CLisServSSQNImpCadItensNFeTextBox.Name = "CLisServSSQNImpCadItensNFeTextBox"
         Me.CLisServSSQNImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1967,7 +1967,7 @@ Partial Class FrmConsultaProdutos
         '
         'CSitTribSSQNImpCadItensNFeTextBox
         '
-        Me.CSitTribSSQNImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "cSitTribSSQNImpCadItensNFe", True))
+        Me.CSitTribSSQNImpCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "cSitTribSSQNImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CSitTribSSQNImpCadItensNFeTextBox.Location = New System.Drawing.Point(248, 2436)
         Me.CSitTribSSQNImpCadItensNFeTextBox.Name = "CSitTribSSQNImpCadItensNFeTextBox"
         Me.CSitTribSSQNImpCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)
@@ -1975,7 +1975,7 @@ Partial Class FrmConsultaProdutos
         '
         'InfoAdicionalProdCadItensNFeTextBox
         '
-        Me.InfoAdicionalProdCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "InfoAdicionalProdCadItensNFe", True))
+        Me.InfoAdicionalProdCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItens_NFeBindingSource, "InfoAdicionalProdCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.InfoAdicionalProdCadItensNFeTextBox.Location = New System.Drawing.Point(248, 2465)
         Me.InfoAdicionalProdCadItensNFeTextBox.Name = "InfoAdicionalProdCadItensNFeTextBox"
         Me.InfoAdicionalProdCadItensNFeTextBox.Size = New System.Drawing.Size(121, 23)

@@ -6,7 +6,7 @@ Partial Public Class FrmConsultaProdutos
     End Sub
 
     Private Sub FrmConsultaProdutos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.CadastroItens_NFeTableAdapter.Fill(Me.DadosNFeDataSet.CadastroItens_NFe)
+        Me.CadastroItens_NFeTableAdapter.FillDesc(Me.DadosNFeDataSet.CadastroItens_NFe)
         TextBoxPesquisa.Select()
     End Sub
 

@@ -115,7 +115,7 @@ Partial Class FrmConsultaProdutosLORVETRA
         '
         'ControleEstoqueTextBox
         '
-        Me.ControleEstoqueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_ESTOQUEBindingSource, "ControleEstoque", True))
+        Me.ControleEstoqueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_ESTOQUEBindingSource, "ControleEstoque", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.ControleEstoqueTextBox.Location = New System.Drawing.Point(0, 0)
         Me.ControleEstoqueTextBox.Name = "ControleEstoqueTextBox"
         Me.ControleEstoqueTextBox.Size = New System.Drawing.Size(100, 20)
@@ -123,7 +123,7 @@ Partial Class FrmConsultaProdutosLORVETRA
         '
         'ProdutoEstoqueTextBox
         '
-        Me.ProdutoEstoqueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_ESTOQUEBindingSource, "ProdutoEstoque", True))
+        Me.ProdutoEstoqueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_ESTOQUEBindingSource, "ProdutoEstoque", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.ProdutoEstoqueTextBox.Location = New System.Drawing.Point(0, 0)
         Me.ProdutoEstoqueTextBox.Name = "ProdutoEstoqueTextBox"
         Me.ProdutoEstoqueTextBox.Size = New System.Drawing.Size(100, 20)
@@ -131,7 +131,7 @@ Partial Class FrmConsultaProdutosLORVETRA
         '
         'CodigoBarrasEstoqueTextBox
         '
-        Me.CodigoBarrasEstoqueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_ESTOQUEBindingSource, "CodigoBarrasEstoque", True))
+        Me.CodigoBarrasEstoqueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_ESTOQUEBindingSource, "CodigoBarrasEstoque", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CodigoBarrasEstoqueTextBox.Location = New System.Drawing.Point(0, 0)
         Me.CodigoBarrasEstoqueTextBox.Name = "CodigoBarrasEstoqueTextBox"
         Me.CodigoBarrasEstoqueTextBox.Size = New System.Drawing.Size(100, 20)
@@ -139,7 +139,7 @@ Partial Class FrmConsultaProdutosLORVETRA
         '
         'NCMSHEstoqueTextBox
         '
-        Me.NCMSHEstoqueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_ESTOQUEBindingSource, "NCMSHEstoque", True))
+        Me.NCMSHEstoqueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_ESTOQUEBindingSource, "NCMSHEstoque", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.NCMSHEstoqueTextBox.Location = New System.Drawing.Point(0, 0)
         Me.NCMSHEstoqueTextBox.Name = "NCMSHEstoqueTextBox"
         Me.NCMSHEstoqueTextBox.Size = New System.Drawing.Size(100, 20)
@@ -147,7 +147,7 @@ Partial Class FrmConsultaProdutosLORVETRA
         '
         'CFOPSaidaPdEstoqueTextBox
         '
-        Me.CFOPSaidaPdEstoqueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_ESTOQUEBindingSource, "CFOPSaidaPdEstoque", True))
+        Me.CFOPSaidaPdEstoqueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_ESTOQUEBindingSource, "CFOPSaidaPdEstoque", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CFOPSaidaPdEstoqueTextBox.Location = New System.Drawing.Point(0, 0)
         Me.CFOPSaidaPdEstoqueTextBox.Name = "CFOPSaidaPdEstoqueTextBox"
         Me.CFOPSaidaPdEstoqueTextBox.Size = New System.Drawing.Size(100, 20)
@@ -155,7 +155,7 @@ Partial Class FrmConsultaProdutosLORVETRA
         '
         'UnidadeEstoqueTextBox
         '
-        Me.UnidadeEstoqueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_ESTOQUEBindingSource, "UnidadeEstoque", True))
+        Me.UnidadeEstoqueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_ESTOQUEBindingSource, "UnidadeEstoque", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.UnidadeEstoqueTextBox.Location = New System.Drawing.Point(0, 0)
         Me.UnidadeEstoqueTextBox.Name = "UnidadeEstoqueTextBox"
         Me.UnidadeEstoqueTextBox.Size = New System.Drawing.Size(100, 20)
@@ -163,7 +163,7 @@ Partial Class FrmConsultaProdutosLORVETRA
         '
         'PrVendaVarejo1EstoqueTextBox
         '
-        Me.PrVendaVarejo1EstoqueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_ESTOQUEBindingSource, "PrVendaVarejo1Estoque", True))
+        Me.PrVendaVarejo1EstoqueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_ESTOQUEBindingSource, "PrVendaVarejo1Estoque", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.PrVendaVarejo1EstoqueTextBox.Location = New System.Drawing.Point(0, 0)
         Me.PrVendaVarejo1EstoqueTextBox.Name = "PrVendaVarejo1EstoqueTextBox"
         Me.PrVendaVarejo1EstoqueTextBox.Size = New System.Drawing.Size(100, 20)
@@ -171,7 +171,7 @@ Partial Class FrmConsultaProdutosLORVETRA
         '
         'OrigemTrbEstoqueTextBox
         '
-        Me.OrigemTrbEstoqueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_ESTOQUEBindingSource, "OrigemTrbEstoque", True))
+        Me.OrigemTrbEstoqueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_ESTOQUEBindingSource, "OrigemTrbEstoque", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.OrigemTrbEstoqueTextBox.Location = New System.Drawing.Point(0, 0)
         Me.OrigemTrbEstoqueTextBox.Name = "OrigemTrbEstoqueTextBox"
         Me.OrigemTrbEstoqueTextBox.Size = New System.Drawing.Size(100, 20)
@@ -179,7 +179,7 @@ Partial Class FrmConsultaProdutosLORVETRA
         '
         'SituacaoTrbEstoqueTextBox
         '
-        Me.SituacaoTrbEstoqueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_ESTOQUEBindingSource, "SituacaoTrbEstoque", True))
+        Me.SituacaoTrbEstoqueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_ESTOQUEBindingSource, "SituacaoTrbEstoque", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.SituacaoTrbEstoqueTextBox.Location = New System.Drawing.Point(0, 0)
         Me.SituacaoTrbEstoqueTextBox.Name = "SituacaoTrbEstoqueTextBox"
         Me.SituacaoTrbEstoqueTextBox.Size = New System.Drawing.Size(100, 20)

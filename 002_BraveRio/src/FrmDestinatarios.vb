@@ -9,6 +9,8 @@ Public Class FrmDestinatarios
         If retorno = vbYes Then
 
             Destinatario_NFeBindingSource.AddNew()
+            ' Mono's AddNew leaves the binding on the record shown before; the new row is the last one.
+            Destinatario_NFeBindingSource.MoveLast()
             BtnGravar.Enabled = True
             BtnNovo.Enabled = False
             BtnExcluir.Enabled = True

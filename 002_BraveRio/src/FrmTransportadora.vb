@@ -4,6 +4,8 @@ Public Class FrmTransportadora
         ' AddNew must come first, so the defaults below land in the new row through the bound
         ' controls.
         Me.Transportadora_NFeBindingSource.AddNew()
+        ' Mono's AddNew leaves the binding on the record shown before; the new row is the last one.
+        Me.Transportadora_NFeBindingSource.MoveLast()
         Me.MarcaVolCadTranspComboBox.Text = "--"
         Me.QVolumesVolCadTranspTextBox.Text = "0"
         Me.NVolumesCadTranspTextBox.Text = "0"

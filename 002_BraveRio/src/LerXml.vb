@@ -249,6 +249,8 @@ Public Class LerXml
                                                     ' still add correctly, because each sums a single
                                                     ' column.
                                                     Me.Xml_NFeBindingSource.AddNew()
+                                                    ' Mono's AddNew leaves the binding on the record shown before; the new row is the last one.
+                                                    Me.Xml_NFeBindingSource.MoveLast()
                                                     ValorProdNFeXmlTextBox.Text = ValorVPROD
                                                     ' Every row stores the whole document, so the stored
                                                     ' text grows with rows times file size.
@@ -285,6 +287,8 @@ Public Class LerXml
 
 
                                                     Me.Xml_NFeBindingSource.AddNew()
+                                                    ' Mono's AddNew leaves the binding on the record shown before; the new row is the last one.
+                                                    Me.Xml_NFeBindingSource.MoveLast()
                                                     VICMSProdNFeXmlTextBox.Text = ValorVICMS
                                                     DadosXmlTextBox.Text = xmlDoc.OuterXml
                                                     Me.Xml_NFeBindingSource.EndEdit()
@@ -521,6 +525,8 @@ Public Class LerXml
                                                     ' read after it land in this row until the next
                                                     ' CFOP.
                                                     Me.Xml_NFeBindingSource.AddNew()
+                                                    ' Mono's AddNew leaves the binding on the record shown before; the new row is the last one.
+                                                    Me.Xml_NFeBindingSource.MoveLast()
                                                     CFOPProdNFeXmlTextBox.Text = ValorCFOP
                                                     DadosXmlTextBox.Text = xmlDoc.OuterXml
                                                     Me.Xml_NFeBindingSource.EndEdit()

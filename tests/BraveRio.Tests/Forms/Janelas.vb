@@ -1,0 +1,95 @@
+Imports System.Data.SqlClient
+Imports System.Reflection
+Imports System.Windows.Forms
+
+' What the window tests share: the program's default form instances (My.Forms of BraveRio, as the
+' windows themselves reach each other), answering the message boxes a job shows, acting in a
+' window a job opens with ShowDialog, and a look into the database the program uses.
+Public Module Janelas
+
+    ' The default instance of a window, as BraveRio's own code names it (e.g. FrmClientes.Show()).
+    Public Function Padrao(Of T As Form)() As T
+        Dim projeto = GetType(BraveRio.FrmPrincipalNFe).Assembly.GetType("BraveRio.My.MyProject")
+        Dim formularios = projeto.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Nothing)
+        Return CType(formularios.GetType().GetProperty(GetType(T).Name).GetValue(formularios), T)
+    End Function
+
+    Public Function Aberta(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T)().FirstOrDefault()
+    End Function
+
+    ' Runs a job while a timer watches the open windows: each message box is answered with the
+    ' given button (its text kept), and once window T shows, acao runs in it as the user.
+    ' A failure inside the timer closes the modal windows and is thrown again after the job.
+    Public Function Durante(Of T As Form)(resposta As DialogResult, acao As Action(Of T), job As Action) As List(Of String)
+        Dim textos As New List(Of String)
+        Dim feito = acao Is Nothing
+        Dim falha As Exception = Nothing
+        Using relogio As New Timer()
+            relogio.Interval = 50
+            AddHandler relogio.Tick,
+                Sub()
+                    Try
+                        For Each janela As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                            If janela.Modal AndAlso (acao Is Nothing OrElse Not TypeOf janela Is T) Then
+                                textos.Add(String.Join(" ", janela.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
+                                janela.DialogResult = If(janela.GetType().Name = "MessageBoxForm", resposta, DialogResult.Cancel)
+                            End If
+                        Next
+                        Dim alvo = Aberta(Of T)()
+                        If Not feito AndAlso alvo IsNot Nothing AndAlso alvo.Visible Then
+                            feito = True
+                            acao(alvo)
+                        End If
+                    Catch ex As Exception
+                        falha = ex
+                        relogio.Stop()
+                        For Each janela As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                            If janela.Modal Then janela.Close()
+                        Next
+                    End Try
+                End Sub
+            relogio.Start()
+            job()
+        End Using
+        If falha IsNot Nothing Then Throw New Exception("in the window: " & falha.Message, falha)
+        Assert.True(feito, GetType(T).Name & " did not open")
+        Return textos
+    End Function
+
+    Public Function Respondendo(resposta As DialogResult, job As Action) As List(Of String)
+        Return Durante(Of Form)(resposta, Nothing, job)
+    End Function
+
+    ' Text typed into a field; leaving the field writes it to the bound record.
+    Public Sub Digita(controle As Control, texto As String)
+        controle.Text = texto
+        For Each ligacao As Binding In controle.DataBindings
+            ligacao.WriteValue()
+        Next
+    End Sub
+
+    ' A key pressed in a control (its KeyDown event), as the keyboard sends it.
+    Public Sub Tecla(controle As Control, tecla As Keys)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(controle, {New KeyEventArgs(tecla)})
+    End Sub
+
+    Public Function Marca() As String
+        Return Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
+    End Function
+
+    Public Function Consulta(sql As String, ParamArray valores() As Object) As Object
+        Dim settings = GetType(BraveRio.FrmPrincipalNFe).Assembly.GetType("BraveRio.My.MySettings")
+        Dim padrao = settings.GetProperty("Default").GetValue(Nothing)
+        Using conexao As New SqlConnection(CStr(settings.GetProperty("DadosNFeConnectionString").GetValue(padrao)))
+            conexao.Open()
+            Using comando As New SqlCommand(sql, conexao)
+                For i = 0 To valores.Length - 1
+                    comando.Parameters.AddWithValue("@p" & i, valores(i))
+                Next
+                Return comando.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+End Module
