@@ -4,6 +4,9 @@
 # with its private key into Mono's CurrentUser "My" store, and the certificate alone into CurrentUser "Trust", so
 # that X509Store("MY", CurrentUser) finds it as valid (RM.Autorizacao.CertificadoDigital.SelecionarCertificado
 # searches with validOnly True). Idempotent: an already imported certificate (same serial) is left as it is.
+# Under Mono: store names are folder names, so "MY" (as the code opens it) is a link to certmgr's "My";
+# X509Certificate2.Verify goes through BoringSSL, which reads trusted roots from new-certs/Trust/<hash>.0 and takes
+# a self-signed certificate as its own issuer only when its key usage has keyCertSign.
 # Usage: .ci/make-test-certificate.sh [output folder]   (default: ~/.config/braverio-test-certificate)
 # Environment: CERT_CNPJ (default 11222333000181), CERT_PASSWORD (default 1234).
 set -euo pipefail
