@@ -92,9 +92,8 @@ Module Program
             status = 500
             Return Falha(envelopeNs, "Sender", "Servico desconhecido para o elemento " & conteudo.LocalName)
         End If
-        Dim cStat = retorno.Descendants().FirstOrDefault(Function(e) e.Name.LocalName = "cStat")
-        Console.WriteLine(DateTime.Now.ToString("HH:mm:ss") & " " & conteudo.LocalName & " -> " & retorno.Name.LocalName &
-                          " " & If(cStat Is Nothing, "", cStat.Value))
+        Dim cStats = retorno.Descendants().Where(Function(e) e.Name.LocalName = "cStat" AndAlso e.Parent.Name.LocalName <> "procEventoNFe").Select(Function(e) e.Value)
+        Console.WriteLine(DateTime.Now.ToString("HH:mm:ss") & " " & conteudo.LocalName & " -> " & retorno.Name.LocalName & " " & String.Join(" ", cStats))
 
         Dim ns As XNamespace = dados.NamespaceURI
         Dim resultado As New XElement(ns + "nfeResultMsg", retorno)
