@@ -92,7 +92,7 @@ Module Program
             status = 500
             Return Falha(envelopeNs, "Sender", "Servico desconhecido para o elemento " & conteudo.LocalName)
         End If
-        Dim cStats = retorno.Descendants().Where(Function(e) e.Name.LocalName = "cStat" AndAlso e.Parent.Name.LocalName <> "procEventoNFe").Select(Function(e) e.Value)
+        Dim cStats = retorno.Descendants().Where(Function(e) e.Name.LocalName = "cStat").Select(Function(e) e.Value)
         Console.WriteLine(DateTime.Now.ToString("HH:mm:ss") & " " & conteudo.LocalName & " -> " & retorno.Name.LocalName & " " & String.Join(" ", cStats))
 
         Dim ns As XNamespace = dados.NamespaceURI
