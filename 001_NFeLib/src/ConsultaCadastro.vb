@@ -12,14 +12,14 @@ Public Class ConsultaCadastro
 
     Private _UF As String = String.Empty
     Private _numDoc As String = String.Empty
-    Private _tipoDoc As Enus.TypeDoc = Enus.TypeDoc.CNPJ
+    Private _tipoDoc As TypeDoc = TypeDoc.CNPJ
     Private _tipoAmbiente As String
     Private _versaoDados As String
     Private _codUF As String
     Private _retornoConsCad As retConsCad = Nothing
     Private _xmlRetornoConsCad As Xml.XmlDocument = Nothing
 
-    Public Sub New(CertDig As Security.Cryptography.X509Certificates.X509Certificate2, ambiente As String, versaoDados As String, codUF As String, UF As String, numDoc As String, tipoDoc As Enus.TypeDoc)
+    Public Sub New(CertDig As Security.Cryptography.X509Certificates.X509Certificate2, ambiente As String, versaoDados As String, codUF As String, UF As String, numDoc As String, tipoDoc As TypeDoc)
         _certificateDigit = CertDig
         _versaoDados = versaoDados
         _tipoAmbiente = ambiente
@@ -65,9 +65,7 @@ Public Class ConsultaCadastro
         Try
 
             Dim _servico As Object = ConfigWsUrls.ConfigServico("1", _UF, _tipoAmbiente, "55", TipoServico.NfeConsultaCadastro)
-            ' The enum is converted by numeric value, so both TypeDoc enums must share their
-            ' values.
-            Dim consultaCadastro As Object = New NFE.Processos.NFeConsultaCadastro(_UF, _numDoc, CType(_tipoDoc, NFE.Utils.TypeDoc)) With {
+            Dim consultaCadastro As Object = New NFE.Processos.NFeConsultaCadastro(_UF, _numDoc, _tipoDoc) With {
                 .CertificadoDigital = _certificateDigit,
                 .ConfigServico = _servico,
                 .Timeout = 60000

@@ -3,7 +3,6 @@ Imports NFeLib.NFE.BaseNF.Servicos.DownloadNFe
 Imports NFeLib.NFE.BaseNF.Servicos.DistribuicaoDFe
 Imports System.Xml
 Imports NFeLib.NFE.WebServices
-Imports NFeLib.Classes.Enus
 Imports NFeLib.Classes.Structs
 
 ''' <summary>
@@ -78,7 +77,7 @@ Public Class DownloadXmlNFe
             Dim _namespace As New XmlNamespaceManager(_xmlDoc.NameTable)
             _namespace.AddNamespace("n", "http://www.portalfiscal.inf.br/nfe")
 
-            Dim _servico = ConfigWsUrls.ConfigServico("1", "AN", _parametros.TipoAmbiente, "55", NFE.Utils.TipoServico.NFeDistribuicaoDFe)
+            Dim _servico = ConfigWsUrls.ConfigServico("1", "AN", _parametros.TipoAmbiente, "55", TipoServico.NFeDistribuicaoDFe)
             Dim service As IWebService = New WebRequestWS(_servico, _certificateDigit, "NFeDistribuicaoDFe")
 
             With service
@@ -99,7 +98,8 @@ Public Class DownloadXmlNFe
             If _tentativasEnvio = 1 And (_resp.loteDistDFeInt.docZip.ToList().Where(Function(x) x.schema.Contains("procNFe")).ToList().Count = 0) Then
                 _tentativasEnvio += 1
                 ManifestarDestinatario()
-                EnviarSefaz()
+                ' ManifestarDestinatario queries again on 135; a procNFe found there ends this call.
+                If _xmlProcNFe IsNot Nothing Then Exit Sub
             End If
 
             For Each itemDocZip As docZip In _resp.loteDistDFeInt.docZip
@@ -135,6 +135,7 @@ Public Class DownloadXmlNFe
 
             ''ENVIAR SEFAZ MANIFESTA DESTINATARIO
             Dim eventos As New EventosNFe(New ParametrosEventoNFe With {
+                    .CertDigital = _certificateDigit,
                     .ChaveNFe = _parametros.ChaveNFe,
                    .CnpjEmpresa = _parametros.CnpjEmpresa,
                    .UF = _parametros.UF,
@@ -142,7 +143,7 @@ Public Class DownloadXmlNFe
                      .TipoAmbiente = _parametros.TipoAmbiente,
                     .VersaoDados = _parametros.VersaoDados,
                      .Timeout = _parametros.Timeout,
-                    .TipoEvento = NFE.Utils.TipoEvento.CienciaOperacao,
+                    .TipoEvento = TipoEvento.CienciaOperacao,
                     .SeqEvento = 1})
 
 

@@ -8,7 +8,6 @@ Imports NFeLib.NFE.WebServices
 
 Imports NotasDestinadasDFe = NFeLib.NFE.BaseNF.Servicos.DistribuicaoDFe
 Imports NFeLib.NFE.BaseNF.Servicos
-Imports NFeLib.NFE.BaseNF.Servicos.CancelarNFe
 Imports NFeLib.NFE.BaseNF.Servicos.ConsSitNFe
 Imports NFeLib.NFE.BaseNF
 Imports NFeLib.NFE.Utils
@@ -193,13 +192,14 @@ Public Class EventosNFe
             ' Shared by all three events. A signed event only becomes a proc document when the
             ' authority answers 135; any other status leaves GetXmlProcEvento unchanged and
             ' only GetRetEnvioEvento filled, so callers must check the status themselves.
-            Dim nfe = New Global.NFeLib.NFeLib.NFE.Processos.NFeRecepcaoEvento(_xmlLoteEvento, True)
+            Dim nfe = New Global.NFeLib.NFE.Processos.NFeRecepcaoEvento(_xmlLoteEvento, True)
             nfe.CertificadoDigital = _certificateDigit
             nfe.ConfigServico = _configServico
 
             nfe.EnviarSefaz()
             If nfe.XmlRetornoSefaz IsNot Nothing Then
                 _retEnvioEvento = nfe.RetornoSefaz
+                _xmlRetEvento = nfe.XmlRetornoSefaz
 
                 ' If any step of the chain is Nothing the comparison is not True, so no proc
                 ' document is built and no error text is set.
@@ -392,7 +392,7 @@ Public Class InutilizacaoNFe
                         _xmlProcInut = New XmlDocument
                         _xmlProcInut = Funcoes.GeraXmlInutNFeProc(_parametrosInutNFe.VersaoDados, _xmlAssinado, xmlProcInut)
                     Else
-                        ValidaXML.Erro = _retInutilizacaoNFe.infInut.xMotivo
+                        _erros = _retInutilizacaoNFe.infInut.xMotivo
                     End If
                 Else
                     _erros = "FALHA DE COMUNICAÇÃO COM SEFAZ!!! TENTE MAIS TARDE."
@@ -403,7 +403,7 @@ Public Class InutilizacaoNFe
             End If
 
         Catch ex As Exception
-            ValidaXML.Erro = ex.Message
+            _erros = ex.Message
         End Try
     End Sub
 End Class

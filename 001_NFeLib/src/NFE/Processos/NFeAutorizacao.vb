@@ -53,9 +53,11 @@ Namespace NFE.Processos
             Me.XmlRetornoSefaz = iWebServices.XmlRetornoSefaz
 
             ' The conditions short-circuit in order, so protNFe is read only when a response
-            ' exists and no error was reported. Only cStat 100 leads to the nfeProc.
+            ' exists, no error was reported and the reply holds one (a lot-level reply has none).
+            ' Only cStat 100 leads to the nfeProc.
             If (Me.RetornoSefaz IsNot Nothing) AndAlso
                 (iWebServices.GetErros.Length = 0) AndAlso
+                (Me.RetornoSefaz.protNFe IsNot Nothing) AndAlso
                 (Me.RetornoSefaz.protNFe.infProt.cStat = 100) Then
                 Me.GerarXmlProcessado()
             End If

@@ -7,7 +7,7 @@ Namespace NFE.Processos
     ''' Queries the taxpayer registry of one state by CNPJ, CPF or IE.
     ''' </summary>
     Public Class NFeConsultaCadastro
-        Inherits BaseEnvioSefaz(Of ConsultaCadastro.retConsCad)
+        Inherits BaseEnvioSefaz(Of BaseNF.Servicos.ConsultaCadastro.retConsCad)
 
 
         Private UF As String = String.Empty
@@ -26,7 +26,7 @@ Namespace NFE.Processos
             ' Any exception is caught and only its message is kept in GetErros, so callers must
             ' check GetErros after the call.
             Try
-                Dim xInfConsEnv = New ConsultaCadastro.infConsEnv()
+                Dim xInfConsEnv = New BaseNF.Servicos.ConsultaCadastro.infConsEnv()
                 With xInfConsEnv
                     .xServ = "CONS-CAD"
                     .UF = Me.UF
@@ -42,7 +42,7 @@ Namespace NFE.Processos
 
                 End With
 
-                Dim cCaddCad = New ConsultaCadastro.ConsCad() With {
+                Dim cCaddCad = New BaseNF.Servicos.ConsultaCadastro.ConsCad() With {
                 .versao = Me.ConfigServico.Versao,
                 .infCons = xInfConsEnv
             }
