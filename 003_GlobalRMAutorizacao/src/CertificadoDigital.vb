@@ -43,8 +43,11 @@ Public Module CertificadoDigital
 
       objSignedXml = New SignedXml(objDoc)
       objSignedXml.SigningKey = objCert2.PrivateKey
+      ' NF-e requires RSA-SHA1 with a SHA1 digest; newer frameworks default to SHA256.
+      objSignedXml.SignedInfo.SignatureMethod = SignedXml.XmlDsigRSASHA1Url
 
       objRef = New Reference()
+      objRef.DigestMethod = SignedXml.XmlDsigSHA1Url
       'Localizar elemento de assinatura pela Uri
       atributos = objDoc.GetElementsByTagName(pUri).Item(0).Attributes
       For Each atributo As XmlAttribute In atributos
