@@ -126,6 +126,8 @@ Public Class ServicosSefazTests
 
     <Fact>
     Public Sub ConsultaCadastroPorCnpj()
+        ' The registry knows the companies of the NF-e it has authorized.
+        NFeAutorizada()
         Dim consulta As New ConsultaCadastro(Certificado(), Ambiente, "2.00", CodUF, UF, Cnpj, TypeDoc.CNPJ)
         consulta.EnviarSefaz()
 

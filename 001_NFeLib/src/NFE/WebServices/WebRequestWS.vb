@@ -80,7 +80,7 @@ Namespace NFE.WebServices
             XmlRetornoSefaz = Nothing
             Try
                 Dim wsdl As String = "http://www.portalfiscal.inf.br/nfe/wsdl/" & _servico
-                Dim operacao As String = Operacao(_servico)
+                Dim operacao As String = NomeOperacao(_servico)
                 Dim dados As String = "<nfeDadosMsg xmlns=""" & wsdl & """>" & xmlDoc.DocumentElement.OuterXml & "</nfeDadosMsg>"
                 ' The distribution service wraps the message in its operation element.
                 If _servico = "NFeDistribuicaoDFe" Then
@@ -142,7 +142,7 @@ Namespace NFE.WebServices
         ''' <summary>
         ''' The operation of each NF-e 4.00 service, as named in its WSDL.
         ''' </summary>
-        Private Shared Function Operacao(servico As String) As String
+        Private Shared Function NomeOperacao(servico As String) As String
             Select Case servico
                 Case "NFeAutorizacao4" : Return "nfeAutorizacaoLote"
                 Case "NFeRetAutorizacao4" : Return "nfeRetAutorizacaoLote"
