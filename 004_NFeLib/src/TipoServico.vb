@@ -11,4 +11,5 @@ Public Enum TipoServico
     NfeConsultaCadastro
     NFeDistribuicaoDFe
     NfeDownloadNF
+    Autorizacao
 End Enum

@@ -7,14 +7,14 @@ Namespace WebService
 ''' returns a typed reply.
 ''' </summary>
 Public Interface IWebService
-    Function NFeAutorizacao(ByVal xmlDoc As XmlDocument) As retEnviNFe
-    Function NFeRetAutorizacao(ByVal xmlDoc As XmlDocument) As retConsReciNFe
-    Function NFeConsultaProtocolo(ByVal xmlDoc As XmlDocument) As retConsSitNFe
-    Function RecepcaoEvento(ByVal xmlDoc As XmlDocument) As retEnvEvento
-    Function NFeStatusServico(ByVal xmlDoc As XmlDocument) As retConsStatServ
-    Function NFeConsultaCadastro(ByVal xmlDoc As XmlDocument) As retConsCad
-    Function NFeInutilizacao(ByVal xmlDoc As XmlDocument) As retInutNFe
-    Function NFeDownloadNF(ByVal xmlDoc As XmlDocument) As retDownloadNFe
+    Function NFeAutorizacao(ByVal xmlDoc As XmlDocument) As Global.NFeLib.NFE.BaseNF.Servicos.Autorizacao.retEnviNFe
+    Function NFeRetAutorizacao(ByVal xmlDoc As XmlDocument) As Global.NFeLib.NFE.BaseNF.Servicos.Autorizacao.retConsReciNFe
+    Function NFeConsultaProtocolo(ByVal xmlDoc As XmlDocument) As Global.NFeLib.NFE.BaseNF.Servicos.ConsSitNFe.retConsSitNFe
+    Function RecepcaoEvento(ByVal xmlDoc As XmlDocument) As Global.NFeLib.NFE.BaseNF.Servicos.RecepcaoEvento.retEnvEvento
+    Function NFeStatusServico(ByVal xmlDoc As XmlDocument) As Global.NFeLib.NFE.BaseNF.Servicos.Status.retConsStatServ
+    Function NFeConsultaCadastro(ByVal xmlDoc As XmlDocument) As Global.NFeLib.NFE.BaseNF.Servicos.ConsultaCadastro.retConsCad
+    Function NFeInutilizacao(ByVal xmlDoc As XmlDocument) As Global.NFeLib.NFE.BaseNF.Servicos.Inutilizacao.retInutNFe
+    Function NFeDownloadNF(ByVal xmlDoc As XmlDocument) As Global.NFeLib.NFE.BaseNF.Servicos.DownloadNFe.retDownloadNFe
     Property XmlRetornoSefaz As XmlDocument
     ReadOnly Property GetErros As String
     ''' <summary>
