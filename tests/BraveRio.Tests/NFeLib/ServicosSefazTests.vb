@@ -23,8 +23,10 @@ Public Class ServicosSefazTests
     <Fact>
     Public Sub AutorizacaoSincronaDevolveProtocoloENFeProc()
         Dim chave As String = NovaChave(ProximoNumero())
+        Dim assinada As XmlDocument = NFeAssinada(chave)
+        Assert.Equal("", ValidaXML.Validar(assinada, AppDomain.CurrentDomain.BaseDirectory & "\Xsd40\nfe_v4.00.xsd"))
         Dim envio As New NFeAutorizacao("1") With {
-            .CertificadoDigital = Certificado(), .ConfigServico = Config(TipoServico.NFeAutorizacao), .XmlDocAssinado = NFeAssinada(chave)}
+            .CertificadoDigital = Certificado(), .ConfigServico = Config(TipoServico.NFeAutorizacao), .XmlDocAssinado = assinada}
         envio.EnviarSefaz()
 
         Assert.Equal("", envio.GetErros)
