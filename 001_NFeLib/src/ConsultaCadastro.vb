@@ -82,7 +82,7 @@ Public Class ConsultaCadastro
                 _xmlRetornoConsCad = New Xml.XmlDocument()
                 ' Loaded from OuterXml, so this is a separate document.
                 _xmlRetornoConsCad.LoadXml(_xmlRetornoSefazTmp.OuterXml)
-                _retornoConsCad = DeserializarNFe(Of NFE.BaseNF.Servicos.ConsultaCadastro.retConsCad)(_xmlRetornoSefazTmp.OuterXml)
+                _retornoConsCad = Funcoes.DeserializarNFe(Of NFE.BaseNF.Servicos.ConsultaCadastro.retConsCad)(_xmlRetornoSefazTmp.OuterXml)
             Else
                 _erros = "FALHA DE COMUNICAÇÃO COM SEFAZ!!! TENTE MAIS TARDE."
             End If
