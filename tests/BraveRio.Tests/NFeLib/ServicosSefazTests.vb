@@ -140,10 +140,16 @@ Public Class ServicosSefazTests
 
     <Fact>
     Public Sub NotasDestinadasListaANFeRecebida()
-        Thread.CurrentThread.CurrentCulture = New CultureInfo("pt-BR")
         Dim chave As String = NFeAutorizada()
         Dim notas As New NotasDestinadasEmpresa("0", Cnpj, CodUF, Ambiente, "1.01", Certificado().SerialNumber)
-        notas.EnviarSefaz()
+        ' The summaries' dates are read back as dd/MM, in the program's culture.
+        Dim cultura As CultureInfo = Thread.CurrentThread.CurrentCulture
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("pt-BR")
+        Try
+            notas.EnviarSefaz()
+        Finally
+            Thread.CurrentThread.CurrentCulture = cultura
+        End Try
 
         Assert.Equal("", notas.GetErros)
         Assert.Contains(notas.GetRetNFeDestinadas.Cast(Of NFE.BaseNF.Servicos.DistribuicaoDFe.resNFe)(), Function(r) r.chNFe = chave)

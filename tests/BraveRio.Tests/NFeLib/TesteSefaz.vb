@@ -18,15 +18,23 @@ Public Module TesteSefaz
 
     Private _certificado As X509Certificate2
 
+    Private ReadOnly _trava As New Object()
+
+    ''' <summary>
+    ''' Picked once: CertificadoDigital keeps one shared store, so the test classes running side by side must not
+    ''' open it together.
+    ''' </summary>
     Public Function Certificado() As X509Certificate2
-        If _certificado Is Nothing Then
-            Dim store As New X509Store("MY", StoreLocation.CurrentUser)
-            store.Open(OpenFlags.ReadOnly)
-            Dim serie As String = store.Certificates.Cast(Of X509Certificate2)().First(Function(c) c.Subject.Contains(Cnpj)).SerialNumber
-            store.Close()
-            _certificado = CertificadoDigital.SelecionarCertificado(serie)
-        End If
-        Return _certificado
+        SyncLock _trava
+            If _certificado Is Nothing Then
+                Dim store As New X509Store("MY", StoreLocation.CurrentUser)
+                store.Open(OpenFlags.ReadOnly)
+                Dim serie As String = store.Certificates.Cast(Of X509Certificate2)().First(Function(c) c.Subject.Contains(Cnpj)).SerialNumber
+                store.Close()
+                _certificado = CertificadoDigital.SelecionarCertificado(serie)
+            End If
+            Return _certificado
+        End SyncLock
     End Function
 
     Public Function Config(servico As TipoServico) As ConfigWsUrls
@@ -42,8 +50,7 @@ Public Module TesteSefaz
     Private _numero As Integer = CInt(Date.UtcNow.Ticks Mod 900000000L)
 
     Public Function ProximoNumero() As Integer
-        _numero += 1
-        Return _numero
+        Return Threading.Interlocked.Increment(_numero)
     End Function
 
     ''' <summary>A small NF-e 4.00 of the company to itself, signed with the test certificate.</summary>
