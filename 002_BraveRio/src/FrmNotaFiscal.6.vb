@@ -93,7 +93,7 @@ Partial Public Class FrmNotaFiscal
         Dim wait As New WaitForm
         wait.WaitStart()
 
-        Dim request As HttpWebRequest = HttpWebRequest.Create("http://www.webdanfe.com.br/danfe/GeraDanfe.php")
+        Dim request As HttpWebRequest = HttpWebRequest.Create(My.Settings.UrlWebDanfe)
         Dim xml = GetXml()
         Dim data As String = "arquivoXml=" & xml
         ' Create a new encoding.
