@@ -328,7 +328,7 @@ Partial Public Class SQLServer2014
                 ExecuteSQLStmt("CREATE TABLE [dbo].[" & tabela(0) & "] (" & String.Join(", ", tabela, 1, tabela.Length - 1) & ")")
             End If
         Next
-        Dim linhas As String() = File.ReadAllLines(Path.Combine(My.Application.Info.DirectoryPath, "Cad_Cidade_IBGE.txt"), System.Text.Encoding.UTF8)
+        Dim linhas As String() = File.ReadAllLines(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Cad_Cidade_IBGE.txt"), System.Text.Encoding.UTF8)
         Using conexao As New SqlConnection(My.Settings.DadosNFeConnectionString)
             conexao.Open()
             ' 400 municipalities (2000 parameters) per command: SQL Server takes at most 2100.

@@ -27,7 +27,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,14330;Initial Catalog=DadosNFe;User ID=sa;Password=standin;Encrypt=False")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,14330;Initial Catalog=DadosNFe;User ID=sa;Password=standin;Encrypt=False;Persist Security Info=True")>  _
         Public ReadOnly Property DadosNFeConnectionString() As String
             Get
                 Return CType(Me("DadosNFeConnectionString"),String)

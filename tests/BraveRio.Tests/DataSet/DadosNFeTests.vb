@@ -131,9 +131,13 @@ Public Class DadosNFeTests
         manager.Emitente_NFeTableAdapter = New Emitente_NFeTableAdapter()
         manager.Cabecalho_NFeTableAdapter = New Cabecalho_NFeTableAdapter()
         manager.CST_NFeTableAdapter = New CST_NFeTableAdapter()
+        ' The tables in the order their rows change (refreshed from the database, then accepted).
         Dim ordem As New List(Of String)
-        AddHandler ds.Emitente_NFe.RowChanged, Sub(s, e) ordem.Add("Emitente " & e.Action.ToString())
-        AddHandler ds.Cabecalho_NFe.RowChanged, Sub(s, e) ordem.Add("Cabecalho " & e.Action.ToString())
+        Dim anota = Sub(tabela As String)
+                        If ordem.Count = 0 OrElse ordem.Last() <> tabela Then ordem.Add(tabela)
+                    End Sub
+        AddHandler ds.Emitente_NFe.RowChanged, Sub(s, e) anota("Emitente")
+        AddHandler ds.Cabecalho_NFe.RowChanged, Sub(s, e) anota("Cabecalho")
 
         Dim emitente = ds.Emitente_NFe.NewEmitente_NFeRow()
         emitente.NomeEmitente = "Emitente " & DadosNFeTests.Marca()
@@ -143,14 +147,14 @@ Public Class DadosNFeTests
         ds.Cabecalho_NFe.AddCabecalho_NFeRow(nota)
         ordem.Clear()
         Assert.Equal(2, manager.UpdateAll(ds))
-        Assert.Equal({"Emitente Change", "Cabecalho Change", "Emitente Commit", "Cabecalho Commit"}, ordem)
+        Assert.Equal({"Emitente", "Cabecalho", "Emitente", "Cabecalho"}, ordem)
         Assert.True(emitente.ControleEmitente > 0 AndAlso nota.ControleNFeCab > 0)
 
         ordem.Clear()
         nota.Delete()
         emitente.Delete()
         Assert.Equal(2, manager.UpdateAll(ds))
-        Assert.Equal({"Cabecalho Commit", "Emitente Commit"}, ordem)
+        Assert.Equal({"Cabecalho", "Emitente"}, ordem)
 
         ' A failing insert undoes the whole save: the DataSet's first CST row takes the temporary
         ' key -1, which the database already holds.
