@@ -43,7 +43,13 @@ Public Class DadosNFeTests
         Executa("CREATE TABLE TAB_USUARIOS (ControleUsuario int IDENTITY(1,1) NOT NULL PRIMARY KEY, Usuario varchar(50) NULL)")
         Executa("INSERT INTO TAB_USUARIOS (Usuario) VALUES ('antigo')")
 
-        Call New SQLServer2014().criarTabelaeCampos()
+        ' The "Atualiza Campos" button of TabCriadorAlteracaoDeTabelas.
+        Using tela As New TabCriadorAlteracaoDeTabelas()
+            tela.Show()
+            Dim botao = CType(tela.GetType().GetProperty("Button1", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(tela), Windows.Forms.Button)
+            Assert.Equal("Atualiza Campos", botao.Text)
+            botao.PerformClick()
+        End Using
 
         Dim usuarios As New DataTable()
         Using adaptador As New SqlDataAdapter("SELECT * FROM TAB_USUARIOS", ConexaoDoPrograma)
@@ -118,7 +124,7 @@ Public Class DadosNFeTests
 
         ' FrmConsultaTransportadora passes the search box's text as both parameters.
         Dim achados As New DadosNFeDataSet()
-        adapter.FillControleNomeTransporta(achados.Transportadora_NFe, nome.Substring(6, 8), nome.Substring(6, 8))
+        adapter.FillControleNomeTransporta(achados.Transportadora_NFe, nome.Substring(12), nome.Substring(12))
         Assert.Equal(controle, achados.Transportadora_NFe.Single().ControleCadTransp)
         adapter.FillControleNomeTransporta(achados.Transportadora_NFe, CStr(controle), CStr(controle))
         Assert.Equal(nome, achados.Transportadora_NFe.Single(Function(r) r.ControleCadTransp = controle).NomeCadTransp)
@@ -149,6 +155,9 @@ Public Class DadosNFeTests
         Assert.Equal(2, manager.UpdateAll(ds))
         Assert.Equal({"Emitente", "Cabecalho", "Emitente", "Cabecalho"}, ordem)
         Assert.True(emitente.ControleEmitente > 0 AndAlso nota.ControleNFeCab > 0)
+        Dim lido As New DadosNFeDataSet()
+        Call New Emitente_NFeTableAdapter().FillControle(lido.Emitente_NFe, emitente.ControleEmitente)
+        Assert.Equal(emitente.NomeEmitente, lido.Emitente_NFe.Single().NomeEmitente)
 
         ordem.Clear()
         nota.Delete()
