@@ -9,11 +9,6 @@ Imports System.Xml.Schema
 Public Module ValidaXML
 
     ''' <summary>
-    ''' Last error of a process that keeps it here.
-    ''' </summary>
-    Public Property Erro As String = String.Empty
-
-    ''' <summary>
     ''' Returns an empty string when the document is valid, otherwise the validation messages.
     ''' A missing or unreadable XSD throws.
     ''' </summary>
