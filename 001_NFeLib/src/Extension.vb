@@ -16,6 +16,11 @@ Public Module Extension
         Return Convert.ToDecimal(valor.Trim())
     End Function
 
+    <Extension()>
+    Public Function ToDecimal(valor As Double) As Decimal
+        Return Convert.ToDecimal(valor)
+    End Function
+
     ''' <summary>
     ''' Drops accents and the characters the NF-e text fields do not take (&amp; &lt; &gt; quotes and
     ''' control characters), and joins repeated spaces.
