@@ -191,7 +191,7 @@ Public Class EventosNFe
             Dim _configServico = ConfigWsUrls.ConfigServico("1", _parametroEvento.UF, _parametroEvento.TipoAmbiente, "55", TipoServico.RecepcaoEvento)
             ' Shared by all three events. A signed event only becomes a proc document when the
             ' authority answers 135; any other status leaves GetXmlProcEvento unchanged and
-            ' only GetRetEnvioEvento filled, so callers must check the status themselves.
+            ' only GetRetEnvioEvento and GetXmlRetEvento filled, so callers must check the status themselves.
             Dim nfe = New Global.NFeLib.NFE.Processos.NFeRecepcaoEvento(_xmlLoteEvento, True)
             nfe.CertificadoDigital = _certificateDigit
             nfe.ConfigServico = _configServico
