@@ -4,10 +4,10 @@ Imports System.Windows.Forms
 Imports System.Xml.Schema
 Imports System.Xml
 Imports System.IO
-Imports GARMEREL.Diretorio
-Imports GARMEREL.DFe.Utils
-Imports GARMEREL.Autorizacao
-Imports GARMEREL.Diretorio.Pub
+Imports RM.Diretorio
+Imports NFeLib.NFE.Utils.FunctionNFe
+Imports RM.Autorizacao
+Imports RM.Diretorio.Pub
 Imports System.Security.Cryptography.Xml
 
 Module AutorizacaoNFe

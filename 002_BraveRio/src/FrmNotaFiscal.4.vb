@@ -5,8 +5,8 @@ Imports ConsultaCNPJ
 Imports System.Globalization
 Imports BraveRio.FilaLote
 Imports MetroFramework
-Imports GARMEREL.Autorizacao
-Imports GARMEREL.MontarXml
+Imports RM.Autorizacao
+Imports RM.MontarXml
 
 Partial Public Class FrmNotaFiscal
     Inherits System.Windows.Forms.Form

@@ -306,7 +306,7 @@ Partial Public Class FrmNotaFiscal
         End If
     End Sub
 
-    Private Sub AtuallizaToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub AtuallizaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AtuallizaToolStripMenuItem.Click
 
 
 
@@ -329,7 +329,7 @@ Partial Public Class FrmNotaFiscal
 
 
     End Sub
-    Private Sub StatusNFeToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub StatusNFeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StatusNFeToolStripMenuItem.Click
 
         VerificaStatusNFe()
 
@@ -504,7 +504,7 @@ Partial Public Class FrmNotaFiscal
         TextBoxProdutoFB.BackColor = Color.White
     End Sub
 
-    Private Sub CadastroDeProdutosToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub CadastroDeProdutosToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CadastroDeProdutosToolStripMenuItem.Click
 
         FrmCadastroProdutos.Show()
 

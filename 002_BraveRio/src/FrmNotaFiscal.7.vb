@@ -1,8 +1,8 @@
-Imports GARMEREL.Autorizacao
+Imports RM.Autorizacao
 Imports System.Drawing.Printing
 Imports Microsoft.Reporting.WinForms
-Imports GARMEREL.MontarXml
-Imports GARMEREL.Diretorio.Pub
+Imports RM.MontarXml
+Imports RM.Diretorio.Pub
 Imports System.ComponentModel
 
 Partial Public Class FrmNotaFiscal
@@ -272,7 +272,7 @@ Partial Public Class FrmNotaFiscal
 
     End Sub
 
-    Private Sub RefazerCalculosToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub RefazerCalculosToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RefazerCalculosToolStripMenuItem.Click
         SomarTotalNFe()
     End Sub
 
@@ -451,7 +451,7 @@ Partial Public Class FrmNotaFiscal
 
     End Sub
 
-    Private Sub BToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub BToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BToolStripMenuItem.Click
 
         BtnCancelarNFe.Enabled = True
 

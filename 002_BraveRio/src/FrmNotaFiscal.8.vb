@@ -1,10 +1,10 @@
 Imports System.Data.SqlClient
 Imports System.Net.Mail
 Imports System.Security.Cryptography
-Imports GARMEREL.Autorizacao
-Imports GARMEREL.MontarXml
+Imports RM.Autorizacao
+Imports RM.MontarXml
 Imports ConsultaCNPJ
-Imports GARMEREL.Diretorio.Pub
+Imports RM.Diretorio.Pub
 Imports BraveRio.Util
 Imports BraveRio.Class_SQLServer
 Imports BraveRio.AlterarBancoDadosRmNessaMaquina
@@ -210,7 +210,7 @@ Partial Public Class FrmNotaFiscal
 
     End Sub
 
-    Private Sub ForçarNovaToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ForçarNovaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ForçarNovaToolStripMenuItem.Click
 
         PreencheCamposIDe()
         PreencheTotaisNFe()

@@ -1,0 +1,3 @@
+Public Class FrmWait
+
+End Class
