@@ -4,10 +4,12 @@ Imports System.Windows.Forms
 Imports System.Xml.Schema
 Imports System.Xml
 Imports System.IO
-Imports RM.Diretorio
+Imports RM.MontarXml
 Imports NFeLib.NFE.Utils.FunctionNFe
 Imports RM.Autorizacao
 Imports RM.Diretorio.Pub
+Imports NFeLib.NFE.WebServices
+Imports NFeLib.NFE.Processos
 Imports System.Security.Cryptography.Xml
 
 Module AutorizacaoNFe

@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class FrmWait
-    Inherits System.Windows.Forms.Form
+    Inherits MetroFramework.Forms.MetroForm
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()>
@@ -21,7 +21,7 @@ Partial Class FrmWait
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.MetroProgressBar1 = New System.Windows.Forms.ProgressBar()
+        Me.MetroProgressBar1 = New MetroFramework.Controls.MetroProgressBar()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
@@ -65,6 +65,6 @@ Partial Class FrmWait
     End Sub
 
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents MetroProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents MetroProgressBar1 As MetroFramework.Controls.MetroProgressBar
     Friend WithEvents Label2 As System.Windows.Forms.Label
 End Class
