@@ -130,7 +130,7 @@ Partial Public Class FrmNotaFiscal
   End Sub
 
   Private Sub ExcluirStatusProtocolo()
-    StatusInfoProt_NFeBindingSource.AddNew()
+    StatusInfoProt_NFeBindingSource.RemoveCurrent()
     StatusInfoProt_NFeBindingSource.EndEdit()
   End Sub
 
@@ -179,7 +179,7 @@ Partial Public Class FrmNotaFiscal
 
   Private Sub ExcluirFatura()
     Me.Validate()
-    Fatura_NFeBindingSource.AddNew()
+    Fatura_NFeBindingSource.RemoveCurrent()
     Fatura_NFeBindingSource.EndEdit()
   End Sub
 

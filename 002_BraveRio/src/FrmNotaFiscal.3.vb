@@ -391,7 +391,7 @@ Partial Public Class FrmNotaFiscal
             CanceladaNFeCabRadioButton.Checked = True
             ComboboxFalse()
         End If
-        If LabelStatus.Text = "Inultilizada" Then
+        If LabelStatus.Text = "Inutilizada" Then
             InultilizadaNFeCabRadioButton.Checked = True
             ComboboxFalse()
 

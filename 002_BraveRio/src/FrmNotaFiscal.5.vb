@@ -498,7 +498,7 @@ Partial Public Class FrmNotaFiscal
 
             If My.Settings.PadraoCSTOutros = False Then
                 ' This is the third 900 path. It differs from the CheckBoxNT path in modBC "3"
-                ' instead of "0", and in PISAliq/COFINSAliq CST 01 filled from cells 57, 51, 58
+                ' instead of "0", and in PISAliq/COFINSAliq CST 01 filled from cells 57, 56, 58
                 ' and 67, 68, 69 in place of the NT groups.
                 If CheckBoxNT.Checked = False Then
                     If CheckBoxICmsRetido.Checked = False Then
@@ -548,7 +548,7 @@ Partial Public Class FrmNotaFiscal
                                     .PISAliq = New Global.RM.MontarXml.PISAliq With {
                                         .CST = "01",
                                         .pPIS = CDec(String.Format(My.Settings.CasasDecimais, pFCPUFDestNT)),
-                                        .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBC_FCPSTNT)),
+                                        .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBCFCPUFDestNT)),
                                         .vPIS = CDec(String.Format(My.Settings.CasasDecimais, vFCPUFDestNT))
                                     }
                                 },
@@ -1017,7 +1017,7 @@ Partial Public Class FrmNotaFiscal
             '# Fim da geração do icms Retido
             If My.Settings.PadraoCSTOutros = False Then
                 ' This mirrors the third 900 path for code 90: modBC "3", with PIS/COFINS CST 01
-                ' taken from cells 57, 51, 58 and 67, 68, 69. With CheckBoxICmsRetido ticked, a
+                ' taken from cells 57, 56, 58 and 67, 68, 69. With CheckBoxICmsRetido ticked, a
                 ' code 90 item gets no imposto unless PadraoCSTOutros or CheckBoxNT is set.
                 If CheckBoxNT.Checked = False Then
                     If CheckBoxICmsRetido.Checked = False Then
@@ -1069,7 +1069,7 @@ Partial Public Class FrmNotaFiscal
                                 .PISAliq = New Global.RM.MontarXml.PISAliq With {
                                     .CST = "01",
                                     .pPIS = CDec(String.Format(My.Settings.CasasDecimais, pFCPUFDestNT)),
-                                    .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBC_FCPSTNT)),
+                                    .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBCFCPUFDestNT)),
                                     .vPIS = CDec(String.Format(My.Settings.CasasDecimais, vFCPUFDestNT))
                                 }
                             },

@@ -215,12 +215,12 @@ Partial Public Class FrmNotaFiscal
             Dim VDesconto As Double = String.Format(My.Settings.CasasDecimais, row.Cells(18).Value.ToString().ToDecimal())
             Dim VOutro As Double = String.Format(My.Settings.CasasDecimais, row.Cells(19).Value.ToString().ToDecimal())
             'para icms ipi confins etc...
-            Dim VIPI As Double = String.Format(My.Settings.CasasDecimais, row.Cells("VIPIItensNFe").Value.ToString().ToDecimal())
-            Dim VICMS As Double = String.Format(My.Settings.CasasDecimais, row.Cells("VICMSItensNFe").Value.ToString().ToDecimal())
-            Dim VCONFIS As Double = String.Format(My.Settings.CasasDecimais, row.Cells("VConfinsItensNFe").Value.ToString().ToDecimal())
-            Dim VPIS As Double = String.Format(My.Settings.CasasDecimais, row.Cells("VPisItensNFe").Value.ToString().ToDecimal())
-            Dim VBCICMS As Double = String.Format(My.Settings.CasasDecimais, row.Cells("VBaseCalcICMSItensNFe").Value.ToString().ToDecimal())
-            Dim VTotal As Double = String.Format(My.Settings.CasasDecimais, row.Cells("VProdutosItensNFe").Value.ToString().ToDecimal())
+            Dim VIPI As Double = String.Format(My.Settings.CasasDecimais, row.Cells("vIPIImpItensNFe").Value.ToString().ToDecimal())
+            Dim VICMS As Double = String.Format(My.Settings.CasasDecimais, row.Cells("vICMSImpItensNFe").Value.ToString().ToDecimal())
+            Dim VCONFIS As Double = String.Format(My.Settings.CasasDecimais, row.Cells("vCofinsImpItensNFe").Value.ToString().ToDecimal())
+            Dim VPIS As Double = String.Format(My.Settings.CasasDecimais, row.Cells("vPISImpItensNFe").Value.ToString().ToDecimal())
+            Dim VBCICMS As Double = String.Format(My.Settings.CasasDecimais, row.Cells("vBaseCalcImpItensNFe").Value.ToString().ToDecimal())
+            Dim VTotal As Double = String.Format(My.Settings.CasasDecimais, row.Cells("DataGridViewTextBoxColumn36").Value.ToString().ToDecimal())
             Dim VTribT As Double = String.Format(My.Settings.CasasDecimais, row.Cells("VTotalTribItensNFe").Value.ToString().ToDecimal())
 
             NF1 += VFrete

@@ -442,7 +442,7 @@ Partial Public Class FrmNotaFiscal
             ComboboxFalse()
 
         End If
-        If LabelStatus.Text = "Inultilizada" Then
+        If LabelStatus.Text = "Inutilizada" Then
             InultilizadaNFeCabRadioButton.Checked = True
             ComboboxFalse()
 
