@@ -153,7 +153,7 @@ Module AutorizacaoNFe
             ' This appends the receipt number to whatever text the field already holds. The
             ' field is overwritten with nProt once the invoice is authorized.
             Form.NProtocoloInfoProtTextBox.Text = Form.NProtocoloInfoProtTextBox.Text & _NFeAutorizacao.RetornoSefaz.infRec.nRec
-            Form.MotivoInfoProtTextBox.Text = Form.NProtocoloInfoProtTextBox.Text & _NFeAutorizacao.XmlRetornoSefaz.OuterXml
+            Form.MotivoInfoProtTextBox.Text = _NFeAutorizacao.RetornoSefaz.xMotivo
 
             FrmProc.listBoxMsg.Items.Add(_NFeAutorizacao.RetornoSefaz.protNFe.infProt.cStat & " " & _NFeAutorizacao.RetornoSefaz.protNFe.infProt.xMotivo)
 
