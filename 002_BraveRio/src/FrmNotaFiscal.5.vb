@@ -176,7 +176,7 @@ Partial Public Class FrmNotaFiscal
             ' commercial ones (2, 8, 9, 10), so they always match. Money fields are formatted with
             ' the CasasDecimais setting and then parsed back by CDec, so the setting has to yield
             ' text that CDec can read in the current culture.
-            Dim ProdItem As New Global.RM.MontarXml.prod With {
+            Dim ProdItem As New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.prod With {
                 .cProd = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(1).Value.ToString.Replace(" ", ""),
                 .cEAN = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(2).Value.ToString,
                 .xProd = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(3).Value.ToString.Trim.LimparTexto,
@@ -221,7 +221,7 @@ Partial Public Class FrmNotaFiscal
                 Dim vTotTrib101 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(81).Value.ToString.ToDecimal
                 ' For CSOSN 101, ICMSSN101 carries only CSOSN and orig. IPI is sent as CST 50 with
                 ' cEnq 999, and PIS/COFINS as CST 01 with zero rate and values.
-                DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib101, .ICMS = New Global.RM.MontarXml.ICMS With {.ICMSSN101 = New Global.RM.MontarXml.ICMSSN101 With {.CSOSN = "101", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .IPI = New Global.RM.MontarXml.IPI With {.cEnq = "999", .IPITrib = New Global.RM.MontarXml.IPITrib With {.CST = "50"}}, .PIS = New Global.RM.MontarXml.PIS With {.PISAliq = New Global.RM.MontarXml.PISAliq With {.CST = "01", .pPIS = "0", .vBC = "0", .vPIS = "0"}}, .COFINS = New Global.RM.MontarXml.COFINS With {.COFINSAliq = New Global.RM.MontarXml.COFINSAliq With {.CST = "01"}}}
+                DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib101, .ICMS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS With {.ICMSSN101 = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMSSN101 With {.CSOSN = "101", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .IPI = New Global.RM.MontarXml.IPI With {.cEnq = "999", .IPITrib = New Global.RM.MontarXml.IPITrib With {.CST = "50"}}, .PIS = New Global.RM.MontarXml.PIS With {.PISAliq = New Global.RM.MontarXml.PISAliq With {.CST = "01", .pPIS = "0", .vBC = "0", .vPIS = "0"}}, .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {.COFINSAliq = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINSAliq With {.CST = "01"}}}
             End If
             ' These IBS/CBS values use a fixed base of 15.20 and fixed 2% rates, whatever the item
             ' is. Each share is Math.Round(15.2 * 2 / 100, 2) = 0.304, which rounds to 0.30. vIBS
@@ -255,22 +255,22 @@ Partial Public Class FrmNotaFiscal
                 ' leaves the item without imposto. The CRT test here is a string compare with "1".
                 If Me.Itens_NFeDataGridView.Rows.Item(i).Cells(33).Value.ToString.ToDecimal = "102" And RegimeContabilCRTEmitenteComboBox.Text = "1" And Me.Itens_NFeDataGridView.Rows.Item(i).Cells(66).Value.ToString.ToDecimal = "01" Then
                     Dim vTotTrib102 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(81).Value.ToString.ToDecimal
-                    DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib102, .ICMS = New Global.RM.MontarXml.ICMS With {.ICMSSN102 = New Global.RM.MontarXml.ICMSSN102 With {.CSOSN = "102", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .PIS = New Global.RM.MontarXml.PIS With {.PISAliq = New Global.RM.MontarXml.PISAliq With {.CST = "01", .pPIS = "0", .vBC = "0", .vPIS = "0"}}, .COFINS = New Global.RM.MontarXml.COFINS With {.COFINSAliq = New Global.RM.MontarXml.COFINSAliq With {.CST = "01"}}}
+                    DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib102, .ICMS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS With {.ICMSSN102 = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMSSN102 With {.CSOSN = "102", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .PIS = New Global.RM.MontarXml.PIS With {.PISAliq = New Global.RM.MontarXml.PISAliq With {.CST = "01", .pPIS = "0", .vBC = "0", .vPIS = "0"}}, .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {.COFINSAliq = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINSAliq With {.CST = "01"}}}
                 End If
 
                 If Me.Itens_NFeDataGridView.Rows.Item(i).Cells(33).Value.ToString.ToDecimal = "102" And RegimeContabilCRTEmitenteComboBox.Text = "1" And Me.Itens_NFeDataGridView.Rows.Item(i).Cells(66).Value.ToString.ToDecimal = "04" Then
                     Dim vTotTrib104 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(81).Value.ToString.ToDecimal
-                    DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib104, .ICMS = New Global.RM.MontarXml.ICMS With {.ICMSSN102 = New Global.RM.MontarXml.ICMSSN102 With {.CSOSN = "102", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .PIS = New Global.RM.MontarXml.PIS With {.PISNT = New Global.RM.MontarXml.PISNT With {.CST = "04"}}, .COFINS = New Global.RM.MontarXml.COFINS With {.COFINSNT = New Global.RM.MontarXml.COFINSNT With {.CST = "04"}}}
+                    DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib104, .ICMS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS With {.ICMSSN102 = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMSSN102 With {.CSOSN = "102", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .PIS = New Global.RM.MontarXml.PIS With {.PISNT = New Global.RM.MontarXml.PISNT With {.CST = "04"}}, .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {.COFINSNT = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINSNT With {.CST = "04"}}}
                 End If
 
                 If Me.Itens_NFeDataGridView.Rows.Item(i).Cells(33).Value.ToString.ToDecimal = "102" And RegimeContabilCRTEmitenteComboBox.Text = "1" And Me.Itens_NFeDataGridView.Rows.Item(i).Cells(66).Value.ToString.ToDecimal = "07" Then
                     Dim vTotTrib107 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(81).Value.ToString.ToDecimal
-                    DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib107, .ICMS = New Global.RM.MontarXml.ICMS With {.ICMSSN102 = New Global.RM.MontarXml.ICMSSN102 With {.CSOSN = "102", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .PIS = New Global.RM.MontarXml.PIS With {.PISNT = New Global.RM.MontarXml.PISNT With {.CST = "07"}}, .COFINS = New Global.RM.MontarXml.COFINS With {.COFINSNT = New Global.RM.MontarXml.COFINSNT With {.CST = "07"}}}
+                    DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib107, .ICMS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS With {.ICMSSN102 = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMSSN102 With {.CSOSN = "102", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .PIS = New Global.RM.MontarXml.PIS With {.PISNT = New Global.RM.MontarXml.PISNT With {.CST = "07"}}, .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {.COFINSNT = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINSNT With {.CST = "07"}}}
                 End If
 
                 If Me.Itens_NFeDataGridView.Rows.Item(i).Cells(33).Value.ToString.ToDecimal = "102" And RegimeContabilCRTEmitenteComboBox.Text = "1" And Me.Itens_NFeDataGridView.Rows.Item(i).Cells(66).Value.ToString.ToDecimal = "08" Then
                     Dim vTotTrib108 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(81).Value.ToString.ToDecimal
-                    DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib108, .ICMS = New Global.RM.MontarXml.ICMS With {.ICMSSN102 = New Global.RM.MontarXml.ICMSSN102 With {.CSOSN = "102", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .PIS = New Global.RM.MontarXml.PIS With {.PISNT = New Global.RM.MontarXml.PISNT With {.CST = "08"}}, .COFINS = New Global.RM.MontarXml.COFINS With {.COFINSNT = New Global.RM.MontarXml.COFINSNT With {.CST = "08"}}}
+                    DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib108, .ICMS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS With {.ICMSSN102 = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMSSN102 With {.CSOSN = "102", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .PIS = New Global.RM.MontarXml.PIS With {.PISNT = New Global.RM.MontarXml.PISNT With {.CST = "08"}}, .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {.COFINSNT = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINSNT With {.CST = "08"}}}
                 End If
                 'CST = 49
                 If Me.Itens_NFeDataGridView.Rows.Item(i).Cells(33).Value.ToString.ToDecimal = "102" And RegimeContabilCRTEmitenteComboBox.Text = "1" And Me.Itens_NFeDataGridView.Rows.Item(i).Cells(66).Value.ToString.ToDecimal = "49" Then
@@ -278,7 +278,7 @@ Partial Public Class FrmNotaFiscal
                     ' Only this branch sends the IBSCBS group, with CST "000" and cClassTrib
                     ' "000001" fixed. vCBS repeats the 2% formula inline: 15.2 * 2 / 100 = 0.304,
                     ' which rounds to 0.30.
-                    DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib102, .ICMS = New Global.RM.MontarXml.ICMS With {.ICMSSN102 = New Global.RM.MontarXml.ICMSSN102 With {.CSOSN = "102", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .PIS = New Global.RM.MontarXml.PIS With {.PISOutr = New Global.RM.MontarXml.PISOutr With {.CST = "49"}}, .COFINS = New Global.RM.MontarXml.COFINS With {.COFINSOutr = New Global.RM.MontarXml.COFINSOutr With {.CST = "49"}}, .IBSCBS = New Global.RM.MontarXml.IBSCBS With {.CST = "000", .cClassTrib = "000001", .gIBSCBS = New Global.RM.MontarXml.gIBSCBS With {.vBC = D2(vBcIbsCbs), .gIBSUF = New Global.RM.MontarXml.gIBSUF With {.pIBSUF = _pIBSUF, .vIBSUF = D2(vIBSUF)}, .gIBSMun = New Global.RM.MontarXml.gIBSMun With {.pIBSMun = _pIBSMUN, .vIBSMun = D2(vIBSMUN)}, .vIBS = D2(vIBS), .gCBS = New Global.RM.MontarXml.gCBS With {.pCBS = 2, .vCBS = Math.Round(((vBcIbsCbs * 2) / 100), 2)}}}}
+                    DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib102, .ICMS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS With {.ICMSSN102 = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMSSN102 With {.CSOSN = "102", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .PIS = New Global.RM.MontarXml.PIS With {.PISOutr = New Global.RM.MontarXml.PISOutr With {.CST = "49"}}, .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {.COFINSOutr = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINSOutr With {.CST = "49"}}, .IBSCBS = New Global.RM.MontarXml.IBSCBS With {.CST = "000", .cClassTrib = "000001", .gIBSCBS = New Global.RM.MontarXml.gIBSCBS With {.vBC = D2(vBcIbsCbs), .gIBSUF = New Global.RM.MontarXml.gIBSUF With {.pIBSUF = _pIBSUF, .vIBSUF = D2(vIBSUF)}, .gIBSMun = New Global.RM.MontarXml.gIBSMun With {.pIBSMun = _pIBSMUN, .vIBSMun = D2(vIBSMUN)}, .vIBS = D2(vIBS), .gCBS = New Global.RM.MontarXml.gCBS With {.pCBS = 2, .vCBS = Math.Round(((vBcIbsCbs * 2) / 100), 2)}}}}
                 End If
 
             End If
@@ -303,7 +303,7 @@ Partial Public Class FrmNotaFiscal
                     Dim vTotTrib103 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(81).Value.ToString.ToDecimal
                     ' A CSOSN 103 item is written through the ICMSSN102 group with CSOSN "103",
                     ' and PIS/COFINS NT CST 07.
-                    DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib103, .ICMS = New Global.RM.MontarXml.ICMS With {.ICMSSN102 = New Global.RM.MontarXml.ICMSSN102 With {.CSOSN = "103", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .PIS = New Global.RM.MontarXml.PIS With {.PISNT = New Global.RM.MontarXml.PISNT With {.CST = "07"}}, .COFINS = New Global.RM.MontarXml.COFINS With {.COFINSNT = New Global.RM.MontarXml.COFINSNT With {.CST = "07"}}}
+                    DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib103, .ICMS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS With {.ICMSSN102 = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMSSN102 With {.CSOSN = "103", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .PIS = New Global.RM.MontarXml.PIS With {.PISNT = New Global.RM.MontarXml.PISNT With {.CST = "07"}}, .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {.COFINSNT = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINSNT With {.CST = "07"}}}
                 End If
             End If
 
@@ -311,14 +311,14 @@ Partial Public Class FrmNotaFiscal
             If Me.Itens_NFeDataGridView.Rows.Item(i).Cells(33).Value.ToString.ToDecimal = "40" Then
                 Dim vTotTrib40 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(81).Value.ToString.ToDecimal
                 ' CST 40 uses ICMS40 with the same IPI CST 50 and zero PIS CST 01 as the 101 case.
-                DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib40, .ICMS = New Global.RM.MontarXml.ICMS With {.ICMS40 = New Global.RM.MontarXml.ICMS40 With {.CST = "40", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .IPI = New Global.RM.MontarXml.IPI With {.cEnq = "999", .IPITrib = New Global.RM.MontarXml.IPITrib With {.CST = "50"}}, .PIS = New Global.RM.MontarXml.PIS With {.PISAliq = New Global.RM.MontarXml.PISAliq With {.CST = "01", .pPIS = "0", .vBC = "0", .vPIS = "0"}}, .COFINS = New Global.RM.MontarXml.COFINS With {.COFINSAliq = New Global.RM.MontarXml.COFINSAliq With {.CST = "01"}}}
+                DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib40, .ICMS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS With {.ICMS40 = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS40 With {.CST = "40", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .IPI = New Global.RM.MontarXml.IPI With {.cEnq = "999", .IPITrib = New Global.RM.MontarXml.IPITrib With {.CST = "50"}}, .PIS = New Global.RM.MontarXml.PIS With {.PISAliq = New Global.RM.MontarXml.PISAliq With {.CST = "01", .pPIS = "0", .vBC = "0", .vPIS = "0"}}, .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {.COFINSAliq = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINSAliq With {.CST = "01"}}}
             End If
 
             'CST 400'
             If Me.Itens_NFeDataGridView.Rows.Item(i).Cells(33).Value.ToString.ToDecimal = "400" Then
                 Dim vTotTrib400 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(81).Value.ToString.ToDecimal
                 ' CSOSN 400 is also written through ICMSSN102, with zero PIS/COFINS CST 01.
-                DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib400, .ICMS = New Global.RM.MontarXml.ICMS With {.ICMSSN102 = New Global.RM.MontarXml.ICMSSN102 With {.CSOSN = "400", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .PIS = New Global.RM.MontarXml.PIS With {.PISAliq = New Global.RM.MontarXml.PISAliq With {.CST = "01", .pPIS = "0", .vBC = "0", .vPIS = "0"}}, .COFINS = New Global.RM.MontarXml.COFINS With {.COFINSAliq = New Global.RM.MontarXml.COFINSAliq With {.CST = "01"}}}
+                DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib400, .ICMS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS With {.ICMSSN102 = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMSSN102 With {.CSOSN = "400", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .PIS = New Global.RM.MontarXml.PIS With {.PISAliq = New Global.RM.MontarXml.PISAliq With {.CST = "01", .pPIS = "0", .vBC = "0", .vPIS = "0"}}, .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {.COFINSAliq = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINSAliq With {.CST = "01"}}}
             End If
 
             'CST 500'
@@ -344,16 +344,16 @@ Partial Public Class FrmNotaFiscal
                 ' A 500 item is built only when cell 66 is 01, 07, 08 or 49, compared as numbers.
                 ' Any other PIS code leaves the item without imposto.
                 If Me.Itens_NFeDataGridView.Rows.Item(i).Cells(33).Value.ToString.ToDecimal = "500" And RegimeContabilCRTEmitenteComboBox.Text = "1" And Me.Itens_NFeDataGridView.Rows.Item(i).Cells(66).Value.ToString.ToDecimal = "01" Then
-                    DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib500, .ICMS = New Global.RM.MontarXml.ICMS With {.ICMSSN500 = New Global.RM.MontarXml.ICMSSN500 With {.CSOSN = "500", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .PIS = New Global.RM.MontarXml.PIS With {.PISAliq = New Global.RM.MontarXml.PISAliq With {.CST = "01", .pPIS = "0", .vBC = "0", .vPIS = "0"}}, .COFINS = New Global.RM.MontarXml.COFINS With {.COFINSAliq = New Global.RM.MontarXml.COFINSAliq With {.CST = "01"}}}
+                    DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib500, .ICMS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS With {.ICMSSN500 = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMSSN500 With {.CSOSN = "500", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .PIS = New Global.RM.MontarXml.PIS With {.PISAliq = New Global.RM.MontarXml.PISAliq With {.CST = "01", .pPIS = "0", .vBC = "0", .vPIS = "0"}}, .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {.COFINSAliq = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINSAliq With {.CST = "01"}}}
                 End If
                 If Me.Itens_NFeDataGridView.Rows.Item(i).Cells(33).Value.ToString.ToDecimal = "500" And RegimeContabilCRTEmitenteComboBox.Text = "1" And Me.Itens_NFeDataGridView.Rows.Item(i).Cells(66).Value.ToString.ToDecimal = "07" Then
-                    DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib500, .ICMS = New Global.RM.MontarXml.ICMS With {.ICMSSN500 = New Global.RM.MontarXml.ICMSSN500 With {.CSOSN = "500", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .PIS = New Global.RM.MontarXml.PIS With {.PISNT = New Global.RM.MontarXml.PISNT With {.CST = "07"}}, .COFINS = New Global.RM.MontarXml.COFINS With {.COFINSNT = New Global.RM.MontarXml.COFINSNT With {.CST = "07"}}}
+                    DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib500, .ICMS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS With {.ICMSSN500 = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMSSN500 With {.CSOSN = "500", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .PIS = New Global.RM.MontarXml.PIS With {.PISNT = New Global.RM.MontarXml.PISNT With {.CST = "07"}}, .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {.COFINSNT = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINSNT With {.CST = "07"}}}
                 End If
                 If Me.Itens_NFeDataGridView.Rows.Item(i).Cells(33).Value.ToString.ToDecimal = "500" And RegimeContabilCRTEmitenteComboBox.Text = "1" And Me.Itens_NFeDataGridView.Rows.Item(i).Cells(66).Value.ToString.ToDecimal = "08" Then
-                    DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib500, .ICMS = New Global.RM.MontarXml.ICMS With {.ICMSSN500 = New Global.RM.MontarXml.ICMSSN500 With {.CSOSN = "500", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .PIS = New Global.RM.MontarXml.PIS With {.PISNT = New Global.RM.MontarXml.PISNT With {.CST = "08"}}, .COFINS = New Global.RM.MontarXml.COFINS With {.COFINSNT = New Global.RM.MontarXml.COFINSNT With {.CST = "08"}}}
+                    DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib500, .ICMS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS With {.ICMSSN500 = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMSSN500 With {.CSOSN = "500", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .PIS = New Global.RM.MontarXml.PIS With {.PISNT = New Global.RM.MontarXml.PISNT With {.CST = "08"}}, .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {.COFINSNT = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINSNT With {.CST = "08"}}}
                 End If
                 If Me.Itens_NFeDataGridView.Rows.Item(i).Cells(33).Value.ToString.ToDecimal = "500" And RegimeContabilCRTEmitenteComboBox.Text = "1" And Me.Itens_NFeDataGridView.Rows.Item(i).Cells(66).Value.ToString.ToDecimal = "49" Then
-                    DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib500, .ICMS = New Global.RM.MontarXml.ICMS With {.ICMSSN500 = New Global.RM.MontarXml.ICMSSN500 With {.CSOSN = "500", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .PIS = New Global.RM.MontarXml.PIS With {.PISOutr = New Global.RM.MontarXml.PISOutr With {.CST = "49", .pPIS = "0", .vBC = "0", .vPIS = "0"}}, .COFINS = New Global.RM.MontarXml.COFINS With {.COFINSOutr = New Global.RM.MontarXml.COFINSOutr With {.CST = "49"}}}
+                    DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib500, .ICMS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS With {.ICMSSN500 = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMSSN500 With {.CSOSN = "500", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .PIS = New Global.RM.MontarXml.PIS With {.PISOutr = New Global.RM.MontarXml.PISOutr With {.CST = "49", .pPIS = "0", .vBC = "0", .vPIS = "0"}}, .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {.COFINSOutr = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINSOutr With {.CST = "49"}}}
                 End If
 
             ElseIf Me.Itens_NFeDataGridView.Rows.Item(i).Cells(33).Value.ToString.ToDecimal = "500" And CDbl(RegimeContabilCRTEmitenteComboBox.Text) > 1 Then
@@ -389,8 +389,8 @@ Partial Public Class FrmNotaFiscal
                     Dim vICMSSTRet90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(69).Value.ToString.ToDecimal
                     DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {
                             .vTotTrib = vTotTrib90,
-                            .ICMS = New Global.RM.MontarXml.ICMS With {
-                                .ICMSSN900 = New Global.RM.MontarXml.ICMSSN900 With {
+                            .ICMS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS With {
+                                .ICMSSN900 = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMSSN900 With {
                                     .CSOSN = "900",
                                     .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal
                                 }
@@ -414,8 +414,8 @@ Partial Public Class FrmNotaFiscal
                                     .vPIS = CDec(String.Format(My.Settings.CasasDecimais, "0"))
                                 }
                             },
-                            .COFINS = New Global.RM.MontarXml.COFINS With {
-                                .COFINSOutr = New Global.RM.MontarXml.COFINSOutr With {
+                            .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {
+                                .COFINSOutr = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINSOutr With {
                                     .CST = "49",
                                     .pCOFINS = "0",
                                     .vBC = "0"
@@ -454,8 +454,8 @@ Partial Public Class FrmNotaFiscal
                         ' value are taken from cells 51, 52 and 53.
                         DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {
                             .vTotTrib = vTotTribCstNt,
-                            .ICMS = New Global.RM.MontarXml.ICMS With {
-                                .ICMSSN900 = New Global.RM.MontarXml.ICMSSN900 With {
+                            .ICMS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS With {
+                                .ICMSSN900 = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMSSN900 With {
                                     .CSOSN = "900",
                                     .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal,
                                     .modBC = "0",
@@ -484,8 +484,8 @@ Partial Public Class FrmNotaFiscal
                                     .CST = CSTPISImpItensNFeTextBox.Text
                                 }
                             },
-                            .COFINS = New Global.RM.MontarXml.COFINS With {
-                                .COFINSNT = New Global.RM.MontarXml.COFINSNT With {
+                            .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {
+                                .COFINSNT = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINSNT With {
                                     .CST = CSTCofinsImpItensNFeTextBox.Text
                                 }
                             }
@@ -521,8 +521,8 @@ Partial Public Class FrmNotaFiscal
                             Dim vICMSSTRetNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(69).Value.ToString.ToDecimal
                             DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {
                                 .vTotTrib = vTotTribCstNtSn,
-                                .ICMS = New Global.RM.MontarXml.ICMS With {
-                                    .ICMSSN900 = New Global.RM.MontarXml.ICMSSN900 With {
+                                .ICMS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS With {
+                                    .ICMSSN900 = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMSSN900 With {
                                         .CSOSN = "900",
                                         .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal,
                                         .modBC = "3",
@@ -552,8 +552,8 @@ Partial Public Class FrmNotaFiscal
                                         .vPIS = CDec(String.Format(My.Settings.CasasDecimais, vFCPUFDestNT))
                                     }
                                 },
-                                .COFINS = New Global.RM.MontarXml.COFINS With {
-                                    .COFINSAliq = New Global.RM.MontarXml.COFINSAliq With {
+                                .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {
+                                    .COFINSAliq = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINSAliq With {
                                         .CST = "01",
                                         .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBCSTRetNT)),
                                         .pCOFINS = CDec(String.Format(My.Settings.CasasDecimais, pSTNT)),
@@ -586,7 +586,7 @@ Partial Public Class FrmNotaFiscal
                 Dim vTotTrib60 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(81).Value.ToString.ToDecimal
                 ' In CST 60, pPIS takes the value of cell 57 while the PIS base and value are
                 ' fixed at "0".
-                DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib60, .ICMS = New Global.RM.MontarXml.ICMS With {.ICMS60 = New Global.RM.MontarXml.ICMS60 With {.CST = "60", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .PIS = New Global.RM.MontarXml.PIS With {.PISAliq = New Global.RM.MontarXml.PISAliq With {.CST = "01", .pPIS = CDec(String.Format(My.Settings.CasasDecimais, pFCPUFDest60)), .vBC = "0", .vPIS = "0"}}, .COFINS = New Global.RM.MontarXml.COFINS With {.COFINSAliq = New Global.RM.MontarXml.COFINSAliq With {.CST = "01"}}}
+                DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib60, .ICMS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS With {.ICMS60 = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS60 With {.CST = "60", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .PIS = New Global.RM.MontarXml.PIS With {.PISAliq = New Global.RM.MontarXml.PISAliq With {.CST = "01", .pPIS = CDec(String.Format(My.Settings.CasasDecimais, pFCPUFDest60)), .vBC = "0", .vPIS = "0"}}, .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {.COFINSAliq = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINSAliq With {.CST = "01"}}}
             End If
 
             'CST 51'
@@ -594,7 +594,7 @@ Partial Public Class FrmNotaFiscal
                 Dim vTotTrib0 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(81).Value.ToString.ToDecimal
                 ' CST 51 sends orig fixed at "0" and PIS/COFINS NT with CST 07, so cell 31 does
                 ' not reach the XML for these items.
-                DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib0, .ICMS = New Global.RM.MontarXml.ICMS With {.ICMS51 = New Global.RM.MontarXml.ICMS51 With {.CST = "51", .orig = "0"}}, .PIS = New Global.RM.MontarXml.PIS With {.PISNT = New Global.RM.MontarXml.PISNT With {.CST = "07"}}, .COFINS = New Global.RM.MontarXml.COFINS With {.COFINSNT = New Global.RM.MontarXml.COFINSNT With {.CST = "07"}}}
+                DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib0, .ICMS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS With {.ICMS51 = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS51 With {.CST = "51", .orig = "0"}}, .PIS = New Global.RM.MontarXml.PIS With {.PISNT = New Global.RM.MontarXml.PISNT With {.CST = "07"}}, .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {.COFINSNT = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINSNT With {.CST = "07"}}}
             End If
             'CST 00'
             If Me.Itens_NFeDataGridView.Rows.Item(i).Cells(33).Value.ToString.ToDecimal = "0" Then
@@ -624,8 +624,8 @@ Partial Public Class FrmNotaFiscal
                 If InscricaoEstadualCadDestTextBox.Text <> "" Then
                     DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {
                         .vTotTrib = vTotTrib00,
-                        .ICMS = New Global.RM.MontarXml.ICMS With {
-                            .ICMS00 = New Global.RM.MontarXml.ICMS00 With {
+                        .ICMS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS With {
+                            .ICMS00 = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS00 With {
                                 .CST = "00",
                                 .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value,
                                 .modBC = "3",
@@ -651,8 +651,8 @@ Partial Public Class FrmNotaFiscal
                                 .vPIS = CDec(String.Format(My.Settings.CasasDecimais, vFCPUFDest00))
                             }
                         },
-                        .COFINS = New Global.RM.MontarXml.COFINS With {
-                            .COFINSAliq = New Global.RM.MontarXml.COFINSAliq With {
+                        .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {
+                            .COFINSAliq = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINSAliq With {
                                 .CST = "01",
                                 .pCOFINS = CDec(String.Format(My.Settings.CasasDecimais, pST00)),
                                 .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBCSTRet00)),
@@ -664,8 +664,8 @@ Partial Public Class FrmNotaFiscal
                 ElseIf InscricaoEstadualCadDestTextBox.Text = "" And UFEmitenteComboBox.Text = UFDestNFeCabComboBox.Text Then
                     DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {
                         .vTotTrib = vTotTrib00,
-                        .ICMS = New Global.RM.MontarXml.ICMS With {
-                            .ICMS00 = New Global.RM.MontarXml.ICMS00 With {
+                        .ICMS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS With {
+                            .ICMS00 = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS00 With {
                                 .CST = "00",
                                 .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value,
                                 .modBC = "3",
@@ -691,8 +691,8 @@ Partial Public Class FrmNotaFiscal
                                 .vPIS = CDec(String.Format(My.Settings.CasasDecimais, vFCPUFDest00))
                             }
                         },
-                        .COFINS = New Global.RM.MontarXml.COFINS With {
-                            .COFINSAliq = New Global.RM.MontarXml.COFINSAliq With {
+                        .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {
+                            .COFINSAliq = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINSAliq With {
                                 .CST = "01",
                                 .pCOFINS = CDec(String.Format(My.Settings.CasasDecimais, pST00)),
                                 .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBCSTRet00)),
@@ -706,8 +706,8 @@ Partial Public Class FrmNotaFiscal
                     ' 0. Nothing in this group comes from the item's cells.
                     DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {
                         .vTotTrib = vTotTrib00,
-                        .ICMS = New Global.RM.MontarXml.ICMS With {
-                            .ICMS00 = New Global.RM.MontarXml.ICMS00 With {
+                        .ICMS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS With {
+                            .ICMS00 = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS00 With {
                                 .CST = "00",
                                 .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value,
                                 .modBC = "3",
@@ -733,8 +733,8 @@ Partial Public Class FrmNotaFiscal
                                 .vPIS = CDec(String.Format(My.Settings.CasasDecimais, vFCPUFDest00))
                             }
                         },
-                        .COFINS = New Global.RM.MontarXml.COFINS With {
-                            .COFINSAliq = New Global.RM.MontarXml.COFINSAliq With {
+                        .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {
+                            .COFINSAliq = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINSAliq With {
                                 .CST = "01",
                                 .pCOFINS = CDec(String.Format(My.Settings.CasasDecimais, pST00)),
                                 .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBCSTRet00)),
@@ -782,8 +782,8 @@ Partial Public Class FrmNotaFiscal
                     ' case adds the fixed ICMSUFDest group.
                     DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {
                             .vTotTrib = vTotTrib20,
-                            .ICMS = New Global.RM.MontarXml.ICMS With {
-                                .ICMS20 = New Global.RM.MontarXml.ICMS20 With {
+                            .ICMS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS With {
+                                .ICMS20 = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS20 With {
                                     .CST = "20",
                                     .orig = "0",
                                     .modBC = "3",
@@ -800,8 +800,8 @@ Partial Public Class FrmNotaFiscal
                                     .vPIS = CDec(String.Format(My.Settings.CasasDecimais, vFCPUFDest20))
                                 }
                             },
-                            .COFINS = New Global.RM.MontarXml.COFINS With {
-                                .COFINSAliq = New Global.RM.MontarXml.COFINSAliq With {
+                            .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {
+                                .COFINSAliq = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINSAliq With {
                                     .CST = "01",
                                     .pCOFINS = CDec(String.Format(My.Settings.CasasDecimais, pST20)),
                                     .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBCSTRet20)),
@@ -813,8 +813,8 @@ Partial Public Class FrmNotaFiscal
                 ElseIf InscricaoEstadualCadDestTextBox.Text = "" And UFEmitenteComboBox.Text = UFDestNFeCabComboBox.Text Then
                     DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {
                             .vTotTrib = vTotTrib20,
-                            .ICMS = New Global.RM.MontarXml.ICMS With {
-                                .ICMS20 = New Global.RM.MontarXml.ICMS20 With {
+                            .ICMS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS With {
+                                .ICMS20 = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS20 With {
                                     .CST = "20",
                                     .orig = "0",
                                     .modBC = "3",
@@ -831,8 +831,8 @@ Partial Public Class FrmNotaFiscal
                                     .vPIS = CDec(String.Format(My.Settings.CasasDecimais, vFCPUFDest20))
                                 }
                             },
-                            .COFINS = New Global.RM.MontarXml.COFINS With {
-                                .COFINSAliq = New Global.RM.MontarXml.COFINSAliq With {
+                            .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {
+                                .COFINSAliq = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINSAliq With {
                                     .CST = "01",
                                     .pCOFINS = CDec(String.Format(My.Settings.CasasDecimais, pST20)),
                                     .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBCSTRet20)),
@@ -846,8 +846,8 @@ Partial Public Class FrmNotaFiscal
                     'Bloco dica ICMS SN
                     DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {
                                 .vTotTrib = vTotTrib20,
-                                .ICMS = New Global.RM.MontarXml.ICMS With {
-                                    .ICMS20 = New Global.RM.MontarXml.ICMS20 With {
+                                .ICMS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS With {
+                                    .ICMS20 = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS20 With {
                                         .CST = "20",
                                         .orig = "0",
                                         .modBC = "3",
@@ -864,8 +864,8 @@ Partial Public Class FrmNotaFiscal
                                         .vPIS = CDec(String.Format(My.Settings.CasasDecimais, vFCPUFDest20))
                                     }
                                 },
-                                .COFINS = New Global.RM.MontarXml.COFINS With {
-                                    .COFINSAliq = New Global.RM.MontarXml.COFINSAliq With {
+                                .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {
+                                    .COFINSAliq = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINSAliq With {
                                         .CST = "01",
                                         .pCOFINS = CDec(String.Format(My.Settings.CasasDecimais, pST20)),
                                         .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBCSTRet20)),
@@ -911,8 +911,8 @@ Partial Public Class FrmNotaFiscal
                     Dim vICMSSTRet90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(69).Value.ToString.ToDecimal
                     DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {
                             .vTotTrib = vTotTrib90,
-                            .ICMS = New Global.RM.MontarXml.ICMS With {
-                                .ICMS90 = New Global.RM.MontarXml.ICMS90 With {
+                            .ICMS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS With {
+                                .ICMS90 = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS90 With {
                                     .CST = "90",
                                     .orig = "0"
                                 }
@@ -936,8 +936,8 @@ Partial Public Class FrmNotaFiscal
                                     .vPIS = CDec(String.Format(My.Settings.CasasDecimais, "0"))
                                 }
                             },
-                            .COFINS = New Global.RM.MontarXml.COFINS With {
-                                .COFINSOutr = New Global.RM.MontarXml.COFINSOutr With {
+                            .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {
+                                .COFINSOutr = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINSOutr With {
                                     .CST = "49",
                                     .pCOFINS = "0",
                                     .vBC = "0"
@@ -974,8 +974,8 @@ Partial Public Class FrmNotaFiscal
                         Dim vICMSSTRetNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(69).Value.ToString.ToDecimal
                         DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {
                             .vTotTrib = vTotTribCstNt,
-                            .ICMS = New Global.RM.MontarXml.ICMS With {
-                                .ICMS90 = New Global.RM.MontarXml.ICMS90 With {
+                            .ICMS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS With {
+                                .ICMS90 = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS90 With {
                                     .CST = "90",
                                     .orig = "0",
                                     .modBC = "0",
@@ -1004,8 +1004,8 @@ Partial Public Class FrmNotaFiscal
                                     .CST = CSTPISImpItensNFeTextBox.Text
                                 }
                             },
-                            .COFINS = New Global.RM.MontarXml.COFINS With {
-                                .COFINSNT = New Global.RM.MontarXml.COFINSNT With {
+                            .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {
+                                .COFINSNT = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINSNT With {
                                     .CST = CSTCofinsImpItensNFeTextBox.Text
                                 }
                             }
@@ -1040,8 +1040,8 @@ Partial Public Class FrmNotaFiscal
                             Dim vICMSSTRetNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(69).Value.ToString.ToDecimal
                             DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {
                             .vTotTrib = vTotTribCstNtSn,
-                            .ICMS = New Global.RM.MontarXml.ICMS With {
-                                .ICMS90 = New Global.RM.MontarXml.ICMS90 With {
+                            .ICMS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS With {
+                                .ICMS90 = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS90 With {
                                     .CST = "90",
                                     .orig = "0",
                                     .modBC = "3",
@@ -1073,8 +1073,8 @@ Partial Public Class FrmNotaFiscal
                                     .vPIS = CDec(String.Format(My.Settings.CasasDecimais, vFCPUFDestNT))
                                 }
                             },
-                            .COFINS = New Global.RM.MontarXml.COFINS With {
-                                .COFINSAliq = New Global.RM.MontarXml.COFINSAliq With {
+                            .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {
+                                .COFINSAliq = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINSAliq With {
                                     .CST = "01",
                                     .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBCSTRetNT)),
                                     .pCOFINS = CDec(String.Format(My.Settings.CasasDecimais, pSTNT)),
@@ -1154,18 +1154,18 @@ Partial Public Class FrmNotaFiscal
 
             ' These three Ifs are independent. If more than one option is checked, the last one
             ' wins. If none is checked, transporta is left as it was.
-            If CheckBoxCnpj.Checked = True Then DiretorioPublico.TranspNFe.transporta = New Global.RM.MontarXml.transporta With {.CNPJ = CnpjTransportaNFeCabTextBox.Text, .CPF = Nothing, .xNome = NomeTransportaNFeCabTextBox.Text, .IE = If(InscEstadualTransportaNFeCabTextBox.Text = "", Nothing, InscEstadualTransportaNFeCabTextBox.Text), .xEnder = EnderecoTransportaNFeCabTextBox.Text, .xMun = MunicipioTransportaNFeCabTextBox.Text, .UF = UFTransportaNFeCabComboBox.Text}
-            If CheckBoxCPF.Checked = True Then DiretorioPublico.TranspNFe.transporta = New Global.RM.MontarXml.transporta With {.CNPJ = Nothing, .CPF = CnpjTransportaNFeCabTextBox.Text, .xNome = NomeTransportaNFeCabTextBox.Text, .IE = If(InscEstadualTransportaNFeCabTextBox.Text = "", Nothing, InscEstadualTransportaNFeCabTextBox.Text), .xEnder = EnderecoTransportaNFeCabTextBox.Text, .xMun = MunicipioTransportaNFeCabTextBox.Text, .UF = UFTransportaNFeCabComboBox.Text}
-            If RadioButtonCPFTransNulo.Checked = True Then DiretorioPublico.TranspNFe.transporta = New Global.RM.MontarXml.transporta With {.CNPJ = Nothing, .CPF = Nothing, .xNome = Nothing, .IE = Nothing, .xEnder = Nothing, .xMun = Nothing, .UF = Nothing}
+            If CheckBoxCnpj.Checked = True Then DiretorioPublico.TranspNFe.transporta = New Global.NFeLib.transporta With {.CNPJ = CnpjTransportaNFeCabTextBox.Text, .CPF = Nothing, .xNome = NomeTransportaNFeCabTextBox.Text, .IE = If(InscEstadualTransportaNFeCabTextBox.Text = "", Nothing, InscEstadualTransportaNFeCabTextBox.Text), .xEnder = EnderecoTransportaNFeCabTextBox.Text, .xMun = MunicipioTransportaNFeCabTextBox.Text, .UF = UFTransportaNFeCabComboBox.Text}
+            If CheckBoxCPF.Checked = True Then DiretorioPublico.TranspNFe.transporta = New Global.NFeLib.transporta With {.CNPJ = Nothing, .CPF = CnpjTransportaNFeCabTextBox.Text, .xNome = NomeTransportaNFeCabTextBox.Text, .IE = If(InscEstadualTransportaNFeCabTextBox.Text = "", Nothing, InscEstadualTransportaNFeCabTextBox.Text), .xEnder = EnderecoTransportaNFeCabTextBox.Text, .xMun = MunicipioTransportaNFeCabTextBox.Text, .UF = UFTransportaNFeCabComboBox.Text}
+            If RadioButtonCPFTransNulo.Checked = True Then DiretorioPublico.TranspNFe.transporta = New Global.NFeLib.transporta With {.CNPJ = Nothing, .CPF = Nothing, .xNome = Nothing, .IE = Nothing, .xEnder = Nothing, .xMun = Nothing, .UF = Nothing}
             ' veicTransp is built only when the vehicle state is filled, so inside the Else its UF
             ' is never Nothing.
             If UFVeicNFeCabComboBox.Text = "" Then
             Else
-                DiretorioPublico.TranspNFe.veicTransp = New Global.RM.MontarXml.veicTransp With {.placa = If(PlacaVeicNFeCabTextBox.Text = "", Nothing, PlacaVeicNFeCabTextBox.Text), .UF = If(UFVeicNFeCabComboBox.Text = "", Nothing, UFVeicNFeCabComboBox.Text), .RNTC = If(RNTCVeicNFeCabTextBox.Text = "", Nothing, RNTCVeicNFeCabTextBox.Text)}
+                DiretorioPublico.TranspNFe.veicTransp = New Global.NFeLib.veicTransp With {.placa = If(PlacaVeicNFeCabTextBox.Text = "", Nothing, PlacaVeicNFeCabTextBox.Text), .UF = If(UFVeicNFeCabComboBox.Text = "", Nothing, UFVeicNFeCabComboBox.Text), .RNTC = If(RNTCVeicNFeCabTextBox.Text = "", Nothing, RNTCVeicNFeCabTextBox.Text)}
             End If
             ' pesoB and pesoL go through CDec and rely on the "0" defaults above for empty boxes.
             ' Any other non-numeric text throws.
-            DiretorioPublico.TranspNFe.vol = New Global.RM.MontarXml.vol() With {.qVol = QVolumesVolNFeCabTextBox.Text, .esp = EspecieVolNFeCabComboBox.Text, .marca = MarcaVolNFeCabTextBox.Text, .nVol = NVolumesVolNFeCabTextBox.Text, .pesoB = CDec(TextBox1PesoTrans.Text), .pesoL = CDec(TextBox2LiquidoTrans.Text)}
+            DiretorioPublico.TranspNFe.vol = New Global.NFeLib.vol() With {.qVol = QVolumesVolNFeCabTextBox.Text, .esp = EspecieVolNFeCabComboBox.Text, .marca = MarcaVolNFeCabTextBox.Text, .nVol = NVolumesVolNFeCabTextBox.Text, .pesoB = CDec(TextBox1PesoTrans.Text), .pesoL = CDec(TextBox2LiquidoTrans.Text)}
         End If
 
 
@@ -1254,13 +1254,13 @@ Partial Public Class FrmNotaFiscal
 
         ' Serialization happens before signing. The unsigned document is saved first, so a failed
         ' signature or validation still leaves that copy on disk.
-        DiretorioPublico.XmlDoc = Global.RM.Autorizacao.FunctionNFe.Serializar(DiretorioPublico.NFe4, Nothing)
+        DiretorioPublico.XmlDoc = Global.NFeLib.NFE.Utils.FunctionNFe.Serializar(DiretorioPublico.NFe4, Nothing)
 
         '' Salvar o XML na Pasta Padrão antes de assinar
         DiretorioPublico.XmlDoc.Save(CnpjEmitenteTextBox.Text & "\Xml" & "\1 - Gerados" & "\" & IdNFeCabTextBox.Text & ".Xml")
         ' The folder paths start from the raw CNPJ text with no root, so they resolve against the
         ' current working directory. Saving throws if the folders do not exist.
-        FunctionNFe.SalvarXml(DiretorioPublico.XmlDoc, CnpjEmitenteTextBox.Text & "\Xml" & "\1 - Gerados" & "\" & IdNFeCabTextBox.Text, "Line.xml")
+        Global.NFeLib.NFE.Utils.FunctionNFe.SalvarXml(DiretorioPublico.XmlDoc, CnpjEmitenteTextBox.Text & "\Xml" & "\1 - Gerados" & "\" & IdNFeCabTextBox.Text, "Line.xml")
 
         '' Criar o Arquivo XML para Assinar'
         frmProc.ProgressBar1.Value = 45
@@ -1299,7 +1299,7 @@ Partial Public Class FrmNotaFiscal
             ' copy.
             DiretorioPublico.XmlDocAssinadoValidado = DiretorioPublico.XmlDocAssinado
             DiretorioPublico.XmlDocAssinadoValidado.Save(CnpjEmitenteTextBox.Text & "\Xml" & "\3 - Gerados Assinados e Validados" & "\" & IdNFeCabTextBox.Text & ".Xml")
-            FunctionNFe.SalvarXml(DiretorioPublico.XmlDocAssinadoValidado, CnpjEmitenteTextBox.Text & "\Xml" & "\3 - Gerados Assinados e Validados" & "\" & IdNFeCabTextBox.Text, "LineAss.xml")
+            Global.NFeLib.NFE.Utils.FunctionNFe.SalvarXml(DiretorioPublico.XmlDocAssinadoValidado, CnpjEmitenteTextBox.Text & "\Xml" & "\3 - Gerados Assinados e Validados" & "\" & IdNFeCabTextBox.Text, "LineAss.xml")
 
             frmProc.ProgressBar1.Value = 75
             frmProc.listBoxMsg.Items.Add("Localizando XML para conferência de Valores!!!")
