@@ -636,17 +636,17 @@ Partial Class FrmNotaFiscal
         Me.CadCidadeIBGEBindingSource.DataMember = "Cad_Cidade_IBGE"
         Me.CadCidadeIBGEBindingSource.DataSource = Me.DadosNFeDataSet
         'Itens_NFeBindingSource
-        Me.Itens_NFeBindingSource.DataMember = "Cabecalho_NFe_Itens_NFe"
         Me.Itens_NFeBindingSource.DataSource = Me.Cabecalho_NFeBindingSource
+        Me.Itens_NFeBindingSource.DataMember = "Cabecalho_NFe_Itens_NFe"
         'Fatura_NFeBindingSource
-        Me.Fatura_NFeBindingSource.DataMember = "Cabecalho_NFe_Fatura_NFe"
         Me.Fatura_NFeBindingSource.DataSource = Me.Cabecalho_NFeBindingSource
+        Me.Fatura_NFeBindingSource.DataMember = "Cabecalho_NFe_Fatura_NFe"
         'Duplicatas_NFeBindingSource
-        Me.Duplicatas_NFeBindingSource.DataMember = "Cabecalho_NFe_Duplicatas_NFe"
         Me.Duplicatas_NFeBindingSource.DataSource = Me.Cabecalho_NFeBindingSource
+        Me.Duplicatas_NFeBindingSource.DataMember = "Cabecalho_NFe_Duplicatas_NFe"
         'StatusInfoProt_NFeBindingSource
-        Me.StatusInfoProt_NFeBindingSource.DataMember = "Cabecalho_NFe_StatusInfoProt_NFe"
         Me.StatusInfoProt_NFeBindingSource.DataSource = Me.Cabecalho_NFeBindingSource
+        Me.StatusInfoProt_NFeBindingSource.DataMember = "Cabecalho_NFe_StatusInfoProt_NFe"
         'Cabecalho_NFeTableAdapter
         Me.Cabecalho_NFeTableAdapter.ClearBeforeFill = True
         'Emitente_NFeTableAdapter
@@ -1757,7 +1757,7 @@ Partial Class FrmNotaFiscal
         Me.LabelIndTotalSimNao.Text = "Ind. Total (1 Sim, 0 Não)"
         'IndicadorTotalComboBox
         Me.IndicadorTotalComboBox.Items.AddRange(New Object() {"0", "1"})
-        Me.IndicadorTotalComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "IndicadorTotal", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.IndicadorTotalComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "IndicadorTotal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.IndicadorTotalComboBox.Location = New System.Drawing.Point(166, 46)
         Me.IndicadorTotalComboBox.Name = "IndicadorTotalComboBox"
         Me.IndicadorTotalComboBox.Size = New System.Drawing.Size(150, 20)
@@ -1770,217 +1770,217 @@ Partial Class FrmNotaFiscal
         Me.GroupBox13.TabIndex = 7
         Me.GroupBox13.Text = "Produto"
         'ControleItensNFeTextBox
-        Me.ControleItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "ControleItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.ControleItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "ControleItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ControleItensNFeTextBox.Location = New System.Drawing.Point(6, 20)
         Me.ControleItensNFeTextBox.Name = "ControleItensNFeTextBox"
         Me.ControleItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ControleItensNFeTextBox.TabIndex = 0
         'ControleNFeCabItensNFeTextBox
-        Me.ControleNFeCabItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "ControleNFeCabItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.ControleNFeCabItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "ControleNFeCabItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ControleNFeCabItensNFeTextBox.Location = New System.Drawing.Point(166, 20)
         Me.ControleNFeCabItensNFeTextBox.Name = "ControleNFeCabItensNFeTextBox"
         Me.ControleNFeCabItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ControleNFeCabItensNFeTextBox.TabIndex = 1
         'NumeroNFeCabItensNFeTextBox
-        Me.NumeroNFeCabItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "NumeroNFeCabItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.NumeroNFeCabItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "NumeroNFeCabItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.NumeroNFeCabItensNFeTextBox.Location = New System.Drawing.Point(326, 20)
         Me.NumeroNFeCabItensNFeTextBox.Name = "NumeroNFeCabItensNFeTextBox"
         Me.NumeroNFeCabItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NumeroNFeCabItensNFeTextBox.TabIndex = 2
         'NItemNFeTextBox
-        Me.NItemNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "nItemNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.NItemNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "nItemNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.NItemNFeTextBox.Location = New System.Drawing.Point(486, 20)
         Me.NItemNFeTextBox.Name = "NItemNFeTextBox"
         Me.NItemNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NItemNFeTextBox.TabIndex = 3
         'CProdutoItensNFeTextBox
-        Me.CProdutoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "cProdutoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.CProdutoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "cProdutoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CProdutoItensNFeTextBox.Location = New System.Drawing.Point(646, 20)
         Me.CProdutoItensNFeTextBox.Name = "CProdutoItensNFeTextBox"
         Me.CProdutoItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CProdutoItensNFeTextBox.TabIndex = 4
         'CEANItensNFeTextBox
-        Me.CEANItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "cEANItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.CEANItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "cEANItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CEANItensNFeTextBox.Location = New System.Drawing.Point(806, 20)
         Me.CEANItensNFeTextBox.Name = "CEANItensNFeTextBox"
         Me.CEANItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CEANItensNFeTextBox.TabIndex = 5
         'NomeProdutoItensNFeTextBox
-        Me.NomeProdutoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "NomeProdutoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.NomeProdutoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "NomeProdutoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.NomeProdutoItensNFeTextBox.Location = New System.Drawing.Point(6, 46)
         Me.NomeProdutoItensNFeTextBox.Name = "NomeProdutoItensNFeTextBox"
         Me.NomeProdutoItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NomeProdutoItensNFeTextBox.TabIndex = 6
         'NCMItensNFeTextBox
-        Me.NCMItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "NCMItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.NCMItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "NCMItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.NCMItensNFeTextBox.Location = New System.Drawing.Point(166, 46)
         Me.NCMItensNFeTextBox.Name = "NCMItensNFeTextBox"
         Me.NCMItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NCMItensNFeTextBox.TabIndex = 7
         'CESTItensNFeTextBox
-        Me.CESTItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "CESTItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.CESTItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "CESTItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CESTItensNFeTextBox.Location = New System.Drawing.Point(326, 46)
         Me.CESTItensNFeTextBox.Name = "CESTItensNFeTextBox"
         Me.CESTItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CESTItensNFeTextBox.TabIndex = 8
         'NveOpcItensNFeTextBox
-        Me.NveOpcItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "NveOpcItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.NveOpcItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "NveOpcItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.NveOpcItensNFeTextBox.Location = New System.Drawing.Point(486, 46)
         Me.NveOpcItensNFeTextBox.Name = "NveOpcItensNFeTextBox"
         Me.NveOpcItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NveOpcItensNFeTextBox.TabIndex = 9
         'EXTIPEItensNFeTextBox
-        Me.EXTIPEItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "EXTIPEItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.EXTIPEItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "EXTIPEItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.EXTIPEItensNFeTextBox.Location = New System.Drawing.Point(646, 46)
         Me.EXTIPEItensNFeTextBox.Name = "EXTIPEItensNFeTextBox"
         Me.EXTIPEItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.EXTIPEItensNFeTextBox.TabIndex = 10
         'CFOPItensNFeTextBox
-        Me.CFOPItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "CFOPItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.CFOPItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "CFOPItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CFOPItensNFeTextBox.Location = New System.Drawing.Point(806, 46)
         Me.CFOPItensNFeTextBox.Name = "CFOPItensNFeTextBox"
         Me.CFOPItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CFOPItensNFeTextBox.TabIndex = 11
         'UComercializacaoItensNFeTextBox
-        Me.UComercializacaoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "uComercializacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.UComercializacaoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "uComercializacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.UComercializacaoItensNFeTextBox.Location = New System.Drawing.Point(6, 72)
         Me.UComercializacaoItensNFeTextBox.Name = "UComercializacaoItensNFeTextBox"
         Me.UComercializacaoItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.UComercializacaoItensNFeTextBox.TabIndex = 12
         'QComercializacaoItensNFeTextBox
-        Me.QComercializacaoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "qComercializacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.QComercializacaoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "qComercializacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.QComercializacaoItensNFeTextBox.Location = New System.Drawing.Point(166, 72)
         Me.QComercializacaoItensNFeTextBox.Name = "QComercializacaoItensNFeTextBox"
         Me.QComercializacaoItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.QComercializacaoItensNFeTextBox.TabIndex = 13
         'VUnComercializacaoItensNFeTextBox
-        Me.VUnComercializacaoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vUnComercializacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VUnComercializacaoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vUnComercializacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VUnComercializacaoItensNFeTextBox.Location = New System.Drawing.Point(326, 72)
         Me.VUnComercializacaoItensNFeTextBox.Name = "VUnComercializacaoItensNFeTextBox"
         Me.VUnComercializacaoItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VUnComercializacaoItensNFeTextBox.TabIndex = 14
         'VProdutosItensNFeTextBox
-        Me.VProdutosItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vProdutosItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VProdutosItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vProdutosItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VProdutosItensNFeTextBox.Location = New System.Drawing.Point(486, 72)
         Me.VProdutosItensNFeTextBox.Name = "VProdutosItensNFeTextBox"
         Me.VProdutosItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VProdutosItensNFeTextBox.TabIndex = 15
         'CEANTributacaoItensNFeTextBox
-        Me.CEANTributacaoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "cEANTributacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.CEANTributacaoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "cEANTributacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CEANTributacaoItensNFeTextBox.Location = New System.Drawing.Point(646, 72)
         Me.CEANTributacaoItensNFeTextBox.Name = "CEANTributacaoItensNFeTextBox"
         Me.CEANTributacaoItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CEANTributacaoItensNFeTextBox.TabIndex = 16
         'UTributacaoItensNFeTextBox
-        Me.UTributacaoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "uTributacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.UTributacaoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "uTributacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.UTributacaoItensNFeTextBox.Location = New System.Drawing.Point(806, 72)
         Me.UTributacaoItensNFeTextBox.Name = "UTributacaoItensNFeTextBox"
         Me.UTributacaoItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.UTributacaoItensNFeTextBox.TabIndex = 17
         'QTributacaoItensNFeTextBox
-        Me.QTributacaoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "qTributacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.QTributacaoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "qTributacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.QTributacaoItensNFeTextBox.Location = New System.Drawing.Point(6, 98)
         Me.QTributacaoItensNFeTextBox.Name = "QTributacaoItensNFeTextBox"
         Me.QTributacaoItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.QTributacaoItensNFeTextBox.TabIndex = 18
         'VUnTributacaoItensNFeTextBox
-        Me.VUnTributacaoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vUnTributacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VUnTributacaoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vUnTributacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VUnTributacaoItensNFeTextBox.Location = New System.Drawing.Point(166, 98)
         Me.VUnTributacaoItensNFeTextBox.Name = "VUnTributacaoItensNFeTextBox"
         Me.VUnTributacaoItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VUnTributacaoItensNFeTextBox.TabIndex = 19
         'VFreteItensNFeTextBox
-        Me.VFreteItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vFreteItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VFreteItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vFreteItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VFreteItensNFeTextBox.Location = New System.Drawing.Point(326, 98)
         Me.VFreteItensNFeTextBox.Name = "VFreteItensNFeTextBox"
         Me.VFreteItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VFreteItensNFeTextBox.TabIndex = 20
         'VSeguroItensNFeTextBox
-        Me.VSeguroItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vSeguroItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VSeguroItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vSeguroItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VSeguroItensNFeTextBox.Location = New System.Drawing.Point(486, 98)
         Me.VSeguroItensNFeTextBox.Name = "VSeguroItensNFeTextBox"
         Me.VSeguroItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VSeguroItensNFeTextBox.TabIndex = 21
         'VDescontoItensNFeTextBox
-        Me.VDescontoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vDescontoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VDescontoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vDescontoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VDescontoItensNFeTextBox.Location = New System.Drawing.Point(646, 98)
         Me.VDescontoItensNFeTextBox.Name = "VDescontoItensNFeTextBox"
         Me.VDescontoItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VDescontoItensNFeTextBox.TabIndex = 22
         'VOutrosItensNFeTextBox
-        Me.VOutrosItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vOutrosItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VOutrosItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vOutrosItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VOutrosItensNFeTextBox.Location = New System.Drawing.Point(806, 98)
         Me.VOutrosItensNFeTextBox.Name = "VOutrosItensNFeTextBox"
         Me.VOutrosItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VOutrosItensNFeTextBox.TabIndex = 23
         'VTotalTribItensNFeTextBox
-        Me.VTotalTribItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vTotalTribItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VTotalTribItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vTotalTribItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VTotalTribItensNFeTextBox.Location = New System.Drawing.Point(6, 124)
         Me.VTotalTribItensNFeTextBox.Name = "VTotalTribItensNFeTextBox"
         Me.VTotalTribItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VTotalTribItensNFeTextBox.TabIndex = 24
         'DadosImportacaoItensNFeTextBox
-        Me.DadosImportacaoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "DadosImportacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.DadosImportacaoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "DadosImportacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DadosImportacaoItensNFeTextBox.Location = New System.Drawing.Point(166, 124)
         Me.DadosImportacaoItensNFeTextBox.Name = "DadosImportacaoItensNFeTextBox"
         Me.DadosImportacaoItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.DadosImportacaoItensNFeTextBox.TabIndex = 25
         'DetExportacaoOpcItensNFeTextBox
-        Me.DetExportacaoOpcItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "DetExportacaoOpcItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.DetExportacaoOpcItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "DetExportacaoOpcItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetExportacaoOpcItensNFeTextBox.Location = New System.Drawing.Point(326, 124)
         Me.DetExportacaoOpcItensNFeTextBox.Name = "DetExportacaoOpcItensNFeTextBox"
         Me.DetExportacaoOpcItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.DetExportacaoOpcItensNFeTextBox.TabIndex = 26
         'DetEspecificoItensNFeTextBox
-        Me.DetEspecificoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "DetEspecificoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.DetEspecificoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "DetEspecificoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetEspecificoItensNFeTextBox.Location = New System.Drawing.Point(486, 124)
         Me.DetEspecificoItensNFeTextBox.Name = "DetEspecificoItensNFeTextBox"
         Me.DetEspecificoItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.DetEspecificoItensNFeTextBox.TabIndex = 27
         'XPedidoItensNFeTextBox
-        Me.XPedidoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "xPedidoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.XPedidoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "xPedidoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.XPedidoItensNFeTextBox.Location = New System.Drawing.Point(646, 124)
         Me.XPedidoItensNFeTextBox.Name = "XPedidoItensNFeTextBox"
         Me.XPedidoItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.XPedidoItensNFeTextBox.TabIndex = 28
         'NItemPedidoItensNFeTextBox
-        Me.NItemPedidoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "nItemPedidoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.NItemPedidoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "nItemPedidoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.NItemPedidoItensNFeTextBox.Location = New System.Drawing.Point(806, 124)
         Me.NItemPedidoItensNFeTextBox.Name = "NItemPedidoItensNFeTextBox"
         Me.NItemPedidoItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NItemPedidoItensNFeTextBox.TabIndex = 29
         'NFCIOpcItensNFeTextBox
-        Me.NFCIOpcItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "nFCIOpcItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.NFCIOpcItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "nFCIOpcItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.NFCIOpcItensNFeTextBox.Location = New System.Drawing.Point(6, 150)
         Me.NFCIOpcItensNFeTextBox.Name = "NFCIOpcItensNFeTextBox"
         Me.NFCIOpcItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NFCIOpcItensNFeTextBox.TabIndex = 30
         'VeiculoProdItensNFeTextBox
-        Me.VeiculoProdItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "VeiculoProdItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VeiculoProdItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "VeiculoProdItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VeiculoProdItensNFeTextBox.Location = New System.Drawing.Point(166, 150)
         Me.VeiculoProdItensNFeTextBox.Name = "VeiculoProdItensNFeTextBox"
         Me.VeiculoProdItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VeiculoProdItensNFeTextBox.TabIndex = 31
         'MedicamentoItensNFeTextBox
-        Me.MedicamentoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "MedicamentoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.MedicamentoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "MedicamentoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.MedicamentoItensNFeTextBox.Location = New System.Drawing.Point(326, 150)
         Me.MedicamentoItensNFeTextBox.Name = "MedicamentoItensNFeTextBox"
         Me.MedicamentoItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.MedicamentoItensNFeTextBox.TabIndex = 32
         'ArmamentosItensNFeTextBox
-        Me.ArmamentosItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "ArmamentosItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.ArmamentosItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "ArmamentosItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ArmamentosItensNFeTextBox.Location = New System.Drawing.Point(486, 150)
         Me.ArmamentosItensNFeTextBox.Name = "ArmamentosItensNFeTextBox"
         Me.ArmamentosItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ArmamentosItensNFeTextBox.TabIndex = 33
         'CombustiveisItensNFeTextBox
-        Me.CombustiveisItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "CombustiveisItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.CombustiveisItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "CombustiveisItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CombustiveisItensNFeTextBox.Location = New System.Drawing.Point(646, 150)
         Me.CombustiveisItensNFeTextBox.Name = "CombustiveisItensNFeTextBox"
         Me.CombustiveisItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CombustiveisItensNFeTextBox.TabIndex = 34
         'NRECOPITextBox
-        Me.NRECOPITextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "nRECOPI", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.NRECOPITextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "nRECOPI", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.NRECOPITextBox.Location = New System.Drawing.Point(806, 150)
         Me.NRECOPITextBox.Name = "NRECOPITextBox"
         Me.NRECOPITextBox.Size = New System.Drawing.Size(150, 20)
@@ -2000,98 +2000,98 @@ Partial Class FrmNotaFiscal
         Me.TabPageICMSItens.Text = "ICMS"
         Me.TabPageICMSItens.UseVisualStyleBackColor = True
         'OrigemImpItensNFeTextBox
-        Me.OrigemImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "OrigemImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.OrigemImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "OrigemImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.OrigemImpItensNFeTextBox.Location = New System.Drawing.Point(6, 4)
         Me.OrigemImpItensNFeTextBox.Name = "OrigemImpItensNFeTextBox"
         Me.OrigemImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.OrigemImpItensNFeTextBox.TabIndex = 0
         'CSTImpItensNFeTextBox
-        Me.CSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "CSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.CSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "CSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CSTImpItensNFeTextBox.Location = New System.Drawing.Point(166, 4)
         Me.CSTImpItensNFeTextBox.Name = "CSTImpItensNFeTextBox"
         Me.CSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CSTImpItensNFeTextBox.TabIndex = 1
         'ModBaseCalcImpItensNFeTextBox
-        Me.ModBaseCalcImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "ModBaseCalcImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.ModBaseCalcImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "ModBaseCalcImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ModBaseCalcImpItensNFeTextBox.Location = New System.Drawing.Point(326, 4)
         Me.ModBaseCalcImpItensNFeTextBox.Name = "ModBaseCalcImpItensNFeTextBox"
         Me.ModBaseCalcImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ModBaseCalcImpItensNFeTextBox.TabIndex = 2
         'PRedBCImpItensNFeTextBox
-        Me.PRedBCImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pRedBCImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.PRedBCImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pRedBCImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.PRedBCImpItensNFeTextBox.Location = New System.Drawing.Point(486, 4)
         Me.PRedBCImpItensNFeTextBox.Name = "PRedBCImpItensNFeTextBox"
         Me.PRedBCImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.PRedBCImpItensNFeTextBox.TabIndex = 3
         'VBaseCalcImpItensNFeTextBox
-        Me.VBaseCalcImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBaseCalcImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VBaseCalcImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBaseCalcImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VBaseCalcImpItensNFeTextBox.Location = New System.Drawing.Point(646, 4)
         Me.VBaseCalcImpItensNFeTextBox.Name = "VBaseCalcImpItensNFeTextBox"
         Me.VBaseCalcImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VBaseCalcImpItensNFeTextBox.TabIndex = 4
         'PICMSImpItensNFeTextBox
-        Me.PICMSImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pICMSImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.PICMSImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pICMSImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.PICMSImpItensNFeTextBox.Location = New System.Drawing.Point(806, 4)
         Me.PICMSImpItensNFeTextBox.Name = "PICMSImpItensNFeTextBox"
         Me.PICMSImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.PICMSImpItensNFeTextBox.TabIndex = 5
         'VICMSImpItensNFeTextBox
-        Me.VICMSImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vICMSImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VICMSImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vICMSImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VICMSImpItensNFeTextBox.Location = New System.Drawing.Point(6, 30)
         Me.VICMSImpItensNFeTextBox.Name = "VICMSImpItensNFeTextBox"
         Me.VICMSImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VICMSImpItensNFeTextBox.TabIndex = 6
         'PCredSNImpItensNFeTextBox
-        Me.PCredSNImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pCredSNImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.PCredSNImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pCredSNImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.PCredSNImpItensNFeTextBox.Location = New System.Drawing.Point(166, 30)
         Me.PCredSNImpItensNFeTextBox.Name = "PCredSNImpItensNFeTextBox"
         Me.PCredSNImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.PCredSNImpItensNFeTextBox.TabIndex = 7
         'VCredICMSSNImpItensNFeTextBox
-        Me.VCredICMSSNImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vCredICMSSNImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VCredICMSSNImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vCredICMSSNImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VCredICMSSNImpItensNFeTextBox.Location = New System.Drawing.Point(326, 30)
         Me.VCredICMSSNImpItensNFeTextBox.Name = "VCredICMSSNImpItensNFeTextBox"
         Me.VCredICMSSNImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VCredICMSSNImpItensNFeTextBox.TabIndex = 8
         'VICMSDesonImpItensNFeTextBox
-        Me.VICMSDesonImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vICMSDesonImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VICMSDesonImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vICMSDesonImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VICMSDesonImpItensNFeTextBox.Location = New System.Drawing.Point(486, 30)
         Me.VICMSDesonImpItensNFeTextBox.Name = "VICMSDesonImpItensNFeTextBox"
         Me.VICMSDesonImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VICMSDesonImpItensNFeTextBox.TabIndex = 9
         'VICMSOpImpItensNFeTextBox
-        Me.VICMSOpImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vICMSOpImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VICMSOpImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vICMSOpImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VICMSOpImpItensNFeTextBox.Location = New System.Drawing.Point(646, 30)
         Me.VICMSOpImpItensNFeTextBox.Name = "VICMSOpImpItensNFeTextBox"
         Me.VICMSOpImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VICMSOpImpItensNFeTextBox.TabIndex = 10
         'PDifImpItensNFeTextBox
-        Me.PDifImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pDifImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.PDifImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pDifImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.PDifImpItensNFeTextBox.Location = New System.Drawing.Point(806, 30)
         Me.PDifImpItensNFeTextBox.Name = "PDifImpItensNFeTextBox"
         Me.PDifImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.PDifImpItensNFeTextBox.TabIndex = 11
         'VICMSDIFImpItensNFeTextBox
-        Me.VICMSDIFImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vICMSDIFImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VICMSDIFImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vICMSDIFImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VICMSDIFImpItensNFeTextBox.Location = New System.Drawing.Point(6, 56)
         Me.VICMSDIFImpItensNFeTextBox.Name = "VICMSDIFImpItensNFeTextBox"
         Me.VICMSDIFImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VICMSDIFImpItensNFeTextBox.TabIndex = 12
         'MotDestICMSImpItensNFeTextBox
-        Me.MotDestICMSImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "MotDestICMSImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.MotDestICMSImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "MotDestICMSImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.MotDestICMSImpItensNFeTextBox.Location = New System.Drawing.Point(166, 56)
         Me.MotDestICMSImpItensNFeTextBox.Name = "MotDestICMSImpItensNFeTextBox"
         Me.MotDestICMSImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.MotDestICMSImpItensNFeTextBox.TabIndex = 13
         'PBCOpImpItensNFeTextBox
-        Me.PBCOpImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pBCOpImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.PBCOpImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pBCOpImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.PBCOpImpItensNFeTextBox.Location = New System.Drawing.Point(326, 56)
         Me.PBCOpImpItensNFeTextBox.Name = "PBCOpImpItensNFeTextBox"
         Me.PBCOpImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.PBCOpImpItensNFeTextBox.TabIndex = 14
         'UFSTImpItensNFeComboBox
         Me.UFSTImpItensNFeComboBox.Items.AddRange(New Object() {"AC", "AL", "AM", "AP", "BA", "CE", "DF", "ES", "GO", "MA", "MG", "MS", "MT", "PA", "PB", "PE", "PI", "PR", "RJ", "RN", "RO", "RR", "RS", "SC", "SE", "SP", "TO"})
-        Me.UFSTImpItensNFeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "UFSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.UFSTImpItensNFeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "UFSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.UFSTImpItensNFeComboBox.Location = New System.Drawing.Point(486, 56)
         Me.UFSTImpItensNFeComboBox.Name = "UFSTImpItensNFeComboBox"
         Me.UFSTImpItensNFeComboBox.Size = New System.Drawing.Size(150, 20)
@@ -2104,61 +2104,61 @@ Partial Class FrmNotaFiscal
         Me.GroupBox10.TabIndex = 16
         Me.GroupBox10.Text = "ICMS ST"
         'ModBaseCalcSTImpItensNFeTextBox
-        Me.ModBaseCalcSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "ModBaseCalcSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.ModBaseCalcSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "ModBaseCalcSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ModBaseCalcSTImpItensNFeTextBox.Location = New System.Drawing.Point(6, 20)
         Me.ModBaseCalcSTImpItensNFeTextBox.Name = "ModBaseCalcSTImpItensNFeTextBox"
         Me.ModBaseCalcSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ModBaseCalcSTImpItensNFeTextBox.TabIndex = 0
         'PMVASTImpItensNFeTextBox
-        Me.PMVASTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pMVASTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.PMVASTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pMVASTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.PMVASTImpItensNFeTextBox.Location = New System.Drawing.Point(166, 20)
         Me.PMVASTImpItensNFeTextBox.Name = "PMVASTImpItensNFeTextBox"
         Me.PMVASTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.PMVASTImpItensNFeTextBox.TabIndex = 1
         'PRedBCSTImpItensNFeTextBox
-        Me.PRedBCSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pRedBCSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.PRedBCSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pRedBCSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.PRedBCSTImpItensNFeTextBox.Location = New System.Drawing.Point(326, 20)
         Me.PRedBCSTImpItensNFeTextBox.Name = "PRedBCSTImpItensNFeTextBox"
         Me.PRedBCSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.PRedBCSTImpItensNFeTextBox.TabIndex = 2
         'VBaseCalcSTImpItensNFeTextBox
-        Me.VBaseCalcSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBaseCalcSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VBaseCalcSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBaseCalcSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VBaseCalcSTImpItensNFeTextBox.Location = New System.Drawing.Point(486, 20)
         Me.VBaseCalcSTImpItensNFeTextBox.Name = "VBaseCalcSTImpItensNFeTextBox"
         Me.VBaseCalcSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VBaseCalcSTImpItensNFeTextBox.TabIndex = 3
         'PICMSSTImpItensNFeTextBox
-        Me.PICMSSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pICMSSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.PICMSSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pICMSSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.PICMSSTImpItensNFeTextBox.Location = New System.Drawing.Point(646, 20)
         Me.PICMSSTImpItensNFeTextBox.Name = "PICMSSTImpItensNFeTextBox"
         Me.PICMSSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.PICMSSTImpItensNFeTextBox.TabIndex = 4
         'VICMSSTImpItensNFeTextBox
-        Me.VICMSSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vICMSSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VICMSSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vICMSSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VICMSSTImpItensNFeTextBox.Location = New System.Drawing.Point(806, 20)
         Me.VICMSSTImpItensNFeTextBox.Name = "VICMSSTImpItensNFeTextBox"
         Me.VICMSSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VICMSSTImpItensNFeTextBox.TabIndex = 5
         'VBaseCalcSTRetImpItensNFeTextBox
-        Me.VBaseCalcSTRetImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBaseCalcSTRetImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VBaseCalcSTRetImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBaseCalcSTRetImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VBaseCalcSTRetImpItensNFeTextBox.Location = New System.Drawing.Point(6, 46)
         Me.VBaseCalcSTRetImpItensNFeTextBox.Name = "VBaseCalcSTRetImpItensNFeTextBox"
         Me.VBaseCalcSTRetImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VBaseCalcSTRetImpItensNFeTextBox.TabIndex = 6
         'VICMSRetImpItensNFeTextBox
-        Me.VICMSRetImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vICMSRetImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VICMSRetImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vICMSRetImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VICMSRetImpItensNFeTextBox.Location = New System.Drawing.Point(166, 46)
         Me.VICMSRetImpItensNFeTextBox.Name = "VICMSRetImpItensNFeTextBox"
         Me.VICMSRetImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VICMSRetImpItensNFeTextBox.TabIndex = 7
         'VBCSTDestImpItensNFeTextBox
-        Me.VBCSTDestImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBCSTDestImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VBCSTDestImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBCSTDestImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VBCSTDestImpItensNFeTextBox.Location = New System.Drawing.Point(326, 46)
         Me.VBCSTDestImpItensNFeTextBox.Name = "VBCSTDestImpItensNFeTextBox"
         Me.VBCSTDestImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VBCSTDestImpItensNFeTextBox.TabIndex = 8
         'VICMSSTDestImpItensNFeTextBox
-        Me.VICMSSTDestImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vICMSSTDestImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VICMSSTDestImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vICMSSTDestImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VICMSSTDestImpItensNFeTextBox.Location = New System.Drawing.Point(486, 46)
         Me.VICMSSTDestImpItensNFeTextBox.Name = "VICMSSTDestImpItensNFeTextBox"
         Me.VICMSSTDestImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
@@ -2172,61 +2172,61 @@ Partial Class FrmNotaFiscal
         Me.TabPageIPIItens.Text = "IPI"
         Me.TabPageIPIItens.UseVisualStyleBackColor = True
         'ClEnqImpItensNFeTextBox
-        Me.ClEnqImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "clEnqImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.ClEnqImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "clEnqImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ClEnqImpItensNFeTextBox.Location = New System.Drawing.Point(6, 4)
         Me.ClEnqImpItensNFeTextBox.Name = "ClEnqImpItensNFeTextBox"
         Me.ClEnqImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ClEnqImpItensNFeTextBox.TabIndex = 0
         'CNPJProdImpItensNFeTextBox
-        Me.CNPJProdImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "CNPJProdImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.CNPJProdImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "CNPJProdImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CNPJProdImpItensNFeTextBox.Location = New System.Drawing.Point(166, 4)
         Me.CNPJProdImpItensNFeTextBox.Name = "CNPJProdImpItensNFeTextBox"
         Me.CNPJProdImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CNPJProdImpItensNFeTextBox.TabIndex = 1
         'CSeloImpItensNFeTextBox
-        Me.CSeloImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "cSeloImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.CSeloImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "cSeloImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CSeloImpItensNFeTextBox.Location = New System.Drawing.Point(326, 4)
         Me.CSeloImpItensNFeTextBox.Name = "CSeloImpItensNFeTextBox"
         Me.CSeloImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CSeloImpItensNFeTextBox.TabIndex = 2
         'CEnqImpItensNFeTextBox
-        Me.CEnqImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "cEnqImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.CEnqImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "cEnqImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CEnqImpItensNFeTextBox.Location = New System.Drawing.Point(486, 4)
         Me.CEnqImpItensNFeTextBox.Name = "CEnqImpItensNFeTextBox"
         Me.CEnqImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CEnqImpItensNFeTextBox.TabIndex = 3
         'CSTIPIImpItensNFeTextBox
-        Me.CSTIPIImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "CSTIPIImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.CSTIPIImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "CSTIPIImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CSTIPIImpItensNFeTextBox.Location = New System.Drawing.Point(646, 4)
         Me.CSTIPIImpItensNFeTextBox.Name = "CSTIPIImpItensNFeTextBox"
         Me.CSTIPIImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CSTIPIImpItensNFeTextBox.TabIndex = 4
         'VBaseCalcIPIImpItensNFeTextBox
-        Me.VBaseCalcIPIImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBaseCalcIPIImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VBaseCalcIPIImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBaseCalcIPIImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VBaseCalcIPIImpItensNFeTextBox.Location = New System.Drawing.Point(806, 4)
         Me.VBaseCalcIPIImpItensNFeTextBox.Name = "VBaseCalcIPIImpItensNFeTextBox"
         Me.VBaseCalcIPIImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VBaseCalcIPIImpItensNFeTextBox.TabIndex = 5
         'PIPIImpItensNFeTextBox
-        Me.PIPIImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pIPIImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.PIPIImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pIPIImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.PIPIImpItensNFeTextBox.Location = New System.Drawing.Point(6, 30)
         Me.PIPIImpItensNFeTextBox.Name = "PIPIImpItensNFeTextBox"
         Me.PIPIImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.PIPIImpItensNFeTextBox.TabIndex = 6
         'VIPIImpItensNFeTextBox
-        Me.VIPIImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vIPIImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VIPIImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vIPIImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VIPIImpItensNFeTextBox.Location = New System.Drawing.Point(166, 30)
         Me.VIPIImpItensNFeTextBox.Name = "VIPIImpItensNFeTextBox"
         Me.VIPIImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VIPIImpItensNFeTextBox.TabIndex = 7
         'QUnidImpItensNFeTextBox
-        Me.QUnidImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "qUnidImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.QUnidImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "qUnidImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.QUnidImpItensNFeTextBox.Location = New System.Drawing.Point(326, 30)
         Me.QUnidImpItensNFeTextBox.Name = "QUnidImpItensNFeTextBox"
         Me.QUnidImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.QUnidImpItensNFeTextBox.TabIndex = 8
         'VUnidImpItensNFeTextBox
-        Me.VUnidImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vUnidImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VUnidImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vUnidImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VUnidImpItensNFeTextBox.Location = New System.Drawing.Point(486, 30)
         Me.VUnidImpItensNFeTextBox.Name = "VUnidImpItensNFeTextBox"
         Me.VUnidImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
@@ -2240,25 +2240,25 @@ Partial Class FrmNotaFiscal
         Me.TabPageIIitens.Text = "II"
         Me.TabPageIIitens.UseVisualStyleBackColor = True
         'VBaseCalcIInfoImpItensNFeTextBox
-        Me.VBaseCalcIInfoImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBaseCalcIInfoImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VBaseCalcIInfoImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBaseCalcIInfoImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VBaseCalcIInfoImpItensNFeTextBox.Location = New System.Drawing.Point(6, 4)
         Me.VBaseCalcIInfoImpItensNFeTextBox.Name = "VBaseCalcIInfoImpItensNFeTextBox"
         Me.VBaseCalcIInfoImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VBaseCalcIInfoImpItensNFeTextBox.TabIndex = 0
         'VDespAduImpItensNFeTextBox
-        Me.VDespAduImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vDespAduImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VDespAduImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vDespAduImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VDespAduImpItensNFeTextBox.Location = New System.Drawing.Point(166, 4)
         Me.VDespAduImpItensNFeTextBox.Name = "VDespAduImpItensNFeTextBox"
         Me.VDespAduImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VDespAduImpItensNFeTextBox.TabIndex = 1
         'VIInfoImpItensNFeTextBox
-        Me.VIInfoImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vIInfoImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VIInfoImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vIInfoImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VIInfoImpItensNFeTextBox.Location = New System.Drawing.Point(326, 4)
         Me.VIInfoImpItensNFeTextBox.Name = "VIInfoImpItensNFeTextBox"
         Me.VIInfoImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VIInfoImpItensNFeTextBox.TabIndex = 2
         'VIOFImpItensNFeTextBox
-        Me.VIOFImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vIOFImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VIOFImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vIOFImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VIOFImpItensNFeTextBox.Location = New System.Drawing.Point(486, 4)
         Me.VIOFImpItensNFeTextBox.Name = "VIOFImpItensNFeTextBox"
         Me.VIOFImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
@@ -2272,67 +2272,67 @@ Partial Class FrmNotaFiscal
         Me.TabPagePISItens.Text = "PIS"
         Me.TabPagePISItens.UseVisualStyleBackColor = True
         'CSTPISImpItensNFeTextBox
-        Me.CSTPISImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "CSTPISImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.CSTPISImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "CSTPISImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CSTPISImpItensNFeTextBox.Location = New System.Drawing.Point(6, 4)
         Me.CSTPISImpItensNFeTextBox.Name = "CSTPISImpItensNFeTextBox"
         Me.CSTPISImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CSTPISImpItensNFeTextBox.TabIndex = 0
         'VBaseCalcPISImpItensNFeTextBox
-        Me.VBaseCalcPISImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBaseCalcPISImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VBaseCalcPISImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBaseCalcPISImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VBaseCalcPISImpItensNFeTextBox.Location = New System.Drawing.Point(166, 4)
         Me.VBaseCalcPISImpItensNFeTextBox.Name = "VBaseCalcPISImpItensNFeTextBox"
         Me.VBaseCalcPISImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VBaseCalcPISImpItensNFeTextBox.TabIndex = 1
         'PPISImpItensNFeTextBox
-        Me.PPISImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pPISImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.PPISImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pPISImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.PPISImpItensNFeTextBox.Location = New System.Drawing.Point(326, 4)
         Me.PPISImpItensNFeTextBox.Name = "PPISImpItensNFeTextBox"
         Me.PPISImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.PPISImpItensNFeTextBox.TabIndex = 2
         'VPISImpItensNFeTextBox
-        Me.VPISImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vPISImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VPISImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vPISImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VPISImpItensNFeTextBox.Location = New System.Drawing.Point(486, 4)
         Me.VPISImpItensNFeTextBox.Name = "VPISImpItensNFeTextBox"
         Me.VPISImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VPISImpItensNFeTextBox.TabIndex = 3
         'QBaseCalcProdPISImpItensNFeTextBox
-        Me.QBaseCalcProdPISImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "qBaseCalcProdPISImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.QBaseCalcProdPISImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "qBaseCalcProdPISImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.QBaseCalcProdPISImpItensNFeTextBox.Location = New System.Drawing.Point(646, 4)
         Me.QBaseCalcProdPISImpItensNFeTextBox.Name = "QBaseCalcProdPISImpItensNFeTextBox"
         Me.QBaseCalcProdPISImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.QBaseCalcProdPISImpItensNFeTextBox.TabIndex = 4
         'VAliqProdPISImpItensNFeTextBox
-        Me.VAliqProdPISImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vAliqProdPISImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VAliqProdPISImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vAliqProdPISImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VAliqProdPISImpItensNFeTextBox.Location = New System.Drawing.Point(806, 4)
         Me.VAliqProdPISImpItensNFeTextBox.Name = "VAliqProdPISImpItensNFeTextBox"
         Me.VAliqProdPISImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VAliqProdPISImpItensNFeTextBox.TabIndex = 5
         'VBaseCalcPISSTImpItensNFeTextBox
-        Me.VBaseCalcPISSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBaseCalcPISSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VBaseCalcPISSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBaseCalcPISSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VBaseCalcPISSTImpItensNFeTextBox.Location = New System.Drawing.Point(6, 30)
         Me.VBaseCalcPISSTImpItensNFeTextBox.Name = "VBaseCalcPISSTImpItensNFeTextBox"
         Me.VBaseCalcPISSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VBaseCalcPISSTImpItensNFeTextBox.TabIndex = 6
         'PPISSTImpItensNFeTextBox
-        Me.PPISSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pPISSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.PPISSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pPISSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.PPISSTImpItensNFeTextBox.Location = New System.Drawing.Point(166, 30)
         Me.PPISSTImpItensNFeTextBox.Name = "PPISSTImpItensNFeTextBox"
         Me.PPISSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.PPISSTImpItensNFeTextBox.TabIndex = 7
         'VPISSTImpItensNFeTextBox
-        Me.VPISSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vPISSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VPISSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vPISSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VPISSTImpItensNFeTextBox.Location = New System.Drawing.Point(326, 30)
         Me.VPISSTImpItensNFeTextBox.Name = "VPISSTImpItensNFeTextBox"
         Me.VPISSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VPISSTImpItensNFeTextBox.TabIndex = 8
         'QBaseCalcProdPISSTImpItensNFeTextBox
-        Me.QBaseCalcProdPISSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "qBaseCalcProdPISSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.QBaseCalcProdPISSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "qBaseCalcProdPISSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.QBaseCalcProdPISSTImpItensNFeTextBox.Location = New System.Drawing.Point(486, 30)
         Me.QBaseCalcProdPISSTImpItensNFeTextBox.Name = "QBaseCalcProdPISSTImpItensNFeTextBox"
         Me.QBaseCalcProdPISSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.QBaseCalcProdPISSTImpItensNFeTextBox.TabIndex = 9
         'VAliqProdPISSTImpItensNFeTextBox
-        Me.VAliqProdPISSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vAliqProdPISSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VAliqProdPISSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vAliqProdPISSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VAliqProdPISSTImpItensNFeTextBox.Location = New System.Drawing.Point(646, 30)
         Me.VAliqProdPISSTImpItensNFeTextBox.Name = "VAliqProdPISSTImpItensNFeTextBox"
         Me.VAliqProdPISSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
@@ -2346,67 +2346,67 @@ Partial Class FrmNotaFiscal
         Me.TabPageCofinsItens.Text = "COFINS"
         Me.TabPageCofinsItens.UseVisualStyleBackColor = True
         'CSTCofinsImpItensNFeTextBox
-        Me.CSTCofinsImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "CSTCofinsImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.CSTCofinsImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "CSTCofinsImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CSTCofinsImpItensNFeTextBox.Location = New System.Drawing.Point(6, 4)
         Me.CSTCofinsImpItensNFeTextBox.Name = "CSTCofinsImpItensNFeTextBox"
         Me.CSTCofinsImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CSTCofinsImpItensNFeTextBox.TabIndex = 0
         'VBaseCalcCofinsImpItensNFeTextBox
-        Me.VBaseCalcCofinsImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBaseCalcCofinsImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VBaseCalcCofinsImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBaseCalcCofinsImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VBaseCalcCofinsImpItensNFeTextBox.Location = New System.Drawing.Point(166, 4)
         Me.VBaseCalcCofinsImpItensNFeTextBox.Name = "VBaseCalcCofinsImpItensNFeTextBox"
         Me.VBaseCalcCofinsImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VBaseCalcCofinsImpItensNFeTextBox.TabIndex = 1
         'PCofinsImpItensNFeTextBox
-        Me.PCofinsImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pCofinsImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.PCofinsImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pCofinsImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.PCofinsImpItensNFeTextBox.Location = New System.Drawing.Point(326, 4)
         Me.PCofinsImpItensNFeTextBox.Name = "PCofinsImpItensNFeTextBox"
         Me.PCofinsImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.PCofinsImpItensNFeTextBox.TabIndex = 2
         'VCofinsImpItensNFeTextBox
-        Me.VCofinsImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vCofinsImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VCofinsImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vCofinsImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VCofinsImpItensNFeTextBox.Location = New System.Drawing.Point(486, 4)
         Me.VCofinsImpItensNFeTextBox.Name = "VCofinsImpItensNFeTextBox"
         Me.VCofinsImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VCofinsImpItensNFeTextBox.TabIndex = 3
         'QBaseCalcProdCofinsImpItensNFeTextBox
-        Me.QBaseCalcProdCofinsImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "qBaseCalcProdCofinsImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.QBaseCalcProdCofinsImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "qBaseCalcProdCofinsImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.QBaseCalcProdCofinsImpItensNFeTextBox.Location = New System.Drawing.Point(646, 4)
         Me.QBaseCalcProdCofinsImpItensNFeTextBox.Name = "QBaseCalcProdCofinsImpItensNFeTextBox"
         Me.QBaseCalcProdCofinsImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.QBaseCalcProdCofinsImpItensNFeTextBox.TabIndex = 4
         'VAliqProdCofinsImpItensNFeTextBox
-        Me.VAliqProdCofinsImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vAliqProdCofinsImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VAliqProdCofinsImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vAliqProdCofinsImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VAliqProdCofinsImpItensNFeTextBox.Location = New System.Drawing.Point(806, 4)
         Me.VAliqProdCofinsImpItensNFeTextBox.Name = "VAliqProdCofinsImpItensNFeTextBox"
         Me.VAliqProdCofinsImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VAliqProdCofinsImpItensNFeTextBox.TabIndex = 5
         'VBaseCalcCofinsSTImpItensNFeTextBox
-        Me.VBaseCalcCofinsSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBaseCalcCofinsSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VBaseCalcCofinsSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBaseCalcCofinsSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VBaseCalcCofinsSTImpItensNFeTextBox.Location = New System.Drawing.Point(6, 30)
         Me.VBaseCalcCofinsSTImpItensNFeTextBox.Name = "VBaseCalcCofinsSTImpItensNFeTextBox"
         Me.VBaseCalcCofinsSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VBaseCalcCofinsSTImpItensNFeTextBox.TabIndex = 6
         'PCofinsSTImpItensNFeTextBox
-        Me.PCofinsSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pCofinsSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.PCofinsSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pCofinsSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.PCofinsSTImpItensNFeTextBox.Location = New System.Drawing.Point(166, 30)
         Me.PCofinsSTImpItensNFeTextBox.Name = "PCofinsSTImpItensNFeTextBox"
         Me.PCofinsSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.PCofinsSTImpItensNFeTextBox.TabIndex = 7
         'VCofinsSTImpItensNFeTextBox
-        Me.VCofinsSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vCofinsSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VCofinsSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vCofinsSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VCofinsSTImpItensNFeTextBox.Location = New System.Drawing.Point(326, 30)
         Me.VCofinsSTImpItensNFeTextBox.Name = "VCofinsSTImpItensNFeTextBox"
         Me.VCofinsSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VCofinsSTImpItensNFeTextBox.TabIndex = 8
         'QBaseCalcCofinsSTImpItensNFeTextBox
-        Me.QBaseCalcCofinsSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "qBaseCalcCofinsSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.QBaseCalcCofinsSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "qBaseCalcCofinsSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.QBaseCalcCofinsSTImpItensNFeTextBox.Location = New System.Drawing.Point(486, 30)
         Me.QBaseCalcCofinsSTImpItensNFeTextBox.Name = "QBaseCalcCofinsSTImpItensNFeTextBox"
         Me.QBaseCalcCofinsSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.QBaseCalcCofinsSTImpItensNFeTextBox.TabIndex = 9
         'VAliqProdCofinsSTImpItensNFeTextBox
-        Me.VAliqProdCofinsSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vAliqProdCofinsSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VAliqProdCofinsSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vAliqProdCofinsSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VAliqProdCofinsSTImpItensNFeTextBox.Location = New System.Drawing.Point(646, 30)
         Me.VAliqProdCofinsSTImpItensNFeTextBox.Name = "VAliqProdCofinsSTImpItensNFeTextBox"
         Me.VAliqProdCofinsSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
@@ -2420,31 +2420,31 @@ Partial Class FrmNotaFiscal
         Me.TabPageISSQNitens.Text = "ISSQN"
         Me.TabPageISSQNitens.UseVisualStyleBackColor = True
         'VBaseCalcISSQNImpItensNFeTextBox
-        Me.VBaseCalcISSQNImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBaseCalcISSQNImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VBaseCalcISSQNImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBaseCalcISSQNImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VBaseCalcISSQNImpItensNFeTextBox.Location = New System.Drawing.Point(6, 4)
         Me.VBaseCalcISSQNImpItensNFeTextBox.Name = "VBaseCalcISSQNImpItensNFeTextBox"
         Me.VBaseCalcISSQNImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VBaseCalcISSQNImpItensNFeTextBox.TabIndex = 0
         'VAliqSSQNImpItensNFeTextBox
-        Me.VAliqSSQNImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vAliqSSQNImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VAliqSSQNImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vAliqSSQNImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VAliqSSQNImpItensNFeTextBox.Location = New System.Drawing.Point(166, 4)
         Me.VAliqSSQNImpItensNFeTextBox.Name = "VAliqSSQNImpItensNFeTextBox"
         Me.VAliqSSQNImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VAliqSSQNImpItensNFeTextBox.TabIndex = 1
         'CMunFGSSQNImpItensNFeTextBox
-        Me.CMunFGSSQNImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "cMunFGSSQNImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.CMunFGSSQNImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "cMunFGSSQNImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CMunFGSSQNImpItensNFeTextBox.Location = New System.Drawing.Point(326, 4)
         Me.CMunFGSSQNImpItensNFeTextBox.Name = "CMunFGSSQNImpItensNFeTextBox"
         Me.CMunFGSSQNImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CMunFGSSQNImpItensNFeTextBox.TabIndex = 2
         'CLisServSSQNImpItensNFeTextBox
-        Me.CLisServSSQNImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "cLisServSSQNImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.CLisServSSQNImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "cLisServSSQNImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CLisServSSQNImpItensNFeTextBox.Location = New System.Drawing.Point(486, 4)
         Me.CLisServSSQNImpItensNFeTextBox.Name = "CLisServSSQNImpItensNFeTextBox"
         Me.CLisServSSQNImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CLisServSSQNImpItensNFeTextBox.TabIndex = 3
         'CSitTribSSQNImpItensNFeTextBox
-        Me.CSitTribSSQNImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "cSitTribSSQNImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.CSitTribSSQNImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "cSitTribSSQNImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CSitTribSSQNImpItensNFeTextBox.Location = New System.Drawing.Point(646, 4)
         Me.CSitTribSSQNImpItensNFeTextBox.Name = "CSitTribSSQNImpItensNFeTextBox"
         Me.CSitTribSSQNImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
@@ -2458,7 +2458,7 @@ Partial Class FrmNotaFiscal
         Me.TabPageInfoAdprod.Text = "Inf. Adicional"
         Me.TabPageInfoAdprod.UseVisualStyleBackColor = True
         'InfoAdicionalProdItensNFeRichTextBox
-        Me.InfoAdicionalProdItensNFeRichTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "InfoAdicionalProdItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.InfoAdicionalProdItensNFeRichTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "InfoAdicionalProdItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.InfoAdicionalProdItensNFeRichTextBox.Location = New System.Drawing.Point(6, 4)
         Me.InfoAdicionalProdItensNFeRichTextBox.Name = "InfoAdicionalProdItensNFeRichTextBox"
         Me.InfoAdicionalProdItensNFeRichTextBox.Size = New System.Drawing.Size(470, 60)
@@ -3103,37 +3103,37 @@ Partial Class FrmNotaFiscal
         Me.Panel2.Size = New System.Drawing.Size(972, 34)
         Me.Panel2.TabIndex = 2
         'ControleFatTextBox
-        Me.ControleFatTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fatura_NFeBindingSource, "ControleFat", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.ControleFatTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fatura_NFeBindingSource, "ControleFat", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ControleFatTextBox.Location = New System.Drawing.Point(6, 4)
         Me.ControleFatTextBox.Name = "ControleFatTextBox"
         Me.ControleFatTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ControleFatTextBox.TabIndex = 0
         'ControleNFeCabFatTextBox
-        Me.ControleNFeCabFatTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fatura_NFeBindingSource, "ControleNFeCabFat", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.ControleNFeCabFatTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fatura_NFeBindingSource, "ControleNFeCabFat", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ControleNFeCabFatTextBox.Location = New System.Drawing.Point(166, 4)
         Me.ControleNFeCabFatTextBox.Name = "ControleNFeCabFatTextBox"
         Me.ControleNFeCabFatTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ControleNFeCabFatTextBox.TabIndex = 1
         'NFaturaFatTextBox
-        Me.NFaturaFatTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fatura_NFeBindingSource, "nFaturaFat", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.NFaturaFatTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fatura_NFeBindingSource, "nFaturaFat", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.NFaturaFatTextBox.Location = New System.Drawing.Point(326, 4)
         Me.NFaturaFatTextBox.Name = "NFaturaFatTextBox"
         Me.NFaturaFatTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NFaturaFatTextBox.TabIndex = 2
         'VOrigemFatTextBox
-        Me.VOrigemFatTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fatura_NFeBindingSource, "vOrigemFat", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VOrigemFatTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fatura_NFeBindingSource, "vOrigemFat", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VOrigemFatTextBox.Location = New System.Drawing.Point(486, 4)
         Me.VOrigemFatTextBox.Name = "VOrigemFatTextBox"
         Me.VOrigemFatTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VOrigemFatTextBox.TabIndex = 3
         'VDescFatTextBox
-        Me.VDescFatTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fatura_NFeBindingSource, "vDescFat", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VDescFatTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fatura_NFeBindingSource, "vDescFat", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VDescFatTextBox.Location = New System.Drawing.Point(646, 4)
         Me.VDescFatTextBox.Name = "VDescFatTextBox"
         Me.VDescFatTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VDescFatTextBox.TabIndex = 4
         'VLiquidoFatTextBox
-        Me.VLiquidoFatTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fatura_NFeBindingSource, "vLiquidoFat", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VLiquidoFatTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fatura_NFeBindingSource, "vLiquidoFat", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VLiquidoFatTextBox.Location = New System.Drawing.Point(806, 4)
         Me.VLiquidoFatTextBox.Name = "VLiquidoFatTextBox"
         Me.VLiquidoFatTextBox.Size = New System.Drawing.Size(150, 20)
@@ -3177,37 +3177,37 @@ Partial Class FrmNotaFiscal
         Me.GroupBox8.TabIndex = 1
         Me.GroupBox8.Text = "Duplicatas"
         'ControleDupTextBox
-        Me.ControleDupTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Duplicatas_NFeBindingSource, "ControleDup", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.ControleDupTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Duplicatas_NFeBindingSource, "ControleDup", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ControleDupTextBox.Location = New System.Drawing.Point(6, 20)
         Me.ControleDupTextBox.Name = "ControleDupTextBox"
         Me.ControleDupTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ControleDupTextBox.TabIndex = 0
         'ControleNFeCabDupTextBox
-        Me.ControleNFeCabDupTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Duplicatas_NFeBindingSource, "ControleNFeCabDup", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.ControleNFeCabDupTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Duplicatas_NFeBindingSource, "ControleNFeCabDup", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ControleNFeCabDupTextBox.Location = New System.Drawing.Point(166, 20)
         Me.ControleNFeCabDupTextBox.Name = "ControleNFeCabDupTextBox"
         Me.ControleNFeCabDupTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ControleNFeCabDupTextBox.TabIndex = 1
         'ControleFatDupTextBox
-        Me.ControleFatDupTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Duplicatas_NFeBindingSource, "ControleFatDup", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.ControleFatDupTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Duplicatas_NFeBindingSource, "ControleFatDup", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ControleFatDupTextBox.Location = New System.Drawing.Point(326, 20)
         Me.ControleFatDupTextBox.Name = "ControleFatDupTextBox"
         Me.ControleFatDupTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ControleFatDupTextBox.TabIndex = 2
         'NDuplicataDupTextBox
-        Me.NDuplicataDupTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Duplicatas_NFeBindingSource, "nDuplicataDup", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.NDuplicataDupTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Duplicatas_NFeBindingSource, "nDuplicataDup", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.NDuplicataDupTextBox.Location = New System.Drawing.Point(486, 20)
         Me.NDuplicataDupTextBox.Name = "NDuplicataDupTextBox"
         Me.NDuplicataDupTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NDuplicataDupTextBox.TabIndex = 3
         'DVencimentoDupMaskedTextBox
-        Me.DVencimentoDupMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Duplicatas_NFeBindingSource, "dVencimentoDup", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.DVencimentoDupMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Duplicatas_NFeBindingSource, "dVencimentoDup", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DVencimentoDupMaskedTextBox.Location = New System.Drawing.Point(646, 20)
         Me.DVencimentoDupMaskedTextBox.Name = "DVencimentoDupMaskedTextBox"
         Me.DVencimentoDupMaskedTextBox.Size = New System.Drawing.Size(150, 20)
         Me.DVencimentoDupMaskedTextBox.TabIndex = 4
         'VDuplicataDupTextBox
-        Me.VDuplicataDupTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Duplicatas_NFeBindingSource, "vDuplicataDup", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VDuplicataDupTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Duplicatas_NFeBindingSource, "vDuplicataDup", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VDuplicataDupTextBox.Location = New System.Drawing.Point(806, 20)
         Me.VDuplicataDupTextBox.Name = "VDuplicataDupTextBox"
         Me.VDuplicataDupTextBox.Size = New System.Drawing.Size(150, 20)
@@ -3311,55 +3311,55 @@ Partial Class FrmNotaFiscal
         Me.Panel1.Size = New System.Drawing.Size(972, 60)
         Me.Panel1.TabIndex = 0
         'ControleInfoProtTextBox
-        Me.ControleInfoProtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StatusInfoProt_NFeBindingSource, "ControleInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.ControleInfoProtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StatusInfoProt_NFeBindingSource, "ControleInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ControleInfoProtTextBox.Location = New System.Drawing.Point(6, 4)
         Me.ControleInfoProtTextBox.Name = "ControleInfoProtTextBox"
         Me.ControleInfoProtTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ControleInfoProtTextBox.TabIndex = 0
         'ControleNFeCabInfoProtTextBox
-        Me.ControleNFeCabInfoProtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StatusInfoProt_NFeBindingSource, "ControleNFeCabInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.ControleNFeCabInfoProtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StatusInfoProt_NFeBindingSource, "ControleNFeCabInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ControleNFeCabInfoProtTextBox.Location = New System.Drawing.Point(166, 4)
         Me.ControleNFeCabInfoProtTextBox.Name = "ControleNFeCabInfoProtTextBox"
         Me.ControleNFeCabInfoProtTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ControleNFeCabInfoProtTextBox.TabIndex = 1
         'VersaoAplicacaoInfoProtTextBox
-        Me.VersaoAplicacaoInfoProtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StatusInfoProt_NFeBindingSource, "VersaoAplicacaoInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.VersaoAplicacaoInfoProtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StatusInfoProt_NFeBindingSource, "VersaoAplicacaoInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.VersaoAplicacaoInfoProtTextBox.Location = New System.Drawing.Point(326, 4)
         Me.VersaoAplicacaoInfoProtTextBox.Name = "VersaoAplicacaoInfoProtTextBox"
         Me.VersaoAplicacaoInfoProtTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VersaoAplicacaoInfoProtTextBox.TabIndex = 2
         'ChaveNFeInfoProtTextBox
-        Me.ChaveNFeInfoProtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StatusInfoProt_NFeBindingSource, "ChaveNFeInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.ChaveNFeInfoProtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StatusInfoProt_NFeBindingSource, "ChaveNFeInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ChaveNFeInfoProtTextBox.Location = New System.Drawing.Point(486, 4)
         Me.ChaveNFeInfoProtTextBox.Name = "ChaveNFeInfoProtTextBox"
         Me.ChaveNFeInfoProtTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ChaveNFeInfoProtTextBox.TabIndex = 3
         'DhRecbtoInfoProtMaskedTextBox
-        Me.DhRecbtoInfoProtMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StatusInfoProt_NFeBindingSource, "DhRecbtoInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.DhRecbtoInfoProtMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StatusInfoProt_NFeBindingSource, "DhRecbtoInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DhRecbtoInfoProtMaskedTextBox.Location = New System.Drawing.Point(646, 4)
         Me.DhRecbtoInfoProtMaskedTextBox.Name = "DhRecbtoInfoProtMaskedTextBox"
         Me.DhRecbtoInfoProtMaskedTextBox.Size = New System.Drawing.Size(150, 20)
         Me.DhRecbtoInfoProtMaskedTextBox.TabIndex = 4
         'NProtocoloInfoProtTextBox
-        Me.NProtocoloInfoProtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StatusInfoProt_NFeBindingSource, "nProtocoloInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.NProtocoloInfoProtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StatusInfoProt_NFeBindingSource, "nProtocoloInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.NProtocoloInfoProtTextBox.Location = New System.Drawing.Point(806, 4)
         Me.NProtocoloInfoProtTextBox.Name = "NProtocoloInfoProtTextBox"
         Me.NProtocoloInfoProtTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NProtocoloInfoProtTextBox.TabIndex = 5
         'DigValidadorInfoProtTextBox
-        Me.DigValidadorInfoProtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StatusInfoProt_NFeBindingSource, "DigValidadorInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.DigValidadorInfoProtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StatusInfoProt_NFeBindingSource, "DigValidadorInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DigValidadorInfoProtTextBox.Location = New System.Drawing.Point(6, 30)
         Me.DigValidadorInfoProtTextBox.Name = "DigValidadorInfoProtTextBox"
         Me.DigValidadorInfoProtTextBox.Size = New System.Drawing.Size(150, 20)
         Me.DigValidadorInfoProtTextBox.TabIndex = 6
         'CStatusInfoProtTextBox
-        Me.CStatusInfoProtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StatusInfoProt_NFeBindingSource, "cStatusInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.CStatusInfoProtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StatusInfoProt_NFeBindingSource, "cStatusInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CStatusInfoProtTextBox.Location = New System.Drawing.Point(166, 30)
         Me.CStatusInfoProtTextBox.Name = "CStatusInfoProtTextBox"
         Me.CStatusInfoProtTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CStatusInfoProtTextBox.TabIndex = 7
         'MotivoInfoProtTextBox
-        Me.MotivoInfoProtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StatusInfoProt_NFeBindingSource, "MotivoInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation))
+        Me.MotivoInfoProtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StatusInfoProt_NFeBindingSource, "MotivoInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.MotivoInfoProtTextBox.Location = New System.Drawing.Point(326, 30)
         Me.MotivoInfoProtTextBox.Name = "MotivoInfoProtTextBox"
         Me.MotivoInfoProtTextBox.Size = New System.Drawing.Size(150, 20)
