@@ -310,6 +310,7 @@ Friend Class Session
                 Case "tinyint" : w.Write(New Byte() {&H26, 1})
                 Case "bit" : w.Write(New Byte() {&H68, 1})
                 Case "float" : w.Write(New Byte() {&H6D, 8})
+                Case "real" : w.Write(New Byte() {&H6D, 4})
                 Case "money" : w.Write(New Byte() {&H6E, 8})
                 Case "decimal" : w.Write(New Byte() {&H6A, 17, 38, CByte(scale(c))})
                 Case "datetime" : w.Write(New Byte() {&H6F, 8})
@@ -341,7 +342,8 @@ Friend Class Session
                     If TypeOf row(c) Is Long AndAlso (CLng(row(c)) > Integer.MaxValue OrElse CLng(row(c)) < Integer.MinValue) Then Return "bigint"
                 Next
                 Return "int"
-            Case "float", "real", "double" : Return "float"
+            Case "float", "double" : Return "float"
+            Case "real" : Return "real"
             Case "smallmoney" : Return "money"
             Case "numeric" : Return "decimal"
             Case "smalldatetime" : Return "datetime"
@@ -373,6 +375,7 @@ Friend Class Session
                     If TypeOf v Is String Then Return CStr(v) = "1" OrElse CStr(v).Equals("true", StringComparison.OrdinalIgnoreCase)
                     Return Convert.ToDouble(v) <> 0
                 Case "float" : Return Convert.ToDouble(v, inv)
+                Case "real" : Return Convert.ToSingle(v, inv)
                 Case "money", "decimal" : Return Convert.ToDecimal(v, inv)
                 Case "datetime", "date", "datetime2"
                     If TypeOf v Is String Then Return DateTime.Parse(CStr(v), inv)
@@ -402,6 +405,7 @@ Friend Class Session
             Case "tinyint" : w.Write(CByte(1)) : w.Write(CByte(v))
             Case "bit" : w.Write(CByte(1)) : w.Write(CByte(If(CBool(v), 1, 0)))
             Case "float" : w.Write(CByte(8)) : w.Write(CDbl(v))
+            Case "real" : w.Write(CByte(4)) : w.Write(CSng(v))
             Case "money"
                 Dim m = CLng(Math.Round(CDec(v) * 10000D))
                 w.Write(CByte(8)) : w.Write(CInt(m >> 32)) : w.Write(CUInt(m And &HFFFFFFFFL))
