@@ -122,16 +122,28 @@ CREATE TEMP VIEW information_schema_columns AS SELECT 'dbo' AS TABLE_SCHEMA, m.n
             Dim pos = 0
             RunList(toks, pos, False, True)
         Catch ex As Exception
-            Dim num = 50000
+            Dim num = 50000, msg = ex.Message
             If TypeOf ex Is SqlError Then
                 num = DirectCast(ex, SqlError).Number
             ElseIf TypeOf ex Is SqliteException Then
-                Dim m = ex.Message
-                num = If(m.Contains("no such table"), 208, If(m.Contains("no such column"), 207,
-                      If(m.Contains("syntax error") OrElse m.Contains("incomplete input"), 102, If(m.Contains("UNIQUE constraint"), 2627,
-                      If(m.Contains("NOT NULL constraint"), 515, If(m.Contains("already exists"), 2714, 50000))))))
+                ' SQLite's message in SQL Server's words and numbers
+                Dim m = DirectCast(ex, SqliteException).Message
+                Dim g = Function(p As String) Regex.Match(m, p).Groups(1).Value.Trim(""""c, "["c, "]"c)
+                If m.Contains("no such table") Then
+                    num = 208 : msg = "Invalid object name '" & g("no such table: ([^']+)") & "'."
+                ElseIf m.Contains("no such column") Then
+                    num = 207 : msg = "Invalid column name '" & g("no such column: ([^']+)") & "'."
+                ElseIf m.Contains("syntax error") OrElse m.Contains("incomplete input") Then
+                    num = 102 : msg = "Incorrect syntax near '" & g("near ""(.*)"": syntax") & "'."
+                ElseIf m.Contains("UNIQUE constraint") Then
+                    num = 2627 : msg = "Violation of PRIMARY KEY or UNIQUE constraint. Cannot insert duplicate key (" & g("failed: ([^']+)") & ")."
+                ElseIf m.Contains("NOT NULL constraint") Then
+                    num = 515 : msg = "Cannot insert the value NULL into column '" & g("failed: ([^']+)") & "'; column does not allow nulls."
+                ElseIf m.Contains("already exists") Then
+                    num = 2714 : msg = "There is already an object named '" & g("(?:table|index|view) (\S+) already exists") & "' in the database."
+                End If
             End If
-            results.Add(New Result With {.ErrNum = num, .ErrMsg = ex.Message})
+            results.Add(New Result With {.ErrNum = num, .ErrMsg = msg})
         End Try
         Return results
     End Function
