@@ -78,11 +78,11 @@ Friend Class Engine
         con.CreateFunction(Of Object, Object, Object)("like", Function(p, v) SqlLike(p, v, Nothing))
         con.CreateFunction(Of Object, Object, Object, Object)("like", Function(p, v, e) SqlLike(p, v, e))
         Exec("PRAGMA journal_mode=WAL; PRAGMA synchronous=NORMAL;
-CREATE TEMP VIEW sys_tables AS SELECT name, lower(name) AS object_id, 'U' AS type, 1 AS schema_id FROM main.sqlite_master WHERE type = 'table';
-CREATE TEMP VIEW sys_objects AS SELECT name, lower(name) AS object_id, CASE type WHEN 'table' THEN 'U' ELSE 'V' END AS type FROM main.sqlite_master WHERE type IN ('table', 'view');
-CREATE TEMP VIEW sys_columns AS SELECT lower(m.name) AS object_id, p.name AS name, p.cid + 1 AS column_id FROM main.sqlite_master m JOIN pragma_table_info(m.name) p WHERE m.type = 'table';
-CREATE TEMP VIEW information_schema_tables AS SELECT 'dbo' AS TABLE_SCHEMA, name AS TABLE_NAME, 'BASE TABLE' AS TABLE_TYPE FROM main.sqlite_master WHERE type = 'table';
-CREATE TEMP VIEW information_schema_columns AS SELECT 'dbo' AS TABLE_SCHEMA, m.name AS TABLE_NAME, p.name AS COLUMN_NAME, p.cid + 1 AS ORDINAL_POSITION, p.type AS DATA_TYPE, CASE p.""notnull"" WHEN 0 THEN 'YES' ELSE 'NO' END AS IS_NULLABLE FROM main.sqlite_master m JOIN pragma_table_info(m.name) p WHERE m.type = 'table';")
+CREATE TEMP VIEW sys_tables AS SELECT name COLLATE NOCASE AS name, lower(name) AS object_id, 'U' AS type, 1 AS schema_id FROM main.sqlite_master WHERE type = 'table';
+CREATE TEMP VIEW sys_objects AS SELECT name COLLATE NOCASE AS name, lower(name) AS object_id, CASE type WHEN 'table' THEN 'U' ELSE 'V' END AS type FROM main.sqlite_master WHERE type IN ('table', 'view');
+CREATE TEMP VIEW sys_columns AS SELECT lower(m.name) AS object_id, p.name COLLATE NOCASE AS name, p.cid + 1 AS column_id FROM main.sqlite_master m JOIN pragma_table_info(m.name) p WHERE m.type = 'table';
+CREATE TEMP VIEW information_schema_tables AS SELECT 'dbo' AS TABLE_SCHEMA, name COLLATE NOCASE AS TABLE_NAME, 'BASE TABLE' AS TABLE_TYPE FROM main.sqlite_master WHERE type = 'table';
+CREATE TEMP VIEW information_schema_columns AS SELECT 'dbo' AS TABLE_SCHEMA, m.name COLLATE NOCASE AS TABLE_NAME, p.name COLLATE NOCASE AS COLUMN_NAME, p.cid + 1 AS ORDINAL_POSITION, p.type AS DATA_TYPE, CASE p.""notnull"" WHEN 0 THEN 'YES' ELSE 'NO' END AS IS_NULLABLE FROM main.sqlite_master m JOIN pragma_table_info(m.name) p WHERE m.type = 'table';")
     End Sub
 
     Private Shared Function SqlLike(p As Object, v As Object, e As Object) As Object
