@@ -326,7 +326,8 @@ CREATE TEMP VIEW information_schema_columns AS SELECT 'dbo' AS TABLE_SCHEMA, m.n
         End Using
     End Function
 
-    ' DBCC CHECKIDENT (T, RESEED, n): the next identity is n + 1, or n when the table never had a row.
+    ' DBCC CHECKIDENT (T, RESEED, n): the next identity is n + 1 (SQLite's AUTOINCREMENT never hands out 0 or
+    ' less to an empty table, so a table that never had a row gets n + 1 too, not n as on SQL Server).
     Private Sub CheckIdent(st As List(Of Tok))
         If Not st(1).IsW("CHECKIDENT") Then Return
         Dim args = SplitTop(st, 3, st.Count - 2)
@@ -337,7 +338,7 @@ CREATE TEMP VIEW information_schema_columns AS SELECT 'dbo' AS TABLE_SCHEMA, m.n
             Throw New SqlError(7997, "'" & name & "' does not contain an identity column.")
         End If
         If Exec("UPDATE sqlite_sequence SET seq = @n WHERE name = @t", "@n", n, "@t", name) = 0 Then
-            Exec("INSERT INTO sqlite_sequence (name, seq) VALUES (@t, @n)", "@t", name, "@n", n - 1)
+            Exec("INSERT INTO sqlite_sequence (name, seq) VALUES (@t, @n)", "@t", name, "@n", n)
         End If
     End Sub
 
