@@ -35,6 +35,11 @@ Public Class ServicosSefazTests
         Dim proc As XmlDocument = envio.XmlNFeProcessada
         Assert.Equal("nfeProc", proc.DocumentElement.LocalName)
         Assert.Equal("ID" & envio.RetornoSefaz.protNFe.infProt.nProt, proc.DocumentElement("protNFe")("infProt").GetAttribute("Id"))
+
+        Dim repetido As New NFeAutorizacao("1") With {
+            .CertificadoDigital = Certificado(), .ConfigServico = Config(TipoServico.NFeAutorizacao), .XmlDocAssinado = assinada}
+        repetido.EnviarSefaz()
+        Assert.Equal("204", repetido.RetornoSefaz.protNFe.infProt.cStat)
     End Sub
 
     <Fact>
