@@ -24,6 +24,15 @@ Namespace NFE.BaseNF.Informacoes.Detalhes
             Return (Not String.IsNullOrEmpty(CEST))
         End Function
 
+        ''' <summary>
+        ''' indEscala belongs to the CEST group of the layout, so it is written only with a CEST.
+        ''' </summary>
+        Public Property indEscala As String
+
+        Public Function ShouldSerializeindEscala() As Boolean
+            Return ShouldSerializeCEST() AndAlso Not String.IsNullOrEmpty(indEscala)
+        End Function
+
         Public Property EXTIPI As String
         Public Property genero As String
         Public Property CFOP As String
