@@ -21,7 +21,7 @@ Public Class DanfePaisagem
     Dim contadorProdutos As Integer = 0
     Dim pagina As Integer = 1
     Dim totalPaginas As Integer
-    Dim nfe As NFe
+    Dim nfe As Global.RM.MontarXml.NFe
     Dim protocolo As String 'Protocolo fornecido pela Sefaz no perído de Homologacao/Producao
     Dim dhRecbto As String 'Data e hora do recebimento do Protocolo fornecido pela Sefaz no perído de Homologacao/Producao
 
@@ -52,7 +52,7 @@ Public Class DanfePaisagem
     ''' <summary>
     ''' Takes an already built NFe plus the protocol number and the receipt time as text.
     ''' </summary>
-    Public Sub New(nfeRef As NFe, numProt As String, dataProt As String, msgSoftWareHouse As String)
+    Public Sub New(nfeRef As Global.RM.MontarXml.NFe, numProt As String, dataProt As String, msgSoftWareHouse As String)
         Me.msgSoftWareHouse = msgSoftWareHouse
         Dim printDoc As New PrintDocument
 
@@ -80,7 +80,7 @@ Public Class DanfePaisagem
     Public Sub New(xmlDoc As XmlDocument, msgSoftWareHouse As String)
         Me.msgSoftWareHouse = msgSoftWareHouse
         Dim printDoc As New PrintDocument
-        nfe = New NFe
+        nfe = New Global.RM.MontarXml.NFe
 
         Dim doc As XDocument = XDocument.Parse(xmlDoc.OuterXml)
         ' The default namespace is removed only so the unprefixed XPath queries below match.
@@ -99,7 +99,7 @@ Public Class DanfePaisagem
             Dim nfeProc = FuncoesNFe.DeserializarNFe(Of nfeProc)(xmlDoc.OuterXml)
             nfe = nfeProc.NFe
         Else
-            nfe = FuncoesNFe.DeserializarNFe(Of nfeProc)(xmlDoc.OuterXml).NFe
+            nfe = FuncoesNFe.DeserializarNFe(Of Global.RM.MontarXml.NFe)(xmlDoc.OuterXml)
         End If
 
 
@@ -157,11 +157,8 @@ Public Class DanfePaisagem
 
         YProduto = 115
 
-        If (pagina = 1) Then
-            YProdutoFimPagina = 160
-        Else
-            YProdutoFimPagina = 195
-        End If
+        ' The count always runs from page 1, whatever page is being printed.
+        YProdutoFimPagina = 160
 
         totalPaginas = 1
 
@@ -172,7 +169,7 @@ Public Class DanfePaisagem
             YProduto += 2.8F
             lote = 0
             textoLote = String.Empty
-            For Each medicamento In produto.prod.med
+            For Each medicamento In produto.prod.rastro
                 lote += 1
                 textoLote += If(String.IsNullOrEmpty(textoLote), Nothing, " ") + "Lote: " + medicamento.nLote + " Qtd: " + Convert.ToDecimal(medicamento.qLote).ToString("#.##", FuncoesNFe.ptBR)
                 If lote = 3 Then
@@ -194,11 +191,7 @@ Public Class DanfePaisagem
                 ' Later pages start under the column headings at 52 mm and end at 195 mm. That
                 ' holds 38 plain items, since 52 + 37 × 3.8 = 192.6.
                 YProduto = 52
-                If (pagina = 1) Then
-                    YProdutoFimPagina = 160
-                Else
-                    YProdutoFimPagina = 195
-                End If
+                YProdutoFimPagina = 195
             End If
 
         Next
@@ -258,8 +251,8 @@ Public Class DanfePaisagem
         graphicsSaida.Graphics.DrawString("Nº", font12B, Brushes.Black, 10.3F, 11)
         ' The quoted dots are literal, so the pt-BR decimal separator cannot replace them: 123456
         ' prints as 000.123.456. Int32.Parse throws on empty or non-digit text.
-        graphicsSaida.Graphics.DrawString((Int32.Parse(nfe.infNFe.ide.cNF).ToString("000'.'000'.'000", FuncoesNFe.ptBR)), font10B, Brushes.Black, 2.6F, 17)
-        graphicsSaida.Graphics.DrawString("SÉRIE 1", font12, Brushes.Black, 5.0F, 24)
+        graphicsSaida.Graphics.DrawString((Int32.Parse(nfe.infNFe.ide.nNF).ToString("000'.'000'.'000", FuncoesNFe.ptBR)), font10B, Brushes.Black, 2.6F, 17)
+        graphicsSaida.Graphics.DrawString("SÉRIE " & nfe.infNFe.ide.serie, font12, Brushes.Black, 5.0F, 24)
 
         ' The logo is looked up in the process's current working directory, not beside the
         ' executable, and is skipped when absent.
@@ -302,7 +295,7 @@ Public Class DanfePaisagem
         graphicsSaida.Graphics.DrawString("0 - ENTRADA", font7, Brushes.Black, 134.5F, 13.5F)
         graphicsSaida.Graphics.DrawString("1 - SAÍDA", font7, Brushes.Black, 134.5F, 17)
         graphicsSaida.Graphics.DrawString("N.º " + (Int32.Parse(nfe.infNFe.ide.nNF).ToString("000'.'000'.'000", FuncoesNFe.ptBR)), font10B, Brushes.Black, 131.5F, 21)
-        graphicsSaida.Graphics.DrawString("SÉRIE 1", font10B, Brushes.Black, 131.5F, 25)
+        graphicsSaida.Graphics.DrawString("SÉRIE " & nfe.infNFe.ide.serie, font10B, Brushes.Black, 131.5F, 25)
         graphicsSaida.Graphics.DrawString("FOLHA " & pagina & "/" & totalPaginas, font10B, Brushes.Black, 131.5F, 29)
 
         ' DADOS GERAIS
@@ -450,11 +443,10 @@ Public Class DanfePaisagem
         End If
         g.DrawString(valoresDupicatas, FontArial7, Brushes.Black, 31, 71)
 
-        ' The emission date fills both the emission and the entry/exit date boxes; the time box
-        ' receives the raw dhEmi text.
+        ' The emission date, then the entry/exit date and its time.
         g.DrawString(Convert.ToDateTime(nfe.infNFe.ide.dhEmi).ToString("dd/MM/yyyy"), font10, Brushes.Black, 247.0F, 50.2F)
-        g.DrawString(Convert.ToDateTime(nfe.infNFe.ide.dhEmi).ToString("dd/MM/yyyy"), font10, Brushes.Black, 247.0F, 57.2F)
-        g.DrawString(nfe.infNFe.ide.dhEmi, font10, Brushes.Black, 247.0F, 64.2F)
+        g.DrawString(Convert.ToDateTime(nfe.infNFe.ide.dhSaiEnt).ToString("dd/MM/yyyy"), font10, Brushes.Black, 247.0F, 57.2F)
+        g.DrawString(Convert.ToDateTime(nfe.infNFe.ide.dhSaiEnt).ToString("HH:mm:ss"), font10, Brushes.Black, 247.0F, 64.2F)
 
         ' CALCULO DO IMPOSTO
         Dim sf2 As New StringFormat()
@@ -481,8 +473,8 @@ Public Class DanfePaisagem
 
             If nfe.infNFe.transp IsNot Nothing Then
                 If nfe.infNFe.transp.transporta IsNot Nothing Then
-                    cnpj = Convert.ToInt64(nfe.infNFe.transp.transporta.CNPJ).ToString("00'.'000'.'000'/'0000'-'00", FuncoesNFe.ptBR)
-                    cpf = Convert.ToInt64(nfe.infNFe.transp.transporta.CPF).ToString("000'.'000'.'000'-'00", FuncoesNFe.ptBR)
+                    If nfe.infNFe.transp.transporta.CNPJ IsNot Nothing Then cnpj = Convert.ToInt64(nfe.infNFe.transp.transporta.CNPJ).ToString("00'.'000'.'000'/'0000'-'00", FuncoesNFe.ptBR)
+                    If nfe.infNFe.transp.transporta.CPF IsNot Nothing Then cpf = Convert.ToInt64(nfe.infNFe.transp.transporta.CPF).ToString("000'.'000'.'000'-'00", FuncoesNFe.ptBR)
                     g.DrawString(nfe.infNFe.transp.transporta.xNome, font10, Brushes.Black, 31.0F, 92.2F)
                 End If
                 g.DrawString(nfe.infNFe.transp.modFrete, font10, Brushes.Black, 162.0F, 92.2F)
@@ -625,7 +617,7 @@ Public Class DanfePaisagem
                 Dim CST As String = String.Empty
                 ' Both IPI columns stay blank unless the item has IPITrib.
                 If produto.imposto.IPI IsNot Nothing AndAlso produto.imposto.IPI.IPITrib IsNot Nothing Then
-                    vlr_aliq_ipi = Convert.ToDecimal(produto.imposto.IPI.IPITrib.vIPI).ToString("N", FuncoesNFe.ptBR)
+                    vlr_aliq_ipi = Convert.ToDecimal(produto.imposto.IPI.IPITrib.pIPI).ToString("N", FuncoesNFe.ptBR)
                     vlr_ipi = Convert.ToDecimal(produto.imposto.IPI.IPITrib.vIPI).ToString("N", FuncoesNFe.ptBR)
                 End If
 
@@ -646,14 +638,14 @@ Public Class DanfePaisagem
                 g.DrawString(Vlr_icms, font6, Brushes.Black, New RectangleF(217.0F, YProduto, 12, font6.Height), sf3)
                 g.DrawString(Vlr_bcICMSSub, font6, Brushes.Black, New RectangleF(231.0F, YProduto, 16, font6.Height), sf3)
                 g.DrawString(Vlr_ICMSSub, font6, Brushes.Black, New RectangleF(247.0F, YProduto, 15, font6.Height), sf3)
-                g.DrawString(vlr_aliq_ipi, font6, Brushes.Black, New RectangleF(261.0F, YProduto, 10, font6.Height), sf3)
+                g.DrawString(vlr_ipi, font6, Brushes.Black, New RectangleF(261.0F, YProduto, 10, font6.Height), sf3)
 
                 g.DrawString(Vlr_aliq_icms, font6, Brushes.Black, New RectangleF(271, YProduto, 10, font6.Height), sf3)
-                g.DrawString(vlr_ipi, font6, Brushes.Black, New RectangleF(279, YProduto, 10, font6.Height), sf3)
+                g.DrawString(vlr_aliq_ipi, font6, Brushes.Black, New RectangleF(279, YProduto, 10, font6.Height), sf3)
                 YProduto += 2.8F
                 lote = 0
                 textoLote = String.Empty
-                For Each medicamento In produto.prod.med
+                For Each medicamento In produto.prod.rastro
                     lote += 1
                     ' Batches are grouped three to a line, so four batches give one line of three
                     ' and one of one. "#.##" drops trailing zeros and a leading zero: 2.50 prints
@@ -680,7 +672,7 @@ Public Class DanfePaisagem
                 ' The check runs after the whole item and its batch lines are drawn. An item is
                 ' therefore never split across pages, but the last row on a page may reach past
                 ' the limit by its own height.
-                If YProduto > yProdutoFimPagina Then
+                If YProduto > yProdutoFimPagina AndAlso contadorProdutos < nfe.infNFe.det.Count Then
                     graphicsSaida.HasMorePages = True
                     Exit For
                 Else

@@ -6,6 +6,7 @@ Imports NFeLib.NFE.Utils
 Imports RM.Diretorio.Pub
 Imports RM.MontarXml
 
+<Collection("DiretorioPublico")>
 Public Class NFeXmlTests
 
     Public Const Chave As String = "15261212345678000195550010000000421000012343"

@@ -181,8 +181,11 @@ Namespace NFE.BaseNF.Informacoes.Detalhes
 
         Public Property nFCI As String
 
+        ''' <summary>
+        ''' Starts empty like med, so the DANFE can list the batches without a null check.
+        ''' </summary>
         <XmlElement("rastro")>
-        Public Property rastro As List(Of rastro)
+        Public Property rastro As New List(Of rastro)
 
         Public Property veicProd As Informacoes.TranspVolumes.veicProd
 
