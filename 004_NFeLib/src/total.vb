@@ -3,6 +3,6 @@
 ''' </summary>
 Public Class total
     Public Property ICMSTot As ICMSTot
-    Public Property ISSQNTot As ISSQNtot
-    Public Property RetTrib As retTrib
+    <System.Xml.Serialization.XmlElement("ISSQNtot")> Public Property ISSQNTot As ISSQNtot
+    <System.Xml.Serialization.XmlElement("retTrib")> Public Property RetTrib As retTrib
 End Class

@@ -7,14 +7,19 @@ Imports NFeLib.Danfes
 Public Class DanfeTests
 
     ''' <summary>
-    ''' The landscape DANFE reads the XML GerarNFe produced and draws it. Mono's print controllers
+    ''' The landscape DANFE reads the authorized XML (nfeProc: the NFe GerarNFe produced and its
+    ''' protocol) and draws it. Mono's print controllers
     ''' need an installed printer, so the pages go to a bitmap through the document's own PrintPage
     ''' handler. libgdiplus places text badly in millimetre units, but lines right: one separator
     ''' line is drawn under each item row.
     ''' </summary>
     <Fact>
     Public Sub DanfePaisagemDrawsTheItemsOfTheGeneratedNFe()
-        Dim doc = New DanfePaisagem(NFeXmlTests.GerarXml(), "").RptPrintDocument
+        Dim nfeProc As New System.Xml.XmlDocument
+        nfeProc.LoadXml("<nfeProc versao=""4.00"" xmlns=""http://www.portalfiscal.inf.br/nfe"">" & NFeXmlTests.GerarXml().DocumentElement.OuterXml &
+                        "<protNFe versao=""4.00""><infProt><tpAmb>2</tpAmb><chNFe>" & NFeXmlTests.Chave & "</chNFe><dhRecbto>2026-12-15T10:05:00-03:00</dhRecbto>" &
+                        "<nProt>315260000000001</nProt><cStat>100</cStat><xMotivo>Autorizado o uso da NF-e</xMotivo></infProt></protNFe></nfeProc>")
+        Dim doc = New DanfePaisagem(nfeProc, "").RptPrintDocument
         Dim imprimir = GetType(PrintDocument).GetMethod("OnPrintPage", BindingFlags.NonPublic Or BindingFlags.Instance)
         Dim paginas As Integer = 0
         Dim e As PrintPageEventArgs
