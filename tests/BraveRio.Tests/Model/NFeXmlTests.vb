@@ -3,6 +3,7 @@ Imports NFeLib
 Imports NFeLib.NFE.BaseNF.Informacoes.Detalhes
 Imports NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao
 Imports NFeLib.NFE.Utils
+Imports RM.Autorizacao
 Imports RM.Diretorio.Pub
 Imports RM.MontarXml
 
@@ -13,7 +14,7 @@ Public Class NFeXmlTests
 
     ''' <summary>
     ''' Fills DiretorioPublico as FrmNotaFiscal.GerarEnviarNFe40 does for an invoice of two items
-    ''' (CST 00 and CST 40), builds the NF-e with GerarNFe and serializes it.
+    ''' (CST 00 and CST 40), builds the NF-e with GerarNFe and serializes it with FunctionNFe.
     ''' </summary>
     Public Shared Function GerarXml() As XmlDocument
         DiretorioPublico.LimparMemoria()
@@ -87,6 +88,10 @@ Public Class NFeXmlTests
         Assert.Equal("200.00", inf.SelectSingleNode("n:total/n:ICMSTot/n:vProd", ns).InnerText)
         Assert.Equal("2027-01-15", inf.SelectSingleNode("n:cobr/n:dup/n:dVenc", ns).InnerText)
         Assert.Equal("205.00", inf.SelectSingleNode("n:pag/n:detPag/n:vPag", ns).InnerText)
+
+        ' Signed as the program signs it, it passes the validation the program runs before sending.
+        Dim assinada = CertificadoDigital.Assinar(doc, "infNFe", TesteSefaz.Certificado())
+        Assert.Equal("", ValidaXML.Validar(assinada, AppDomain.CurrentDomain.BaseDirectory & "\Xsd40\nfe_v4.00.xsd"))
     End Sub
 
 End Class
