@@ -1,7 +1,5 @@
 Imports System.Globalization
-Imports System.IO
 Imports System.Runtime.CompilerServices
-Imports System.Xml.Serialization
 Imports RM.MontarXml
 
 ''' <summary>
@@ -13,14 +11,11 @@ Public Module FuncoesNFe
     Public ReadOnly ptBR As New CultureInfo("pt-BR")
 
     ''' <summary>
-    ''' Reads an NF-e XML text (nfeProc, NFe, ...) back into the class T. Malformed XML or another
-    ''' root element throws to the caller.
+    ''' Reads an NF-e XML text (nfeProc, NFe, ...) back into the class T: the library's own
+    ''' FunctionNFe.DeserializarNFe, under the name the DANFE uses.
     ''' </summary>
     Public Function DeserializarNFe(Of T As {Class, New})(xml As String) As T
-        Dim ser As New XmlSerializer(GetType(T))
-        Using read As New StringReader(xml)
-            Return DirectCast(ser.Deserialize(read), T)
-        End Using
+        Return NFE.Utils.FunctionNFe.DeserializarNFe(Of T)(xml)
     End Function
 
     ''' <summary>
