@@ -8,6 +8,7 @@ Friend NotInheritable Class PdfTexto
 
     Friend Const CaracteresPorLinha As Integer = 95
     Private Const LinhasPorPagina As Integer = 76
+    Private Const Recuo As String = "    "
 
     ''' <summary>Splits lines longer than the page is wide.</summary>
     Friend Shared Function Quebrar(linhas As IEnumerable(Of String)) As List(Of String)
@@ -15,10 +16,11 @@ Friend NotInheritable Class PdfTexto
         For Each linha In linhas
             Dim resto = If(linha, "")
             Do While resto.Length > CaracteresPorLinha
+                ' Cut at the last space past the continuation indent, else at the width.
                 Dim corte = resto.LastIndexOf(" "c, CaracteresPorLinha)
-                If corte <= 0 Then corte = CaracteresPorLinha
+                If corte <= Recuo.Length Then corte = CaracteresPorLinha
                 saida.Add(resto.Substring(0, corte))
-                resto = "    " & resto.Substring(corte).TrimStart()
+                resto = Recuo & resto.Substring(corte).TrimStart()
             Loop
             saida.Add(resto)
         Next
