@@ -94,4 +94,23 @@ Public Class NFeXmlTests
         Assert.Equal("", ValidaXML.Validar(assinada, AppDomain.CurrentDomain.BaseDirectory & "\Xsd40\nfe_v4.00.xsd"))
     End Sub
 
+    ''' <summary>
+    ''' A return invoice references the key it returns (ide/NFref); with no bill number and no
+    ''' instalment there is no billing group.
+    ''' </summary>
+    <Fact>
+    Public Sub GerarNFeReferencesTheKeyAndLeavesOutEmptyBilling()
+        GerarXml()
+        DiretorioPublico.RefenciaNFe.refNFe = Chave
+        DiretorioPublico.FaturaNFe = New fat()
+        DiretorioPublico.ListDup.Clear()
+        Dim nfe = NFeXml.GerarNFe(DiretorioPublico.VersaoXMl, DiretorioPublico.IdeNFe, DiretorioPublico.RefenciaNFe, DiretorioPublico.EmitenteNFe, DiretorioPublico.DestinatarioNFe, DiretorioPublico.ListItensNFe, DiretorioPublico.FaturaNFe, DiretorioPublico.ListDup, DiretorioPublico.TotaisNFe, DiretorioPublico.TranspNFe, DiretorioPublico.ListPag, DiretorioPublico.InfoAdicional, "2612")
+        Dim doc = FunctionNFe.Serializar(nfe, Nothing)
+        Dim ns As New XmlNamespaceManager(doc.NameTable)
+        ns.AddNamespace("n", "http://www.portalfiscal.inf.br/nfe")
+
+        Assert.Equal(Chave, doc.SelectSingleNode("/n:NFe/n:infNFe/n:ide/n:NFref/n:refNFe", ns).InnerText)
+        Assert.Null(doc.SelectSingleNode("/n:NFe/n:infNFe/n:cobr", ns))
+    End Sub
+
 End Class
