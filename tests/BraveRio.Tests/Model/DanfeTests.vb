@@ -1,25 +1,30 @@
 Imports System.Drawing
 Imports System.Drawing.Printing
 Imports System.Reflection
+Imports System.Xml
 Imports NFeLib.Danfes
+Imports NFeLib.NFE.Utils
+Imports RM.MontarXml
 
 <Collection("DiretorioPublico")>
 Public Class DanfeTests
 
     ''' <summary>
-    ''' The landscape DANFE reads the authorized XML (nfeProc: the NFe GerarNFe produced and its
-    ''' protocol) and draws it. Mono's print controllers
+    ''' The landscape DANFE reads the authorized XML, built as AutorizacaoNFe builds it (an nfeProc
+    ''' holding the NFe GerarNFe produced and its protocol), and draws it. Mono's print controllers
     ''' need an installed printer, so the pages go to a bitmap through the document's own PrintPage
     ''' handler. libgdiplus places text badly in millimetre units, but lines right: one separator
     ''' line is drawn under each item row.
     ''' </summary>
     <Fact>
     Public Sub DanfePaisagemDrawsTheItemsOfTheGeneratedNFe()
-        Dim nfeProc As New System.Xml.XmlDocument
-        nfeProc.LoadXml("<nfeProc versao=""4.00"" xmlns=""http://www.portalfiscal.inf.br/nfe"">" & NFeXmlTests.GerarXml().DocumentElement.OuterXml &
-                        "<protNFe versao=""4.00""><infProt><tpAmb>2</tpAmb><chNFe>" & NFeXmlTests.Chave & "</chNFe><dhRecbto>2026-12-15T10:05:00-03:00</dhRecbto>" &
-                        "<nProt>315260000000001</nProt><cStat>100</cStat><xMotivo>Autorizado o uso da NF-e</xMotivo></infProt></protNFe></nfeProc>")
-        Dim doc = New DanfePaisagem(nfeProc, "").RptPrintDocument
+        Dim autorizada = FunctionNFe.Serializar(New nfeProc With {.versao = "4.00"}, Nothing)
+        autorizada.DocumentElement.AppendChild(autorizada.ImportNode(NFeXmlTests.GerarXml().DocumentElement, True))
+        Dim protocolo As New XmlDocument
+        protocolo.LoadXml("<protNFe versao=""4.00"" xmlns=""http://www.portalfiscal.inf.br/nfe""><infProt><tpAmb>2</tpAmb><chNFe>" & NFeXmlTests.Chave &
+                          "</chNFe><dhRecbto>2026-12-15T10:05:00-03:00</dhRecbto><nProt>315260000000001</nProt><cStat>100</cStat></infProt></protNFe>")
+        autorizada.DocumentElement.AppendChild(autorizada.ImportNode(protocolo.DocumentElement, True))
+        Dim doc = New DanfePaisagem(autorizada, "").RptPrintDocument
         Dim imprimir = GetType(PrintDocument).GetMethod("OnPrintPage", BindingFlags.NonPublic Or BindingFlags.Instance)
         Dim paginas As Integer = 0
         Dim e As PrintPageEventArgs
