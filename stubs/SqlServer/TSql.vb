@@ -78,11 +78,11 @@ Friend Class Engine
         con.CreateFunction(Of Object, Object, Object)("like", Function(p, v) SqlLike(p, v, Nothing))
         con.CreateFunction(Of Object, Object, Object, Object)("like", Function(p, v, e) SqlLike(p, v, e))
         Exec("PRAGMA journal_mode=WAL; PRAGMA synchronous=NORMAL;
-CREATE TEMP VIEW sys_tables AS SELECT name, lower(name) AS object_id, 'U' AS type, 1 AS schema_id FROM main.sqlite_master WHERE type = 'table';
-CREATE TEMP VIEW sys_objects AS SELECT name, lower(name) AS object_id, CASE type WHEN 'table' THEN 'U' ELSE 'V' END AS type FROM main.sqlite_master WHERE type IN ('table', 'view');
-CREATE TEMP VIEW sys_columns AS SELECT lower(m.name) AS object_id, p.name AS name, p.cid + 1 AS column_id FROM main.sqlite_master m JOIN pragma_table_info(m.name) p WHERE m.type = 'table';
-CREATE TEMP VIEW information_schema_tables AS SELECT 'dbo' AS TABLE_SCHEMA, name AS TABLE_NAME, 'BASE TABLE' AS TABLE_TYPE FROM main.sqlite_master WHERE type = 'table';
-CREATE TEMP VIEW information_schema_columns AS SELECT 'dbo' AS TABLE_SCHEMA, m.name AS TABLE_NAME, p.name AS COLUMN_NAME, p.cid + 1 AS ORDINAL_POSITION, p.type AS DATA_TYPE, CASE p.""notnull"" WHEN 0 THEN 'YES' ELSE 'NO' END AS IS_NULLABLE FROM main.sqlite_master m JOIN pragma_table_info(m.name) p WHERE m.type = 'table';")
+CREATE TEMP VIEW sys_tables AS SELECT name COLLATE NOCASE AS name, lower(name) AS object_id, 'U' AS type, 1 AS schema_id FROM main.sqlite_master WHERE type = 'table';
+CREATE TEMP VIEW sys_objects AS SELECT name COLLATE NOCASE AS name, lower(name) AS object_id, CASE type WHEN 'table' THEN 'U' ELSE 'V' END AS type FROM main.sqlite_master WHERE type IN ('table', 'view');
+CREATE TEMP VIEW sys_columns AS SELECT lower(m.name) AS object_id, p.name COLLATE NOCASE AS name, p.cid + 1 AS column_id FROM main.sqlite_master m JOIN pragma_table_info(m.name) p WHERE m.type = 'table';
+CREATE TEMP VIEW information_schema_tables AS SELECT 'dbo' AS TABLE_SCHEMA, name COLLATE NOCASE AS TABLE_NAME, 'BASE TABLE' AS TABLE_TYPE FROM main.sqlite_master WHERE type = 'table';
+CREATE TEMP VIEW information_schema_columns AS SELECT 'dbo' AS TABLE_SCHEMA, m.name COLLATE NOCASE AS TABLE_NAME, p.name COLLATE NOCASE AS COLUMN_NAME, p.cid + 1 AS ORDINAL_POSITION, p.type AS DATA_TYPE, CASE p.""notnull"" WHEN 0 THEN 'YES' ELSE 'NO' END AS IS_NULLABLE FROM main.sqlite_master m JOIN pragma_table_info(m.name) p WHERE m.type = 'table';")
     End Sub
 
     Private Shared Function SqlLike(p As Object, v As Object, e As Object) As Object
@@ -122,16 +122,28 @@ CREATE TEMP VIEW information_schema_columns AS SELECT 'dbo' AS TABLE_SCHEMA, m.n
             Dim pos = 0
             RunList(toks, pos, False, True)
         Catch ex As Exception
-            Dim num = 50000
+            Dim num = 50000, msg = ex.Message
             If TypeOf ex Is SqlError Then
                 num = DirectCast(ex, SqlError).Number
             ElseIf TypeOf ex Is SqliteException Then
-                Dim m = ex.Message
-                num = If(m.Contains("no such table"), 208, If(m.Contains("no such column"), 207,
-                      If(m.Contains("syntax error") OrElse m.Contains("incomplete input"), 102, If(m.Contains("UNIQUE constraint"), 2627,
-                      If(m.Contains("NOT NULL constraint"), 515, If(m.Contains("already exists"), 2714, 50000))))))
+                ' SQLite's message in SQL Server's words and numbers
+                Dim m = DirectCast(ex, SqliteException).Message
+                Dim g = Function(p As String) Regex.Match(m, p).Groups(1).Value.Trim(""""c, "["c, "]"c)
+                If m.Contains("no such table") Then
+                    num = 208 : msg = "Invalid object name '" & g("no such table: ([^']+)") & "'."
+                ElseIf m.Contains("no such column") Then
+                    num = 207 : msg = "Invalid column name '" & g("no such column: ([^']+)") & "'."
+                ElseIf m.Contains("syntax error") OrElse m.Contains("incomplete input") Then
+                    num = 102 : msg = "Incorrect syntax near '" & g("near ""(.*)"": syntax") & "'."
+                ElseIf m.Contains("UNIQUE constraint") Then
+                    num = 2627 : msg = "Violation of PRIMARY KEY or UNIQUE constraint. Cannot insert duplicate key (" & g("failed: ([^']+)") & ")."
+                ElseIf m.Contains("NOT NULL constraint") Then
+                    num = 515 : msg = "Cannot insert the value NULL into column '" & g("failed: ([^']+)") & "'; column does not allow nulls."
+                ElseIf m.Contains("already exists") Then
+                    num = 2714 : msg = "There is already an object named '" & g("(?:table|index|view) (\S+) already exists") & "' in the database."
+                End If
             End If
-            results.Add(New Result With {.ErrNum = num, .ErrMsg = ex.Message})
+            results.Add(New Result With {.ErrNum = num, .ErrMsg = msg})
         End Try
         Return results
     End Function
@@ -314,7 +326,8 @@ CREATE TEMP VIEW information_schema_columns AS SELECT 'dbo' AS TABLE_SCHEMA, m.n
         End Using
     End Function
 
-    ' DBCC CHECKIDENT (T, RESEED, n): the next identity is n + 1, or n when the table never had a row.
+    ' DBCC CHECKIDENT (T, RESEED, n): the next identity is n + 1 (SQLite's AUTOINCREMENT never hands out 0 or
+    ' less to an empty table, so a table that never had a row gets n + 1 too, not n as on SQL Server).
     Private Sub CheckIdent(st As List(Of Tok))
         If Not st(1).IsW("CHECKIDENT") Then Return
         Dim args = SplitTop(st, 3, st.Count - 2)
@@ -325,7 +338,7 @@ CREATE TEMP VIEW information_schema_columns AS SELECT 'dbo' AS TABLE_SCHEMA, m.n
             Throw New SqlError(7997, "'" & name & "' does not contain an identity column.")
         End If
         If Exec("UPDATE sqlite_sequence SET seq = @n WHERE name = @t", "@n", n, "@t", name) = 0 Then
-            Exec("INSERT INTO sqlite_sequence (name, seq) VALUES (@t, @n)", "@t", name, "@n", n - 1)
+            Exec("INSERT INTO sqlite_sequence (name, seq) VALUES (@t, @n)", "@t", name, "@n", n)
         End If
     End Sub
 
