@@ -4,10 +4,12 @@ Imports System.Windows.Forms
 Imports System.Xml.Schema
 Imports System.Xml
 Imports System.IO
-Imports GARMEREL.Diretorio
-Imports GARMEREL.DFe.Utils
-Imports GARMEREL.Autorizacao
-Imports GARMEREL.Diretorio.Pub
+Imports RM.MontarXml
+Imports NFeLib.NFE.Utils.FunctionNFe
+Imports RM.Autorizacao
+Imports RM.Diretorio.Pub
+Imports NFeLib.NFE.WebServices
+Imports NFeLib.NFE.Processos
 Imports System.Security.Cryptography.Xml
 
 Module AutorizacaoNFe
@@ -151,7 +153,7 @@ Module AutorizacaoNFe
             ' This appends the receipt number to whatever text the field already holds. The
             ' field is overwritten with nProt once the invoice is authorized.
             Form.NProtocoloInfoProtTextBox.Text = Form.NProtocoloInfoProtTextBox.Text & _NFeAutorizacao.RetornoSefaz.infRec.nRec
-            Form.MotivoInfoProtTextBox.Text = Form.NProtocoloInfoProtTextBox.Text & _NFeAutorizacao.XmlRetornoSefaz.OuterXml
+            Form.MotivoInfoProtTextBox.Text = _NFeAutorizacao.RetornoSefaz.xMotivo
 
             FrmProc.listBoxMsg.Items.Add(_NFeAutorizacao.RetornoSefaz.protNFe.infProt.cStat & " " & _NFeAutorizacao.RetornoSefaz.protNFe.infProt.xMotivo)
 

@@ -215,12 +215,12 @@ Partial Public Class FrmNotaFiscal
             Dim VDesconto As Double = String.Format(My.Settings.CasasDecimais, row.Cells(18).Value.ToString().ToDecimal())
             Dim VOutro As Double = String.Format(My.Settings.CasasDecimais, row.Cells(19).Value.ToString().ToDecimal())
             'para icms ipi confins etc...
-            Dim VIPI As Double = String.Format(My.Settings.CasasDecimais, row.Cells("VIPIItensNFe").Value.ToString().ToDecimal())
-            Dim VICMS As Double = String.Format(My.Settings.CasasDecimais, row.Cells("VICMSItensNFe").Value.ToString().ToDecimal())
-            Dim VCONFIS As Double = String.Format(My.Settings.CasasDecimais, row.Cells("VConfinsItensNFe").Value.ToString().ToDecimal())
-            Dim VPIS As Double = String.Format(My.Settings.CasasDecimais, row.Cells("VPisItensNFe").Value.ToString().ToDecimal())
-            Dim VBCICMS As Double = String.Format(My.Settings.CasasDecimais, row.Cells("VBaseCalcICMSItensNFe").Value.ToString().ToDecimal())
-            Dim VTotal As Double = String.Format(My.Settings.CasasDecimais, row.Cells("VProdutosItensNFe").Value.ToString().ToDecimal())
+            Dim VIPI As Double = String.Format(My.Settings.CasasDecimais, row.Cells("vIPIImpItensNFe").Value.ToString().ToDecimal())
+            Dim VICMS As Double = String.Format(My.Settings.CasasDecimais, row.Cells("vICMSImpItensNFe").Value.ToString().ToDecimal())
+            Dim VCONFIS As Double = String.Format(My.Settings.CasasDecimais, row.Cells("vCofinsImpItensNFe").Value.ToString().ToDecimal())
+            Dim VPIS As Double = String.Format(My.Settings.CasasDecimais, row.Cells("vPISImpItensNFe").Value.ToString().ToDecimal())
+            Dim VBCICMS As Double = String.Format(My.Settings.CasasDecimais, row.Cells("vBaseCalcImpItensNFe").Value.ToString().ToDecimal())
+            Dim VTotal As Double = String.Format(My.Settings.CasasDecimais, row.Cells("DataGridViewTextBoxColumn36").Value.ToString().ToDecimal())
             Dim VTribT As Double = String.Format(My.Settings.CasasDecimais, row.Cells("VTotalTribItensNFe").Value.ToString().ToDecimal())
 
             NF1 += VFrete
@@ -306,7 +306,7 @@ Partial Public Class FrmNotaFiscal
         End If
     End Sub
 
-    Private Sub AtuallizaToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub AtuallizaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AtuallizaToolStripMenuItem.Click
 
 
 
@@ -329,7 +329,7 @@ Partial Public Class FrmNotaFiscal
 
 
     End Sub
-    Private Sub StatusNFeToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub StatusNFeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StatusNFeToolStripMenuItem.Click
 
         VerificaStatusNFe()
 
@@ -504,7 +504,7 @@ Partial Public Class FrmNotaFiscal
         TextBoxProdutoFB.BackColor = Color.White
     End Sub
 
-    Private Sub CadastroDeProdutosToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub CadastroDeProdutosToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CadastroDeProdutosToolStripMenuItem.Click
 
         FrmCadastroProdutos.Show()
 

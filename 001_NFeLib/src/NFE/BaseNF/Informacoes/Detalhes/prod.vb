@@ -24,6 +24,15 @@ Namespace NFE.BaseNF.Informacoes.Detalhes
             Return (Not String.IsNullOrEmpty(CEST))
         End Function
 
+        ''' <summary>
+        ''' indEscala belongs to the CEST group of the layout, so it is written only with a CEST.
+        ''' </summary>
+        Public Property indEscala As String
+
+        Public Function ShouldSerializeindEscala() As Boolean
+            Return ShouldSerializeCEST() AndAlso Not String.IsNullOrEmpty(indEscala)
+        End Function
+
         Public Property EXTIPI As String
         Public Property genero As String
         Public Property CFOP As String
@@ -172,8 +181,11 @@ Namespace NFE.BaseNF.Informacoes.Detalhes
 
         Public Property nFCI As String
 
+        ''' <summary>
+        ''' Starts empty like med, so the DANFE can list the batches without a null check.
+        ''' </summary>
         <XmlElement("rastro")>
-        Public Property rastro As List(Of rastro)
+        Public Property rastro As New List(Of rastro)
 
         Public Property veicProd As Informacoes.TranspVolumes.veicProd
 
