@@ -1514,7 +1514,7 @@ Partial Class FrmCadProdutos
         'CSTImpItensNFeTextBox
         '
         Me.CSTImpItensNFeTextBox.BackColor = System.Drawing.Color.Gold
-        Me.CSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "SituacaoTrbEstoque", True))
+        Me.CSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "SituacaoTrbEstoque", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CSTImpItensNFeTextBox.Location = New System.Drawing.Point(59, 37)
         Me.CSTImpItensNFeTextBox.Name = "CSTImpItensNFeTextBox"
         Me.CSTImpItensNFeTextBox.Size = New System.Drawing.Size(41, 23)
@@ -1533,7 +1533,7 @@ Partial Class FrmCadProdutos
         'OrigemImpItensNFeTextBox
         '
         Me.OrigemImpItensNFeTextBox.BackColor = System.Drawing.Color.Gold
-        Me.OrigemImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "OrigemTrbEstoque", True))
+        Me.OrigemImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "OrigemTrbEstoque", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.OrigemImpItensNFeTextBox.Location = New System.Drawing.Point(9, 37)
         Me.OrigemImpItensNFeTextBox.Name = "OrigemImpItensNFeTextBox"
         Me.OrigemImpItensNFeTextBox.Size = New System.Drawing.Size(44, 23)
@@ -1685,7 +1685,7 @@ Partial Class FrmCadProdutos
         '
         Me.QComercializacaoCadItensNFeTextBox.BackColor = System.Drawing.Color.Gold
         Me.QComercializacaoCadItensNFeTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.QComercializacaoCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "SaldoQtdEstoque", True))
+        Me.QComercializacaoCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "SaldoQtdEstoque", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.QComercializacaoCadItensNFeTextBox.Location = New System.Drawing.Point(386, 81)
         Me.QComercializacaoCadItensNFeTextBox.Name = "QComercializacaoCadItensNFeTextBox"
         Me.QComercializacaoCadItensNFeTextBox.Size = New System.Drawing.Size(114, 23)
@@ -1694,7 +1694,7 @@ Partial Class FrmCadProdutos
         'UComercializacaoCadItensNFeComboBox
         '
         Me.UComercializacaoCadItensNFeComboBox.BackColor = System.Drawing.Color.Gold
-        Me.UComercializacaoCadItensNFeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "UnidadeEstoque", True))
+        Me.UComercializacaoCadItensNFeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "UnidadeEstoque", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.UComercializacaoCadItensNFeComboBox.FormattingEnabled = True
         Me.UComercializacaoCadItensNFeComboBox.Items.AddRange(New Object() {"UN"})
         Me.UComercializacaoCadItensNFeComboBox.Location = New System.Drawing.Point(280, 81)
@@ -1706,7 +1706,7 @@ Partial Class FrmCadProdutos
         '
         Me.CFOPCadItensNFeTextBox.BackColor = System.Drawing.Color.Gold
         Me.CFOPCadItensNFeTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.CFOPCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "CFOPSaidaPdEstoque", True))
+        Me.CFOPCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "CFOPSaidaPdEstoque", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CFOPCadItensNFeTextBox.Location = New System.Drawing.Point(221, 81)
         Me.CFOPCadItensNFeTextBox.Name = "CFOPCadItensNFeTextBox"
         Me.CFOPCadItensNFeTextBox.Size = New System.Drawing.Size(50, 23)
@@ -1732,7 +1732,7 @@ Partial Class FrmCadProdutos
         '
         Me.NCMCadItensNFeTextBox.BackColor = System.Drawing.Color.Gold
         Me.NCMCadItensNFeTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.NCMCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "NCMSHEstoque", True))
+        Me.NCMCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "NCMSHEstoque", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.NCMCadItensNFeTextBox.Location = New System.Drawing.Point(858, 37)
         Me.NCMCadItensNFeTextBox.Name = "NCMCadItensNFeTextBox"
         Me.NCMCadItensNFeTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1742,7 +1742,7 @@ Partial Class FrmCadProdutos
         '
         Me.NomeProdutoCadItensNFeTextBox.BackColor = System.Drawing.Color.Gold
         Me.NomeProdutoCadItensNFeTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.NomeProdutoCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "ProdutoEstoque", True))
+        Me.NomeProdutoCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "ProdutoEstoque", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.NomeProdutoCadItensNFeTextBox.Location = New System.Drawing.Point(280, 37)
         Me.NomeProdutoCadItensNFeTextBox.Name = "NomeProdutoCadItensNFeTextBox"
         Me.NomeProdutoCadItensNFeTextBox.Size = New System.Drawing.Size(572, 23)
@@ -1761,7 +1761,7 @@ Partial Class FrmCadProdutos
         '
         Me.CProdutoCadItensNFeTextBox.BackColor = System.Drawing.Color.Gold
         Me.CProdutoCadItensNFeTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.CProdutoCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "CodigoBarrasEstoque", True))
+        Me.CProdutoCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "CodigoBarrasEstoque", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CProdutoCadItensNFeTextBox.Location = New System.Drawing.Point(65, 37)
         Me.CProdutoCadItensNFeTextBox.Name = "CProdutoCadItensNFeTextBox"
         Me.CProdutoCadItensNFeTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1769,7 +1769,7 @@ Partial Class FrmCadProdutos
         '
         'ControleCadItensNFeTextBox
         '
-        Me.ControleCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "ControleEstoque", True))
+        Me.ControleCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "ControleEstoque", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ControleCadItensNFeTextBox.Enabled = False
         Me.ControleCadItensNFeTextBox.Location = New System.Drawing.Point(9, 37)
         Me.ControleCadItensNFeTextBox.Name = "ControleCadItensNFeTextBox"
@@ -2190,7 +2190,7 @@ Partial Class FrmCadProdutos
         '
         'IdEmpresaEstoqueTextBox
         '
-        Me.IdEmpresaEstoqueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "IdEmpresaEstoque", True))
+        Me.IdEmpresaEstoqueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "IdEmpresaEstoque", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.IdEmpresaEstoqueTextBox.Location = New System.Drawing.Point(749, 1)
         Me.IdEmpresaEstoqueTextBox.Name = "IdEmpresaEstoqueTextBox"
         Me.IdEmpresaEstoqueTextBox.Size = New System.Drawing.Size(100, 23)

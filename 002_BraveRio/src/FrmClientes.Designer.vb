@@ -281,7 +281,7 @@ Partial Class FrmClientes
         '
         Me.CNPJCadDestMaskedTextBox.BackColor = System.Drawing.Color.Gold
         Me.CNPJCadDestMaskedTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.CNPJCadDestMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABCLIENTEBindingSource, "CGCCliente", True))
+        Me.CNPJCadDestMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABCLIENTEBindingSource, "CGCCliente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CNPJCadDestMaskedTextBox.Font = New System.Drawing.Font("Arial Narrow", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CNPJCadDestMaskedTextBox.Location = New System.Drawing.Point(10, 60)
         Me.CNPJCadDestMaskedTextBox.Name = "CNPJCadDestMaskedTextBox"
@@ -302,7 +302,7 @@ Partial Class FrmClientes
         '
         Me.NomeCadDestTextBox.BackColor = System.Drawing.Color.Gold
         Me.NomeCadDestTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.NomeCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABCLIENTEBindingSource, "NomeCliente", True))
+        Me.NomeCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABCLIENTEBindingSource, "NomeCliente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.NomeCadDestTextBox.Font = New System.Drawing.Font("Arial Narrow", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NomeCadDestTextBox.Location = New System.Drawing.Point(225, 60)
         Me.NomeCadDestTextBox.Name = "NomeCadDestTextBox"
@@ -313,7 +313,7 @@ Partial Class FrmClientes
         '
         Me.LogradouroCadDestTextBox.BackColor = System.Drawing.Color.Gold
         Me.LogradouroCadDestTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.LogradouroCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABCLIENTEBindingSource, "EnderecoCliente", True))
+        Me.LogradouroCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABCLIENTEBindingSource, "EnderecoCliente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.LogradouroCadDestTextBox.Location = New System.Drawing.Point(10, 114)
         Me.LogradouroCadDestTextBox.Name = "LogradouroCadDestTextBox"
         Me.LogradouroCadDestTextBox.Size = New System.Drawing.Size(950, 25)
@@ -378,7 +378,7 @@ Partial Class FrmClientes
         '
         Me.BairroCadDestTextBox.BackColor = System.Drawing.Color.Gold
         Me.BairroCadDestTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.BairroCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABCLIENTEBindingSource, "BairroCliente", True))
+        Me.BairroCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABCLIENTEBindingSource, "BairroCliente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BairroCadDestTextBox.Location = New System.Drawing.Point(10, 241)
         Me.BairroCadDestTextBox.Name = "BairroCadDestTextBox"
         Me.BairroCadDestTextBox.Size = New System.Drawing.Size(117, 25)
@@ -538,7 +538,7 @@ Partial Class FrmClientes
         '
         Me.CodMunCadDestTextBox.BackColor = System.Drawing.Color.Gold
         Me.CodMunCadDestTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.CodMunCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABCLIENTEBindingSource, "CodMunicipioCliente", True))
+        Me.CodMunCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABCLIENTEBindingSource, "CodMunicipioCliente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CodMunCadDestTextBox.Location = New System.Drawing.Point(133, 241)
         Me.CodMunCadDestTextBox.Name = "CodMunCadDestTextBox"
         Me.CodMunCadDestTextBox.Size = New System.Drawing.Size(72, 25)
@@ -548,7 +548,7 @@ Partial Class FrmClientes
         '
         Me.MunicipioCadDestTextBox.BackColor = System.Drawing.Color.Gold
         Me.MunicipioCadDestTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.MunicipioCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABCLIENTEBindingSource, "CidadeCliente", True))
+        Me.MunicipioCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABCLIENTEBindingSource, "CidadeCliente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.MunicipioCadDestTextBox.Location = New System.Drawing.Point(262, 241)
         Me.MunicipioCadDestTextBox.Name = "MunicipioCadDestTextBox"
         Me.MunicipioCadDestTextBox.Size = New System.Drawing.Size(140, 25)
@@ -557,7 +557,7 @@ Partial Class FrmClientes
         'UFCadDestComboBox
         '
         Me.UFCadDestComboBox.BackColor = System.Drawing.Color.Gold
-        Me.UFCadDestComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABCLIENTEBindingSource, "EstadoCliente", True))
+        Me.UFCadDestComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABCLIENTEBindingSource, "EstadoCliente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.UFCadDestComboBox.FormattingEnabled = True
         Me.UFCadDestComboBox.Location = New System.Drawing.Point(408, 240)
         Me.UFCadDestComboBox.Name = "UFCadDestComboBox"
@@ -568,7 +568,7 @@ Partial Class FrmClientes
         '
         Me.CepCadDestMaskedTextBox.BackColor = System.Drawing.Color.Gold
         Me.CepCadDestMaskedTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.CepCadDestMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABCLIENTEBindingSource, "CepCliente", True))
+        Me.CepCadDestMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABCLIENTEBindingSource, "CepCliente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CepCadDestMaskedTextBox.Location = New System.Drawing.Point(467, 243)
         Me.CepCadDestMaskedTextBox.Name = "CepCadDestMaskedTextBox"
         Me.CepCadDestMaskedTextBox.Size = New System.Drawing.Size(140, 25)
@@ -596,7 +596,7 @@ Partial Class FrmClientes
         'FoneCadDestMaskedTextBox
         '
         Me.FoneCadDestMaskedTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.FoneCadDestMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABCLIENTEBindingSource, "CelularCliente", True))
+        Me.FoneCadDestMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABCLIENTEBindingSource, "CelularCliente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.FoneCadDestMaskedTextBox.Location = New System.Drawing.Point(841, 243)
         Me.FoneCadDestMaskedTextBox.Name = "FoneCadDestMaskedTextBox"
         Me.FoneCadDestMaskedTextBox.Size = New System.Drawing.Size(119, 25)
@@ -606,7 +606,7 @@ Partial Class FrmClientes
         '
         Me.IndInscricaoEstadualCadDestTextBox.BackColor = System.Drawing.SystemColors.MenuHighlight
         Me.IndInscricaoEstadualCadDestTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.IndInscricaoEstadualCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABCLIENTEBindingSource, "InscricaoEstadCliente", True))
+        Me.IndInscricaoEstadualCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABCLIENTEBindingSource, "InscricaoEstadCliente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.IndInscricaoEstadualCadDestTextBox.ForeColor = System.Drawing.Color.White
         Me.IndInscricaoEstadualCadDestTextBox.Location = New System.Drawing.Point(10, 292)
         Me.IndInscricaoEstadualCadDestTextBox.Name = "IndInscricaoEstadualCadDestTextBox"
@@ -624,7 +624,7 @@ Partial Class FrmClientes
         'EmailCadDestTextBox
         '
         Me.EmailCadDestTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.EmailCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABCLIENTEBindingSource, "eMailCliente", True))
+        Me.EmailCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABCLIENTEBindingSource, "eMailCliente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.EmailCadDestTextBox.Location = New System.Drawing.Point(315, 292)
         Me.EmailCadDestTextBox.Name = "EmailCadDestTextBox"
         Me.EmailCadDestTextBox.Size = New System.Drawing.Size(646, 25)
@@ -699,7 +699,7 @@ Partial Class FrmClientes
         '
         'FisicaClienteCheckBox
         '
-        Me.FisicaClienteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TABCLIENTEBindingSource, "FisicaCliente", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Indeterminate))
+        Me.FisicaClienteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TABCLIENTEBindingSource, "FisicaCliente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.FisicaClienteCheckBox.Location = New System.Drawing.Point(869, 108)
         Me.FisicaClienteCheckBox.Name = "FisicaClienteCheckBox"
         Me.FisicaClienteCheckBox.Size = New System.Drawing.Size(72, 24)
@@ -709,7 +709,7 @@ Partial Class FrmClientes
         '
         'JuridicaClienteCheckBox
         '
-        Me.JuridicaClienteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TABCLIENTEBindingSource, "JuridicaCliente", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Indeterminate))
+        Me.JuridicaClienteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TABCLIENTEBindingSource, "JuridicaCliente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.JuridicaClienteCheckBox.Location = New System.Drawing.Point(869, 126)
         Me.JuridicaClienteCheckBox.Name = "JuridicaClienteCheckBox"
         Me.JuridicaClienteCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -720,7 +720,7 @@ Partial Class FrmClientes
         'MaskedTextBoxCPF
         '
         Me.MaskedTextBoxCPF.BackColor = System.Drawing.Color.Gold
-        Me.MaskedTextBoxCPF.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABCLIENTEBindingSource, "CpfCliente", True))
+        Me.MaskedTextBoxCPF.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABCLIENTEBindingSource, "CpfCliente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.MaskedTextBoxCPF.Location = New System.Drawing.Point(457, 1)
         Me.MaskedTextBoxCPF.Name = "MaskedTextBoxCPF"
         Me.MaskedTextBoxCPF.Size = New System.Drawing.Size(206, 23)
@@ -728,7 +728,7 @@ Partial Class FrmClientes
         '
         'IdEmpresaClienteTextBox
         '
-        Me.IdEmpresaClienteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABCLIENTEBindingSource, "IdEmpresaCliente", True))
+        Me.IdEmpresaClienteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABCLIENTEBindingSource, "IdEmpresaCliente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.IdEmpresaClienteTextBox.Location = New System.Drawing.Point(509, 0)
         Me.IdEmpresaClienteTextBox.Name = "IdEmpresaClienteTextBox"
         Me.IdEmpresaClienteTextBox.Size = New System.Drawing.Size(100, 23)

@@ -225,7 +225,7 @@ Partial Class FrmConsultaClientes
         '
         'FisicaClienteCheckBox
         '
-        Me.FisicaClienteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TAB_CLIENTEBindingSource, "FisicaCliente", True, System.Windows.Forms.DataSourceUpdateMode.Never, System.Windows.Forms.CheckState.Indeterminate))
+        Me.FisicaClienteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TAB_CLIENTEBindingSource, "FisicaCliente", True, System.Windows.Forms.DataSourceUpdateMode.Never, False))
         Me.FisicaClienteCheckBox.Location = New System.Drawing.Point(0, 0)
         Me.FisicaClienteCheckBox.Name = "FisicaClienteCheckBox"
         Me.FisicaClienteCheckBox.Size = New System.Drawing.Size(100, 24)
@@ -234,7 +234,7 @@ Partial Class FrmConsultaClientes
         '
         'JuridicaClienteCheckBox
         '
-        Me.JuridicaClienteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TAB_CLIENTEBindingSource, "JuridicaCliente", True, System.Windows.Forms.DataSourceUpdateMode.Never, System.Windows.Forms.CheckState.Indeterminate))
+        Me.JuridicaClienteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TAB_CLIENTEBindingSource, "JuridicaCliente", True, System.Windows.Forms.DataSourceUpdateMode.Never, False))
         Me.JuridicaClienteCheckBox.Location = New System.Drawing.Point(0, 0)
         Me.JuridicaClienteCheckBox.Name = "JuridicaClienteCheckBox"
         Me.JuridicaClienteCheckBox.Size = New System.Drawing.Size(100, 24)

@@ -282,7 +282,7 @@ Partial Class FrmDestinatarios
         'CNPJCadDestMaskedTextBox
         '
         Me.CNPJCadDestMaskedTextBox.BackColor = System.Drawing.Color.Gold
-        Me.CNPJCadDestMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "CNPJCadDest", True))
+        Me.CNPJCadDestMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "CNPJCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CNPJCadDestMaskedTextBox.Location = New System.Drawing.Point(9, 46)
         Me.CNPJCadDestMaskedTextBox.Name = "CNPJCadDestMaskedTextBox"
         Me.CNPJCadDestMaskedTextBox.Size = New System.Drawing.Size(177, 23)
@@ -301,7 +301,7 @@ Partial Class FrmDestinatarios
         'NomeCadDestTextBox
         '
         Me.NomeCadDestTextBox.BackColor = System.Drawing.Color.Gold
-        Me.NomeCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "NomeCadDest", True))
+        Me.NomeCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "NomeCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.NomeCadDestTextBox.Location = New System.Drawing.Point(193, 46)
         Me.NomeCadDestTextBox.Name = "NomeCadDestTextBox"
         Me.NomeCadDestTextBox.Size = New System.Drawing.Size(631, 23)
@@ -310,7 +310,7 @@ Partial Class FrmDestinatarios
         'LogradouroCadDestTextBox
         '
         Me.LogradouroCadDestTextBox.BackColor = System.Drawing.Color.Gold
-        Me.LogradouroCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "LogradouroCadDest", True))
+        Me.LogradouroCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "LogradouroCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.LogradouroCadDestTextBox.Location = New System.Drawing.Point(9, 90)
         Me.LogradouroCadDestTextBox.Name = "LogradouroCadDestTextBox"
         Me.LogradouroCadDestTextBox.Size = New System.Drawing.Size(815, 23)
@@ -318,7 +318,7 @@ Partial Class FrmDestinatarios
         '
         'ComplementoCadDestTextBox
         '
-        Me.ComplementoCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "ComplementoCadDest", True))
+        Me.ComplementoCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "ComplementoCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ComplementoCadDestTextBox.Location = New System.Drawing.Point(9, 132)
         Me.ComplementoCadDestTextBox.Name = "ComplementoCadDestTextBox"
         Me.ComplementoCadDestTextBox.Size = New System.Drawing.Size(815, 23)
@@ -327,7 +327,7 @@ Partial Class FrmDestinatarios
         'BairroCadDestTextBox
         '
         Me.BairroCadDestTextBox.BackColor = System.Drawing.Color.Gold
-        Me.BairroCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "BairroCadDest", True))
+        Me.BairroCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "BairroCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BairroCadDestTextBox.Location = New System.Drawing.Point(9, 176)
         Me.BairroCadDestTextBox.Name = "BairroCadDestTextBox"
         Me.BairroCadDestTextBox.Size = New System.Drawing.Size(121, 23)
@@ -336,7 +336,7 @@ Partial Class FrmDestinatarios
         'CodMunCadDestTextBox
         '
         Me.CodMunCadDestTextBox.BackColor = System.Drawing.Color.Gold
-        Me.CodMunCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "CodMunCadDest", True))
+        Me.CodMunCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "CodMunCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CodMunCadDestTextBox.Location = New System.Drawing.Point(139, 176)
         Me.CodMunCadDestTextBox.Name = "CodMunCadDestTextBox"
         Me.CodMunCadDestTextBox.Size = New System.Drawing.Size(62, 23)
@@ -345,7 +345,7 @@ Partial Class FrmDestinatarios
         'MunicipioCadDestTextBox
         '
         Me.MunicipioCadDestTextBox.BackColor = System.Drawing.Color.Gold
-        Me.MunicipioCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "MunicipioCadDest", True))
+        Me.MunicipioCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "MunicipioCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.MunicipioCadDestTextBox.Location = New System.Drawing.Point(207, 176)
         Me.MunicipioCadDestTextBox.Name = "MunicipioCadDestTextBox"
         Me.MunicipioCadDestTextBox.Size = New System.Drawing.Size(121, 23)
@@ -354,7 +354,7 @@ Partial Class FrmDestinatarios
         'UFCadDestComboBox
         '
         Me.UFCadDestComboBox.BackColor = System.Drawing.Color.Gold
-        Me.UFCadDestComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "UFCadDest", True))
+        Me.UFCadDestComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "UFCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.UFCadDestComboBox.FormattingEnabled = True
         Me.UFCadDestComboBox.Location = New System.Drawing.Point(337, 176)
         Me.UFCadDestComboBox.Name = "UFCadDestComboBox"
@@ -364,7 +364,7 @@ Partial Class FrmDestinatarios
         'CepCadDestMaskedTextBox
         '
         Me.CepCadDestMaskedTextBox.BackColor = System.Drawing.Color.Gold
-        Me.CepCadDestMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "CepCadDest", True))
+        Me.CepCadDestMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "CepCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CepCadDestMaskedTextBox.Location = New System.Drawing.Point(400, 176)
         Me.CepCadDestMaskedTextBox.Name = "CepCadDestMaskedTextBox"
         Me.CepCadDestMaskedTextBox.Size = New System.Drawing.Size(121, 23)
@@ -373,7 +373,7 @@ Partial Class FrmDestinatarios
         'CodPaisCadDestTextBox
         '
         Me.CodPaisCadDestTextBox.BackColor = System.Drawing.Color.Gold
-        Me.CodPaisCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "CodPaisCadDest", True))
+        Me.CodPaisCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "CodPaisCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CodPaisCadDestTextBox.Location = New System.Drawing.Point(527, 176)
         Me.CodPaisCadDestTextBox.Name = "CodPaisCadDestTextBox"
         Me.CodPaisCadDestTextBox.Size = New System.Drawing.Size(58, 23)
@@ -381,7 +381,7 @@ Partial Class FrmDestinatarios
         '
         'NomePaisCadDestTextBox
         '
-        Me.NomePaisCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "NomePaisCadDest", True))
+        Me.NomePaisCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "NomePaisCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.NomePaisCadDestTextBox.Location = New System.Drawing.Point(591, 176)
         Me.NomePaisCadDestTextBox.Name = "NomePaisCadDestTextBox"
         Me.NomePaisCadDestTextBox.Size = New System.Drawing.Size(121, 23)
@@ -389,7 +389,7 @@ Partial Class FrmDestinatarios
         '
         'FoneCadDestMaskedTextBox
         '
-        Me.FoneCadDestMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "FoneCadDest", True))
+        Me.FoneCadDestMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "FoneCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.FoneCadDestMaskedTextBox.Location = New System.Drawing.Point(721, 176)
         Me.FoneCadDestMaskedTextBox.Name = "FoneCadDestMaskedTextBox"
         Me.FoneCadDestMaskedTextBox.Size = New System.Drawing.Size(103, 23)
@@ -398,7 +398,7 @@ Partial Class FrmDestinatarios
         'IndInscricaoEstadualCadDestTextBox
         '
         Me.IndInscricaoEstadualCadDestTextBox.BackColor = System.Drawing.Color.Gold
-        Me.IndInscricaoEstadualCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "IndInscricaoEstadualCadDest", True))
+        Me.IndInscricaoEstadualCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "IndInscricaoEstadualCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.IndInscricaoEstadualCadDestTextBox.Location = New System.Drawing.Point(9, 220)
         Me.IndInscricaoEstadualCadDestTextBox.Name = "IndInscricaoEstadualCadDestTextBox"
         Me.IndInscricaoEstadualCadDestTextBox.Size = New System.Drawing.Size(121, 23)
@@ -406,7 +406,7 @@ Partial Class FrmDestinatarios
         '
         'InscricaoEstadualSFCadDestTextBox
         '
-        Me.InscricaoEstadualSFCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "InscricaoEstadualSFCadDest", True))
+        Me.InscricaoEstadualSFCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "InscricaoEstadualSFCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.InscricaoEstadualSFCadDestTextBox.Location = New System.Drawing.Point(139, 220)
         Me.InscricaoEstadualSFCadDestTextBox.Name = "InscricaoEstadualSFCadDestTextBox"
         Me.InscricaoEstadualSFCadDestTextBox.Size = New System.Drawing.Size(121, 23)
@@ -414,7 +414,7 @@ Partial Class FrmDestinatarios
         '
         'EmailCadDestTextBox
         '
-        Me.EmailCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "EmailCadDest", True))
+        Me.EmailCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "EmailCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.EmailCadDestTextBox.Location = New System.Drawing.Point(270, 220)
         Me.EmailCadDestTextBox.Name = "EmailCadDestTextBox"
         Me.EmailCadDestTextBox.Size = New System.Drawing.Size(554, 23)
@@ -423,7 +423,7 @@ Partial Class FrmDestinatarios
         'ControleCadDestTextBox
         '
         Me.ControleCadDestTextBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.ControleCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "ControleCadDest", True))
+        Me.ControleCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "ControleCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ControleCadDestTextBox.Enabled = False
         Me.ControleCadDestTextBox.Location = New System.Drawing.Point(721, 108)
         Me.ControleCadDestTextBox.Name = "ControleCadDestTextBox"

@@ -358,7 +358,7 @@ Partial Class FrmTransportadora
         '
         'ControleCadTranspTextBox
         '
-        Me.ControleCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "ControleCadTransp", True))
+        Me.ControleCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "ControleCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ControleCadTranspTextBox.Enabled = False
         Me.ControleCadTranspTextBox.Location = New System.Drawing.Point(11, 37)
         Me.ControleCadTranspTextBox.Name = "ControleCadTranspTextBox"
@@ -378,7 +378,7 @@ Partial Class FrmTransportadora
         'CNPJCadTranspMaskedTextBox
         '
         Me.CNPJCadTranspMaskedTextBox.BackColor = System.Drawing.Color.Gold
-        Me.CNPJCadTranspMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "CNPJCadTransp", True))
+        Me.CNPJCadTranspMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "CNPJCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CNPJCadTranspMaskedTextBox.Location = New System.Drawing.Point(71, 37)
         Me.CNPJCadTranspMaskedTextBox.Name = "CNPJCadTranspMaskedTextBox"
         Me.CNPJCadTranspMaskedTextBox.Size = New System.Drawing.Size(144, 23)
@@ -387,7 +387,7 @@ Partial Class FrmTransportadora
         'NomeCadTranspTextBox
         '
         Me.NomeCadTranspTextBox.BackColor = System.Drawing.Color.Gold
-        Me.NomeCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "NomeCadTransp", True))
+        Me.NomeCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "NomeCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.NomeCadTranspTextBox.Location = New System.Drawing.Point(222, 37)
         Me.NomeCadTranspTextBox.Name = "NomeCadTranspTextBox"
         Me.NomeCadTranspTextBox.Size = New System.Drawing.Size(553, 23)
@@ -396,7 +396,7 @@ Partial Class FrmTransportadora
         'IECadTranspMaskedTextBox
         '
         Me.IECadTranspMaskedTextBox.BackColor = System.Drawing.Color.Gold
-        Me.IECadTranspMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "IECadTransp", True))
+        Me.IECadTranspMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "IECadTransp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.IECadTranspMaskedTextBox.Location = New System.Drawing.Point(10, 81)
         Me.IECadTranspMaskedTextBox.Name = "IECadTranspMaskedTextBox"
         Me.IECadTranspMaskedTextBox.Size = New System.Drawing.Size(121, 23)
@@ -405,7 +405,7 @@ Partial Class FrmTransportadora
         'EnderecoCadTranspTextBox
         '
         Me.EnderecoCadTranspTextBox.BackColor = System.Drawing.Color.Gold
-        Me.EnderecoCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "EnderecoCadTransp", True))
+        Me.EnderecoCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "EnderecoCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.EnderecoCadTranspTextBox.Location = New System.Drawing.Point(140, 81)
         Me.EnderecoCadTranspTextBox.Name = "EnderecoCadTranspTextBox"
         Me.EnderecoCadTranspTextBox.Size = New System.Drawing.Size(121, 23)
@@ -414,7 +414,7 @@ Partial Class FrmTransportadora
         'MunicipioCadTranspTextBox
         '
         Me.MunicipioCadTranspTextBox.BackColor = System.Drawing.Color.Gold
-        Me.MunicipioCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "MunicipioCadTransp", True))
+        Me.MunicipioCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "MunicipioCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.MunicipioCadTranspTextBox.Location = New System.Drawing.Point(267, 81)
         Me.MunicipioCadTranspTextBox.Name = "MunicipioCadTranspTextBox"
         Me.MunicipioCadTranspTextBox.Size = New System.Drawing.Size(121, 23)
@@ -423,7 +423,7 @@ Partial Class FrmTransportadora
         'UFCadTranspComboBox
         '
         Me.UFCadTranspComboBox.BackColor = System.Drawing.Color.Gold
-        Me.UFCadTranspComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "UFCadTransp", True))
+        Me.UFCadTranspComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "UFCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.UFCadTranspComboBox.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.UFCadTranspComboBox.FormattingEnabled = True
         Me.UFCadTranspComboBox.Items.AddRange(New Object() {"PA", "MA", "MT", "ST", "AP", "SP", "GO", "AC", "TO", "RJ"})
@@ -435,7 +435,7 @@ Partial Class FrmTransportadora
         'PlacaVeicCadTranspTextBox
         '
         Me.PlacaVeicCadTranspTextBox.BackColor = System.Drawing.Color.LightSkyBlue
-        Me.PlacaVeicCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "PlacaVeicCadTransp", True))
+        Me.PlacaVeicCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "PlacaVeicCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.PlacaVeicCadTranspTextBox.Location = New System.Drawing.Point(444, 81)
         Me.PlacaVeicCadTranspTextBox.Name = "PlacaVeicCadTranspTextBox"
         Me.PlacaVeicCadTranspTextBox.Size = New System.Drawing.Size(121, 23)
@@ -444,7 +444,7 @@ Partial Class FrmTransportadora
         'UFVeicCadTranspComboBox
         '
         Me.UFVeicCadTranspComboBox.BackColor = System.Drawing.Color.LightSkyBlue
-        Me.UFVeicCadTranspComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "UFVeicCadTransp", True))
+        Me.UFVeicCadTranspComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "UFVeicCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.UFVeicCadTranspComboBox.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.UFVeicCadTranspComboBox.FormattingEnabled = True
         Me.UFVeicCadTranspComboBox.Location = New System.Drawing.Point(574, 81)
@@ -455,7 +455,7 @@ Partial Class FrmTransportadora
         'RNTCVeicCadTranspTextBox
         '
         Me.RNTCVeicCadTranspTextBox.BackColor = System.Drawing.Color.LightSkyBlue
-        Me.RNTCVeicCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "RNTCVeicCadTransp", True))
+        Me.RNTCVeicCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "RNTCVeicCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.RNTCVeicCadTranspTextBox.Location = New System.Drawing.Point(654, 81)
         Me.RNTCVeicCadTranspTextBox.Name = "RNTCVeicCadTranspTextBox"
         Me.RNTCVeicCadTranspTextBox.Size = New System.Drawing.Size(121, 23)
@@ -464,7 +464,7 @@ Partial Class FrmTransportadora
         'QVolumesVolCadTranspTextBox
         '
         Me.QVolumesVolCadTranspTextBox.BackColor = System.Drawing.Color.AliceBlue
-        Me.QVolumesVolCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "qVolumesVolCadTransp", True))
+        Me.QVolumesVolCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "qVolumesVolCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.QVolumesVolCadTranspTextBox.Location = New System.Drawing.Point(10, 125)
         Me.QVolumesVolCadTranspTextBox.Name = "QVolumesVolCadTranspTextBox"
         Me.QVolumesVolCadTranspTextBox.Size = New System.Drawing.Size(121, 23)
@@ -473,7 +473,7 @@ Partial Class FrmTransportadora
         'EspecieVolCadTranspComboBox
         '
         Me.EspecieVolCadTranspComboBox.BackColor = System.Drawing.Color.AliceBlue
-        Me.EspecieVolCadTranspComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "EspecieVolCadTransp", True))
+        Me.EspecieVolCadTranspComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "EspecieVolCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.EspecieVolCadTranspComboBox.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.EspecieVolCadTranspComboBox.FormattingEnabled = True
         Me.EspecieVolCadTranspComboBox.Location = New System.Drawing.Point(140, 125)
@@ -484,7 +484,7 @@ Partial Class FrmTransportadora
         'MarcaVolCadTranspComboBox
         '
         Me.MarcaVolCadTranspComboBox.BackColor = System.Drawing.Color.AliceBlue
-        Me.MarcaVolCadTranspComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "MarcaVolCadTransp", True))
+        Me.MarcaVolCadTranspComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "MarcaVolCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.MarcaVolCadTranspComboBox.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.MarcaVolCadTranspComboBox.FormattingEnabled = True
         Me.MarcaVolCadTranspComboBox.Location = New System.Drawing.Point(267, 125)
@@ -495,7 +495,7 @@ Partial Class FrmTransportadora
         'NVolumesCadTranspTextBox
         '
         Me.NVolumesCadTranspTextBox.BackColor = System.Drawing.Color.AliceBlue
-        Me.NVolumesCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "nVolumesCadTransp", True))
+        Me.NVolumesCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "nVolumesCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.NVolumesCadTranspTextBox.Location = New System.Drawing.Point(524, 125)
         Me.NVolumesCadTranspTextBox.Name = "NVolumesCadTranspTextBox"
         Me.NVolumesCadTranspTextBox.Size = New System.Drawing.Size(121, 23)
@@ -504,7 +504,7 @@ Partial Class FrmTransportadora
         'PesoLiqCadTranspTextBox
         '
         Me.PesoLiqCadTranspTextBox.BackColor = System.Drawing.Color.AliceBlue
-        Me.PesoLiqCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "PesoLiqCadTransp", True))
+        Me.PesoLiqCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "PesoLiqCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.PesoLiqCadTranspTextBox.Location = New System.Drawing.Point(654, 125)
         Me.PesoLiqCadTranspTextBox.Name = "PesoLiqCadTranspTextBox"
         Me.PesoLiqCadTranspTextBox.Size = New System.Drawing.Size(121, 23)
@@ -513,7 +513,7 @@ Partial Class FrmTransportadora
         'PesoBrutoCadTranspTextBox
         '
         Me.PesoBrutoCadTranspTextBox.BackColor = System.Drawing.Color.AliceBlue
-        Me.PesoBrutoCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "PesoBrutoCadTransp", True))
+        Me.PesoBrutoCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "PesoBrutoCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.PesoBrutoCadTranspTextBox.Location = New System.Drawing.Point(10, 169)
         Me.PesoBrutoCadTranspTextBox.Name = "PesoBrutoCadTranspTextBox"
         Me.PesoBrutoCadTranspTextBox.Size = New System.Drawing.Size(121, 23)
