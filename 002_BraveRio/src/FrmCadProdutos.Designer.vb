@@ -1514,7 +1514,7 @@ Partial Class FrmCadProdutos
         'CSTImpItensNFeTextBox
         '
         Me.CSTImpItensNFeTextBox.BackColor = System.Drawing.Color.Gold
-        Me.CSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "SituacaoTrbEstoque", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "SituacaoTrbEstoque", True))
         Me.CSTImpItensNFeTextBox.Location = New System.Drawing.Point(59, 37)
         Me.CSTImpItensNFeTextBox.Name = "CSTImpItensNFeTextBox"
         Me.CSTImpItensNFeTextBox.Size = New System.Drawing.Size(41, 23)
@@ -1533,7 +1533,7 @@ Partial Class FrmCadProdutos
         'OrigemImpItensNFeTextBox
         '
         Me.OrigemImpItensNFeTextBox.BackColor = System.Drawing.Color.Gold
-        Me.OrigemImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "OrigemTrbEstoque", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.OrigemImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "OrigemTrbEstoque", True))
         Me.OrigemImpItensNFeTextBox.Location = New System.Drawing.Point(9, 37)
         Me.OrigemImpItensNFeTextBox.Name = "OrigemImpItensNFeTextBox"
         Me.OrigemImpItensNFeTextBox.Size = New System.Drawing.Size(44, 23)
@@ -1685,7 +1685,7 @@ Partial Class FrmCadProdutos
         '
         Me.QComercializacaoCadItensNFeTextBox.BackColor = System.Drawing.Color.Gold
         Me.QComercializacaoCadItensNFeTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.QComercializacaoCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "SaldoQtdEstoque", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.QComercializacaoCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "SaldoQtdEstoque", True))
         Me.QComercializacaoCadItensNFeTextBox.Location = New System.Drawing.Point(386, 81)
         Me.QComercializacaoCadItensNFeTextBox.Name = "QComercializacaoCadItensNFeTextBox"
         Me.QComercializacaoCadItensNFeTextBox.Size = New System.Drawing.Size(114, 23)
@@ -1706,7 +1706,7 @@ Partial Class FrmCadProdutos
         '
         Me.CFOPCadItensNFeTextBox.BackColor = System.Drawing.Color.Gold
         Me.CFOPCadItensNFeTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.CFOPCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "CFOPSaidaPdEstoque", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CFOPCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "CFOPSaidaPdEstoque", True))
         Me.CFOPCadItensNFeTextBox.Location = New System.Drawing.Point(221, 81)
         Me.CFOPCadItensNFeTextBox.Name = "CFOPCadItensNFeTextBox"
         Me.CFOPCadItensNFeTextBox.Size = New System.Drawing.Size(50, 23)
@@ -1769,7 +1769,7 @@ Partial Class FrmCadProdutos
         '
         'ControleCadItensNFeTextBox
         '
-        Me.ControleCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "ControleEstoque", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ControleCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "ControleEstoque", True))
         Me.ControleCadItensNFeTextBox.Enabled = False
         Me.ControleCadItensNFeTextBox.Location = New System.Drawing.Point(9, 37)
         Me.ControleCadItensNFeTextBox.Name = "ControleCadItensNFeTextBox"
@@ -2190,7 +2190,7 @@ Partial Class FrmCadProdutos
         '
         'IdEmpresaEstoqueTextBox
         '
-        Me.IdEmpresaEstoqueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "IdEmpresaEstoque", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.IdEmpresaEstoqueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "IdEmpresaEstoque", True))
         Me.IdEmpresaEstoqueTextBox.Location = New System.Drawing.Point(749, 1)
         Me.IdEmpresaEstoqueTextBox.Name = "IdEmpresaEstoqueTextBox"
         Me.IdEmpresaEstoqueTextBox.Size = New System.Drawing.Size(100, 23)

@@ -423,7 +423,7 @@ Partial Class FrmDestinatarios
         'ControleCadDestTextBox
         '
         Me.ControleCadDestTextBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.ControleCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "ControleCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ControleCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "ControleCadDest", True))
         Me.ControleCadDestTextBox.Enabled = False
         Me.ControleCadDestTextBox.Location = New System.Drawing.Point(721, 108)
         Me.ControleCadDestTextBox.Name = "ControleCadDestTextBox"

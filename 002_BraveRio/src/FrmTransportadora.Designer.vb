@@ -358,7 +358,7 @@ Partial Class FrmTransportadora
         '
         'ControleCadTranspTextBox
         '
-        Me.ControleCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "ControleCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ControleCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "ControleCadTransp", True))
         Me.ControleCadTranspTextBox.Enabled = False
         Me.ControleCadTranspTextBox.Location = New System.Drawing.Point(11, 37)
         Me.ControleCadTranspTextBox.Name = "ControleCadTranspTextBox"
@@ -464,7 +464,7 @@ Partial Class FrmTransportadora
         'QVolumesVolCadTranspTextBox
         '
         Me.QVolumesVolCadTranspTextBox.BackColor = System.Drawing.Color.AliceBlue
-        Me.QVolumesVolCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "qVolumesVolCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.QVolumesVolCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "qVolumesVolCadTransp", True))
         Me.QVolumesVolCadTranspTextBox.Location = New System.Drawing.Point(10, 125)
         Me.QVolumesVolCadTranspTextBox.Name = "QVolumesVolCadTranspTextBox"
         Me.QVolumesVolCadTranspTextBox.Size = New System.Drawing.Size(121, 23)
@@ -495,7 +495,7 @@ Partial Class FrmTransportadora
         'NVolumesCadTranspTextBox
         '
         Me.NVolumesCadTranspTextBox.BackColor = System.Drawing.Color.AliceBlue
-        Me.NVolumesCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "nVolumesCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.NVolumesCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "nVolumesCadTransp", True))
         Me.NVolumesCadTranspTextBox.Location = New System.Drawing.Point(524, 125)
         Me.NVolumesCadTranspTextBox.Name = "NVolumesCadTranspTextBox"
         Me.NVolumesCadTranspTextBox.Size = New System.Drawing.Size(121, 23)

@@ -27,8 +27,10 @@ Public Class BuscasTests
         Janelas.Digita(clientes.CNPJCadDestMaskedTextBox, "11222333000181")
         clientes.BtnGravar.PerformClick()
 
-        ' Another record is current; Localizar finds the customer by name and Enter brings it back.
-        Janelas.Respondendo(DialogResult.Yes, Sub() clientes.BtnNovo.PerformClick())
+        ' Opened again on the first record, Localizar finds the customer by name and Enter brings it back.
+        clientes.Close()
+        clientes = Janelas.Padrao(Of FrmClientes)()
+        clientes.Show()
         Dim linhas = 0
         Janelas.Durante(Of FrmConsultaClientes)(DialogResult.OK,
             Sub(busca)
@@ -51,7 +53,9 @@ Public Class BuscasTests
         Janelas.Digita(cadastro.NomeProdutoCadItensNFeTextBox, nome)
         Janelas.Respondendo(DialogResult.OK, Sub() cadastro.BtnGravar.PerformClick())
 
-        cadastro.CadastroItensNFeBindingSource.MoveFirst()
+        cadastro.Close()
+        cadastro = Janelas.Padrao(Of FrmCadastroProdutos)()
+        cadastro.Show()
         Dim linhas = 0
         Janelas.Durante(Of FrmConsultaProdutos)(DialogResult.OK,
             Sub(busca)
@@ -74,7 +78,9 @@ Public Class BuscasTests
         Janelas.Digita(cadastro.NomeProdutoCadItensNFeTextBox, nome)
         Janelas.Respondendo(DialogResult.Yes, Sub() cadastro.BtnGravar.PerformClick())
 
-        cadastro.TABESTOQUEBindingSource.MoveFirst()
+        cadastro.Close()
+        cadastro = Janelas.Padrao(Of FrmCadProdutos)()
+        cadastro.Show()
         Dim linhas = 0
         Janelas.Durante(Of FrmConsultaProdutosLORVETRA)(DialogResult.OK,
             Sub(busca)

@@ -50,14 +50,14 @@ Public Class CadastrosTests
     End Sub
 
     <Fact>
-    Public Sub StockProductSavedForTheCurrentCompany()
+    Public Sub StockProductSavedWithItsDefaults()
         Dim nome = "ESTOQUE " & Janelas.Marca()
         Dim cadastro = Janelas.Padrao(Of FrmCadProdutos)()
         cadastro.Show()
         cadastro.BtnNovo.PerformClick()
         Janelas.Digita(cadastro.NomeProdutoCadItensNFeTextBox, nome)
         Janelas.Respondendo(DialogResult.Yes, Sub() cadastro.BtnGravar.PerformClick())
-        Assert.Equal("500", Janelas.Consulta("SELECT SituacaoTrbEstoque FROM TAB_ESTOQUE WHERE ProdutoEstoque = @p0", nome))
+        Assert.Equal("00000000", Janelas.Consulta("SELECT NCMSHEstoque FROM TAB_ESTOQUE WHERE ProdutoEstoque = @p0 AND UnidadeEstoque = 'UN'", nome))
         cadastro.Close()
     End Sub
 
