@@ -62,6 +62,31 @@ Public Class CadastrosTests
     End Sub
 
     <Fact>
+    Public Sub RecipientSavedInItsRegister()
+        Dim nome = "DESTINATARIO " & Janelas.Marca()
+        Dim destinatarios = Janelas.Padrao(Of FrmDestinatarios)()
+        destinatarios.Show()
+        Janelas.Respondendo(DialogResult.Yes, Sub() destinatarios.BtnNovo.PerformClick())
+        Janelas.Digita(destinatarios.NomeCadDestTextBox, nome)
+        Janelas.Digita(destinatarios.CNPJCadDestMaskedTextBox, "11222333000181")
+        Janelas.Respondendo(DialogResult.OK, Sub() destinatarios.BtnGravar.PerformClick())
+        Assert.Equal(1, CInt(Janelas.Consulta("SELECT COUNT(*) FROM Destinatario_NFe WHERE NomeCadDest = @p0 AND CNPJCadDest = '11222333000181'", nome)))
+        destinatarios.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CarrierSavedWithItsDefaults()
+        Dim nome = "TRANSPORTADORA " & Janelas.Marca()
+        Dim transportadoras = Janelas.Padrao(Of FrmTransportadora)()
+        transportadoras.Show()
+        Janelas.Respondendo(DialogResult.Yes, Sub() transportadoras.BtnNovo.PerformClick())
+        Janelas.Digita(transportadoras.NomeCadTranspTextBox, nome)
+        Janelas.Respondendo(DialogResult.OK, Sub() transportadoras.BtnGravar.PerformClick())
+        Assert.Equal("PA", Janelas.Consulta("SELECT UFCadTransp FROM Transportadora_NFe WHERE NomeCadTransp = @p0 AND EspecieVolCadTransp = 'DINHEIRO'", nome))
+        transportadoras.Close()
+    End Sub
+
+    <Fact>
     Public Sub AtualizaCamposCreatesAMissingTable()
         Dim tabelas = Janelas.Padrao(Of TabCriadorAlteracaoDeTabelas)()
         tabelas.Show()
