@@ -1968,7 +1968,7 @@ Partial Class FrmConsultaNFe
         '
         'PendenteNFeCabRadioButton
         '
-        Me.PendenteNFeCabRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Cabecalho_NFeBindingSource, "PendenteNFeCab", True))
+        Me.PendenteNFeCabRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Cabecalho_NFeBindingSource, "PendenteNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.PendenteNFeCabRadioButton.Location = New System.Drawing.Point(229, 2123)
         Me.PendenteNFeCabRadioButton.Name = "PendenteNFeCabRadioButton"
         Me.PendenteNFeCabRadioButton.Size = New System.Drawing.Size(104, 24)
@@ -1979,7 +1979,7 @@ Partial Class FrmConsultaNFe
         '
         'SemRetornoNFeCabRadioButton
         '
-        Me.SemRetornoNFeCabRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Cabecalho_NFeBindingSource, "SemRetornoNFeCab", True))
+        Me.SemRetornoNFeCabRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Cabecalho_NFeBindingSource, "SemRetornoNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.SemRetornoNFeCabRadioButton.Location = New System.Drawing.Point(229, 2153)
         Me.SemRetornoNFeCabRadioButton.Name = "SemRetornoNFeCabRadioButton"
         Me.SemRetornoNFeCabRadioButton.Size = New System.Drawing.Size(104, 24)
@@ -1990,7 +1990,7 @@ Partial Class FrmConsultaNFe
         '
         'AutorizadaNFeCabRadioButton
         '
-        Me.AutorizadaNFeCabRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Cabecalho_NFeBindingSource, "AutorizadaNFeCab", True))
+        Me.AutorizadaNFeCabRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Cabecalho_NFeBindingSource, "AutorizadaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.AutorizadaNFeCabRadioButton.Location = New System.Drawing.Point(229, 2183)
         Me.AutorizadaNFeCabRadioButton.Name = "AutorizadaNFeCabRadioButton"
         Me.AutorizadaNFeCabRadioButton.Size = New System.Drawing.Size(104, 24)
@@ -2001,7 +2001,7 @@ Partial Class FrmConsultaNFe
         '
         'DenegadaNFeCabRadioButton
         '
-        Me.DenegadaNFeCabRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Cabecalho_NFeBindingSource, "DenegadaNFeCab", True))
+        Me.DenegadaNFeCabRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Cabecalho_NFeBindingSource, "DenegadaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.DenegadaNFeCabRadioButton.Location = New System.Drawing.Point(229, 2213)
         Me.DenegadaNFeCabRadioButton.Name = "DenegadaNFeCabRadioButton"
         Me.DenegadaNFeCabRadioButton.Size = New System.Drawing.Size(104, 24)
@@ -2012,7 +2012,7 @@ Partial Class FrmConsultaNFe
         '
         'RejeitadaNFeCabRadioButton
         '
-        Me.RejeitadaNFeCabRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Cabecalho_NFeBindingSource, "RejeitadaNFeCab", True))
+        Me.RejeitadaNFeCabRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Cabecalho_NFeBindingSource, "RejeitadaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.RejeitadaNFeCabRadioButton.Location = New System.Drawing.Point(229, 2243)
         Me.RejeitadaNFeCabRadioButton.Name = "RejeitadaNFeCabRadioButton"
         Me.RejeitadaNFeCabRadioButton.Size = New System.Drawing.Size(104, 24)
@@ -2023,7 +2023,7 @@ Partial Class FrmConsultaNFe
         '
         'CanceladaNFeCabRadioButton
         '
-        Me.CanceladaNFeCabRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Cabecalho_NFeBindingSource, "CanceladaNFeCab", True))
+        Me.CanceladaNFeCabRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Cabecalho_NFeBindingSource, "CanceladaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.CanceladaNFeCabRadioButton.Location = New System.Drawing.Point(229, 2273)
         Me.CanceladaNFeCabRadioButton.Name = "CanceladaNFeCabRadioButton"
         Me.CanceladaNFeCabRadioButton.Size = New System.Drawing.Size(104, 24)
@@ -2034,7 +2034,7 @@ Partial Class FrmConsultaNFe
         '
         'InultilizadaNFeCabRadioButton
         '
-        Me.InultilizadaNFeCabRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Cabecalho_NFeBindingSource, "InultilizadaNFeCab", True))
+        Me.InultilizadaNFeCabRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Cabecalho_NFeBindingSource, "InultilizadaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.InultilizadaNFeCabRadioButton.Location = New System.Drawing.Point(229, 2303)
         Me.InultilizadaNFeCabRadioButton.Name = "InultilizadaNFeCabRadioButton"
         Me.InultilizadaNFeCabRadioButton.Size = New System.Drawing.Size(104, 24)

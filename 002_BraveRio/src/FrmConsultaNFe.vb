@@ -30,13 +30,13 @@ Partial Public Class FrmConsultaNFe
                     Autorizadas = Autorizadas + (Cabecalho_NFeDataGridView.Rows.Item(a).Cells.Item(7).Value)
                 ElseIf Cabecalho_NFeDataGridView.Rows.Item(a).Cells.Item(10).Value = True Then ' rosa
                     Cabecalho_NFeDataGridView.Rows.Item(a).DefaultCellStyle.ForeColor = Color.Crimson
-                    Canceladas = Canceladas + (Cabecalho_NFeDataGridView.Rows.Item(a).Cells.Item(7).Value)
+                    Denegadas = Denegadas + (Cabecalho_NFeDataGridView.Rows.Item(a).Cells.Item(7).Value)
                 ElseIf Cabecalho_NFeDataGridView.Rows.Item(a).Cells.Item(11).Value = True Then ' laranja
                     Cabecalho_NFeDataGridView.Rows.Item(a).DefaultCellStyle.ForeColor = Color.Orange
                     Rejeitadas = Rejeitadas + (Cabecalho_NFeDataGridView.Rows.Item(a).Cells.Item(7).Value)
                 ElseIf Cabecalho_NFeDataGridView.Rows.Item(a).Cells.Item(12).Value = True Then ' roxo
                     Cabecalho_NFeDataGridView.Rows.Item(a).DefaultCellStyle.ForeColor = Color.Purple
-                    Rejeitadas = Rejeitadas + (Cabecalho_NFeDataGridView.Rows.Item(a).Cells.Item(7).Value)
+                    Canceladas = Canceladas + (Cabecalho_NFeDataGridView.Rows.Item(a).Cells.Item(7).Value)
                 ElseIf Cabecalho_NFeDataGridView.Rows.Item(a).Cells.Item(13).Value = True Then ' verde
                     Cabecalho_NFeDataGridView.Rows.Item(a).DefaultCellStyle.ForeColor = Color.Green
                     Inutilizadas = Inutilizadas + (Cabecalho_NFeDataGridView.Rows.Item(a).Cells.Item(7).Value)

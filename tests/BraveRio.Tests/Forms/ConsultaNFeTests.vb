@@ -1,0 +1,34 @@
+Imports System.Windows.Forms
+Imports BraveRio
+
+' Issue 10: the invoice list of the last company, its rows totalled by status.
+<Collection("DadosNFe")>
+Public Class ConsultaNFeTests
+
+    <Fact>
+    Public Sub InvoiceListTotalsEachStatus()
+        Call New SQLServer2014().criarTabelaeCampos()
+        Janelas.Consulta("INSERT INTO Emitente_NFe (CnpjEmitente, NomeEmitente) VALUES ('11222333000181', @p0)", "EMITENTE " & Janelas.Marca())
+        Dim emitente = CInt(Janelas.Consulta("SELECT MAX(ControleEmitente) FROM Emitente_NFe"))
+        For Each nota In {New With {.Status = "AutorizadaNFeCab", .Valor = 5D}, New With {.Status = "DenegadaNFeCab", .Valor = 10D}, New With {.Status = "CanceladaNFeCab", .Valor = 20D}}
+            Janelas.Consulta("INSERT INTO Cabecalho_NFe (ControleEmitNFeCab, vNotaFiscalNFeCab, PendenteNFeCab, AutorizadaNFeCab, DenegadaNFeCab, RejeitadaNFeCab, CanceladaNFeCab, InultilizadaNFeCab) " &
+                             "VALUES (@p0, @p1, 0, @p2, @p3, 0, @p4, 0)", emitente, nota.Valor,
+                             nota.Status = "AutorizadaNFeCab", nota.Status = "DenegadaNFeCab", nota.Status = "CanceladaNFeCab")
+        Next
+        Dim anterior = Global.BraveRio.My.MySettings.Default.EmitenteUltimo
+        Global.BraveRio.My.MySettings.Default.EmitenteUltimo = emitente
+        Try
+            Dim consulta = Janelas.Padrao(Of FrmConsultaNFe)()
+            consulta.Show()
+            Assert.Equal(3, consulta.Cabecalho_NFeDataGridView.RowCount)
+            Assert.Equal(FormatNumber(5), consulta.LabelAutorizadas.Text)
+            Assert.Equal(FormatNumber(10), consulta.LabelDenegadas.Text)
+            Assert.Equal(FormatNumber(20), consulta.LabelCanceladas.Text)
+            Assert.Equal(FormatNumber(0), consulta.LabelRejeitadas.Text)
+            consulta.Close()
+        Finally
+            Global.BraveRio.My.MySettings.Default.EmitenteUltimo = anterior
+        End Try
+    End Sub
+
+End Class
