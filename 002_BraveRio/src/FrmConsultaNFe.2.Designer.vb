@@ -1382,7 +1382,7 @@ Partial Class FrmConsultaNFe
         '
         'ControleNFeCabTextBox
         '
-        Me.ControleNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "ControleNFeCab", True))
+        Me.ControleNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "ControleNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.ControleNFeCabTextBox.Location = New System.Drawing.Point(229, 35)
         Me.ControleNFeCabTextBox.Name = "ControleNFeCabTextBox"
         Me.ControleNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1400,7 +1400,7 @@ Partial Class FrmConsultaNFe
         '
         'InfNFeVersaoNFeCabTextBox
         '
-        Me.InfNFeVersaoNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "InfNFeVersaoNFeCab", True))
+        Me.InfNFeVersaoNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "InfNFeVersaoNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.InfNFeVersaoNFeCabTextBox.Location = New System.Drawing.Point(229, 64)
         Me.InfNFeVersaoNFeCabTextBox.Name = "InfNFeVersaoNFeCabTextBox"
         Me.InfNFeVersaoNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1408,7 +1408,7 @@ Partial Class FrmConsultaNFe
         '
         'IdNFeCabTextBox
         '
-        Me.IdNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "IdNFeCab", True))
+        Me.IdNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "IdNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.IdNFeCabTextBox.Location = New System.Drawing.Point(229, 93)
         Me.IdNFeCabTextBox.Name = "IdNFeCabTextBox"
         Me.IdNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1416,7 +1416,7 @@ Partial Class FrmConsultaNFe
         '
         'CodUfNFeCabTextBox
         '
-        Me.CodUfNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "CodUfNFeCab", True))
+        Me.CodUfNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "CodUfNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CodUfNFeCabTextBox.Location = New System.Drawing.Point(229, 122)
         Me.CodUfNFeCabTextBox.Name = "CodUfNFeCabTextBox"
         Me.CodUfNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1424,7 +1424,7 @@ Partial Class FrmConsultaNFe
         '
         'CodNfNFeCabTextBox
         '
-        Me.CodNfNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "CodNfNFeCab", True))
+        Me.CodNfNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "CodNfNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CodNfNFeCabTextBox.Location = New System.Drawing.Point(229, 151)
         Me.CodNfNFeCabTextBox.Name = "CodNfNFeCabTextBox"
         Me.CodNfNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1432,7 +1432,7 @@ Partial Class FrmConsultaNFe
         '
         'NatOperacNFeCabTextBox
         '
-        Me.NatOperacNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "NatOperacNFeCab", True))
+        Me.NatOperacNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "NatOperacNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.NatOperacNFeCabTextBox.Location = New System.Drawing.Point(229, 180)
         Me.NatOperacNFeCabTextBox.Name = "NatOperacNFeCabTextBox"
         Me.NatOperacNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1440,7 +1440,7 @@ Partial Class FrmConsultaNFe
         '
         'IndicadorPagNFeCabTextBox
         '
-        Me.IndicadorPagNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "IndicadorPagNFeCab", True))
+        Me.IndicadorPagNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "IndicadorPagNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.IndicadorPagNFeCabTextBox.Location = New System.Drawing.Point(229, 209)
         Me.IndicadorPagNFeCabTextBox.Name = "IndicadorPagNFeCabTextBox"
         Me.IndicadorPagNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1448,7 +1448,7 @@ Partial Class FrmConsultaNFe
         '
         'ModNFeCabTextBox
         '
-        Me.ModNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "ModNFeCab", True))
+        Me.ModNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "ModNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.ModNFeCabTextBox.Location = New System.Drawing.Point(229, 238)
         Me.ModNFeCabTextBox.Name = "ModNFeCabTextBox"
         Me.ModNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1456,7 +1456,7 @@ Partial Class FrmConsultaNFe
         '
         'SerieNFeCabTextBox
         '
-        Me.SerieNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "SerieNFeCab", True))
+        Me.SerieNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "SerieNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.SerieNFeCabTextBox.Location = New System.Drawing.Point(229, 267)
         Me.SerieNFeCabTextBox.Name = "SerieNFeCabTextBox"
         Me.SerieNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1464,7 +1464,7 @@ Partial Class FrmConsultaNFe
         '
         'NumeroNFeCabTextBox
         '
-        Me.NumeroNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "NumeroNFeCab", True))
+        Me.NumeroNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "NumeroNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.NumeroNFeCabTextBox.Location = New System.Drawing.Point(229, 296)
         Me.NumeroNFeCabTextBox.Name = "NumeroNFeCabTextBox"
         Me.NumeroNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1472,7 +1472,7 @@ Partial Class FrmConsultaNFe
         '
         'DhEmissaoNFeCabMaskedTextBox
         '
-        Me.DhEmissaoNFeCabMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "DhEmissaoNFeCab", True))
+        Me.DhEmissaoNFeCabMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "DhEmissaoNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.DhEmissaoNFeCabMaskedTextBox.Location = New System.Drawing.Point(229, 325)
         Me.DhEmissaoNFeCabMaskedTextBox.Name = "DhEmissaoNFeCabMaskedTextBox"
         Me.DhEmissaoNFeCabMaskedTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1480,7 +1480,7 @@ Partial Class FrmConsultaNFe
         '
         'DhSaidaEntNFeCabMaskedTextBox
         '
-        Me.DhSaidaEntNFeCabMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "DhSaidaEntNFeCab", True))
+        Me.DhSaidaEntNFeCabMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "DhSaidaEntNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.DhSaidaEntNFeCabMaskedTextBox.Location = New System.Drawing.Point(229, 354)
         Me.DhSaidaEntNFeCabMaskedTextBox.Name = "DhSaidaEntNFeCabMaskedTextBox"
         Me.DhSaidaEntNFeCabMaskedTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1488,7 +1488,7 @@ Partial Class FrmConsultaNFe
         '
         'TpNFNfeCabTextBox
         '
-        Me.TpNFNfeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "TpNFNfeCab", True))
+        Me.TpNFNfeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "TpNFNfeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TpNFNfeCabTextBox.Location = New System.Drawing.Point(229, 383)
         Me.TpNFNfeCabTextBox.Name = "TpNFNfeCabTextBox"
         Me.TpNFNfeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1496,7 +1496,7 @@ Partial Class FrmConsultaNFe
         '
         'IdDestNFeCabTextBox
         '
-        Me.IdDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "IdDestNFeCab", True))
+        Me.IdDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "IdDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.IdDestNFeCabTextBox.Location = New System.Drawing.Point(229, 412)
         Me.IdDestNFeCabTextBox.Name = "IdDestNFeCabTextBox"
         Me.IdDestNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1504,7 +1504,7 @@ Partial Class FrmConsultaNFe
         '
         'CodMunFGNFeCabTextBox
         '
-        Me.CodMunFGNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "CodMunFGNFeCab", True))
+        Me.CodMunFGNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "CodMunFGNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CodMunFGNFeCabTextBox.Location = New System.Drawing.Point(229, 441)
         Me.CodMunFGNFeCabTextBox.Name = "CodMunFGNFeCabTextBox"
         Me.CodMunFGNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1512,7 +1512,7 @@ Partial Class FrmConsultaNFe
         '
         'TipoImpressNFeCabTextBox
         '
-        Me.TipoImpressNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "TipoImpressNFeCab", True))
+        Me.TipoImpressNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "TipoImpressNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TipoImpressNFeCabTextBox.Location = New System.Drawing.Point(229, 470)
         Me.TipoImpressNFeCabTextBox.Name = "TipoImpressNFeCabTextBox"
         Me.TipoImpressNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1520,7 +1520,7 @@ Partial Class FrmConsultaNFe
         '
         'TipoEmissaoNFeCabTextBox
         '
-        Me.TipoEmissaoNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "TipoEmissaoNFeCab", True))
+        Me.TipoEmissaoNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "TipoEmissaoNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TipoEmissaoNFeCabTextBox.Location = New System.Drawing.Point(229, 499)
         Me.TipoEmissaoNFeCabTextBox.Name = "TipoEmissaoNFeCabTextBox"
         Me.TipoEmissaoNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1528,7 +1528,7 @@ Partial Class FrmConsultaNFe
         '
         'CDVerificadorNFeCabTextBox
         '
-        Me.CDVerificadorNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "CDVerificadorNFeCab", True))
+        Me.CDVerificadorNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "CDVerificadorNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CDVerificadorNFeCabTextBox.Location = New System.Drawing.Point(229, 528)
         Me.CDVerificadorNFeCabTextBox.Name = "CDVerificadorNFeCabTextBox"
         Me.CDVerificadorNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1536,7 +1536,7 @@ Partial Class FrmConsultaNFe
         '
         'TipoAmbienteNFeCabTextBox
         '
-        Me.TipoAmbienteNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "TipoAmbienteNFeCab", True))
+        Me.TipoAmbienteNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "TipoAmbienteNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TipoAmbienteNFeCabTextBox.Location = New System.Drawing.Point(229, 557)
         Me.TipoAmbienteNFeCabTextBox.Name = "TipoAmbienteNFeCabTextBox"
         Me.TipoAmbienteNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1544,7 +1544,7 @@ Partial Class FrmConsultaNFe
         '
         'FinalidadeNFeCabTextBox
         '
-        Me.FinalidadeNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "FinalidadeNFeCab", True))
+        Me.FinalidadeNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "FinalidadeNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.FinalidadeNFeCabTextBox.Location = New System.Drawing.Point(229, 586)
         Me.FinalidadeNFeCabTextBox.Name = "FinalidadeNFeCabTextBox"
         Me.FinalidadeNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1552,7 +1552,7 @@ Partial Class FrmConsultaNFe
         '
         'IndConsFinalNFeCabTextBox
         '
-        Me.IndConsFinalNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "IndConsFinalNFeCab", True))
+        Me.IndConsFinalNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "IndConsFinalNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.IndConsFinalNFeCabTextBox.Location = New System.Drawing.Point(229, 615)
         Me.IndConsFinalNFeCabTextBox.Name = "IndConsFinalNFeCabTextBox"
         Me.IndConsFinalNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1560,7 +1560,7 @@ Partial Class FrmConsultaNFe
         '
         'IndPresencaNFeCabTextBox
         '
-        Me.IndPresencaNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "IndPresencaNFeCab", True))
+        Me.IndPresencaNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "IndPresencaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.IndPresencaNFeCabTextBox.Location = New System.Drawing.Point(229, 644)
         Me.IndPresencaNFeCabTextBox.Name = "IndPresencaNFeCabTextBox"
         Me.IndPresencaNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1568,7 +1568,7 @@ Partial Class FrmConsultaNFe
         '
         'ProcEmissaoNFeCabTextBox
         '
-        Me.ProcEmissaoNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "ProcEmissaoNFeCab", True))
+        Me.ProcEmissaoNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "ProcEmissaoNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.ProcEmissaoNFeCabTextBox.Location = New System.Drawing.Point(229, 673)
         Me.ProcEmissaoNFeCabTextBox.Name = "ProcEmissaoNFeCabTextBox"
         Me.ProcEmissaoNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1576,7 +1576,7 @@ Partial Class FrmConsultaNFe
         '
         'VersaoProcNFeCabTextBox
         '
-        Me.VersaoProcNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "VersaoProcNFeCab", True))
+        Me.VersaoProcNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "VersaoProcNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VersaoProcNFeCabTextBox.Location = New System.Drawing.Point(229, 702)
         Me.VersaoProcNFeCabTextBox.Name = "VersaoProcNFeCabTextBox"
         Me.VersaoProcNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1584,7 +1584,7 @@ Partial Class FrmConsultaNFe
         '
         'ReferenciaNFeCabTextBox
         '
-        Me.ReferenciaNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "ReferenciaNFeCab", True))
+        Me.ReferenciaNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "ReferenciaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.ReferenciaNFeCabTextBox.Location = New System.Drawing.Point(229, 731)
         Me.ReferenciaNFeCabTextBox.Name = "ReferenciaNFeCabTextBox"
         Me.ReferenciaNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1592,7 +1592,7 @@ Partial Class FrmConsultaNFe
         '
         'CNPJDestNFeCabTextBox
         '
-        Me.CNPJDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "CNPJDestNFeCab", True))
+        Me.CNPJDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "CNPJDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CNPJDestNFeCabTextBox.Location = New System.Drawing.Point(229, 760)
         Me.CNPJDestNFeCabTextBox.Name = "CNPJDestNFeCabTextBox"
         Me.CNPJDestNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1600,7 +1600,7 @@ Partial Class FrmConsultaNFe
         '
         'NomeDestNFeCabTextBox
         '
-        Me.NomeDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "NomeDestNFeCab", True))
+        Me.NomeDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "NomeDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.NomeDestNFeCabTextBox.Location = New System.Drawing.Point(229, 789)
         Me.NomeDestNFeCabTextBox.Name = "NomeDestNFeCabTextBox"
         Me.NomeDestNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1608,7 +1608,7 @@ Partial Class FrmConsultaNFe
         '
         'LogradouroDestNFeCabTextBox
         '
-        Me.LogradouroDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "LogradouroDestNFeCab", True))
+        Me.LogradouroDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "LogradouroDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.LogradouroDestNFeCabTextBox.Location = New System.Drawing.Point(229, 818)
         Me.LogradouroDestNFeCabTextBox.Name = "LogradouroDestNFeCabTextBox"
         Me.LogradouroDestNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1616,7 +1616,7 @@ Partial Class FrmConsultaNFe
         '
         'ComplementoDestNFeCabTextBox
         '
-        Me.ComplementoDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "ComplementoDestNFeCab", True))
+        Me.ComplementoDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "ComplementoDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.ComplementoDestNFeCabTextBox.Location = New System.Drawing.Point(229, 847)
         Me.ComplementoDestNFeCabTextBox.Name = "ComplementoDestNFeCabTextBox"
         Me.ComplementoDestNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1624,7 +1624,7 @@ Partial Class FrmConsultaNFe
         '
         'BairroDestNFeCabTextBox
         '
-        Me.BairroDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "BairroDestNFeCab", True))
+        Me.BairroDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "BairroDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.BairroDestNFeCabTextBox.Location = New System.Drawing.Point(229, 876)
         Me.BairroDestNFeCabTextBox.Name = "BairroDestNFeCabTextBox"
         Me.BairroDestNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1632,7 +1632,7 @@ Partial Class FrmConsultaNFe
         '
         'CodMunDestNFeCabTextBox
         '
-        Me.CodMunDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "CodMunDestNFeCab", True))
+        Me.CodMunDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "CodMunDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CodMunDestNFeCabTextBox.Location = New System.Drawing.Point(229, 905)
         Me.CodMunDestNFeCabTextBox.Name = "CodMunDestNFeCabTextBox"
         Me.CodMunDestNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1640,7 +1640,7 @@ Partial Class FrmConsultaNFe
         '
         'MunicipioDestNFeCabTextBox
         '
-        Me.MunicipioDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "MunicipioDestNFeCab", True))
+        Me.MunicipioDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "MunicipioDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.MunicipioDestNFeCabTextBox.Location = New System.Drawing.Point(229, 934)
         Me.MunicipioDestNFeCabTextBox.Name = "MunicipioDestNFeCabTextBox"
         Me.MunicipioDestNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1648,7 +1648,7 @@ Partial Class FrmConsultaNFe
         '
         'UFDestNFeCabTextBox
         '
-        Me.UFDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "UFDestNFeCab", True))
+        Me.UFDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "UFDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.UFDestNFeCabTextBox.Location = New System.Drawing.Point(229, 963)
         Me.UFDestNFeCabTextBox.Name = "UFDestNFeCabTextBox"
         Me.UFDestNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1656,7 +1656,7 @@ Partial Class FrmConsultaNFe
         '
         'CepDestNFeCabTextBox
         '
-        Me.CepDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "CepDestNFeCab", True))
+        Me.CepDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "CepDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CepDestNFeCabTextBox.Location = New System.Drawing.Point(229, 992)
         Me.CepDestNFeCabTextBox.Name = "CepDestNFeCabTextBox"
         Me.CepDestNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1664,7 +1664,7 @@ Partial Class FrmConsultaNFe
         '
         'CodPaisDestNFeCabTextBox
         '
-        Me.CodPaisDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "CodPaisDestNFeCab", True))
+        Me.CodPaisDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "CodPaisDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CodPaisDestNFeCabTextBox.Location = New System.Drawing.Point(229, 1021)
         Me.CodPaisDestNFeCabTextBox.Name = "CodPaisDestNFeCabTextBox"
         Me.CodPaisDestNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1672,7 +1672,7 @@ Partial Class FrmConsultaNFe
         '
         'NomePaisDestNFeCabTextBox
         '
-        Me.NomePaisDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "NomePaisDestNFeCab", True))
+        Me.NomePaisDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "NomePaisDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.NomePaisDestNFeCabTextBox.Location = New System.Drawing.Point(229, 1050)
         Me.NomePaisDestNFeCabTextBox.Name = "NomePaisDestNFeCabTextBox"
         Me.NomePaisDestNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1680,7 +1680,7 @@ Partial Class FrmConsultaNFe
         '
         'FoneDestNFeCabTextBox
         '
-        Me.FoneDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "FoneDestNFeCab", True))
+        Me.FoneDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "FoneDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.FoneDestNFeCabTextBox.Location = New System.Drawing.Point(229, 1079)
         Me.FoneDestNFeCabTextBox.Name = "FoneDestNFeCabTextBox"
         Me.FoneDestNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1688,7 +1688,7 @@ Partial Class FrmConsultaNFe
         '
         'IndInscEstadualDestNFeCabTextBox
         '
-        Me.IndInscEstadualDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "IndInscEstadualDestNFeCab", True))
+        Me.IndInscEstadualDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "IndInscEstadualDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.IndInscEstadualDestNFeCabTextBox.Location = New System.Drawing.Point(229, 1108)
         Me.IndInscEstadualDestNFeCabTextBox.Name = "IndInscEstadualDestNFeCabTextBox"
         Me.IndInscEstadualDestNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1696,7 +1696,7 @@ Partial Class FrmConsultaNFe
         '
         'InscricaoEstadualSufDestNFeCabTextBox
         '
-        Me.InscricaoEstadualSufDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "InscricaoEstadualSufDestNFeCab", True))
+        Me.InscricaoEstadualSufDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "InscricaoEstadualSufDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.InscricaoEstadualSufDestNFeCabTextBox.Location = New System.Drawing.Point(229, 1137)
         Me.InscricaoEstadualSufDestNFeCabTextBox.Name = "InscricaoEstadualSufDestNFeCabTextBox"
         Me.InscricaoEstadualSufDestNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1704,7 +1704,7 @@ Partial Class FrmConsultaNFe
         '
         'EmailDestNFeCabTextBox
         '
-        Me.EmailDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "EmailDestNFeCab", True))
+        Me.EmailDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "EmailDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.EmailDestNFeCabTextBox.Location = New System.Drawing.Point(229, 1166)
         Me.EmailDestNFeCabTextBox.Name = "EmailDestNFeCabTextBox"
         Me.EmailDestNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1712,7 +1712,7 @@ Partial Class FrmConsultaNFe
         '
         'VBaseCalcNFeCabTextBox
         '
-        Me.VBaseCalcNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vBaseCalcNFeCab", True))
+        Me.VBaseCalcNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vBaseCalcNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VBaseCalcNFeCabTextBox.Location = New System.Drawing.Point(229, 1195)
         Me.VBaseCalcNFeCabTextBox.Name = "VBaseCalcNFeCabTextBox"
         Me.VBaseCalcNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1720,7 +1720,7 @@ Partial Class FrmConsultaNFe
         '
         'VICMSNFeCabTextBox
         '
-        Me.VICMSNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vICMSNFeCab", True))
+        Me.VICMSNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vICMSNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VICMSNFeCabTextBox.Location = New System.Drawing.Point(229, 1224)
         Me.VICMSNFeCabTextBox.Name = "VICMSNFeCabTextBox"
         Me.VICMSNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1728,7 +1728,7 @@ Partial Class FrmConsultaNFe
         '
         'VICMSDesonNFeCabTextBox
         '
-        Me.VICMSDesonNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vICMSDesonNFeCab", True))
+        Me.VICMSDesonNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vICMSDesonNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VICMSDesonNFeCabTextBox.Location = New System.Drawing.Point(229, 1253)
         Me.VICMSDesonNFeCabTextBox.Name = "VICMSDesonNFeCabTextBox"
         Me.VICMSDesonNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1736,7 +1736,7 @@ Partial Class FrmConsultaNFe
         '
         'VBCSTNFeCabTextBox
         '
-        Me.VBCSTNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vBCSTNFeCab", True))
+        Me.VBCSTNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vBCSTNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VBCSTNFeCabTextBox.Location = New System.Drawing.Point(229, 1282)
         Me.VBCSTNFeCabTextBox.Name = "VBCSTNFeCabTextBox"
         Me.VBCSTNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1744,7 +1744,7 @@ Partial Class FrmConsultaNFe
         '
         'VSubsTribNFeCabTextBox
         '
-        Me.VSubsTribNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vSubsTribNFeCab", True))
+        Me.VSubsTribNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vSubsTribNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VSubsTribNFeCabTextBox.Location = New System.Drawing.Point(229, 1311)
         Me.VSubsTribNFeCabTextBox.Name = "VSubsTribNFeCabTextBox"
         Me.VSubsTribNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1752,7 +1752,7 @@ Partial Class FrmConsultaNFe
         '
         'VProdutosNFeCabTextBox
         '
-        Me.VProdutosNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vProdutosNFeCab", True))
+        Me.VProdutosNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vProdutosNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VProdutosNFeCabTextBox.Location = New System.Drawing.Point(229, 1340)
         Me.VProdutosNFeCabTextBox.Name = "VProdutosNFeCabTextBox"
         Me.VProdutosNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1760,7 +1760,7 @@ Partial Class FrmConsultaNFe
         '
         'VFreteNFeCabTextBox
         '
-        Me.VFreteNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vFreteNFeCab", True))
+        Me.VFreteNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vFreteNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VFreteNFeCabTextBox.Location = New System.Drawing.Point(229, 1369)
         Me.VFreteNFeCabTextBox.Name = "VFreteNFeCabTextBox"
         Me.VFreteNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1768,7 +1768,7 @@ Partial Class FrmConsultaNFe
         '
         'VSeguroNFeCabTextBox
         '
-        Me.VSeguroNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vSeguroNFeCab", True))
+        Me.VSeguroNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vSeguroNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VSeguroNFeCabTextBox.Location = New System.Drawing.Point(229, 1398)
         Me.VSeguroNFeCabTextBox.Name = "VSeguroNFeCabTextBox"
         Me.VSeguroNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1776,7 +1776,7 @@ Partial Class FrmConsultaNFe
         '
         'VDescontoNFeCabTextBox
         '
-        Me.VDescontoNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vDescontoNFeCab", True))
+        Me.VDescontoNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vDescontoNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VDescontoNFeCabTextBox.Location = New System.Drawing.Point(229, 1427)
         Me.VDescontoNFeCabTextBox.Name = "VDescontoNFeCabTextBox"
         Me.VDescontoNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1784,7 +1784,7 @@ Partial Class FrmConsultaNFe
         '
         'VIINFeCabTextBox
         '
-        Me.VIINFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vIINFeCab", True))
+        Me.VIINFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vIINFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VIINFeCabTextBox.Location = New System.Drawing.Point(229, 1456)
         Me.VIINFeCabTextBox.Name = "VIINFeCabTextBox"
         Me.VIINFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1792,7 +1792,7 @@ Partial Class FrmConsultaNFe
         '
         'VIPINFeCabTextBox
         '
-        Me.VIPINFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vIPINFeCab", True))
+        Me.VIPINFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vIPINFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VIPINFeCabTextBox.Location = New System.Drawing.Point(229, 1485)
         Me.VIPINFeCabTextBox.Name = "VIPINFeCabTextBox"
         Me.VIPINFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1800,7 +1800,7 @@ Partial Class FrmConsultaNFe
         '
         'VPISNFeCabTextBox
         '
-        Me.VPISNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vPISNFeCab", True))
+        Me.VPISNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vPISNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VPISNFeCabTextBox.Location = New System.Drawing.Point(229, 1514)
         Me.VPISNFeCabTextBox.Name = "VPISNFeCabTextBox"
         Me.VPISNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1808,7 +1808,7 @@ Partial Class FrmConsultaNFe
         '
         'VConfinsNFeCabTextBox
         '
-        Me.VConfinsNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vConfinsNFeCab", True))
+        Me.VConfinsNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vConfinsNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VConfinsNFeCabTextBox.Location = New System.Drawing.Point(229, 1543)
         Me.VConfinsNFeCabTextBox.Name = "VConfinsNFeCabTextBox"
         Me.VConfinsNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1816,7 +1816,7 @@ Partial Class FrmConsultaNFe
         '
         'VOutroNFeCabTextBox
         '
-        Me.VOutroNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vOutroNFeCab", True))
+        Me.VOutroNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vOutroNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VOutroNFeCabTextBox.Location = New System.Drawing.Point(229, 1572)
         Me.VOutroNFeCabTextBox.Name = "VOutroNFeCabTextBox"
         Me.VOutroNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1824,7 +1824,7 @@ Partial Class FrmConsultaNFe
         '
         'VNotaFiscalNFeCabTextBox
         '
-        Me.VNotaFiscalNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vNotaFiscalNFeCab", True))
+        Me.VNotaFiscalNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vNotaFiscalNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VNotaFiscalNFeCabTextBox.Location = New System.Drawing.Point(229, 1601)
         Me.VNotaFiscalNFeCabTextBox.Name = "VNotaFiscalNFeCabTextBox"
         Me.VNotaFiscalNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1832,7 +1832,7 @@ Partial Class FrmConsultaNFe
         '
         'VTotalTributosNFeCabTextBox
         '
-        Me.VTotalTributosNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vTotalTributosNFeCab", True))
+        Me.VTotalTributosNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vTotalTributosNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.VTotalTributosNFeCabTextBox.Location = New System.Drawing.Point(229, 1630)
         Me.VTotalTributosNFeCabTextBox.Name = "VTotalTributosNFeCabTextBox"
         Me.VTotalTributosNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1840,7 +1840,7 @@ Partial Class FrmConsultaNFe
         '
         'ModFreteTranspNFeCabTextBox
         '
-        Me.ModFreteTranspNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "ModFreteTranspNFeCab", True))
+        Me.ModFreteTranspNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "ModFreteTranspNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.ModFreteTranspNFeCabTextBox.Location = New System.Drawing.Point(229, 1659)
         Me.ModFreteTranspNFeCabTextBox.Name = "ModFreteTranspNFeCabTextBox"
         Me.ModFreteTranspNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1848,7 +1848,7 @@ Partial Class FrmConsultaNFe
         '
         'CnpjTransportaNFeCabTextBox
         '
-        Me.CnpjTransportaNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "CnpjTransportaNFeCab", True))
+        Me.CnpjTransportaNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "CnpjTransportaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CnpjTransportaNFeCabTextBox.Location = New System.Drawing.Point(229, 1688)
         Me.CnpjTransportaNFeCabTextBox.Name = "CnpjTransportaNFeCabTextBox"
         Me.CnpjTransportaNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1856,7 +1856,7 @@ Partial Class FrmConsultaNFe
         '
         'NomeTransportaNFeCabTextBox
         '
-        Me.NomeTransportaNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "NomeTransportaNFeCab", True))
+        Me.NomeTransportaNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "NomeTransportaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.NomeTransportaNFeCabTextBox.Location = New System.Drawing.Point(229, 1717)
         Me.NomeTransportaNFeCabTextBox.Name = "NomeTransportaNFeCabTextBox"
         Me.NomeTransportaNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1864,7 +1864,7 @@ Partial Class FrmConsultaNFe
         '
         'InscEstadualTransportaNFeCabTextBox
         '
-        Me.InscEstadualTransportaNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "InscEstadualTransportaNFeCab", True))
+        Me.InscEstadualTransportaNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "InscEstadualTransportaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.InscEstadualTransportaNFeCabTextBox.Location = New System.Drawing.Point(229, 1746)
         Me.InscEstadualTransportaNFeCabTextBox.Name = "InscEstadualTransportaNFeCabTextBox"
         Me.InscEstadualTransportaNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1872,7 +1872,7 @@ Partial Class FrmConsultaNFe
         '
         'EnderecoTransportaNFeCabTextBox
         '
-        Me.EnderecoTransportaNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "EnderecoTransportaNFeCab", True))
+        Me.EnderecoTransportaNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "EnderecoTransportaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.EnderecoTransportaNFeCabTextBox.Location = New System.Drawing.Point(229, 1775)
         Me.EnderecoTransportaNFeCabTextBox.Name = "EnderecoTransportaNFeCabTextBox"
         Me.EnderecoTransportaNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1880,7 +1880,7 @@ Partial Class FrmConsultaNFe
         '
         'MunicipioTransportaNFeCabTextBox
         '
-        Me.MunicipioTransportaNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "MunicipioTransportaNFeCab", True))
+        Me.MunicipioTransportaNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "MunicipioTransportaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.MunicipioTransportaNFeCabTextBox.Location = New System.Drawing.Point(229, 1804)
         Me.MunicipioTransportaNFeCabTextBox.Name = "MunicipioTransportaNFeCabTextBox"
         Me.MunicipioTransportaNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1888,7 +1888,7 @@ Partial Class FrmConsultaNFe
         '
         'UFTransportaNFeCabTextBox
         '
-        Me.UFTransportaNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "UFTransportaNFeCab", True))
+        Me.UFTransportaNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "UFTransportaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.UFTransportaNFeCabTextBox.Location = New System.Drawing.Point(229, 1833)
         Me.UFTransportaNFeCabTextBox.Name = "UFTransportaNFeCabTextBox"
         Me.UFTransportaNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1896,7 +1896,7 @@ Partial Class FrmConsultaNFe
         '
         'PlacaVeicNFeCabTextBox
         '
-        Me.PlacaVeicNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "PlacaVeicNFeCab", True))
+        Me.PlacaVeicNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "PlacaVeicNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.PlacaVeicNFeCabTextBox.Location = New System.Drawing.Point(229, 1862)
         Me.PlacaVeicNFeCabTextBox.Name = "PlacaVeicNFeCabTextBox"
         Me.PlacaVeicNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1904,7 +1904,7 @@ Partial Class FrmConsultaNFe
         '
         'UFVeicNFeCabTextBox
         '
-        Me.UFVeicNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "UFVeicNFeCab", True))
+        Me.UFVeicNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "UFVeicNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.UFVeicNFeCabTextBox.Location = New System.Drawing.Point(229, 1891)
         Me.UFVeicNFeCabTextBox.Name = "UFVeicNFeCabTextBox"
         Me.UFVeicNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1912,7 +1912,7 @@ Partial Class FrmConsultaNFe
         '
         'RNTCVeicNFeCabTextBox
         '
-        Me.RNTCVeicNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "RNTCVeicNFeCab", True))
+        Me.RNTCVeicNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "RNTCVeicNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.RNTCVeicNFeCabTextBox.Location = New System.Drawing.Point(229, 1920)
         Me.RNTCVeicNFeCabTextBox.Name = "RNTCVeicNFeCabTextBox"
         Me.RNTCVeicNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1920,7 +1920,7 @@ Partial Class FrmConsultaNFe
         '
         'QVolumesVolNFeCabTextBox
         '
-        Me.QVolumesVolNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "qVolumesVolNFeCab", True))
+        Me.QVolumesVolNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "qVolumesVolNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.QVolumesVolNFeCabTextBox.Location = New System.Drawing.Point(229, 1949)
         Me.QVolumesVolNFeCabTextBox.Name = "QVolumesVolNFeCabTextBox"
         Me.QVolumesVolNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1928,7 +1928,7 @@ Partial Class FrmConsultaNFe
         '
         'EspecieVolNFeCabTextBox
         '
-        Me.EspecieVolNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "EspecieVolNFeCab", True))
+        Me.EspecieVolNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "EspecieVolNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.EspecieVolNFeCabTextBox.Location = New System.Drawing.Point(229, 1978)
         Me.EspecieVolNFeCabTextBox.Name = "EspecieVolNFeCabTextBox"
         Me.EspecieVolNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1936,7 +1936,7 @@ Partial Class FrmConsultaNFe
         '
         'MarcaVolNFeCabTextBox
         '
-        Me.MarcaVolNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "MarcaVolNFeCab", True))
+        Me.MarcaVolNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "MarcaVolNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.MarcaVolNFeCabTextBox.Location = New System.Drawing.Point(229, 2007)
         Me.MarcaVolNFeCabTextBox.Name = "MarcaVolNFeCabTextBox"
         Me.MarcaVolNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1944,7 +1944,7 @@ Partial Class FrmConsultaNFe
         '
         'NVolumesVolNFeCabTextBox
         '
-        Me.NVolumesVolNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "nVolumesVolNFeCab", True))
+        Me.NVolumesVolNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "nVolumesVolNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.NVolumesVolNFeCabTextBox.Location = New System.Drawing.Point(229, 2036)
         Me.NVolumesVolNFeCabTextBox.Name = "NVolumesVolNFeCabTextBox"
         Me.NVolumesVolNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1952,7 +1952,7 @@ Partial Class FrmConsultaNFe
         '
         'InfComplementarNFeCabTextBox
         '
-        Me.InfComplementarNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "InfComplementarNFeCab", True))
+        Me.InfComplementarNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "InfComplementarNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.InfComplementarNFeCabTextBox.Location = New System.Drawing.Point(229, 2065)
         Me.InfComplementarNFeCabTextBox.Name = "InfComplementarNFeCabTextBox"
         Me.InfComplementarNFeCabTextBox.Size = New System.Drawing.Size(104, 23)
@@ -1960,7 +1960,7 @@ Partial Class FrmConsultaNFe
         '
         'InfAdicionalFiscalTextBox
         '
-        Me.InfAdicionalFiscalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "InfAdicionalFiscal", True))
+        Me.InfAdicionalFiscalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "InfAdicionalFiscal", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.InfAdicionalFiscalTextBox.Location = New System.Drawing.Point(229, 2094)
         Me.InfAdicionalFiscalTextBox.Name = "InfAdicionalFiscalTextBox"
         Me.InfAdicionalFiscalTextBox.Size = New System.Drawing.Size(104, 23)
@@ -2045,7 +2045,7 @@ Partial Class FrmConsultaNFe
         '
         'DataCanceladaNFeCabMaskedTextBox
         '
-        Me.DataCanceladaNFeCabMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "DataCanceladaNFeCab", True))
+        Me.DataCanceladaNFeCabMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "DataCanceladaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.DataCanceladaNFeCabMaskedTextBox.Location = New System.Drawing.Point(229, 2333)
         Me.DataCanceladaNFeCabMaskedTextBox.Name = "DataCanceladaNFeCabMaskedTextBox"
         Me.DataCanceladaNFeCabMaskedTextBox.Size = New System.Drawing.Size(104, 23)
@@ -2936,7 +2936,7 @@ Partial Class FrmConsultaNFe
         '
         'ControleEmitNFeCabTextBox
         '
-        Me.ControleEmitNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "ControleEmitNFeCab", True))
+        Me.ControleEmitNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "ControleEmitNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.ControleEmitNFeCabTextBox.Location = New System.Drawing.Point(1024, 218)
         Me.ControleEmitNFeCabTextBox.Name = "ControleEmitNFeCabTextBox"
         Me.ControleEmitNFeCabTextBox.Size = New System.Drawing.Size(100, 23)
@@ -2944,7 +2944,7 @@ Partial Class FrmConsultaNFe
         '
         'NomeEmitNFeCabTextBox
         '
-        Me.NomeEmitNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "NomeEmitNFeCab", True))
+        Me.NomeEmitNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "NomeEmitNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.NomeEmitNFeCabTextBox.Location = New System.Drawing.Point(1011, 245)
         Me.NomeEmitNFeCabTextBox.Name = "NomeEmitNFeCabTextBox"
         Me.NomeEmitNFeCabTextBox.Size = New System.Drawing.Size(100, 23)

@@ -40,7 +40,7 @@ Public Class AtualizacaoFtpTests
         ' The program's backslash paths (MONO_IOMAP) put the files in the folder.
         Assert.Equal("zip " & marca, File.ReadAllText(Path.Combine(pasta, "vUpdateNFe.zip")))
         Assert.Equal("exe " & marca, File.ReadAllText(Path.Combine(pasta, "ExtrairZipRMNFe.exe")))
-        atualizar.Close()
+        Janelas.Fecha(atualizar)
     End Sub
 
 End Class

@@ -28,7 +28,7 @@ Public Class BuscasTests
         clientes.BtnGravar.PerformClick()
 
         ' Opened again on the first record, Localizar finds the customer by name and Enter brings it back.
-        clientes.Close()
+        Janelas.Fecha(clientes)
         clientes = Janelas.Padrao(Of FrmClientes)()
         clientes.Show()
         Dim linhas = 0
@@ -41,7 +41,7 @@ Public Class BuscasTests
             Sub() clientes.BtnLocalizar.PerformClick())
         Assert.Equal(1, linhas)
         Assert.Equal(nome, clientes.NomeCadDestTextBox.Text)
-        clientes.Close()
+        Janelas.Fecha(clientes)
     End Sub
 
     <Fact>
@@ -53,7 +53,7 @@ Public Class BuscasTests
         Janelas.Digita(cadastro.NomeProdutoCadItensNFeTextBox, nome)
         Janelas.Respondendo(DialogResult.OK, Sub() cadastro.BtnGravar.PerformClick())
 
-        cadastro.Close()
+        Janelas.Fecha(cadastro)
         cadastro = Janelas.Padrao(Of FrmCadastroProdutos)()
         cadastro.Show()
         Dim linhas = 0
@@ -66,7 +66,7 @@ Public Class BuscasTests
             Sub() cadastro.BtnLocalizar.PerformClick())
         Assert.Equal(1, linhas)
         Assert.Equal(nome, cadastro.NomeProdutoCadItensNFeTextBox.Text)
-        cadastro.Close()
+        Janelas.Fecha(cadastro)
     End Sub
 
     <Fact>
@@ -78,7 +78,7 @@ Public Class BuscasTests
         Janelas.Digita(cadastro.NomeProdutoCadItensNFeTextBox, nome)
         Janelas.Respondendo(DialogResult.Yes, Sub() cadastro.BtnGravar.PerformClick())
 
-        cadastro.Close()
+        Janelas.Fecha(cadastro)
         cadastro = Janelas.Padrao(Of FrmCadProdutos)()
         cadastro.Show()
         Dim linhas = 0
@@ -91,7 +91,7 @@ Public Class BuscasTests
             Sub() cadastro.BtnLocalizar.PerformClick())
         Assert.Equal(1, linhas)
         Assert.Equal(nome, cadastro.NomeProdutoCadItensNFeTextBox.Text)
-        cadastro.Close()
+        Janelas.Fecha(cadastro)
     End Sub
 
 End Class

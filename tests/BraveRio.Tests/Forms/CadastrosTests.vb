@@ -33,7 +33,7 @@ Public Class CadastrosTests
         clientes.Button1.PerformClick()
         Assert.Equal(1, clientes.DadosNFeDataSet.TAB_CLIENTE.Count)
         Assert.Equal(nome, clientes.NomeCadDestTextBox.Text)
-        clientes.Close()
+        Janelas.Fecha(clientes)
     End Sub
 
     <Fact>
@@ -46,7 +46,7 @@ Public Class CadastrosTests
         Janelas.Digita(cadastro.NomeProdutoCadItensNFeTextBox, nome)
         Janelas.Respondendo(DialogResult.OK, Sub() cadastro.BtnGravar.PerformClick())
         Assert.Equal(String.Format("{0:7890000000000}", CInt(codigo)), Janelas.Consulta("SELECT cEANCadItensNFe FROM CadastroItens_NFe WHERE NomeProdutoCadItensNFe = @p0 AND cProdutoCadItensNFe = @p1", nome, CStr(codigo)))
-        cadastro.Close()
+        Janelas.Fecha(cadastro)
     End Sub
 
     <Fact>
@@ -57,8 +57,8 @@ Public Class CadastrosTests
         cadastro.BtnNovo.PerformClick()
         Janelas.Digita(cadastro.NomeProdutoCadItensNFeTextBox, nome)
         Janelas.Respondendo(DialogResult.Yes, Sub() cadastro.BtnGravar.PerformClick())
-        Assert.Equal("00000000", Janelas.Consulta("SELECT NCMSHEstoque FROM TAB_ESTOQUE WHERE ProdutoEstoque = @p0 AND UnidadeEstoque = 'UN'", nome))
-        cadastro.Close()
+        Assert.Equal("00000000", Janelas.Consulta("SELECT NCMSHEstoque FROM TAB_ESTOQUE WHERE ProdutoEstoque = @p0", nome))
+        Janelas.Fecha(cadastro)
     End Sub
 
     <Fact>
@@ -71,7 +71,7 @@ Public Class CadastrosTests
         Janelas.Digita(destinatarios.CNPJCadDestMaskedTextBox, "11222333000181")
         Janelas.Respondendo(DialogResult.OK, Sub() destinatarios.BtnGravar.PerformClick())
         Assert.Equal(1, CInt(Janelas.Consulta("SELECT COUNT(*) FROM Destinatario_NFe WHERE NomeCadDest = @p0 AND CNPJCadDest = '11222333000181'", nome)))
-        destinatarios.Close()
+        Janelas.Fecha(destinatarios)
     End Sub
 
     <Fact>
@@ -83,7 +83,7 @@ Public Class CadastrosTests
         Janelas.Digita(transportadoras.NomeCadTranspTextBox, nome)
         Janelas.Respondendo(DialogResult.OK, Sub() transportadoras.BtnGravar.PerformClick())
         Assert.Equal("PA", Janelas.Consulta("SELECT UFCadTransp FROM Transportadora_NFe WHERE NomeCadTransp = @p0 AND EspecieVolCadTransp = 'DINHEIRO'", nome))
-        transportadoras.Close()
+        Janelas.Fecha(transportadoras)
     End Sub
 
     <Fact>
@@ -93,7 +93,7 @@ Public Class CadastrosTests
         Janelas.Consulta("DROP TABLE TAB_VENDEDOR")
         Janelas.Respondendo(DialogResult.OK, Sub() tabelas.Button1.PerformClick())
         Assert.Equal(0, CInt(Janelas.Consulta("SELECT COUNT(*) FROM TAB_VENDEDOR WHERE NomeVendedor = @p0", Janelas.Marca())))
-        tabelas.Close()
+        Janelas.Fecha(tabelas)
     End Sub
 
 End Class

@@ -25,7 +25,7 @@ Public Class ConsultaNFeTests
             Assert.Equal(FormatNumber(10), consulta.LabelDenegadas.Text)
             Assert.Equal(FormatNumber(20), consulta.LabelCanceladas.Text)
             Assert.Equal(FormatNumber(0), consulta.LabelRejeitadas.Text)
-            consulta.Close()
+            Janelas.Fecha(consulta)
         Finally
             Global.BraveRio.My.MySettings.Default.EmitenteUltimo = anterior
         End Try

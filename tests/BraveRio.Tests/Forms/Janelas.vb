@@ -61,6 +61,13 @@ Public Module Janelas
         Return Durante(Of Form)(resposta, Nothing, job)
     End Function
 
+    ' Closes a window as its Sair does; under Mono a window whose bound number boxes are blank
+    ' refuses to close (README), so it is then disposed, and its default instance made anew.
+    Public Sub Fecha(janela As Form)
+        janela.Close()
+        If Not janela.IsDisposed Then janela.Dispose()
+    End Sub
+
     ' Text typed into a field; leaving the field writes it to the bound record.
     Public Sub Digita(controle As Control, texto As String)
         controle.Text = texto

@@ -17,7 +17,7 @@ Public Class PrincipalTests
         Janelas.Consulta("DROP TABLE TAB_VENDEDOR")
         Janelas.Respondendo(DialogResult.OK, Sub() tabelas.Button1.PerformClick())
         Assert.Equal(0, CInt(Janelas.Consulta("SELECT COUNT(*) FROM TAB_VENDEDOR WHERE NomeVendedor = @p0", Janelas.Marca())))
-        tabelas.Close()
+        Janelas.Fecha(tabelas)
 
         Dim menu As New Dictionary(Of ToolStripMenuItem, Type) From {
             {principal.EmitirNFeToolStripMenuItem, GetType(FrmNotaFiscal)},
@@ -35,21 +35,22 @@ Public Class PrincipalTests
             Janelas.Respondendo(DialogResult.OK, Sub() item.Key.PerformClick())
             Dim janela = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType() Is item.Value)
             Assert.True(janela IsNot Nothing AndAlso janela.Visible, item.Value.Name)
-            janela.Close()
+            Janelas.Fecha(janela)
             principal.Show()
         Next
 
         ' The invoice search opens an invoice; the correction letter uses the same search with
         ' PictureBox12 disabled.
         principal.ConsultarNFeToolStripMenuItem.PerformClick()
-        Assert.True(Janelas.Aberta(Of FrmConsultaNFe)().Visible)
+        Dim consulta = Janelas.Aberta(Of FrmConsultaNFe)()
+        Assert.True(consulta.Visible)
         Assert.True(principal.PictureBox12.Enabled)
-        Janelas.Aberta(Of FrmConsultaNFe)().Close()
+        Janelas.Fecha(consulta)
         principal.CartaCorrecaoToolStripMenuItem.PerformClick()
         Assert.True(Janelas.Aberta(Of FrmConsultaNFe)().Visible)
         Assert.False(principal.PictureBox12.Enabled)
-        Janelas.Aberta(Of FrmConsultaNFe)().Close()
-        principal.Close()
+        Janelas.Fecha(Janelas.Aberta(Of FrmConsultaNFe)())
+        Janelas.Fecha(principal)
     End Sub
 
 End Class
