@@ -3,8 +3,8 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports Microsoft.Reporting.WinForms
 
-' Runs a job that opens a report window as a dialog: reads what its report viewer shows (the grid of each data
-' source, row by row as column -> text) and closes it; answers any message box with its default button.
+' The report windows as the tests see them: the program's default instances, their controls, and what their
+' report viewer shows (the grid of each data source, row by row as column -> text).
 Friend Module JanelaDeRelatorio
 
     ''' <summary>The program's default instance of a form (My.Forms), as the program's code names it.</summary>
@@ -19,22 +19,17 @@ Friend Module JanelaDeRelatorio
         Return CType(janela.GetType().GetProperty(nome, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(janela), T)
     End Function
 
-    ''' <summary>What the report window that the job opens shows: data source name -> rows.</summary>
-    Friend Function Mostrado(job As Action, Optional naJanela As Action(Of Form) = Nothing) As Dictionary(Of String, List(Of Dictionary(Of String, String)))
+    ''' <summary>What the report window that the job opens as a dialog shows; the window is closed once read,
+    ''' any message box answered.</summary>
+    Friend Function Mostrado(job As Action) As Dictionary(Of String, List(Of Dictionary(Of String, String)))
         Dim visto As Dictionary(Of String, List(Of Dictionary(Of String, String))) = Nothing
         Using relogio As New Timer()
             relogio.Interval = 200
             AddHandler relogio.Tick,
                 Sub()
                     For Each janela As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                        Dim viewer = janela.Controls.Find("ReportViewer1", True).OfType(Of ReportViewer)().FirstOrDefault()
-                        If viewer IsNot Nothing AndAlso visto Is Nothing Then
-                            visto = Grades(viewer)
-                            If naJanela IsNot Nothing Then naJanela(janela)
-                            If Not janela.IsDisposed AndAlso janela.Modal Then janela.Close()
-                        ElseIf janela.Modal Then
-                            janela.Close()
-                        End If
+                        If janela.Modal AndAlso visto Is Nothing AndAlso janela.Controls.Find("ReportViewer1", True).Any() Then visto = Mostra(janela)
+                        If janela.Modal Then janela.Close()
                     Next
                 End Sub
             relogio.Start()
@@ -44,7 +39,9 @@ Friend Module JanelaDeRelatorio
         Return visto
     End Function
 
-    Private Function Grades(viewer As ReportViewer) As Dictionary(Of String, List(Of Dictionary(Of String, String)))
+    ''' <summary>What the report viewer of an open window shows.</summary>
+    Friend Function Mostra(janela As Form) As Dictionary(Of String, List(Of Dictionary(Of String, String)))
+        Dim viewer = CType(janela.Controls.Find("ReportViewer1", True).Single(), ReportViewer)
         Dim r As New Dictionary(Of String, List(Of Dictionary(Of String, String)))
         For Each fonte In viewer.LocalReport.DataSources
             Dim grade = CType(viewer.Controls.Find(fonte.Name, True).Single(), DataGridView)
