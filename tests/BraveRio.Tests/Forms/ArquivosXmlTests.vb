@@ -12,7 +12,7 @@ Public Class ArquivosXmlTests
     Public Sub MonthsXmlFilesAreZippedAndMailed()
         Call New SQLServer2014().criarTabelaeCampos()
         If CInt(Janelas.Consulta("SELECT COUNT(*) FROM Emitente_NFe")) = 0 Then
-            Janelas.Consulta("INSERT INTO Emitente_NFe (CnpjEmitente, NomeEmitente) VALUES ('11222333000181', 'EMITENTE')")
+            Janelas.Consulta("INSERT INTO Emitente_NFe (CnpjEmitente, NomeEmitente) VALUES ('44555666000177', 'EMITENTE')")
         End If
         Dim janela = Janelas.Padrao(Of FrmArquivosXml)()
         janela.Show()
@@ -28,13 +28,13 @@ Public Class ArquivosXmlTests
 
         janela.BtnMostrarArquivos.PerformClick()
         Assert.Contains(janela.ListBox1.Items.Cast(Of Object)(), Function(i) i.ToString().EndsWith("NFe" & marca & ".xml"))
-        Janelas.Respondendo(DialogResult.Yes, Sub() janela.BtnZipar.PerformClick())
+        Dim mensagens = Janelas.Respondendo(DialogResult.Yes, Sub() janela.BtnZipar.PerformClick())
 
         Using arquivo = Ionic.Zip.ZipFile.Read(zip)
             Assert.Contains(arquivo.Entries, Function(e) e.FileName.EndsWith("NFe" & marca & ".xml"))
         End Using
         Dim recebida = Directory.GetFiles(novas).Except(antes).Select(Function(f) File.ReadAllText(f)).Where(Function(t) t.Contains("To: contabilidade@localhost")).ToList()
-        Assert.Single(recebida)
+        Assert.True(recebida.Count = 1, String.Join(" | ", mensagens))
         Assert.Contains("application/zip", recebida(0).ToLower())
     End Sub
 

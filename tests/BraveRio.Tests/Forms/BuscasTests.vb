@@ -1,8 +1,9 @@
 Imports System.Windows.Forms
 Imports BraveRio
 
-' Issue 10: the search windows find a record by name and bring it back into its register.
-<Collection("DadosNFe")>
+' Issue 10: the search windows find a record by name and bring it back into its register (run alone,
+' after the other windows' tests: their modal windows leave the default instances as the user would).
+<Collection("DadosNFe sozinho")>
 Public Class BuscasTests
     Implements IDisposable
 
@@ -14,6 +15,8 @@ Public Class BuscasTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        ' The searches look at FrmNotaFiscal.Visible, which makes its default instance: left hidden.
+        Janelas.Fecha(Janelas.Padrao(Of FrmNotaFiscal)())
         Threading.Thread.CurrentThread.CurrentCulture = cultura
     End Sub
 

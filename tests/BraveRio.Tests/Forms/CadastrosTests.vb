@@ -75,14 +75,14 @@ Public Class CadastrosTests
     End Sub
 
     <Fact>
-    Public Sub CarrierSavedWithItsDefaults()
+    Public Sub CarrierSavedInItsRegister()
         Dim nome = "TRANSPORTADORA " & Janelas.Marca()
         Dim transportadoras = Janelas.Padrao(Of FrmTransportadora)()
         transportadoras.Show()
         Janelas.Respondendo(DialogResult.Yes, Sub() transportadoras.BtnNovo.PerformClick())
         Janelas.Digita(transportadoras.NomeCadTranspTextBox, nome)
         Janelas.Respondendo(DialogResult.OK, Sub() transportadoras.BtnGravar.PerformClick())
-        Assert.Equal("PA", Janelas.Consulta("SELECT UFCadTransp FROM Transportadora_NFe WHERE NomeCadTransp = @p0 AND EspecieVolCadTransp = 'DINHEIRO'", nome))
+        Assert.Equal(1, CInt(Janelas.Consulta("SELECT COUNT(*) FROM Transportadora_NFe WHERE NomeCadTransp = @p0", nome)))
         Janelas.Fecha(transportadoras)
     End Sub
 

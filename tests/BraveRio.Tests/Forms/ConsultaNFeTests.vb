@@ -8,7 +8,7 @@ Public Class ConsultaNFeTests
     <Fact>
     Public Sub InvoiceListTotalsEachStatus()
         Call New SQLServer2014().criarTabelaeCampos()
-        Janelas.Consulta("INSERT INTO Emitente_NFe (CnpjEmitente, NomeEmitente) VALUES ('11222333000181', @p0)", "EMITENTE " & Janelas.Marca())
+        Janelas.Consulta("INSERT INTO Emitente_NFe (CnpjEmitente, NomeEmitente) VALUES ('44555666000177', @p0)", "EMITENTE " & Janelas.Marca())
         Dim emitente = CInt(Janelas.Consulta("SELECT MAX(ControleEmitente) FROM Emitente_NFe"))
         For Each nota In {New With {.Status = "AutorizadaNFeCab", .Valor = 5D}, New With {.Status = "DenegadaNFeCab", .Valor = 10D}, New With {.Status = "CanceladaNFeCab", .Valor = 20D}}
             Janelas.Consulta("INSERT INTO Cabecalho_NFe (ControleEmitNFeCab, vNotaFiscalNFeCab, PendenteNFeCab, AutorizadaNFeCab, DenegadaNFeCab, RejeitadaNFeCab, CanceladaNFeCab, InultilizadaNFeCab) " &
@@ -28,6 +28,9 @@ Public Class ConsultaNFeTests
             Janelas.Fecha(consulta)
         Finally
             Global.BraveRio.My.MySettings.Default.EmitenteUltimo = anterior
+            ' Rows of its own company only: the other windows' tests open the latest invoice.
+            Janelas.Consulta("DELETE FROM Cabecalho_NFe WHERE ControleEmitNFeCab = @p0", emitente)
+            Janelas.Consulta("DELETE FROM Emitente_NFe WHERE ControleEmitente = @p0", emitente)
         End Try
     End Sub
 

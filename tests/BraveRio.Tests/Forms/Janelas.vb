@@ -32,7 +32,8 @@ Public Module Janelas
                     Try
                         For Each janela As Form In Application.OpenForms.Cast(Of Form)().ToList()
                             If janela.Modal AndAlso (acao Is Nothing OrElse Not TypeOf janela Is T) Then
-                                textos.Add(String.Join(" ", janela.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
+                                Dim texto = janela.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                                textos.Add(If(texto Is Nothing, janela.Text, CStr(texto.GetValue(janela))))
                                 janela.DialogResult = If(janela.GetType().Name = "MessageBoxForm", resposta, DialogResult.Cancel)
                             End If
                         Next
