@@ -4,7 +4,7 @@
 ''' CnpjEmitenteMaskedTextBox and ControleEmitenteTextBox, and FrmConsultaNFe reads
 ''' PictureBox12.Enabled: enabled opens the chosen invoice, disabled starts a correction letter.
 ''' </summary>
-Public Class FrmPrincipalNFe
+Partial Public Class FrmPrincipalNFe
 
     Private Sub FrmPrincipalNFe_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
@@ -26,14 +26,6 @@ Public Class FrmPrincipalNFe
     Private Sub CartaCorrecaoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CartaCorrecaoToolStripMenuItem.Click
         PictureBox12.Enabled = False
         FrmConsultaNFe.Show()
-    End Sub
-
-    Private Sub CancelamentoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CancelamentoToolStripMenuItem.Click
-        CancelamentoNFeChave.Show()
-    End Sub
-
-    Private Sub InutilizacaoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InutilizacaoToolStripMenuItem.Click
-        FrmInultilizar.Show()
     End Sub
 
     Private Sub DanfeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DanfeToolStripMenuItem.Click

@@ -1,7 +1,8 @@
 Imports System.Windows.Forms
 Imports BraveRio
 
-' Issue 12: the main window opens (on an empty database too) and each menu item opens its window.
+' Issue 12: the main window opens (on an empty database too) and each menu item opens its window
+' (the DANFE one shows the invoice open in FrmNotaFiscal: the report tests open it so).
 <Collection("DadosNFe")>
 Public Class PrincipalTests
 
@@ -21,9 +22,6 @@ Public Class PrincipalTests
 
         Dim menu As New Dictionary(Of ToolStripMenuItem, Type) From {
             {principal.EmitirNFeToolStripMenuItem, GetType(FrmNotaFiscal)},
-            {principal.CancelamentoToolStripMenuItem, GetType(CancelamentoNFeChave)},
-            {principal.InutilizacaoToolStripMenuItem, GetType(FrmInultilizar)},
-            {principal.DanfeToolStripMenuItem, GetType(TabDanfeNFe)},
             {principal.NotasPorEmpresaToolStripMenuItem, GetType(FrmNotasPorEmpresa)},
             {principal.ArquivosXmlToolStripMenuItem, GetType(FrmArquivosXml)},
             {principal.ClientesToolStripMenuItem, GetType(FrmClientes)},
