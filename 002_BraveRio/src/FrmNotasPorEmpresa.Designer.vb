@@ -245,8 +245,8 @@ Partial Class FrmNotasPorEmpresa
         '
         'Cabecalho_NFeBindingSource
         '
-        Me.Cabecalho_NFeBindingSource.DataMember = "Emitente_NFe_Cabecalho_NFe"
         Me.Cabecalho_NFeBindingSource.DataSource = Me.Emitente_NFeBindingSource
+        Me.Cabecalho_NFeBindingSource.DataMember = "Emitente_NFe_Cabecalho_NFe"
         '
         'Itens_NFeBindingSource
         '

@@ -3,8 +3,9 @@ Public Class FrmNotasPorEmpresa
     Sub AplicaEmpresa()
         For Each rows As DataGridViewRow In Cabecalho_NFeDataGridView.Rows()
             ' Cell 15 is the NomeEmitNFeCab column; reordering the grid's columns changes which
-            ' field receives the name.
-            rows.Cells(15).Value = NomeEmitenteTextBox.Text
+            ' field receives the name. The name goes into the row's field bound to that column:
+            ' Mono's grid does not write a cell value set in code back to its row.
+            rows.DataBoundItem(Cabecalho_NFeDataGridView.Columns(15).DataPropertyName) = NomeEmitenteTextBox.Text
         Next
 
         SalvarempresaCab()
