@@ -37,6 +37,25 @@ Public Class CadastrosTests
     End Sub
 
     <Fact>
+    Public Sub CityPickedFromTheIbgeListGoesToTheCustomer()
+        Dim cidade = "CIDADE " & Janelas.Marca()
+        Janelas.Consulta("INSERT INTO Cad_Cidade_IBGE (Codigo, cEstado, Estado, cCidade, Cidade) VALUES ('1599999', '15', 'PA', '99999', @p0)", cidade)
+        Dim clientes = Janelas.Padrao(Of FrmClientes)()
+        clientes.Show()
+        Janelas.Respondendo(DialogResult.Yes, Sub() clientes.BtnNovo.PerformClick())
+        Janelas.Durante(Of CidadesIBGE)(DialogResult.OK,
+            Sub(lista)
+                lista.TextBox1.Text = cidade.Substring(7)
+                lista.Button1.PerformClick()
+            End Sub,
+            Sub() clientes.Button2.PerformClick())
+        Assert.Equal(cidade, clientes.MunicipioCadDestTextBox.Text)
+        Assert.Equal("1599999", clientes.CodMunCadDestTextBox.Text)
+        Janelas.Fecha(clientes)
+        Janelas.Consulta("DELETE FROM Cad_Cidade_IBGE WHERE Cidade = @p0", cidade)
+    End Sub
+
+    <Fact>
     Public Sub CatalogueProductSavedWithItsNextCodeAndEan()
         Dim nome = "PRODUTO " & Janelas.Marca()
         Dim cadastro = Janelas.Padrao(Of FrmCadastroProdutos)()
