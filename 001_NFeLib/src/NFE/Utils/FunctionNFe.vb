@@ -195,8 +195,9 @@ Namespace NFE.Utils
         Public Shared Sub SalvarXml(xmlDoc As XmlDocument, pathDir As String,
                                     nameFile As String)
             If Not Directory.Exists(pathDir) Then
-                ' Also creates any missing parent directories.
-                Directory.CreateDirectory(pathDir)
+                ' Also creates any missing parent directories. The program's paths use "\", which
+                ' becomes the system's separator so that the folders nest under Mono as well.
+                Directory.CreateDirectory(pathDir.Replace("\"c, Path.DirectorySeparatorChar))
 
             End If
             ' An existing file with this name is overwritten.
