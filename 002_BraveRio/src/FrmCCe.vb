@@ -8,8 +8,9 @@ Public Class FrmCCe
         ' The "NFe" prefix is stripped so only the key digits remain.
         ChaveNFeCCeTextBox.Text = FrmNotaFiscal.IdNFeCabTextBox.Text.Replace("NFe", "")
 
-        ' Every new correction starts with sequence 1.
-        SeqEventoCCeTextBox.Text = 1
+        ' The list holds this invoice's corrections and the new one, so each new correction takes
+        ' the next sequence: 1, 2, 3...
+        SeqEventoCCeTextBox.Text = CCe_NFeBindingSource.Count
         CNPJEmpresaCCeTextBox.Text = FrmNotaFiscal.CnpjEmitenteTextBox.Text
     End Sub
 

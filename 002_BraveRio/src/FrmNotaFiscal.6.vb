@@ -324,10 +324,50 @@ Partial Public Class FrmNotaFiscal
     End Sub
 
     Private Sub BtnInultilizar_Click(sender As Object, e As EventArgs) Handles BtnInultilizar.Click
+        Dim Selecao As Integer = MessageBox.Show("Inutilizar o Número " & NumeroNFeCabTextBox.Text & " da NFe?", "Mensagem Inutilização!", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+        If Selecao <> vbYes Then Exit Sub
 
+        ' The number of the open invoice is voided alone: the range starts and ends at it.
+        Dim parametros As New NFeLib.Classes.Structs.ParametrosInutilizacaoNFe
+        parametros.SerieCertDigital = CertificadoDigital.SelecionarCertificado(IdCertEmitenteTextBox.Text)
+        parametros.CodUF = CodUfNFeCabComboBox.Text
+        parametros.UF = UFEmitenteComboBox.Text
+        parametros.Ano = Date.Now.ToString("yy")
+        parametros.CnpjEmpresa = CnpjEmitenteTextBox.Text
+        parametros.SerieNF = SerieNFeCabComboBox.Text
+        parametros.NumNFIni = NumeroNFeCabTextBox.Text
+        parametros.NumNFFin = NumeroNFeCabTextBox.Text
+        parametros.VersaoDados = "4.00"
+        parametros.TipoAmbiente = TipoAmbienteNFeCabComboBox.SelectedIndex + 1
+        parametros.Justificativa = "Numero " & NumeroNFeCabTextBox.Text & " da NFe nao utilizado"
 
+        Dim inutilizacao As New NFeLib.InutilizacaoNFe(parametros)
+        inutilizacao.EnviarSefaz()
+        If inutilizacao.GetXmlProcInut Is Nothing Then
+            MessageBox.Show(inutilizacao.GetErros, "Mensagem Inutilização!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
 
+        ' The voided range is kept with the other voidings, tied to this invoice.
+        Dim Inutilizada As DadosNFeDataSet.Inultilzacao_NFeRow = DadosNFeDataSet.Inultilzacao_NFe.NewInultilzacao_NFeRow()
+        Inutilizada.ControleNFeCabInult = ControleNFeCabTextBox.Text
+        Inutilizada.CnpjEmpresaInult = parametros.CnpjEmpresa
+        Inutilizada.ModNFeInult = ModNFeCabComboBox.Text
+        Inutilizada.AnoInult = parametros.Ano
+        Inutilizada.SerieInult = parametros.SerieNF
+        Inutilizada.NumInicialInult = parametros.NumNFIni
+        Inutilizada.NumFinalInult = parametros.NumNFFin
+        Inutilizada.MotivoInult = parametros.Justificativa
+        DadosNFeDataSet.Inultilzacao_NFe.AddInultilzacao_NFeRow(Inutilizada)
+        Call New DadosNFeDataSetTableAdapters.Inultilzacao_NFeTableAdapter().Update(DadosNFeDataSet.Inultilzacao_NFe)
 
+        Dim DataFinal As String = System.DateTime.Now.ToString("MM") & "-" & System.DateTime.Now.ToString("yyyy")
+        NFeLib.NFE.Utils.FunctionNFe.SalvarXml(inutilizacao.GetXmlProcInut, CnpjEmitenteTextBox.Text & "\Xml\8 - Inutilizadas\" & "Mês " & DataFinal,
+                                               "Inut" & parametros.SerieNF & "-" & parametros.NumNFIni & "-" & parametros.NumNFFin & ".xml")
+
+        InultilizadaNFeCabRadioButton.Checked = True
+        VerificaStatusNFe()
+        MessageBox.Show(inutilizacao.GetRetInutNFe.infInut.cStat & " - " & inutilizacao.GetRetInutNFe.infInut.xMotivo, "Mensagem Inutilização!", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
     Private Sub StatusNFeToolStripMenuItem_Click(sender As Object, e As EventArgs)
 
@@ -337,15 +377,80 @@ Partial Public Class FrmNotaFiscal
 
 
     Public Sub ProcessarEventoNFe40(ByVal evento As String)
-        '.....Todos os Novos processos do cancelamento podem ser verfiados no arquivo...
-        '         RM.Autorizacao\Module1.vb
+        ' "CCE": the correction letter open in FrmCCe, with its key, sequence and text, from the
+        ' company of this invoice.
+        Dim parametros As New NFeLib.Classes.Structs.ParametrosEventoNFe
+        parametros.CertDigital = CertificadoDigital.SelecionarCertificado(IdCertEmitenteTextBox.Text)
+        parametros.ChaveNFe = FrmCCe.ChaveNFeCCeTextBox.Text
+        parametros.CnpjEmpresa = FrmCCe.CNPJEmpresaCCeTextBox.Text
+        parametros.CodUF = CodUfNFeCabComboBox.Text
+        parametros.UF = UFEmitenteComboBox.Text
+        parametros.TipoAmbiente = TipoAmbienteNFeCabComboBox.SelectedIndex + 1
+        parametros.VersaoDados = "1.00"
+        parametros.SeqEvento = FrmCCe.SeqEventoCCeTextBox.Text
+        parametros.TipoEvento = NFeLib.TipoEvento.CartaCorrecao
+        parametros.DescricaoEvento = "Carta de Correcao"
+        parametros.TextoCorrecaoCCe = FrmCCe.TextoCorrecaoRichTextBox.Text
+
+        Dim eventos As New NFeLib.EventosNFe(parametros)
+        eventos.CCeNFe()
+        If eventos.GetRetEnvioEvento Is Nothing Then
+            MessageBox.Show(eventos.GetErros, "Mensagem CCe!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+
+        ' The authority's answer goes into the correction letter's row, which is saved.
+        Dim retorno As NFeLib.NFE.BaseNF.Servicos.RecepcaoEvento.infEventoRet = eventos.GetRetEnvioEvento.retEvento(0).infEvento
+        FrmCCe.CStatusCCeTextBox.Text = retorno.cStat
+        FrmCCe.MotivoStatusCCeTextBox.Text = retorno.xMotivo
+        FrmCCe.TipoEventoCCeTextBox.Text = retorno.tpEvento
+        FrmCCe.EventoCCeTextBox.Text = retorno.xEvento
+        FrmCCe.DhRecbtoCCeMaskedTextBox.Text = retorno.dhRegEvento
+        FrmCCe.ProtocoloCCeTextBox.Text = retorno.nProt
+        FrmCCe.BtnGravar.PerformClick()
+
+        If eventos.GetXmlProcEvento IsNot Nothing Then
+            Dim DataFinal As String = System.DateTime.Now.ToString("MM") & "-" & System.DateTime.Now.ToString("yyyy")
+            NFeLib.NFE.Utils.FunctionNFe.SalvarXml(eventos.GetXmlProcEvento, CnpjEmitenteTextBox.Text & "\Xml\9 - CCe\" & "Mês " & DataFinal,
+                                                   "CCe" & parametros.ChaveNFe & "-" & parametros.SeqEvento & ".xml")
+        End If
+        MessageBox.Show(retorno.cStat & " - " & retorno.xMotivo, "Mensagem CCe!", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     Public Sub CartaCorrecao()
     End Sub
 
     Private Sub ConsultaNFeSefaz()
+        Dim consulta As New NFeLib.ProtocoloNFe(CertificadoDigital.SelecionarCertificado(IdCertEmitenteTextBox.Text), TipoAmbienteNFeCabComboBox.SelectedIndex + 1,
+                                                IdNFeCabTextBox.Text.Replace("NFe", ""), CodUfNFeCabComboBox.Text, UFEmitenteComboBox.Text)
+        consulta.EnviarSefaz()
+        If consulta.GetRetConsSitNFe Is Nothing Then
+            MessageBox.Show(consulta.GetErros, "Mensagem Consulta!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
 
+        ' The status SEFAZ keeps for the key becomes the invoice's status.
+        Dim retorno As NFeLib.NFE.BaseNF.Servicos.ConsSitNFe.retConsSitNFe = consulta.GetRetConsSitNFe
+        Select Case retorno.cStat
+            Case "100"
+                AutorizadaNFeCabRadioButton.Checked = True
+            Case "101", "151", "155"
+                CanceladaNFeCabRadioButton.Checked = True
+            Case "110", "301", "302"
+                DenegadaNFeCabRadioButton.Checked = True
+        End Select
+        ' An invoice sent without an answer gets its authorization protocol from the query.
+        If retorno.protNFe IsNot Nothing AndAlso StatusInfoProt_NFeBindingSource.Count = 0 Then
+            IncluirStatusProtocolo()
+            CStatusInfoProtTextBox.Text = retorno.protNFe.infProt.cStat
+            NProtocoloInfoProtTextBox.Text = retorno.protNFe.infProt.nProt
+            ChaveNFeInfoProtTextBox.Text = retorno.protNFe.infProt.chNFe
+            MotivoInfoProtTextBox.Text = retorno.protNFe.infProt.xMotivo
+            DhRecbtoInfoProtMaskedTextBox.Text = retorno.protNFe.infProt.dhRecbto
+            GravarProtocoloStatus()
+        End If
+        VerificaStatusNFe()
+        MessageBox.Show(retorno.cStat & " - " & retorno.xMotivo, "Mensagem Consulta!", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
     Private Sub ConsultaNFeSefazDup()
 

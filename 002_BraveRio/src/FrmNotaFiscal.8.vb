@@ -445,7 +445,16 @@ Partial Public Class FrmNotaFiscal
     End Sub
 
     Private Sub StatusServiçoNFeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StatusServiçoNFeToolStripMenuItem.Click
-
+        ' The authorization service of the company's UF, in the invoice's environment.
+        Dim status As New NFeLib.NFE.Processos.NFeStatusServico()
+        status.CertificadoDigital = CertificadoDigital.SelecionarCertificado(IdCertEmitenteTextBox.Text)
+        status.ConfigServico = NFeLib.NFE.WebServices.ConfigWsUrls.ConfigServico("1", UFEmitenteComboBox.Text, TipoAmbienteNFeCabComboBox.SelectedIndex + 1, "55", NFeLib.TipoServico.NfeStatusServico)
+        status.EnviarSefaz()
+        If status.RetornoSefaz Is Nothing Then
+            MessageBox.Show(status.GetErros, "Status Serviço NFe!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Else
+            MessageBox.Show(status.RetornoSefaz.cStat & " - " & status.RetornoSefaz.xMotivo, "Status Serviço NFe!", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
     End Sub
 
     Private Sub ChaveNFeInfoProtTextBox_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles ChaveNFeInfoProtTextBox.MouseDoubleClick
@@ -551,7 +560,54 @@ Partial Public Class FrmNotaFiscal
     End Sub
 
     Private Sub ProcessarEventoNFe(evento As String)
+        ' "CANCELAR": the company cancels this invoice with its authorization protocol.
+        ' "MANIFDEST": the company, as recipient of the NF-e of this key, confirms the operation.
+        Dim parametros As New NFeLib.Classes.Structs.ParametrosEventoNFe
+        parametros.CertDigital = CertificadoDigital.SelecionarCertificado(IdCertEmitenteTextBox.Text)
+        parametros.ChaveNFe = IdNFeCabTextBox.Text.Replace("NFe", "")
+        parametros.CnpjEmpresa = CnpjEmitenteTextBox.Text
+        parametros.CodUF = CodUfNFeCabComboBox.Text
+        parametros.UF = UFEmitenteComboBox.Text
+        parametros.TipoAmbiente = TipoAmbienteNFeCabComboBox.SelectedIndex + 1
+        parametros.VersaoDados = "1.00"
+        parametros.SeqEvento = 1
 
+        Dim eventos As NFeLib.EventosNFe
+        If evento = "CANCELAR" Then
+            parametros.TipoEvento = NFeLib.TipoEvento.CancelamentoNFe
+            parametros.DescricaoEvento = "Cancelamento"
+            parametros.NumProtAutNFe = NProtocoloInfoProtTextBox.Text
+            parametros.MotivoCancNFe = "Cancelamento da NFe numero " & NumeroNFeCabTextBox.Text & " a pedido do emitente"
+            eventos = New NFeLib.EventosNFe(parametros)
+            eventos.CancelamentoNFe()
+        Else
+            parametros.TipoEvento = NFeLib.TipoEvento.ConfirmacaoOperacao
+            eventos = New NFeLib.EventosNFe(parametros)
+            eventos.ManifestacaoDestinatario()
+        End If
+        If eventos.GetRetEnvioEvento Is Nothing Then
+            MessageBox.Show(eventos.GetErros, "Mensagem Evento!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+
+        Dim retorno As NFeLib.NFE.BaseNF.Servicos.RecepcaoEvento.infEventoRet = eventos.GetRetEnvioEvento.retEvento(0).infEvento
+        If eventos.GetXmlProcEvento IsNot Nothing Then
+            ' The registered event joins the invoice's protocols.
+            IncluirStatusProtocolo()
+            CStatusInfoProtTextBox.Text = retorno.cStat
+            NProtocoloInfoProtTextBox.Text = retorno.nProt
+            ChaveNFeInfoProtTextBox.Text = retorno.chNFe
+            MotivoInfoProtTextBox.Text = retorno.xEvento & ": " & retorno.xMotivo
+            DhRecbtoInfoProtMaskedTextBox.Text = retorno.dhRegEvento
+            GravarProtocoloStatus()
+            If evento = "CANCELAR" Then
+                Dim DataFinal As String = System.DateTime.Now.ToString("MM") & "-" & System.DateTime.Now.ToString("yyyy")
+                NFeLib.NFE.Utils.FunctionNFe.SalvarXml(eventos.GetXmlProcEvento, CnpjEmitenteTextBox.Text & "\Xml\7 - Canceladas\" & "Mês " & DataFinal, "CancNFe" & parametros.ChaveNFe & ".xml")
+                CanceladaNFeCabRadioButton.Checked = True
+                VerificaStatusNFe()
+            End If
+        End If
+        MessageBox.Show(retorno.cStat & " - " & retorno.xMotivo, "Mensagem Evento!", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     Private Sub CancelarSVRSToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CancelarSVRSToolStripMenuItem.Click
@@ -565,13 +621,43 @@ Partial Public Class FrmNotaFiscal
     End Sub
 
     Private Sub DownloadXMLToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DownloadXMLToolStripMenuItem.Click
+        ' The nfeProc of this key from SEFAZ, saved where the authorized invoices are kept.
+        Dim parametros As New NFeLib.Classes.Structs.ParametrosDownloadNFe
+        parametros.CertDigital = CertificadoDigital.SelecionarCertificado(IdCertEmitenteTextBox.Text)
+        parametros.TipoAmbiente = TipoAmbienteNFeCabComboBox.SelectedIndex + 1
+        parametros.CodUF = CodUfNFeCabComboBox.Text
+        parametros.UF = UFEmitenteComboBox.Text
+        parametros.CnpjEmpresa = CnpjEmitenteTextBox.Text
+        parametros.ChaveNFe = IdNFeCabTextBox.Text.Replace("NFe", "")
+        parametros.VersaoDados = "1.00"
 
-
+        Dim download As New NFeLib.DownloadXmlNFe(parametros, "1.01")
+        download.EnviarSefaz()
+        If download.GetXmlProcNFe Is Nothing Then
+            MessageBox.Show(download.GetErros, "Mensagem Download!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+        Dim DataFinal As String = System.DateTime.Now.ToString("MM") & "-" & System.DateTime.Now.ToString("yyyy")
+        NFeLib.NFE.Utils.FunctionNFe.SalvarXml(download.GetXmlProcNFe, CnpjEmitenteTextBox.Text & "\Xml\5 - Autorizadas\" & "Mês " & DataFinal, "NFe" & parametros.ChaveNFe & ".xml")
+        MessageBox.Show("Xml da NFe " & parametros.ChaveNFe & " salvo!", "Mensagem Download!", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     Private Sub CadastroNaSefazDestinatarioToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CadastroNaSefazDestinatarioToolStripMenuItem.Click
-
-
+        ' The recipient's registration in the SEFAZ of its UF.
+        Dim consulta As New NFeLib.ConsultaCadastro(CertificadoDigital.SelecionarCertificado(IdCertEmitenteTextBox.Text), TipoAmbienteNFeCabComboBox.SelectedIndex + 1, "2.00",
+                                                    CodUfNFeCabComboBox.Text, UFDestNFeCabComboBox.Text, CNPJDestNFeCabMaskedTextBox.Text.LimparTexto, NFeLib.TypeDoc.CNPJ)
+        consulta.EnviarSefaz()
+        If consulta.GetRetConsCad Is Nothing Then
+            MessageBox.Show(consulta.GetErros, "Mensagem Cadastro Sefaz!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+        Dim Mensagem As String = consulta.GetRetConsCad.infCons.cStat & " - " & consulta.GetRetConsCad.infCons.xMotivo
+        If consulta.GetRetConsCad.infCons.infCad IsNot Nothing Then
+            For Each cadastro In consulta.GetRetConsCad.infCons.infCad
+                Mensagem = Mensagem & vbNewLine & cadastro.xNome & "  IE: " & cadastro.IE & "  Situação: " & cadastro.cSit
+            Next
+        End If
+        MessageBox.Show(Mensagem, "Mensagem Cadastro Sefaz!", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     Private Sub CheckBoxVendaterceiras_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxVendaterceiras.CheckedChanged
