@@ -18,12 +18,12 @@ Public Class JanelasDeEventoTests
 
         Using tela As New CancelamentoNFeChave()
             tela.Show()
-            Dim emitentes = Campo(Of BindingSource)(tela, "Emitente_NFeBindingSource")
+            Dim emitentes = NaJanela(Of BindingSource)(tela, "Emitente_NFeBindingSource")
             emitentes.Position = emitentes.Find("ControleEmitente", JanelasSefaz.Emitente)
-            Campo(Of TextBox)(tela, "TextBoxChave").Text = chave
-            Campo(Of TextBox)(tela, "TextBoxProtocolo").Text = consulta.GetRetConsSitNFe.protNFe.infProt.nProt
-            Campo(Of TextBox)(tela, "TextBoxTbAmb").Text = TesteSefaz.Ambiente
-            FechaMensagens.Durante(Sub() Campo(Of Button)(tela, "Button1").PerformClick())
+            NaJanela(Of TextBox)(tela, "TextBoxChave").Text = chave
+            NaJanela(Of TextBox)(tela, "TextBoxProtocolo").Text = consulta.GetRetConsSitNFe.protNFe.infProt.nProt
+            NaJanela(Of TextBox)(tela, "TextBoxTbAmb").Text = TesteSefaz.Ambiente
+            FechaMensagens.Durante(Sub() NaJanela(Of Button)(tela, "Button1").PerformClick())
         End Using
 
         consulta = New ProtocoloNFe(TesteSefaz.Certificado(), TesteSefaz.Ambiente, chave, TesteSefaz.CodUF, TesteSefaz.UF)
@@ -40,10 +40,10 @@ Public Class JanelasDeEventoTests
         Dim fim As Integer = TesteSefaz.ProximoNumero()
         Using tela As New FrmInultilizar()
             tela.Show()
-            Campo(Of ComboBox)(tela, "NumInicialInultComboBox").Text = ini.ToString()
-            Campo(Of ComboBox)(tela, "NumFinalInultComboBox").Text = fim.ToString()
-            Campo(Of RichTextBox)(tela, "MotivoInultRichTextBox").Text = "Numeracao pulada por falha no sistema"
-            FechaMensagens.Durante(Sub() Campo(Of Button)(tela, "BtnOK").PerformClick())
+            NaJanela(Of ComboBox)(tela, "NumInicialInultComboBox").Text = ini.ToString()
+            NaJanela(Of ComboBox)(tela, "NumFinalInultComboBox").Text = fim.ToString()
+            NaJanela(Of RichTextBox)(tela, "MotivoInultRichTextBox").Text = "Numeracao pulada por falha no sistema"
+            FechaMensagens.Durante(Sub() NaJanela(Of Button)(tela, "BtnOK").PerformClick())
         End Using
 
         Assert.Equal(TesteSefaz.Cnpj, DadosNFeTests.Executa("SELECT CnpjEmpresaInult FROM Inultilzacao_NFe WHERE NumInicialInult = " & ini & " AND NumFinalInult = " & fim))

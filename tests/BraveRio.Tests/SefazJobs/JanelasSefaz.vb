@@ -39,7 +39,7 @@ Public Module JanelasSefaz
     End Property
 
     ' A control (Friend field) of a window of the program.
-    Public Function Campo(Of T)(janela As Object, nome As String) As T
+    Public Function NaJanela(Of T)(janela As Object, nome As String) As T
         Return CType(janela.GetType().GetField("_" & nome, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(janela), T)
     End Function
 
