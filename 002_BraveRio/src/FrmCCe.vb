@@ -32,6 +32,10 @@ Public Class FrmCCe
 
 #Region "Evento Load do FormulÃrio"
     Private Sub FrmCCe_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
+        ' Mono drops the relation named in the designer while both binding sources initialize;
+        ' naming it again, and resetting the header source once filled, lets the letters follow
+        ' the invoice there too.
+        CCe_NFeBindingSource.DataMember = "Cabecalho_NFe_CCe_NFe"
         If FrmNotaFiscal.Visible = True Then
             ' Loads only the header of the invoice open in FrmNotaFiscal. CCe_NFeBindingSource
             ' follows the Cabecalho_NFe_CCe_NFe relation, so both grids list only that invoice's
@@ -39,6 +43,7 @@ Public Class FrmCCe
             Me.Cabecalho_NFeTableAdapter.FillControleNFeCab(Me.DadosNFeDataSet.Cabecalho_NFe, CInt(FrmNotaFiscal.ControleNFeCabTextBox.Text))
         End If
         Me.CCe_NFeTableAdapter.Fill(Me.DadosNFeDataSet.CCe_NFe)
+        Cabecalho_NFeBindingSource.ResetBindings(True)
 
         ' Writes into the current correction row, if one is listed.
         ChaveNFeCCeTextBox.Text = FrmNotaFiscal.ChaveNFeInfoProtTextBox.Text

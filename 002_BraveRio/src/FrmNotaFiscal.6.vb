@@ -328,18 +328,19 @@ Partial Public Class FrmNotaFiscal
         If Selecao <> vbYes Then Exit Sub
 
         ' The number of the open invoice is voided alone: the range starts and ends at it.
+        Dim Nota As DadosNFeDataSet.Cabecalho_NFeRow = CType(CType(Cabecalho_NFeBindingSource.Current, DataRowView).Row, DadosNFeDataSet.Cabecalho_NFeRow)
         Dim parametros As New NFeLib.Classes.Structs.ParametrosInutilizacaoNFe
         parametros.SerieCertDigital = CertificadoDigital.SelecionarCertificado(IdCertEmitenteTextBox.Text)
-        parametros.CodUF = CodUfNFeCabComboBox.Text
+        parametros.CodUF = My.Settings.UF
         parametros.UF = UFEmitenteComboBox.Text
         parametros.Ano = Date.Now.ToString("yy")
         parametros.CnpjEmpresa = CnpjEmitenteTextBox.Text
-        parametros.SerieNF = SerieNFeCabComboBox.Text
-        parametros.NumNFIni = NumeroNFeCabTextBox.Text
-        parametros.NumNFFin = NumeroNFeCabTextBox.Text
+        parametros.SerieNF = Nota.SerieNFeCab
+        parametros.NumNFIni = Nota.NumeroNFeCab
+        parametros.NumNFFin = Nota.NumeroNFeCab
         parametros.VersaoDados = "4.00"
         parametros.TipoAmbiente = TipoAmbienteNFeCabComboBox.SelectedIndex + 1
-        parametros.Justificativa = "Numero " & NumeroNFeCabTextBox.Text & " da NFe nao utilizado"
+        parametros.Justificativa = "Numero " & Nota.NumeroNFeCab & " da NFe nao utilizado"
 
         Dim inutilizacao As New NFeLib.InutilizacaoNFe(parametros)
         inutilizacao.EnviarSefaz()
@@ -350,9 +351,9 @@ Partial Public Class FrmNotaFiscal
 
         ' The voided range is kept with the other voidings, tied to this invoice.
         Dim Inutilizada As DadosNFeDataSet.Inultilzacao_NFeRow = DadosNFeDataSet.Inultilzacao_NFe.NewInultilzacao_NFeRow()
-        Inutilizada.ControleNFeCabInult = ControleNFeCabTextBox.Text
+        Inutilizada.ControleNFeCabInult = Nota.ControleNFeCab
         Inutilizada.CnpjEmpresaInult = parametros.CnpjEmpresa
-        Inutilizada.ModNFeInult = ModNFeCabComboBox.Text
+        Inutilizada.ModNFeInult = My.Settings.Modelo
         Inutilizada.AnoInult = parametros.Ano
         Inutilizada.SerieInult = parametros.SerieNF
         Inutilizada.NumInicialInult = parametros.NumNFIni
@@ -365,8 +366,12 @@ Partial Public Class FrmNotaFiscal
         NFeLib.NFE.Utils.FunctionNFe.SalvarXml(inutilizacao.GetXmlProcInut, CnpjEmitenteTextBox.Text & "\Xml\8 - Inutilizadas\" & "Mês " & DataFinal,
                                                "Inut" & parametros.SerieNF & "-" & parametros.NumNFIni & "-" & parametros.NumNFFin & ".xml")
 
-        InultilizadaNFeCabRadioButton.Checked = True
-        VerificaStatusNFe()
+        Nota.PendenteNFeCab = False
+        Nota.RejeitadaNFeCab = False
+        Nota.SemRetornoNFeCab = False
+        Nota.InultilizadaNFeCab = True
+        Cabecalho_NFeTableAdapter.Update(DadosNFeDataSet.Cabecalho_NFe)
+        CarregaDadosAtual()
         MessageBox.Show(inutilizacao.GetRetInutNFe.infInut.cStat & " - " & inutilizacao.GetRetInutNFe.infInut.xMotivo, "Mensagem Inutilização!", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
     Private Sub StatusNFeToolStripMenuItem_Click(sender As Object, e As EventArgs)
@@ -383,7 +388,8 @@ Partial Public Class FrmNotaFiscal
         parametros.CertDigital = CertificadoDigital.SelecionarCertificado(IdCertEmitenteTextBox.Text)
         parametros.ChaveNFe = FrmCCe.ChaveNFeCCeTextBox.Text
         parametros.CnpjEmpresa = FrmCCe.CNPJEmpresaCCeTextBox.Text
-        parametros.CodUF = CodUfNFeCabComboBox.Text
+        ' The key begins with the UF code of the NF-e.
+        parametros.CodUF = parametros.ChaveNFe.Substring(0, 2)
         parametros.UF = UFEmitenteComboBox.Text
         parametros.TipoAmbiente = TipoAmbienteNFeCabComboBox.SelectedIndex + 1
         parametros.VersaoDados = "1.00"
@@ -399,15 +405,20 @@ Partial Public Class FrmNotaFiscal
             Exit Sub
         End If
 
-        ' The authority's answer goes into the correction letter's row, which is saved.
+        ' The letter as sent and the authority's answer go into the correction letter's row.
         Dim retorno As NFeLib.NFE.BaseNF.Servicos.RecepcaoEvento.infEventoRet = eventos.GetRetEnvioEvento.retEvento(0).infEvento
-        FrmCCe.CStatusCCeTextBox.Text = retorno.cStat
-        FrmCCe.MotivoStatusCCeTextBox.Text = retorno.xMotivo
-        FrmCCe.TipoEventoCCeTextBox.Text = retorno.tpEvento
-        FrmCCe.EventoCCeTextBox.Text = retorno.xEvento
-        FrmCCe.DhRecbtoCCeMaskedTextBox.Text = retorno.dhRegEvento
-        FrmCCe.ProtocoloCCeTextBox.Text = retorno.nProt
-        FrmCCe.BtnGravar.PerformClick()
+        Dim Carta As DadosNFeDataSet.CCe_NFeRow = CType(CType(FrmCCe.CCe_NFeBindingSource.Current, DataRowView).Row, DadosNFeDataSet.CCe_NFeRow)
+        Carta.ChaveNFeCCe = parametros.ChaveNFe
+        Carta.CNPJEmpresaCCe = parametros.CnpjEmpresa
+        Carta.SeqEventoCCe = parametros.SeqEvento
+        Carta.TextoCorrecao = parametros.TextoCorrecaoCCe
+        Carta.cStatusCCe = retorno.cStat
+        Carta.MotivoStatusCCe = retorno.xMotivo
+        Carta.TipoEventoCCe = retorno.tpEvento
+        Carta.EventoCCe = retorno.xEvento
+        Carta.DhRecbtoCCe = Date.Parse(retorno.dhRegEvento)
+        If retorno.nProt IsNot Nothing Then Carta.ProtocoloCCe = retorno.nProt
+        FrmCCe.CCe_NFeTableAdapter.Update(FrmCCe.DadosNFeDataSet.CCe_NFe)
 
         If eventos.GetXmlProcEvento IsNot Nothing Then
             Dim DataFinal As String = System.DateTime.Now.ToString("MM") & "-" & System.DateTime.Now.ToString("yyyy")
@@ -421,8 +432,11 @@ Partial Public Class FrmNotaFiscal
     End Sub
 
     Private Sub ConsultaNFeSefaz()
+        Dim Nota As DadosNFeDataSet.Cabecalho_NFeRow = CType(CType(Cabecalho_NFeBindingSource.Current, DataRowView).Row, DadosNFeDataSet.Cabecalho_NFeRow)
+        Dim chave As String = IdNFeCabTextBox.Text.Replace("NFe", "")
+        ' The key begins with the UF code of the NF-e.
         Dim consulta As New NFeLib.ProtocoloNFe(CertificadoDigital.SelecionarCertificado(IdCertEmitenteTextBox.Text), TipoAmbienteNFeCabComboBox.SelectedIndex + 1,
-                                                IdNFeCabTextBox.Text.Replace("NFe", ""), CodUfNFeCabComboBox.Text, UFEmitenteComboBox.Text)
+                                                chave, chave.Substring(0, 2), UFEmitenteComboBox.Text)
         consulta.EnviarSefaz()
         If consulta.GetRetConsSitNFe Is Nothing Then
             MessageBox.Show(consulta.GetErros, "Mensagem Consulta!", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -431,25 +445,35 @@ Partial Public Class FrmNotaFiscal
 
         ' The status SEFAZ keeps for the key becomes the invoice's status.
         Dim retorno As NFeLib.NFE.BaseNF.Servicos.ConsSitNFe.retConsSitNFe = consulta.GetRetConsSitNFe
+        Dim Status As String = ""
         Select Case retorno.cStat
             Case "100"
-                AutorizadaNFeCabRadioButton.Checked = True
+                Status = "AutorizadaNFeCab"
             Case "101", "151", "155"
-                CanceladaNFeCabRadioButton.Checked = True
+                Status = "CanceladaNFeCab"
             Case "110", "301", "302"
-                DenegadaNFeCabRadioButton.Checked = True
+                Status = "DenegadaNFeCab"
         End Select
-        ' An invoice sent without an answer gets its authorization protocol from the query.
-        If retorno.protNFe IsNot Nothing AndAlso StatusInfoProt_NFeBindingSource.Count = 0 Then
-            IncluirStatusProtocolo()
-            CStatusInfoProtTextBox.Text = retorno.protNFe.infProt.cStat
-            NProtocoloInfoProtTextBox.Text = retorno.protNFe.infProt.nProt
-            ChaveNFeInfoProtTextBox.Text = retorno.protNFe.infProt.chNFe
-            MotivoInfoProtTextBox.Text = retorno.protNFe.infProt.xMotivo
-            DhRecbtoInfoProtMaskedTextBox.Text = retorno.protNFe.infProt.dhRecbto
-            GravarProtocoloStatus()
+        If Status <> "" Then
+            For Each Campo As String In {"PendenteNFeCab", "SemRetornoNFeCab", "AutorizadaNFeCab", "DenegadaNFeCab", "RejeitadaNFeCab", "CanceladaNFeCab", "InultilizadaNFeCab"}
+                Nota(Campo) = (Campo = Status)
+            Next
         End If
-        VerificaStatusNFe()
+        ' An invoice sent without an answer gets its authorization protocol from the query.
+        If retorno.protNFe IsNot Nothing AndAlso Nota.GetStatusInfoProt_NFeRows().Length = 0 Then
+            Dim Protocolo As DadosNFeDataSet.StatusInfoProt_NFeRow = DadosNFeDataSet.StatusInfoProt_NFe.NewStatusInfoProt_NFeRow()
+            Protocolo.ControleNFeCabInfoProt = Nota.ControleNFeCab
+            Protocolo.cStatusInfoProt = retorno.protNFe.infProt.cStat
+            Protocolo.nProtocoloInfoProt = retorno.protNFe.infProt.nProt
+            Protocolo.ChaveNFeInfoProt = retorno.protNFe.infProt.chNFe
+            Protocolo.MotivoInfoProt = retorno.protNFe.infProt.xMotivo
+            Protocolo.DhRecbtoInfoProt = Date.Parse(retorno.protNFe.infProt.dhRecbto)
+            Protocolo.DigValidadorInfoProt = retorno.protNFe.infProt.digVal
+            DadosNFeDataSet.StatusInfoProt_NFe.AddStatusInfoProt_NFeRow(Protocolo)
+            StatusInfoProt_NFeTableAdapter.Update(DadosNFeDataSet.StatusInfoProt_NFe)
+        End If
+        Cabecalho_NFeTableAdapter.Update(DadosNFeDataSet.Cabecalho_NFe)
+        CarregaDadosAtual()
         MessageBox.Show(retorno.cStat & " - " & retorno.xMotivo, "Mensagem Consulta!", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
     Private Sub ConsultaNFeSefazDup()

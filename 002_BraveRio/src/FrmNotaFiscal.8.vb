@@ -562,11 +562,13 @@ Partial Public Class FrmNotaFiscal
     Private Sub ProcessarEventoNFe(evento As String)
         ' "CANCELAR": the company cancels this invoice with its authorization protocol.
         ' "MANIFDEST": the company, as recipient of the NF-e of this key, confirms the operation.
+        Dim Nota As DadosNFeDataSet.Cabecalho_NFeRow = CType(CType(Cabecalho_NFeBindingSource.Current, DataRowView).Row, DadosNFeDataSet.Cabecalho_NFeRow)
         Dim parametros As New NFeLib.Classes.Structs.ParametrosEventoNFe
         parametros.CertDigital = CertificadoDigital.SelecionarCertificado(IdCertEmitenteTextBox.Text)
         parametros.ChaveNFe = IdNFeCabTextBox.Text.Replace("NFe", "")
         parametros.CnpjEmpresa = CnpjEmitenteTextBox.Text
-        parametros.CodUF = CodUfNFeCabComboBox.Text
+        ' The key begins with the UF code of the NF-e.
+        parametros.CodUF = parametros.ChaveNFe.Substring(0, 2)
         parametros.UF = UFEmitenteComboBox.Text
         parametros.TipoAmbiente = TipoAmbienteNFeCabComboBox.SelectedIndex + 1
         parametros.VersaoDados = "1.00"
@@ -576,7 +578,10 @@ Partial Public Class FrmNotaFiscal
         If evento = "CANCELAR" Then
             parametros.TipoEvento = NFeLib.TipoEvento.CancelamentoNFe
             parametros.DescricaoEvento = "Cancelamento"
-            parametros.NumProtAutNFe = NProtocoloInfoProtTextBox.Text
+            ' The protocol of the invoice's authorization.
+            For Each Autorizacao As DadosNFeDataSet.StatusInfoProt_NFeRow In Nota.GetStatusInfoProt_NFeRows()
+                If Not Autorizacao.IscStatusInfoProtNull AndAlso Autorizacao.cStatusInfoProt = 100 Then parametros.NumProtAutNFe = Autorizacao.nProtocoloInfoProt
+            Next
             parametros.MotivoCancNFe = "Cancelamento da NFe numero " & NumeroNFeCabTextBox.Text & " a pedido do emitente"
             eventos = New NFeLib.EventosNFe(parametros)
             eventos.CancelamentoNFe()
@@ -593,19 +598,24 @@ Partial Public Class FrmNotaFiscal
         Dim retorno As NFeLib.NFE.BaseNF.Servicos.RecepcaoEvento.infEventoRet = eventos.GetRetEnvioEvento.retEvento(0).infEvento
         If eventos.GetXmlProcEvento IsNot Nothing Then
             ' The registered event joins the invoice's protocols.
-            IncluirStatusProtocolo()
-            CStatusInfoProtTextBox.Text = retorno.cStat
-            NProtocoloInfoProtTextBox.Text = retorno.nProt
-            ChaveNFeInfoProtTextBox.Text = retorno.chNFe
-            MotivoInfoProtTextBox.Text = retorno.xEvento & ": " & retorno.xMotivo
-            DhRecbtoInfoProtMaskedTextBox.Text = retorno.dhRegEvento
-            GravarProtocoloStatus()
+            Dim Protocolo As DadosNFeDataSet.StatusInfoProt_NFeRow = DadosNFeDataSet.StatusInfoProt_NFe.NewStatusInfoProt_NFeRow()
+            Protocolo.ControleNFeCabInfoProt = Nota.ControleNFeCab
+            Protocolo.cStatusInfoProt = retorno.cStat
+            Protocolo.nProtocoloInfoProt = retorno.nProt
+            Protocolo.ChaveNFeInfoProt = retorno.chNFe
+            Protocolo.MotivoInfoProt = retorno.xEvento & ": " & retorno.xMotivo
+            Protocolo.DhRecbtoInfoProt = Date.Parse(retorno.dhRegEvento)
+            DadosNFeDataSet.StatusInfoProt_NFe.AddStatusInfoProt_NFeRow(Protocolo)
+            StatusInfoProt_NFeTableAdapter.Update(DadosNFeDataSet.StatusInfoProt_NFe)
             If evento = "CANCELAR" Then
                 Dim DataFinal As String = System.DateTime.Now.ToString("MM") & "-" & System.DateTime.Now.ToString("yyyy")
                 NFeLib.NFE.Utils.FunctionNFe.SalvarXml(eventos.GetXmlProcEvento, CnpjEmitenteTextBox.Text & "\Xml\7 - Canceladas\" & "Mês " & DataFinal, "CancNFe" & parametros.ChaveNFe & ".xml")
-                CanceladaNFeCabRadioButton.Checked = True
-                VerificaStatusNFe()
+                Nota.AutorizadaNFeCab = False
+                Nota.CanceladaNFeCab = True
+                Nota.DataCanceladaNFeCab = Protocolo.DhRecbtoInfoProt
+                Cabecalho_NFeTableAdapter.Update(DadosNFeDataSet.Cabecalho_NFe)
             End If
+            CarregaDadosAtual()
         End If
         MessageBox.Show(retorno.cStat & " - " & retorno.xMotivo, "Mensagem Evento!", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
@@ -625,10 +635,10 @@ Partial Public Class FrmNotaFiscal
         Dim parametros As New NFeLib.Classes.Structs.ParametrosDownloadNFe
         parametros.CertDigital = CertificadoDigital.SelecionarCertificado(IdCertEmitenteTextBox.Text)
         parametros.TipoAmbiente = TipoAmbienteNFeCabComboBox.SelectedIndex + 1
-        parametros.CodUF = CodUfNFeCabComboBox.Text
-        parametros.UF = UFEmitenteComboBox.Text
         parametros.CnpjEmpresa = CnpjEmitenteTextBox.Text
         parametros.ChaveNFe = IdNFeCabTextBox.Text.Replace("NFe", "")
+        parametros.CodUF = parametros.ChaveNFe.Substring(0, 2)
+        parametros.UF = UFEmitenteComboBox.Text
         parametros.VersaoDados = "1.00"
 
         Dim download As New NFeLib.DownloadXmlNFe(parametros, "1.01")
@@ -645,7 +655,7 @@ Partial Public Class FrmNotaFiscal
     Private Sub CadastroNaSefazDestinatarioToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CadastroNaSefazDestinatarioToolStripMenuItem.Click
         ' The recipient's registration in the SEFAZ of its UF.
         Dim consulta As New NFeLib.ConsultaCadastro(CertificadoDigital.SelecionarCertificado(IdCertEmitenteTextBox.Text), TipoAmbienteNFeCabComboBox.SelectedIndex + 1, "2.00",
-                                                    CodUfNFeCabComboBox.Text, UFDestNFeCabComboBox.Text, CNPJDestNFeCabMaskedTextBox.Text.LimparTexto, NFeLib.TypeDoc.CNPJ)
+                                                    My.Settings.UF, UFDestNFeCabComboBox.Text, CNPJDestNFeCabMaskedTextBox.Text.LimparTexto, NFeLib.TypeDoc.CNPJ)
         consulta.EnviarSefaz()
         If consulta.GetRetConsCad Is Nothing Then
             MessageBox.Show(consulta.GetErros, "Mensagem Cadastro Sefaz!", MessageBoxButtons.OK, MessageBoxIcon.Error)
