@@ -3,6 +3,9 @@ Public Class FrmCCe
 #Region "Route Nova CCe"
     Private Sub NovaCCe()
         CCe_NFeBindingSource.AddNew()
+        ' The new letter is the current one before EndEdit commits it (under Mono AddNew leaves
+        ' the position where it was).
+        CCe_NFeBindingSource.MoveLast()
         CCe_NFeBindingSource.EndEdit()
 
         ' The "NFe" prefix is stripped so only the key digits remain.

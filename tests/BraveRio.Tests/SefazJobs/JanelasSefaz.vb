@@ -20,12 +20,21 @@ Public Module JanelasSefaz
             emitente.NomeEmitente = "EMPRESA TESTE LTDA"
             emitente.UFEmitente = TesteSefaz.UF
             emitente.IdCertEmitente = Serie
+            emitente.GeraTributoEmitente = False
+            emitente.FantasiaEmitente = "EMPRESA TESTE" : emitente.LogradouroEmitente = "RUA A" : emitente.NumeroEmitente = "1"
+            emitente.BairroEmitente = "CENTRO" : emitente.CodMunEmitente = "1501402" : emitente.MunicipioEmitente = "BELEM"
+            emitente.CepEmitente = "66000000" : emitente.CodPaisEmitente = "1058" : emitente.NomePaisEmitente = "BRASIL"
+            emitente.IEEmitente = "151234567" : emitente.RegimeContabilCRTEmitente = "1"
             ds.Emitente_NFe.AddEmitente_NFeRow(emitente)
             Call New Emitente_NFeTableAdapter().Update(ds.Emitente_NFe)
             _emitente = emitente.ControleEmitente
         End If
+        ' The program's settings as installed (under Mono a Save by an earlier job writes the settings it never read
+        ' as empty, and its Reload reads them back so), with the test company as the current one.
         Dim settings = GetType(SQLServer2014).Assembly.GetType("BraveRio.My.MySettings")
-        settings.GetProperty("EmitenteUltimo").SetValue(settings.GetProperty("Default").GetValue(Nothing), _emitente)
+        Dim padrao = settings.GetProperty("Default").GetValue(Nothing)
+        settings.GetMethod("Reset").Invoke(padrao, Nothing)
+        settings.GetProperty("EmitenteUltimo").SetValue(padrao, _emitente)
         Dim pasta As String = Path.Combine(Path.GetTempPath(), "sefazjobs-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(pasta)
         Environment.CurrentDirectory = pasta
@@ -42,6 +51,18 @@ Public Module JanelasSefaz
     Public Function NaJanela(Of T)(janela As Object, nome As String) As T
         Return CType(janela.GetType().GetField("_" & nome, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(janela), T)
     End Function
+
+    ' Clicks a button of a window as the user does: its tab page is brought to the front first (a hidden button
+    ' takes no click).
+    Public Sub Clica(janela As Object, nome As String)
+        Dim botao = NaJanela(Of Windows.Forms.Button)(janela, nome)
+        Dim pai As Windows.Forms.Control = botao.Parent
+        While pai IsNot Nothing
+            If TypeOf pai Is Windows.Forms.TabPage Then CType(pai.Parent, Windows.Forms.TabControl).SelectedTab = CType(pai, Windows.Forms.TabPage)
+            pai = pai.Parent
+        End While
+        botao.PerformClick()
+    End Sub
 
     ' The files a job wrote under <CNPJ>\Xml\<pasta>\Mês MM-yyyy of the working folder.
     Public Function Arquivos(pasta As String) As String()

@@ -1,0 +1,198 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports BraveRio
+Imports BraveRio.DadosNFeDataSetTableAdapters
+Imports NFeLib
+
+' The invoice window's SEFAZ jobs, each from its button or menu item, against the SEFAZ and SQL Server stand-ins.
+' Each test puts an invoice of the test company (to itself, so the company is also the recipient) in the database:
+' authorized at the stand-in (key and protocol stored as the send stores them) or pending; the window opens on it.
+<Collection("DadosNFe")>
+Public Class NotaFiscalSefazTests
+
+    Private Controle As Integer
+    Private Chave As String
+
+    Public Sub New()
+        JanelasSefaz.Preparar()
+    End Sub
+
+    ' Opens the window (the program's default instance) on a new invoice of the company.
+    Private Function Nota(autorizada As Boolean) As Form
+        Dim ds As New DadosNFeDataSet()
+        Dim cab = ds.Cabecalho_NFe.NewCabecalho_NFeRow()
+        cab.ControleEmitNFeCab = JanelasSefaz.Emitente : cab.NomeEmitNFeCab = "EMPRESA TESTE LTDA" : cab.SerieNFeCab = "1"
+        cab.NumeroNFeCab = TesteSefaz.ProximoNumero() : cab.DhEmissaoNFeCab = Date.Now : cab.TipoAmbienteNFeCab = "2 - HOMOLOGAÇÃO"
+        cab.CNPJDestNFeCab = TesteSefaz.Cnpj : cab.UFDestNFeCab = TesteSefaz.UF : cab.NomeDestNFeCab = "EMPRESA TESTE LTDA"
+        cab.PendenteNFeCab = Not autorizada : cab.AutorizadaNFeCab = autorizada
+        If autorizada Then
+            Chave = TesteSefaz.NFeAutorizada()
+            cab.IdNFeCab = "NFe" & Chave
+        End If
+        Preenche(cab)
+        ds.Cabecalho_NFe.AddCabecalho_NFeRow(cab)
+        Call New Cabecalho_NFeTableAdapter().Update(ds.Cabecalho_NFe)
+        Controle = cab.ControleNFeCab
+        If autorizada Then
+            Dim consulta As New ProtocoloNFe(TesteSefaz.Certificado(), TesteSefaz.Ambiente, Chave, TesteSefaz.CodUF, TesteSefaz.UF)
+            consulta.EnviarSefaz()
+            Dim status = ds.StatusInfoProt_NFe.NewStatusInfoProt_NFeRow()
+            status.ControleNFeCabInfoProt = Controle : status.ChaveNFeInfoProt = Chave : status.cStatusInfoProt = 100
+            status.nProtocoloInfoProt = consulta.GetRetConsSitNFe.protNFe.infProt.nProt
+            ds.StatusInfoProt_NFe.AddStatusInfoProt_NFeRow(status)
+            Call New StatusInfoProt_NFeTableAdapter().Update(ds.StatusInfoProt_NFe)
+        End If
+        Dim janela = Padrao("FrmNotaFiscal")
+        Dim abertura = Mensagens.Respondendo(Sub() janela.Show())
+        Assert.True(Controle.ToString() = NaJanela(Of TextBox)(janela, "ControleNFeCabTextBox").Text, Controle & "<>" & NaJanela(Of TextBox)(janela, "ControleNFeCabTextBox").Text & " " & String.Join(" | ", abertura))
+        Return janela
+    End Function
+
+    ' The fields the test leaves out hold what the program's own screens write there: empty text, zero, no.
+    Private Shared Sub Preenche(linha As Data.DataRow)
+        For Each coluna As Data.DataColumn In linha.Table.Columns
+            If coluna.AutoIncrement OrElse Not linha.IsNull(coluna) Then Continue For
+            If coluna.DataType Is GetType(String) Then
+                linha(coluna) = ""
+            ElseIf coluna.DataType Is GetType(Boolean) Then
+                linha(coluna) = False
+            ElseIf coluna.DataType IsNot GetType(Date) AndAlso coluna.DataType IsNot GetType(Byte()) Then
+                linha(coluna) = 0
+            End If
+        Next
+    End Sub
+
+    ' The windows are disposed, not closed: under Mono the item boxes that follow the header through its relation keep
+    ' the window from validating and closing (issue 8).
+
+    ' The program's default instance of a window (My.Forms), the one its code names.
+    Private Shared Function Padrao(nome As String) As Form
+        Dim projeto = GetType(SQLServer2014).Assembly.GetType("BraveRio.My.MyProject")
+        Dim forms = projeto.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+        Return CType(forms.GetType().GetProperty(nome).GetValue(forms), Form)
+    End Function
+
+    Private Function Menu(janela As Form, nome As String) As List(Of String)
+        Return Mensagens.Respondendo(Sub() NaJanela(Of ToolStripMenuItem)(janela, nome).PerformClick())
+    End Function
+
+    Private Function Protocolos() As List(Of String)
+        Dim lidos As New List(Of String)
+        Using leitor = New SqlClient.SqlDataAdapter("SELECT cStatusInfoProt, nProtocoloInfoProt, MotivoInfoProt FROM StatusInfoProt_NFe WHERE ControleNFeCabInfoProt = " & Controle, DadosNFeTests.ConexaoDoPrograma)
+            Dim tabela As New Data.DataTable()
+            leitor.Fill(tabela)
+            For Each linha As Data.DataRow In tabela.Rows
+                lidos.Add(linha(0) & " " & linha(1) & " " & linha(2))
+            Next
+        End Using
+        Return lidos
+    End Function
+
+    Private Function Marcada(campo As String) As Boolean
+        Return CBool(DadosNFeTests.Executa("SELECT " & campo & " FROM Cabecalho_NFe WHERE ControleNFeCab = " & Controle))
+    End Function
+
+    <Fact>
+    Public Sub ConsultaDevolveAAutorizacaoDeUmaNotaSemRetorno()
+        Dim janela = Nota(True)
+        ' Sent, but the answer never came: no protocol kept, status "Sem Retorno".
+        DadosNFeTests.Executa("DELETE FROM StatusInfoProt_NFe WHERE ControleNFeCabInfoProt = " & Controle & "; UPDATE Cabecalho_NFe SET AutorizadaNFeCab = 0, SemRetornoNFeCab = 1 WHERE ControleNFeCab = " & Controle)
+        Mensagens.Respondendo(Sub() NaJanela(Of ToolStripMenuItem)(janela, "AtuallizaToolStripMenuItem").PerformClick())
+        Dim textos = Mensagens.Respondendo(Sub() Clica(janela, "BtnConsultaNFe"))
+        janela.Dispose()
+
+        Assert.Contains("Mensagem Consulta!: 100 - Autorizado o uso da NF-e", textos)
+        Assert.True(Marcada("AutorizadaNFeCab"))
+        Assert.False(Marcada("SemRetornoNFeCab"))
+        Assert.StartsWith("100 1", Protocolos().Single())
+    End Sub
+
+    <Fact>
+    Public Sub CancelamentoPelaJanela()
+        Dim janela = Nota(True)
+        Mensagens.Respondendo(Sub() Clica(janela, "BtnCancelarNFe"))
+        janela.Dispose()
+
+        Assert.True(Marcada("CanceladaNFeCab"))
+        Assert.Contains(Protocolos(), Function(p) p.StartsWith("135 "))
+        Assert.Single(Arquivos("7 - Canceladas"), Function(f) f.EndsWith("CancNFe" & Chave & ".xml"))
+        Dim consulta As New ProtocoloNFe(TesteSefaz.Certificado(), TesteSefaz.Ambiente, Chave, TesteSefaz.CodUF, TesteSefaz.UF)
+        consulta.EnviarSefaz()
+        Assert.Equal("101", consulta.GetRetConsSitNFe.cStat)
+    End Sub
+
+    <Fact>
+    Public Sub CartasDeCorrecaoComSequencia()
+        Dim janela = Nota(True)
+        ' FrmCCe opens as a dialog; its answers come in message boxes of their own.
+        Dim textos As New List(Of String)
+        Mensagens.Respondendo(
+            Sub() NaJanela(Of ToolStripMenuItem)(janela, "CartaDeCorreçãoToolStripMenuItem").PerformClick(),
+            Sub(carta)
+                For Each texto In {"Peso bruto correto: 12,5 kg", "Volumes corretos: 3 caixas"}
+                    Clica(carta, "ButtonNovaNFe")
+                    NaJanela(Of RichTextBox)(carta, "TextoCorrecaoRichTextBox").Text = texto
+                    textos.AddRange(Mensagens.Respondendo(Sub() Clica(carta, "BtnEnviar")))
+                Next
+            End Sub)
+        janela.Dispose()
+
+        Assert.Equal(2, textos.Where(Function(t) t = "Mensagem CCe!: 135 - Evento registrado e vinculado a NF-e").Count())
+        Dim cartas As New Data.DataTable()
+        Using leitor As New SqlClient.SqlDataAdapter("SELECT SeqEventoCCe, cStatusCCe, ProtocoloCCe, ControleNFeCabCCe FROM CCe_NFe WHERE ChaveNFeCCe = '" & Chave & "' ORDER BY SeqEventoCCe", DadosNFeTests.ConexaoDoPrograma)
+            leitor.Fill(cartas)
+        End Using
+        Assert.Equal({1, 2}, cartas.Rows.Cast(Of Data.DataRow)().Select(Function(r) CInt(r(0))))
+        Assert.All(cartas.Rows.Cast(Of Data.DataRow)(), Sub(r) Assert.Equal({"135", Controle.ToString()}, {r(1).ToString(), r(3).ToString()}))
+        Assert.Equal(2, Arquivos("9 - CCe").Count(Function(f) f.Contains(Chave)))
+    End Sub
+
+    <Fact>
+    Public Sub InutilizacaoDoNumeroPelaJanela()
+        Dim janela = Nota(False)
+        Dim numero As Integer = CInt(NaJanela(Of TextBox)(janela, "NumeroNFeCabTextBox").Text)
+        Dim textos = Mensagens.Respondendo(Sub() Clica(janela, "BtnInultilizar"))
+        janela.Dispose()
+
+        Assert.Contains("Mensagem Inutilização!: 102 - Inutilizacao de numero homologado", textos)
+        Assert.True(Marcada("InultilizadaNFeCab"))
+        Assert.Equal(numero, DadosNFeTests.Executa("SELECT NumInicialInult FROM Inultilzacao_NFe WHERE ControleNFeCabInult = " & Controle))
+        Assert.Single(Arquivos("8 - Inutilizadas"), Function(f) f.EndsWith("-" & numero & "-" & numero & ".xml"))
+    End Sub
+
+    <Fact>
+    Public Sub StatusDoServicoMostrado()
+        Dim janela = Nota(False)
+        Dim textos = Menu(janela, "StatusServiçoNFeToolStripMenuItem")
+        janela.Dispose()
+        Assert.Contains("Status Serviço NFe!: 107 - Servico em Operacao", textos)
+    End Sub
+
+    <Fact>
+    Public Sub ManifestacaoDoDestinatario()
+        Dim janela = Nota(True)
+        Dim textos = Menu(janela, "ManisfestacaoDestinatarioToolStripMenuItem")
+        janela.Dispose()
+        Assert.Contains("Mensagem Evento!: 135 - Evento registrado e vinculado a NF-e", textos)
+        Assert.Contains(Protocolos(), Function(p) p.StartsWith("135 ") AndAlso p.Contains("Confirmacao da Operacao"))
+    End Sub
+
+    <Fact>
+    Public Sub ConsultaCadastroDoDestinatario()
+        Dim janela = Nota(True)
+        Dim textos = Menu(janela, "CadastroNaSefazDestinatarioToolStripMenuItem")
+        janela.Dispose()
+        Assert.Contains(textos, Function(t) t.StartsWith("Mensagem Cadastro Sefaz!: 111 - ") AndAlso t.Contains("IE: 151234567"))
+    End Sub
+
+    <Fact>
+    Public Sub DownloadDoXmlDaNFe()
+        Dim janela = Nota(True)
+        Menu(janela, "DownloadXMLToolStripMenuItem")
+        janela.Dispose()
+        Dim proc As New Xml.XmlDocument()
+        proc.Load(Arquivos("5 - Autorizadas").Single(Function(f) f.EndsWith("NFe" & Chave & ".xml")))
+        Assert.Equal(Chave, proc.SelectSingleNode("//*[local-name()='protNFe']//*[local-name()='chNFe']").InnerText)
+    End Sub
+
+End Class
