@@ -18,9 +18,21 @@ Public Class NotaFiscalSefazTests
     End Sub
 
     ' Opens the window (the program's default instance) on a new invoice of the company.
-    Private Function Nota(autorizada As Boolean) As Form
+    Private Function Nota(autorizada As Boolean, Optional comItem As Boolean = False) As Form
         Dim ds As New DadosNFeDataSet()
         Dim cab = ds.Cabecalho_NFe.NewCabecalho_NFeRow()
+        If comItem Then
+            cab.InfNFeVersaoNFeCab = "4.00" : cab.CodUfNFeCab = TesteSefaz.CodUF : cab.CodNfNFeCab = "12345678"
+            cab.NatOperacNFeCab = "VENDA" : cab.IndicadorPagNFeCab = "0 - pagamento à vista;" : cab.ModNFeCab = "55"
+            cab.DhSaidaEntNFeCab = Date.Now : cab.TpNFNfeCab = "1 - SAÍDA" : cab.IdDestNFeCab = "1" : cab.CodMunFGNFeCab = "1501402"
+            cab.TipoImpressNFeCab = "1 - DANFE normal, Retrato;" : cab.TipoEmissaoNFeCab = "1 - Normal - emissão normal;"
+            cab.FinalidadeNFeCab = "1 - NF-e normal;" : cab.IndConsFinalNFeCab = "0 - Não;" : cab.IndPresencaNFeCab = "1 - Operação presencial;"
+            cab.ProcEmissaoNFeCab = "0 - emissão de NF-e com aplicativo do contribuinte" : cab.VersaoProcNFeCab = "4.0.2"
+            cab.LogradouroDestNFeCab = "RUA A" : cab.NumeroDestNFeCab = "1" : cab.BairroDestNFeCab = "CENTRO" : cab.CodMunDestNFeCab = "1501402"
+            cab.MunicipioDestNFeCab = "BELEM" : cab.CepDestNFeCab = "66000000" : cab.CodPaisDestNFeCab = "1058" : cab.NomePaisDestNFeCab = "BRASIL"
+            cab.IndInscEstadualDestNFeCab = "1=Contribuinte ICMS (informar a IE do destinatário);" : cab.InscricaoEstadualCadDest = "151234567"
+            cab.ModFreteTranspNFeCab = "9 - Sem Frete." : cab.vProdutosNFeCab = 100D : cab.vNotaFiscalNFeCab = 100D
+        End If
         cab.ControleEmitNFeCab = JanelasSefaz.Emitente : cab.NomeEmitNFeCab = "EMPRESA TESTE LTDA" : cab.SerieNFeCab = "1"
         cab.NumeroNFeCab = TesteSefaz.ProximoNumero() : cab.DhEmissaoNFeCab = Date.Now : cab.TipoAmbienteNFeCab = "2 - HOMOLOGAÇÃO"
         cab.CNPJDestNFeCab = TesteSefaz.Cnpj : cab.UFDestNFeCab = TesteSefaz.UF : cab.NomeDestNFeCab = "EMPRESA TESTE LTDA"
@@ -33,6 +45,20 @@ Public Class NotaFiscalSefazTests
         ds.Cabecalho_NFe.AddCabecalho_NFeRow(cab)
         Call New Cabecalho_NFeTableAdapter().Update(ds.Cabecalho_NFe)
         Controle = cab.ControleNFeCab
+        If comItem Then
+            Dim item = ds.Itens_NFe.NewItens_NFeRow()
+            item.ControleNFeCabItensNFe = Controle : item.NumeroNFeCabItensNFe = cab.NumeroNFeCab : item.nItemNFe = 1 : item.cProdutoItensNFe = "1"
+            item.cEANItensNFe = "SEM GTIN" : item.NomeProdutoItensNFe = "PRODUTO" : item.NCMItensNFe = "84713012" : item.CFOPItensNFe = 5102
+            item.uComercializacaoItensNFe = "UN" : item.qComercializacaoItensNFe = 1D : item.vUnComercializacaoItensNFe = 100D : item.vProdutosItensNFe = 100D
+            item.IndicadorTotal = 1 : item.OrigemImpItensNFe = "0" : item.CSTImpItensNFe = "102" : item.CSTPISImpItensNFe = "01" : item.CSTCofinsImpItensNFe = "01"
+            Preenche(item)
+            ds.Itens_NFe.AddItens_NFeRow(item)
+            Call New Itens_NFeTableAdapter().Update(ds.Itens_NFe)
+            Dim fatura = ds.Fatura_NFe.NewFatura_NFeRow()
+            fatura.ControleNFeCabFat = Controle : fatura.nFaturaFat = cab.NumeroNFeCab : fatura.vOrigemFat = 100D : fatura.vDescFat = 0D : fatura.vLiquidoFat = 100D
+            ds.Fatura_NFe.AddFatura_NFeRow(fatura)
+            Call New Fatura_NFeTableAdapter().Update(ds.Fatura_NFe)
+        End If
         If autorizada Then
             Dim consulta As New ProtocoloNFe(TesteSefaz.Certificado(), TesteSefaz.Ambiente, Chave, TesteSefaz.CodUF, TesteSefaz.UF)
             consulta.EnviarSefaz()
@@ -91,6 +117,28 @@ Public Class NotaFiscalSefazTests
     Private Function Marcada(campo As String) As Boolean
         Return CBool(DadosNFeTests.Executa("SELECT " & campo & " FROM Cabecalho_NFe WHERE ControleNFeCab = " & Controle))
     End Function
+
+    <Fact>
+    Public Sub EnviadaEAutorizada()
+        ' The working folder is the program's: its schemas and the company's XML folders, as installed.
+        Directory.CreateDirectory(Path.Combine(Environment.CurrentDirectory, "Xsd40"))
+        For Each xsd In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Xsd40"))
+            File.Copy(xsd, Path.Combine(Environment.CurrentDirectory, "Xsd40", Path.GetFileName(xsd)))
+        Next
+        For Each pasta In {"1 - Gerados", "2 - Gerados e Assinados", "3 - Gerados Assinados e Validados", Path.Combine("4 - Enviados", "Mês " & Date.Now.ToString("MM-yyyy"))}
+            Directory.CreateDirectory(Path.Combine(Environment.CurrentDirectory, TesteSefaz.Cnpj, "Xml", pasta))
+        Next
+        Dim janela = Nota(False, True)
+        Dim textos = Mensagens.Respondendo(Sub() Clica(janela, "BtnGerarEnviarNFe"))
+        janela.Dispose()
+        Assert.True(Marcada("AutorizadaNFeCab"), String.Join(" | ", textos))
+        Dim protocolo = Protocolos().Single()
+        Assert.StartsWith("100 ", protocolo)
+        Chave = CStr(DadosNFeTests.Executa("SELECT ChaveNFeInfoProt FROM StatusInfoProt_NFe WHERE ControleNFeCabInfoProt = " & Controle))
+        Dim proc As New Xml.XmlDocument()
+        proc.Load(Arquivos("5 - Autorizadas").Single(Function(f) f.EndsWith("NFe" & Chave & ".xml")))
+        Assert.Equal("nfeProc", proc.DocumentElement.LocalName)
+    End Sub
 
     <Fact>
     Public Sub ConsultaDevolveAAutorizacaoDeUmaNotaSemRetorno()

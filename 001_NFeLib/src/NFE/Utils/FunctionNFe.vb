@@ -200,8 +200,9 @@ Namespace NFE.Utils
                 Directory.CreateDirectory(pathDir.Replace("\"c, Path.DirectorySeparatorChar))
 
             End If
-            ' An existing file with this name is overwritten.
-            Using xmlWriter As New XmlTextWriter(pathDir & "\" & nameFile, Encoding.UTF8)
+            ' An existing file with this name is overwritten. A name given as "\name" (so "\\" in the
+            ' path) is the same file.
+            Using xmlWriter As New XmlTextWriter((pathDir & "\" & nameFile).Replace("\"c, Path.DirectorySeparatorChar), Encoding.UTF8)
                 ' No indentation or line breaks are added, so the saved text keeps the document's
                 ' own whitespace.
                 xmlWriter.Formatting = Formatting.None
