@@ -110,6 +110,10 @@ Partial Public Class FrmNotaFiscal
             Me.Fatura_NFeTableAdapter.Fill(Me.DadosNFeDataSet.Fatura_NFe)
             FrmWait.Refresh()
             Me.StatusInfoProt_NFeTableAdapter.Fill(Me.DadosNFeDataSet.StatusInfoProt_NFe)
+            ' Under Mono the item grid keeps the empty list it was first bound to; bound again it
+            ' shows the items (GerarEnviarNFe40 reads them from the grid).
+            Itens_NFeDataGridView.DataSource = Nothing
+            Itens_NFeDataGridView.DataSource = Itens_NFeBindingSource
             FrmWait.Refresh()
             ' Only pending invoices take the current emitter. Every other status keeps the emitter
             ' stored on the header.
@@ -152,6 +156,10 @@ Partial Public Class FrmNotaFiscal
             Me.Fatura_NFeTableAdapter.Fill(Me.DadosNFeDataSet.Fatura_NFe)
             FrmWait.Refresh()
             Me.StatusInfoProt_NFeTableAdapter.Fill(Me.DadosNFeDataSet.StatusInfoProt_NFe)
+            ' Under Mono the item grid keeps the empty list it was first bound to; bound again it
+            ' shows the items (GerarEnviarNFe40 reads them from the grid).
+            Itens_NFeDataGridView.DataSource = Nothing
+            Itens_NFeDataGridView.DataSource = Itens_NFeBindingSource
             FrmWait.Refresh()
 
             FrmWait.Refresh()

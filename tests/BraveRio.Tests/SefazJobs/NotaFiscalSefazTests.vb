@@ -19,6 +19,10 @@ Public Class NotaFiscalSefazTests
 
     ' Opens the window (the program's default instance) on a new invoice of the company.
     Private Function Nota(autorizada As Boolean, Optional comItem As Boolean = False) As Form
+        ' A window left open by an earlier job is put away first.
+        For Each janelaAberta In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Name = "FrmNotaFiscal").ToList()
+            janelaAberta.Dispose()
+        Next
         Dim ds As New DadosNFeDataSet()
         Dim cab = ds.Cabecalho_NFe.NewCabecalho_NFeRow()
         If comItem Then
