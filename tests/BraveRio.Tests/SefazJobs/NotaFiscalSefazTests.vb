@@ -202,7 +202,7 @@ Public Class NotaFiscalSefazTests
     <Fact>
     Public Sub InutilizacaoDoNumeroPelaJanela()
         Dim janela = Nota(False)
-        Dim numero As Integer = CInt(NaJanela(Of TextBox)(janela, "NumeroNFeCabTextBox").Text)
+        Dim numero As Integer = CInt(DadosNFeTests.Executa("SELECT NumeroNFeCab FROM Cabecalho_NFe WHERE ControleNFeCab = " & Controle))
         Dim textos = Mensagens.Respondendo(Sub() Clica(janela, "BtnInultilizar"))
         janela.Dispose()
 
