@@ -587,6 +587,9 @@ Partial Public Class FrmNotaFiscal
             eventos.CancelamentoNFe()
         Else
             parametros.TipoEvento = NFeLib.TipoEvento.ConfirmacaoOperacao
+            ' The recipient's events go to the national environment (cOrgao 91).
+            parametros.CodUF = "91"
+            parametros.UF = "AN"
             eventos = New NFeLib.EventosNFe(parametros)
             eventos.ManifestacaoDestinatario()
         End If
