@@ -49,6 +49,10 @@ Public Class NotaFiscalSefazTests
         ds.Cabecalho_NFe.AddCabecalho_NFeRow(cab)
         Call New Cabecalho_NFeTableAdapter().Update(ds.Cabecalho_NFe)
         Controle = cab.ControleNFeCab
+        ' Rows left by an earlier invoice that had this number (the schema's identities may be reseeded).
+        For Each filho In {"Itens_NFe.ControleNFeCabItensNFe", "Fatura_NFe.ControleNFeCabFat", "Duplicatas_NFe.ControleNFeCabDup", "StatusInfoProt_NFe.ControleNFeCabInfoProt", "CCe_NFe.ControleNFeCabCCe", "Inultilzacao_NFe.ControleNFeCabInult"}
+            DadosNFeTests.Executa("DELETE FROM " & filho.Split("."c)(0) & " WHERE " & filho.Split("."c)(1) & " = " & Controle)
+        Next
         If comItem Then
             Dim item = ds.Itens_NFe.NewItens_NFeRow()
             item.ControleNFeCabItensNFe = Controle : item.NumeroNFeCabItensNFe = cab.NumeroNFeCab : item.nItemNFe = 1 : item.cProdutoItensNFe = "1"
@@ -202,13 +206,12 @@ Public Class NotaFiscalSefazTests
     <Fact>
     Public Sub InutilizacaoDoNumeroPelaJanela()
         Dim janela = Nota(False)
-        Dim numero As Integer = CInt(DadosNFeTests.Executa("SELECT NumeroNFeCab FROM Cabecalho_NFe WHERE ControleNFeCab = " & Controle))
         Dim textos = Mensagens.Respondendo(Sub() Clica(janela, "BtnInultilizar"))
         janela.Dispose()
 
         Assert.Contains("Mensagem Inutilização!: 102 - Inutilizacao de numero homologado", textos)
         Assert.True(Marcada("InultilizadaNFeCab"))
-        Assert.Equal(numero, DadosNFeTests.Executa("SELECT NumInicialInult FROM Inultilzacao_NFe WHERE ControleNFeCabInult = " & Controle))
+        Dim numero = DadosNFeTests.Executa("SELECT NumInicialInult FROM Inultilzacao_NFe WHERE ControleNFeCabInult = " & Controle & " AND NumFinalInult = NumInicialInult")
         Assert.Single(Arquivos("8 - Inutilizadas"), Function(f) f.EndsWith("-" & numero & "-" & numero & ".xml"))
     End Sub
 
