@@ -1,5 +1,7 @@
 Imports System.ComponentModel
 Imports System.Reflection
+Imports System.Text
+Imports System.Text.RegularExpressions
 Imports System.Windows.Forms
 Imports Microsoft.Reporting.WinForms
 
@@ -8,7 +10,7 @@ Imports Microsoft.Reporting.WinForms
 Friend Module JanelaDeRelatorio
 
     ''' <summary>The program's default instance of a form (My.Forms), as the program's code names it.</summary>
-    Friend Function Padrao(nome As String) As Form
+    Friend Function PorNome(nome As String) As Form
         Dim projeto = GetType(ItensNFe).Assembly.GetType("BraveRio.My.MyProject")
         Dim forms = projeto.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Nothing)
         Return CType(forms.GetType().GetProperty(nome).GetValue(forms), Form)
@@ -50,5 +52,14 @@ Friend Module JanelaDeRelatorio
                     Function(c) c.DataPropertyName, Function(c) Convert.ToString(linha.Cells(c.Index).Value))).ToList()
         Next
         Return r
+    End Function
+
+    ''' <summary>The text lines of a PDF that a stand-in wrote (ReportViewer, WebDanfe), wrapped lines joined.</summary>
+    Friend Function TextoDoPdf(arquivo As String) As String
+        Dim bruto = Encoding.GetEncoding(1252).GetString(File.ReadAllBytes(arquivo))
+        Assert.StartsWith("%PDF-", bruto)
+        Dim linhas = Regex.Matches(bruto, "\((.*)\) Tj T\*").Cast(Of Match)().Select(
+            Function(m) m.Groups(1).Value.Replace("\(", "(").Replace("\)", ")").Replace("\\", "\"))
+        Return String.Join(vbLf, linhas).Replace(vbLf & "    ", " ")
     End Function
 End Module

@@ -8,7 +8,7 @@ Public Class RelatoriosTests
 
     ''' <summary>The invoice window showing the invoice (the boxes the report windows read).</summary>
     Private Shared Function NotaNaJanela(nota As NotaDeTeste) As Form
-        Dim nf = Padrao("FrmNotaFiscal")
+        Dim nf = PorNome("FrmNotaFiscal")
         Campo(Of TextBox)(nf, "ControleNFeCabTextBox").Text = nota.ControleNFeCab.ToString()
         Campo(Of TextBox)(nf, "ControleEmitNFeCabTextBox").Text = nota.ControleEmitente.ToString()
         Campo(Of TextBox)(nf, "CnpjEmitenteTextBox").Text = NotaDeTeste.Cnpj
@@ -21,7 +21,7 @@ Public Class RelatoriosTests
         Dim nota As New NotaDeTeste()
         NotaNaJanela(nota)
 
-        Dim visto = Mostrado(Sub() Padrao("DanfeRetratoNFe").ShowDialog())
+        Dim visto = Mostrado(Sub() PorNome("DanfeRetratoNFe").ShowDialog())
 
         Assert.Equal("NFe" & nota.Chave, visto("CABECALHO").Single()("IdNFeCab"))
         Assert.Equal(nota.Numero.ToString(), visto("FATURA").Single()("nFaturaFat"))
@@ -40,7 +40,7 @@ Public Class RelatoriosTests
         Directory.SetCurrentDirectory(pasta)
         Try
             ' Opened by no other window: shown here, its button pressed.
-            Dim tela = Padrao("TabDanfeNFe")
+            Dim tela = PorNome("TabDanfeNFe")
             FechaMensagens.Durante(Sub() tela.Show())
             Dim visto = Mostra(tela)
             FechaMensagens.Durante(Sub() Campo(Of Button)(tela, "Button1").PerformClick())
@@ -50,9 +50,8 @@ Public Class RelatoriosTests
             Directory.SetCurrentDirectory(antes)
         End Try
 
-        Dim pdf = Encoding.GetEncoding(1252).GetString(File.ReadAllBytes(Path.Combine(pasta, NotaDeTeste.Cnpj, "PDF", nota.Chave & ".Pdf")))
+        Dim pdf = TextoDoPdf(Path.Combine(pasta, NotaDeTeste.Cnpj, "PDF", nota.Chave & ".Pdf"))
         Directory.Delete(pasta, True)
-        Assert.StartsWith("%PDF", pdf)
         Assert.Contains("NomeEmitente: Empresa " & nota.Marca, pdf)
         Assert.Contains("nProtocoloInfoProt: " & nota.Protocolo, pdf)
         Assert.Contains("Produto 2 " & nota.Marca, pdf)
@@ -63,7 +62,7 @@ Public Class RelatoriosTests
         Dim nota As New NotaDeTeste()
         NotaNaJanela(nota)
 
-        Dim visto = Mostrado(Sub() Padrao("ItensNFe").ShowDialog())
+        Dim visto = Mostrado(Sub() PorNome("ItensNFe").ShowDialog())
 
         Dim itens = visto("Itens")
         Assert.Equal({"Produto 1 " & nota.Marca, "Produto 2 " & nota.Marca}, itens.Select(Function(i) i("NomeProdutoItensNFe")))
