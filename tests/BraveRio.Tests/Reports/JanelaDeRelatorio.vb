@@ -5,16 +5,9 @@ Imports System.Text.RegularExpressions
 Imports System.Windows.Forms
 Imports Microsoft.Reporting.WinForms
 
-' The report windows as the tests see them: the program's default instances, their controls, and what their
+' The report windows as the tests see them: their controls, and what their
 ' report viewer shows (the grid of each data source, row by row as column -> text).
 Friend Module JanelaDeRelatorio
-
-    ''' <summary>The program's default instance of a form (My.Forms), as the program's code names it.</summary>
-    Friend Function PorNome(nome As String) As Form
-        Dim projeto = GetType(ItensNFe).Assembly.GetType("BraveRio.My.MyProject")
-        Dim forms = projeto.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Nothing)
-        Return CType(forms.GetType().GetProperty(nome).GetValue(forms), Form)
-    End Function
 
     ''' <summary>A control of a window by the name its designer gives it (Friend WithEvents).</summary>
     Friend Function Campo(Of T As Component)(janela As Object, nome As String) As T

@@ -8,7 +8,7 @@ Public Class RelatoriosTests
 
     ''' <summary>The invoice window showing the invoice (the boxes the report windows read).</summary>
     Private Shared Function NotaNaJanela(nota As NotaDeTeste) As Form
-        Dim nf = PorNome("FrmNotaFiscal")
+        Dim nf = Padrao(Of BraveRio.FrmNotaFiscal)()
         Campo(Of TextBox)(nf, "ControleNFeCabTextBox").Text = nota.ControleNFeCab.ToString()
         Campo(Of TextBox)(nf, "ControleEmitNFeCabTextBox").Text = nota.ControleEmitente.ToString()
         Campo(Of TextBox)(nf, "CnpjEmitenteTextBox").Text = NotaDeTeste.Cnpj
@@ -21,7 +21,7 @@ Public Class RelatoriosTests
         Dim nota As New NotaDeTeste()
         NotaNaJanela(nota)
 
-        Dim visto = Mostrado(Sub() PorNome("DanfeRetratoNFe").ShowDialog())
+        Dim visto = Mostrado(Sub() Padrao(Of BraveRio.DanfeRetratoNFe)().ShowDialog())
 
         Assert.Equal("NFe" & nota.Chave, visto("CABECALHO").Single()("IdNFeCab"))
         Assert.Equal(nota.Numero.ToString(), visto("FATURA").Single()("nFaturaFat"))
@@ -40,7 +40,7 @@ Public Class RelatoriosTests
         Directory.SetCurrentDirectory(pasta)
         Try
             ' Opened by no other window: shown here, its button pressed.
-            Dim tela = PorNome("TabDanfeNFe")
+            Dim tela = Padrao(Of BraveRio.TabDanfeNFe)()
             FechaMensagens.Durante(Sub() tela.Show())
             Dim visto = Mostra(tela)
             FechaMensagens.Durante(Sub() Campo(Of Button)(tela, "Button1").PerformClick())
@@ -62,7 +62,7 @@ Public Class RelatoriosTests
         Dim nota As New NotaDeTeste()
         NotaNaJanela(nota)
 
-        Dim visto = Mostrado(Sub() PorNome("ItensNFe").ShowDialog())
+        Dim visto = Mostrado(Sub() Padrao(Of BraveRio.ItensNFe)().ShowDialog())
 
         Dim itens = visto("Itens")
         Assert.Equal({"Produto 1 " & nota.Marca, "Produto 2 " & nota.Marca}, itens.Select(Function(i) i("NomeProdutoItensNFe")))
