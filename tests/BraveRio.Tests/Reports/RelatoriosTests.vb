@@ -68,4 +68,18 @@ Public Class RelatoriosTests
         Assert.Equal({"Produto 1 " & nota.Marca, "Produto 2 " & nota.Marca}, itens.Select(Function(i) i("NomeProdutoItensNFe")))
         Assert.Equal(20.5D, CDec(itens(1)("vProdutosItensNFe")))
     End Sub
+
+    <Fact>
+    Public Sub CorrectionLetterPrintShowsTheLetterAndTheInvoice()
+        Dim nota As New NotaDeTeste()
+        NotaNaJanela(nota)
+        Campo(Of TextBox)(Padrao(Of BraveRio.FrmPrincipalNFe)(), "ControleEmitenteTextBox").Text = nota.ControleEmitente.ToString()
+        Campo(Of TextBox)(Padrao(Of BraveRio.FrmCCe)(), "ControleNFeCabCCeTextBox").Text = nota.ControleNFeCab.ToString()
+
+        Dim visto = Mostrado(Sub() Padrao(Of BraveRio.FrmCCeImpressao)().ShowDialog())
+
+        Assert.Equal("Correção do endereço " & nota.Marca, visto("CCeNFe").Single()("TextoCorrecao"))
+        Assert.Equal(NotaDeTeste.Cnpj, visto("EmitenteNFe").Single()("CnpjEmitente"))
+        Assert.Equal(nota.Numero.ToString(), visto("CabNFe").Single()("NumeroNFeCab"))
+    End Sub
 End Class
