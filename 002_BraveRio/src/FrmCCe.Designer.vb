@@ -733,8 +733,8 @@ Partial Class FrmCCe
         '
         'CCe_NFeBindingSource
         '
-        Me.CCe_NFeBindingSource.DataMember = "Cabecalho_NFe_CCe_NFe"
         Me.CCe_NFeBindingSource.DataSource = Me.Cabecalho_NFeBindingSource
+        Me.CCe_NFeBindingSource.DataMember = "Cabecalho_NFe_CCe_NFe"
         '
         'DataGridViewTextBoxColumn3
         '

@@ -23,8 +23,9 @@ Friend Module JanelaDeRelatorio
             AddHandler relogio.Tick,
                 Sub()
                     For Each janela As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                        If janela.Modal AndAlso visto Is Nothing AndAlso janela.Controls.Find("ReportViewer1", True).Any() Then visto = Mostra(janela)
-                        If janela.Modal Then janela.Close()
+                        If Not janela.Modal OrElse Not janela.Visible Then Continue For
+                        If visto Is Nothing AndAlso janela.Controls.Find("ReportViewer1", True).Any() Then visto = Mostra(janela)
+                        janela.DialogResult = DialogResult.Cancel
                     Next
                 End Sub
             relogio.Start()

@@ -20,6 +20,9 @@ Friend Class NotaDeTeste
         Dim emitente = ds.Emitente_NFe.NewEmitente_NFeRow()
         emitente.CnpjEmitente = Cnpj
         emitente.NomeEmitente = "Empresa " & Marca
+        emitente.UFEmitente = "PA"
+        emitente.RegimeContabilCRTEmitente = "3"
+        emitente.IdCertEmitente = ""
         ds.Emitente_NFe.AddEmitente_NFeRow(emitente)
         Call New Emitente_NFeTableAdapter().Update(ds.Emitente_NFe)
         ControleEmitente = emitente.ControleEmitente
@@ -30,7 +33,13 @@ Friend Class NotaDeTeste
         cab.IdNFeCab = "NFe" & Chave
         cab.NumeroNFeCab = Numero
         cab.NomeDestNFeCab = "Cliente " & Marca
-        cab.vNotaFiscalNFeCab = 30.5D
+        cab.vNotaFiscalNFeCab = 30.75D
+        cab.vProdutosNFeCab = 30.75D
+        cab.DhEmissaoNFeCab = Date.Today
+        cab.ModFreteTranspNFeCab = "9 - Sem Frete."
+        cab.TipoAmbienteNFeCab = "2 - HOMOLOGAÇÃO"
+        cab.PendenteNFeCab = False
+        cab.AutorizadaNFeCab = True
         ds.Cabecalho_NFe.AddCabecalho_NFeRow(cab)
         Call New Cabecalho_NFeTableAdapter().Update(ds.Cabecalho_NFe)
         ControleNFeCab = cab.ControleNFeCab
@@ -51,7 +60,7 @@ Friend Class NotaDeTeste
         Dim fatura = ds.Fatura_NFe.NewFatura_NFeRow()
         fatura.ControleNFeCabFat = ControleNFeCab
         fatura.nFaturaFat = Numero
-        fatura.vLiquidoFat = 30.5D
+        fatura.vLiquidoFat = 30.75D
         ds.Fatura_NFe.AddFatura_NFeRow(fatura)
         Call New Fatura_NFeTableAdapter().Update(ds.Fatura_NFe)
 
