@@ -1,27 +1,40 @@
+Imports System.Reflection
 Imports System.Text
 Imports System.Windows.Forms
+Imports BraveRio
 
 ' The report windows (DANFE, DANFE to PDF, items report, correction letter print, web DANFE) for an invoice
-' inserted through the adapters, against the SQL Server stand-in (14330) and the web DANFE stand-in (18081).
+' inserted through the adapters and shown in the invoice window, against the SQL Server stand-in (14330) and
+' the web DANFE stand-in (18081).
 <Collection("DadosNFe")>
 Public Class RelatoriosTests
+    Implements IDisposable
 
-    ''' <summary>The invoice window showing the invoice (the boxes the report windows read).</summary>
-    Private Shared Function NotaNaJanela(nota As NotaDeTeste) As Form
-        Dim nf = Padrao(Of BraveRio.FrmNotaFiscal)()
-        Campo(Of TextBox)(nf, "ControleNFeCabTextBox").Text = nota.ControleNFeCab.ToString()
-        Campo(Of TextBox)(nf, "ControleEmitNFeCabTextBox").Text = nota.ControleEmitente.ToString()
-        Campo(Of TextBox)(nf, "CnpjEmitenteTextBox").Text = NotaDeTeste.Cnpj
-        Campo(Of TextBox)(nf, "ChaveNFeInfoProtTextBox").Text = nota.Chave
-        Return nf
-    End Function
+    Private ReadOnly nota As New NotaDeTeste()
+    Private ReadOnly nf As FrmNotaFiscal
+
+    ''' <summary>The invoice window open on the company's invoice (EmitenteUltimo), as the program opens it.</summary>
+    Public Sub New()
+        Dim tipo = GetType(FrmNotaFiscal).Assembly.GetType("BraveRio.My.MySettings")
+        tipo.GetProperty("EmitenteUltimo").SetValue(tipo.GetProperty("Default").GetValue(Nothing), nota.ControleEmitente)
+        nf = Padrao(Of FrmNotaFiscal)()
+        FechaMensagens.Durante(Sub() nf.Show())
+        Assert.Equal(nota.ControleNFeCab.ToString(), Campo(Of TextBox)(nf, "ControleNFeCabTextBox").Text)
+    End Sub
+
+    ''' <summary>Closes the invoice window (which shows the main window) and drops both default instances.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        FechaMensagens.Durante(Sub() nf.Close())
+        Dim projeto = GetType(FrmNotaFiscal).Assembly.GetType("BraveRio.My.MyProject")
+        Dim forms = projeto.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+        For Each nome In {"FrmNotaFiscal", "FrmPrincipalNFe"}
+            forms.GetType().GetProperty(nome).SetValue(forms, Nothing)
+        Next
+    End Sub
 
     <Fact>
-    Public Sub DanfeShowsHeaderItemsBillStatusAndIssuer()
-        Dim nota As New NotaDeTeste()
-        NotaNaJanela(nota)
-
-        Dim visto = Mostrado(Sub() Padrao(Of BraveRio.DanfeRetratoNFe)().ShowDialog())
+    Public Sub DanfeMenuShowsHeaderItemsBillStatusAndIssuer()
+        Dim visto = Mostrado(Sub() Campo(Of ToolStripMenuItem)(nf, "DanfeNFeToolStripMenuItem").PerformClick())
 
         Assert.Equal("NFe" & nota.Chave, visto("CABECALHO").Single()("IdNFeCab"))
         Assert.Equal(nota.Numero.ToString(), visto("FATURA").Single()("nFaturaFat"))
@@ -32,15 +45,12 @@ Public Class RelatoriosTests
 
     <Fact>
     Public Sub DanfePdfIsSavedUnderTheCompanysPdfFolder()
-        Dim nota As New NotaDeTeste()
-        NotaNaJanela(nota)
         Dim pasta = Path.Combine(Path.GetTempPath(), "danfe-" & nota.Marca)
         Directory.CreateDirectory(Path.Combine(pasta, NotaDeTeste.Cnpj, "PDF"))
         Dim antes = Directory.GetCurrentDirectory()
         Directory.SetCurrentDirectory(pasta)
         Try
-            ' Opened by no other window: shown here, its button pressed.
-            Dim tela = Padrao(Of BraveRio.TabDanfeNFe)()
+            Dim tela = Padrao(Of TabDanfeNFe)()
             FechaMensagens.Durante(Sub() tela.Show())
             Dim visto = Mostra(tela)
             FechaMensagens.Durante(Sub() Campo(Of Button)(tela, "Button1").PerformClick())
@@ -58,11 +68,8 @@ Public Class RelatoriosTests
     End Sub
 
     <Fact>
-    Public Sub ItensReportShowsTheInvoiceItems()
-        Dim nota As New NotaDeTeste()
-        NotaNaJanela(nota)
-
-        Dim visto = Mostrado(Sub() Padrao(Of BraveRio.ItensNFe)().ShowDialog())
+    Public Sub ItemsReportMenuShowsTheInvoiceItems()
+        Dim visto = Mostrado(Sub() Campo(Of ToolStripMenuItem)(nf, "ItensReportToolStripMenuItem").PerformClick())
 
         Dim itens = visto("Itens")
         Assert.Equal({"Produto 1 " & nota.Marca, "Produto 2 " & nota.Marca}, itens.Select(Function(i) i("NomeProdutoItensNFe")))
@@ -71,15 +78,44 @@ Public Class RelatoriosTests
 
     <Fact>
     Public Sub CorrectionLetterPrintShowsTheLetterAndTheInvoice()
-        Dim nota As New NotaDeTeste()
-        NotaNaJanela(nota)
-        Campo(Of TextBox)(Padrao(Of BraveRio.FrmPrincipalNFe)(), "ControleEmitenteTextBox").Text = nota.ControleEmitente.ToString()
-        Campo(Of TextBox)(Padrao(Of BraveRio.FrmCCe)(), "ControleNFeCabCCeTextBox").Text = nota.ControleNFeCab.ToString()
+        Campo(Of TextBox)(Padrao(Of FrmPrincipalNFe)(), "ControleEmitenteTextBox").Text = nota.ControleEmitente.ToString()
+        Dim cce = Padrao(Of FrmCCe)()
+        FechaMensagens.Durante(Sub() cce.Show())
 
-        Dim visto = Mostrado(Sub() Padrao(Of BraveRio.FrmCCeImpressao)().ShowDialog())
+        Dim visto = Mostrado(Sub() Campo(Of Button)(cce, "Button1").PerformClick())
+        cce.Close()
 
         Assert.Equal("Correção do endereço " & nota.Marca, visto("CCeNFe").Single()("TextoCorrecao"))
         Assert.Equal(NotaDeTeste.Cnpj, visto("EmitenteNFe").Single()("CnpjEmitente"))
         Assert.Equal(nota.Numero.ToString(), visto("CabNFe").Single()("NumeroNFeCab"))
+    End Sub
+
+    <Fact>
+    Public Sub WebDanfePdfIsMadeFromTheAuthorizedXml()
+        ' The authorized nfeProc where the authorization leaves it (AutorizacaoNFe), and the company's Pdf folder.
+        Dim pasta = Path.Combine(Path.GetTempPath(), "webdanfe-" & nota.Marca)
+        Dim autorizadas = Path.Combine(pasta, NotaDeTeste.Cnpj, "Xml", "5 - Autorizadas", "Mês " & Date.Now.ToString("MM-yyyy"))
+        Directory.CreateDirectory(autorizadas)
+        Directory.CreateDirectory(Path.Combine(pasta, NotaDeTeste.Cnpj, "Pdf"))
+        File.WriteAllText(Path.Combine(autorizadas, "NFe" & nota.Chave & ".xml"),
+            "<?xml version=""1.0"" encoding=""UTF-8""?><nfeProc versao=""4.00"" xmlns=""http://www.portalfiscal.inf.br/nfe""><NFe><infNFe Id=""NFe" & nota.Chave &
+            """ versao=""4.00""><ide><natOp>Venda</natOp><mod>55</mod><serie>1</serie><nNF>" & nota.Numero & "</nNF></ide><emit><CNPJ>" & NotaDeTeste.Cnpj &
+            "</CNPJ><xNome>Empresa " & nota.Marca & "</xNome></emit><det nItem=""1""><prod><cProd>P1</cProd><xProd>Produto 1 " & nota.Marca &
+            "</xProd><qCom>1.0000</qCom><vUnCom>10.25</vUnCom><vProd>10.25</vProd></prod></det><total><ICMSTot><vNF>10.25</vNF></ICMSTot></total></infNFe></NFe>" &
+            "<protNFe versao=""4.00""><infProt><chNFe>" & nota.Chave & "</chNFe><nProt>" & nota.Protocolo & "</nProt><cStat>100</cStat></infProt></protNFe></nfeProc>",
+            New UTF8Encoding(False))
+        Dim antes = Directory.GetCurrentDirectory()
+        Directory.SetCurrentDirectory(pasta)
+        Try
+            FechaMensagens.Durante(Sub() Campo(Of ToolStripMenuItem)(nf, "PdfToolStripMenuItem").PerformClick())
+        Finally
+            Directory.SetCurrentDirectory(antes)
+        End Try
+
+        Dim pdf = TextoDoPdf(Path.Combine(pasta, NotaDeTeste.Cnpj, "Pdf", "NFe" & nota.Chave & ".Pdf"))
+        Directory.Delete(pasta, True)
+        Assert.Contains("Chave de acesso: " & nota.Chave, pdf)
+        Assert.Contains("Emitente: Empresa " & nota.Marca, pdf)
+        Assert.Contains("Protocolo de autorização: " & nota.Protocolo, pdf)
     End Sub
 End Class
