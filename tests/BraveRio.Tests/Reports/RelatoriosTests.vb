@@ -50,6 +50,7 @@ Public Class RelatoriosTests
         Dim antes = Directory.GetCurrentDirectory()
         Directory.SetCurrentDirectory(pasta)
         Try
+            ' Shown as the main window's Danfe item shows it, while the invoice window holds the invoice.
             Dim tela = Padrao(Of TabDanfeNFe)()
             FechaMensagens.Durante(Sub() tela.Show())
             Dim visto = Mostra(tela)
