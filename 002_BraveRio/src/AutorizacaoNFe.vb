@@ -137,7 +137,7 @@ Module AutorizacaoNFe
             ' that is overwritten on every send, and once per invoice under "4 - Enviados".
             XmlDocRetornoProtLote.LoadXml(_NFeAutorizacao.XmlRetornoSefaz.OuterXml)
             XmlDocRetornoProtLote.Save(DiretorioNFS & "\" & Cnpj & "\4-nfe lote Retorno.xml")
-            XmlDocRetornoProtLote.Save(DiretorioXmlNFe & "\4 - Enviados\" & "ProtocoloAut_" & Form.IdNFeCabTextBox.Text & ".Xml")
+            SalvarXml(XmlDocRetornoProtLote, DiretorioXmlNFe & "\4 - Enviados", "ProtocoloAut_" & Form.IdNFeCabTextBox.Text & ".Xml")
         Catch ex As Exception
             FrmProc.listBoxMsg.Items.Add(ex.Message & "Lote Retorno")
         End Try
@@ -227,10 +227,9 @@ Module AutorizacaoNFe
 
                     Try
 
-                        ' If this save throws, for example because the monthly folder does not
-                        ' exist, the SalvarXml call below is skipped. The exception is caught
-                        ' and shown, and the form update further down still runs.
-                        XmlDocAssinadoValidadoEnviadoAutorizado.Save(DiretorioXmlNFeEnviado & "\" & "NFe_Enviada" & _NFeAutorizacao.RetornoSefaz.protNFe.infProt.chNFe & ".Xml")
+                        ' If this save throws, the SalvarXml call below is skipped. The exception
+                        ' is caught and shown, and the form update further down still runs.
+                        SalvarXml(XmlDocAssinadoValidadoEnviadoAutorizado, DiretorioXmlNFeEnviado, "NFe_Enviada" & _NFeAutorizacao.RetornoSefaz.protNFe.infProt.chNFe & ".Xml")
                         ' The authorized copy is named after chNFe from the protocol, not the
                         ' form's id, so it matches the key the tax authority returned.
                         SalvarXml(XmlDocAssinadoValidadoEnviadoAutorizado, DiretorioXmlNFeAutorizado, "\" & "NFe" & _NFeAutorizacao.RetornoSefaz.protNFe.infProt.chNFe & ".xml")

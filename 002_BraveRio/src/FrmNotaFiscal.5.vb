@@ -1257,7 +1257,7 @@ Partial Public Class FrmNotaFiscal
         DiretorioPublico.XmlDoc = Global.NFeLib.NFE.Utils.FunctionNFe.Serializar(DiretorioPublico.NFe4, Nothing)
 
         '' Salvar o XML na Pasta Padrão antes de assinar
-        DiretorioPublico.XmlDoc.Save(CnpjEmitenteTextBox.Text & "\Xml" & "\1 - Gerados" & "\" & IdNFeCabTextBox.Text & ".Xml")
+        Global.NFeLib.NFE.Utils.FunctionNFe.SalvarXml(DiretorioPublico.XmlDoc, CnpjEmitenteTextBox.Text & "\Xml" & "\1 - Gerados", IdNFeCabTextBox.Text & ".Xml")
         ' The folder paths start from the raw CNPJ text with no root, so they resolve against the
         ' current working directory. Saving throws if the folders do not exist.
         Global.NFeLib.NFE.Utils.FunctionNFe.SalvarXml(DiretorioPublico.XmlDoc, CnpjEmitenteTextBox.Text & "\Xml" & "\1 - Gerados" & "\" & IdNFeCabTextBox.Text, "Line.xml")
@@ -1270,7 +1270,7 @@ Partial Public Class FrmNotaFiscal
         DiretorioPublico.CertificadoDig = CertificadoDigital.SelecionarCertificado(IdCertEmitenteTextBox.Text)
 
         DiretorioPublico.XmlDocAssinado = CertificadoDigital.Assinar(DiretorioPublico.XmlDoc, "infNFe", DiretorioPublico.CertificadoDig)
-        DiretorioPublico.XmlDocAssinado.Save(CnpjEmitenteTextBox.Text & "\Xml" & "\2 - Gerados e Assinados" & "\" & IdNFeCabTextBox.Text & ".Xml")
+        Global.NFeLib.NFE.Utils.FunctionNFe.SalvarXml(DiretorioPublico.XmlDocAssinado, CnpjEmitenteTextBox.Text & "\Xml" & "\2 - Gerados e Assinados", IdNFeCabTextBox.Text & ".Xml")
         frmProc.ProgressBar1.Value = 55
         frmProc.Label1.Text = frmProc.ProgressBar1.Value & "%"
         frmProc.Refresh()
@@ -1298,7 +1298,7 @@ Partial Public Class FrmNotaFiscal
             ' XmlDocument is a reference type, so this is the same signed document object, not a
             ' copy.
             DiretorioPublico.XmlDocAssinadoValidado = DiretorioPublico.XmlDocAssinado
-            DiretorioPublico.XmlDocAssinadoValidado.Save(CnpjEmitenteTextBox.Text & "\Xml" & "\3 - Gerados Assinados e Validados" & "\" & IdNFeCabTextBox.Text & ".Xml")
+            Global.NFeLib.NFE.Utils.FunctionNFe.SalvarXml(DiretorioPublico.XmlDocAssinadoValidado, CnpjEmitenteTextBox.Text & "\Xml" & "\3 - Gerados Assinados e Validados", IdNFeCabTextBox.Text & ".Xml")
             Global.NFeLib.NFE.Utils.FunctionNFe.SalvarXml(DiretorioPublico.XmlDocAssinadoValidado, CnpjEmitenteTextBox.Text & "\Xml" & "\3 - Gerados Assinados e Validados" & "\" & IdNFeCabTextBox.Text, "LineAss.xml")
 
             frmProc.ProgressBar1.Value = 75

@@ -128,13 +128,10 @@ Public Class NotaFiscalSefazTests
 
     <Fact>
     Public Sub EnviadaEAutorizada()
-        ' The working folder is the program's: its schemas and the company's XML folders, as installed.
+        ' The working folder is the program's, with its schemas.
         Directory.CreateDirectory(Path.Combine(Environment.CurrentDirectory, "Xsd40"))
         For Each xsd In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Xsd40"))
             File.Copy(xsd, Path.Combine(Environment.CurrentDirectory, "Xsd40", Path.GetFileName(xsd)))
-        Next
-        For Each pasta In {"1 - Gerados", "2 - Gerados e Assinados", "3 - Gerados Assinados e Validados", Path.Combine("4 - Enviados", "Mês " & Date.Now.ToString("MM-yyyy"))}
-            Directory.CreateDirectory(Path.Combine(Environment.CurrentDirectory, TesteSefaz.Cnpj, "Xml", pasta))
         Next
         Dim janela = Nota(False, True)
         Dim textos = Mensagens.Respondendo(Sub() Clica(janela, "BtnGerarEnviarNFe"))
