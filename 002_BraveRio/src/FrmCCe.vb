@@ -3,13 +3,17 @@ Public Class FrmCCe
 #Region "Route Nova CCe"
     Private Sub NovaCCe()
         CCe_NFeBindingSource.AddNew()
+        ' The new letter is the current one before EndEdit commits it (under Mono AddNew leaves
+        ' the position where it was).
+        CCe_NFeBindingSource.MoveLast()
         CCe_NFeBindingSource.EndEdit()
 
         ' The "NFe" prefix is stripped so only the key digits remain.
         ChaveNFeCCeTextBox.Text = FrmNotaFiscal.IdNFeCabTextBox.Text.Replace("NFe", "")
 
-        ' Every new correction starts with sequence 1.
-        SeqEventoCCeTextBox.Text = 1
+        ' The list holds this invoice's corrections and the new one, so each new correction takes
+        ' the next sequence: 1, 2, 3...
+        SeqEventoCCeTextBox.Text = CCe_NFeBindingSource.Count
         CNPJEmpresaCCeTextBox.Text = FrmNotaFiscal.CnpjEmitenteTextBox.Text
     End Sub
 
@@ -31,6 +35,10 @@ Public Class FrmCCe
 
 #Region "Evento Load do FormulÃrio"
     Private Sub FrmCCe_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
+        ' Mono drops the relation named in the designer while both binding sources initialize;
+        ' naming it again, and resetting the header source once filled, lets the letters follow
+        ' the invoice there too.
+        CCe_NFeBindingSource.DataMember = "Cabecalho_NFe_CCe_NFe"
         If FrmNotaFiscal.Visible = True Then
             ' Loads only the header of the invoice open in FrmNotaFiscal. CCe_NFeBindingSource
             ' follows the Cabecalho_NFe_CCe_NFe relation, so both grids list only that invoice's
@@ -38,6 +46,7 @@ Public Class FrmCCe
             Me.Cabecalho_NFeTableAdapter.FillControleNFeCab(Me.DadosNFeDataSet.Cabecalho_NFe, CInt(FrmNotaFiscal.ControleNFeCabTextBox.Text))
         End If
         Me.CCe_NFeTableAdapter.Fill(Me.DadosNFeDataSet.CCe_NFe)
+        Cabecalho_NFeBindingSource.ResetBindings(True)
 
         ' Writes into the current correction row, if one is listed.
         ChaveNFeCCeTextBox.Text = FrmNotaFiscal.ChaveNFeInfoProtTextBox.Text

@@ -324,10 +324,55 @@ Partial Public Class FrmNotaFiscal
     End Sub
 
     Private Sub BtnInultilizar_Click(sender As Object, e As EventArgs) Handles BtnInultilizar.Click
+        Dim Selecao As Integer = MessageBox.Show("Inutilizar o Número " & NumeroNFeCabTextBox.Text & " da NFe?", "Mensagem Inutilização!", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+        If Selecao <> vbYes Then Exit Sub
 
+        ' The number of the open invoice is voided alone: the range starts and ends at it.
+        Dim Nota As DadosNFeDataSet.Cabecalho_NFeRow = CType(CType(Cabecalho_NFeBindingSource.Current, DataRowView).Row, DadosNFeDataSet.Cabecalho_NFeRow)
+        Dim parametros As New NFeLib.Classes.Structs.ParametrosInutilizacaoNFe
+        parametros.SerieCertDigital = CertificadoDigital.SelecionarCertificado(IdCertEmitenteTextBox.Text)
+        parametros.CodUF = My.Settings.UF
+        parametros.UF = UFEmitenteComboBox.Text
+        parametros.Ano = Date.Now.ToString("yy")
+        parametros.CnpjEmpresa = CnpjEmitenteTextBox.Text
+        parametros.SerieNF = Nota.SerieNFeCab
+        parametros.NumNFIni = Nota.NumeroNFeCab
+        parametros.NumNFFin = Nota.NumeroNFeCab
+        parametros.VersaoDados = "4.00"
+        parametros.TipoAmbiente = TipoAmbienteNFeCabComboBox.SelectedIndex + 1
+        parametros.Justificativa = "Numero " & Nota.NumeroNFeCab & " da NFe nao utilizado"
 
+        Dim inutilizacao As New NFeLib.InutilizacaoNFe(parametros)
+        inutilizacao.EnviarSefaz()
+        If inutilizacao.GetXmlProcInut Is Nothing Then
+            MessageBox.Show(inutilizacao.GetErros, "Mensagem Inutilização!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
 
+        ' The voided range is kept with the other voidings, tied to this invoice.
+        Dim Inutilizada As DadosNFeDataSet.Inultilzacao_NFeRow = DadosNFeDataSet.Inultilzacao_NFe.NewInultilzacao_NFeRow()
+        Inutilizada.ControleNFeCabInult = Nota.ControleNFeCab
+        Inutilizada.CnpjEmpresaInult = parametros.CnpjEmpresa
+        Inutilizada.ModNFeInult = My.Settings.Modelo
+        Inutilizada.AnoInult = parametros.Ano
+        Inutilizada.SerieInult = parametros.SerieNF
+        Inutilizada.NumInicialInult = parametros.NumNFIni
+        Inutilizada.NumFinalInult = parametros.NumNFFin
+        Inutilizada.MotivoInult = parametros.Justificativa
+        DadosNFeDataSet.Inultilzacao_NFe.AddInultilzacao_NFeRow(Inutilizada)
+        Call New DadosNFeDataSetTableAdapters.Inultilzacao_NFeTableAdapter().Update(DadosNFeDataSet.Inultilzacao_NFe)
 
+        Dim DataFinal As String = System.DateTime.Now.ToString("MM") & "-" & System.DateTime.Now.ToString("yyyy")
+        NFeLib.NFE.Utils.FunctionNFe.SalvarXml(inutilizacao.GetXmlProcInut, CnpjEmitenteTextBox.Text & "\Xml\8 - Inutilizadas\" & "Mês " & DataFinal,
+                                               "Inut" & parametros.SerieNF & "-" & parametros.NumNFIni & "-" & parametros.NumNFFin & ".xml")
+
+        Nota.PendenteNFeCab = False
+        Nota.RejeitadaNFeCab = False
+        Nota.SemRetornoNFeCab = False
+        Nota.InultilizadaNFeCab = True
+        Cabecalho_NFeTableAdapter.Update(DadosNFeDataSet.Cabecalho_NFe)
+        CarregaDadosAtual()
+        MessageBox.Show(inutilizacao.GetRetInutNFe.infInut.cStat & " - " & inutilizacao.GetRetInutNFe.infInut.xMotivo, "Mensagem Inutilização!", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
     Private Sub StatusNFeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StatusNFeToolStripMenuItem.Click
 
@@ -337,15 +382,99 @@ Partial Public Class FrmNotaFiscal
 
 
     Public Sub ProcessarEventoNFe40(ByVal evento As String)
-        '.....Todos os Novos processos do cancelamento podem ser verfiados no arquivo...
-        '         RM.Autorizacao\Module1.vb
+        ' "CCE": the correction letter open in FrmCCe, with its key, sequence and text, from the
+        ' company of this invoice.
+        Dim parametros As New NFeLib.Classes.Structs.ParametrosEventoNFe
+        parametros.CertDigital = CertificadoDigital.SelecionarCertificado(IdCertEmitenteTextBox.Text)
+        parametros.ChaveNFe = FrmCCe.ChaveNFeCCeTextBox.Text
+        parametros.CnpjEmpresa = FrmCCe.CNPJEmpresaCCeTextBox.Text
+        ' The key begins with the UF code of the NF-e.
+        parametros.CodUF = parametros.ChaveNFe.Substring(0, 2)
+        parametros.UF = UFEmitenteComboBox.Text
+        parametros.TipoAmbiente = TipoAmbienteNFeCabComboBox.SelectedIndex + 1
+        parametros.VersaoDados = "1.00"
+        parametros.SeqEvento = FrmCCe.SeqEventoCCeTextBox.Text
+        parametros.TipoEvento = NFeLib.TipoEvento.CartaCorrecao
+        parametros.DescricaoEvento = "Carta de Correcao"
+        parametros.TextoCorrecaoCCe = FrmCCe.TextoCorrecaoRichTextBox.Text
+
+        Dim eventos As New NFeLib.EventosNFe(parametros)
+        eventos.CCeNFe()
+        If eventos.GetRetEnvioEvento Is Nothing Then
+            MessageBox.Show(eventos.GetErros, "Mensagem CCe!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+
+        ' The letter as sent and the authority's answer go into the correction letter's row.
+        Dim retorno As NFeLib.NFE.BaseNF.Servicos.RecepcaoEvento.infEventoRet = eventos.GetRetEnvioEvento.retEvento(0).infEvento
+        Dim Carta As DadosNFeDataSet.CCe_NFeRow = CType(CType(FrmCCe.CCe_NFeBindingSource.Current, DataRowView).Row, DadosNFeDataSet.CCe_NFeRow)
+        Carta.ChaveNFeCCe = parametros.ChaveNFe
+        Carta.CNPJEmpresaCCe = parametros.CnpjEmpresa
+        Carta.SeqEventoCCe = parametros.SeqEvento
+        Carta.TextoCorrecao = parametros.TextoCorrecaoCCe
+        Carta.cStatusCCe = retorno.cStat
+        Carta.MotivoStatusCCe = retorno.xMotivo
+        Carta.TipoEventoCCe = retorno.tpEvento
+        Carta.EventoCCe = retorno.xEvento
+        Carta.DhRecbtoCCe = Date.Parse(retorno.dhRegEvento)
+        If retorno.nProt IsNot Nothing Then Carta.ProtocoloCCe = retorno.nProt
+        FrmCCe.CCe_NFeTableAdapter.Update(FrmCCe.DadosNFeDataSet.CCe_NFe)
+
+        If eventos.GetXmlProcEvento IsNot Nothing Then
+            Dim DataFinal As String = System.DateTime.Now.ToString("MM") & "-" & System.DateTime.Now.ToString("yyyy")
+            NFeLib.NFE.Utils.FunctionNFe.SalvarXml(eventos.GetXmlProcEvento, CnpjEmitenteTextBox.Text & "\Xml\9 - CCe\" & "Mês " & DataFinal,
+                                                   "CCe" & parametros.ChaveNFe & "-" & parametros.SeqEvento & ".xml")
+        End If
+        MessageBox.Show(retorno.cStat & " - " & retorno.xMotivo, "Mensagem CCe!", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     Public Sub CartaCorrecao()
     End Sub
 
     Private Sub ConsultaNFeSefaz()
+        Dim Nota As DadosNFeDataSet.Cabecalho_NFeRow = CType(CType(Cabecalho_NFeBindingSource.Current, DataRowView).Row, DadosNFeDataSet.Cabecalho_NFeRow)
+        Dim chave As String = IdNFeCabTextBox.Text.Replace("NFe", "")
+        ' The key begins with the UF code of the NF-e.
+        Dim consulta As New NFeLib.ProtocoloNFe(CertificadoDigital.SelecionarCertificado(IdCertEmitenteTextBox.Text), TipoAmbienteNFeCabComboBox.SelectedIndex + 1,
+                                                chave, chave.Substring(0, 2), UFEmitenteComboBox.Text)
+        consulta.EnviarSefaz()
+        If consulta.GetRetConsSitNFe Is Nothing Then
+            MessageBox.Show(consulta.GetErros, "Mensagem Consulta!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
 
+        ' The status SEFAZ keeps for the key becomes the invoice's status.
+        Dim retorno As NFeLib.NFE.BaseNF.Servicos.ConsSitNFe.retConsSitNFe = consulta.GetRetConsSitNFe
+        Dim Status As String = ""
+        Select Case retorno.cStat
+            Case "100"
+                Status = "AutorizadaNFeCab"
+            Case "101", "151", "155"
+                Status = "CanceladaNFeCab"
+            Case "110", "301", "302"
+                Status = "DenegadaNFeCab"
+        End Select
+        If Status <> "" Then
+            For Each Campo As String In {"PendenteNFeCab", "SemRetornoNFeCab", "AutorizadaNFeCab", "DenegadaNFeCab", "RejeitadaNFeCab", "CanceladaNFeCab", "InultilizadaNFeCab"}
+                Nota(Campo) = (Campo = Status)
+            Next
+        End If
+        ' An invoice sent without an answer gets its authorization protocol from the query.
+        If retorno.protNFe IsNot Nothing AndAlso Nota.GetStatusInfoProt_NFeRows().Length = 0 Then
+            Dim Protocolo As DadosNFeDataSet.StatusInfoProt_NFeRow = DadosNFeDataSet.StatusInfoProt_NFe.NewStatusInfoProt_NFeRow()
+            Protocolo.ControleNFeCabInfoProt = Nota.ControleNFeCab
+            Protocolo.cStatusInfoProt = retorno.protNFe.infProt.cStat
+            Protocolo.nProtocoloInfoProt = retorno.protNFe.infProt.nProt
+            Protocolo.ChaveNFeInfoProt = retorno.protNFe.infProt.chNFe
+            Protocolo.MotivoInfoProt = retorno.protNFe.infProt.xMotivo
+            Protocolo.DhRecbtoInfoProt = Date.Parse(retorno.protNFe.infProt.dhRecbto)
+            Protocolo.DigValidadorInfoProt = retorno.protNFe.infProt.digVal
+            DadosNFeDataSet.StatusInfoProt_NFe.AddStatusInfoProt_NFeRow(Protocolo)
+            StatusInfoProt_NFeTableAdapter.Update(DadosNFeDataSet.StatusInfoProt_NFe)
+        End If
+        Cabecalho_NFeTableAdapter.Update(DadosNFeDataSet.Cabecalho_NFe)
+        CarregaDadosAtual()
+        MessageBox.Show(retorno.cStat & " - " & retorno.xMotivo, "Mensagem Consulta!", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
     Private Sub ConsultaNFeSefazDup()
 

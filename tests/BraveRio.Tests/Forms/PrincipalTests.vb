@@ -22,6 +22,8 @@ Public Class PrincipalTests
 
         Dim menu As New Dictionary(Of ToolStripMenuItem, Type) From {
             {principal.EmitirNFeToolStripMenuItem, GetType(FrmNotaFiscal)},
+            {principal.CancelamentoToolStripMenuItem, GetType(CancelamentoNFeChave)},
+            {principal.InutilizacaoToolStripMenuItem, GetType(FrmInultilizar)},
             {principal.NotasPorEmpresaToolStripMenuItem, GetType(FrmNotasPorEmpresa)},
             {principal.ArquivosXmlToolStripMenuItem, GetType(FrmArquivosXml)},
             {principal.ClientesToolStripMenuItem, GetType(FrmClientes)},

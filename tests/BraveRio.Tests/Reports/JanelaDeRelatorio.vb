@@ -1,5 +1,7 @@
 Imports System.ComponentModel
 Imports System.Reflection
+Imports System.Text
+Imports System.Text.RegularExpressions
 Imports System.Windows.Forms
 Imports Microsoft.Reporting.WinForms
 
@@ -21,8 +23,9 @@ Friend Module JanelaDeRelatorio
             AddHandler relogio.Tick,
                 Sub()
                     For Each janela As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                        If janela.Modal AndAlso visto Is Nothing AndAlso janela.Controls.Find("ReportViewer1", True).Any() Then visto = Mostra(janela)
-                        If janela.Modal Then janela.Close()
+                        If Not janela.Modal OrElse Not janela.Visible Then Continue For
+                        If visto Is Nothing AndAlso janela.Controls.Find("ReportViewer1", True).Any() Then visto = Mostra(janela)
+                        janela.DialogResult = DialogResult.Cancel
                     Next
                 End Sub
             relogio.Start()
@@ -43,5 +46,14 @@ Friend Module JanelaDeRelatorio
                     Function(c) c.DataPropertyName, Function(c) Convert.ToString(linha.Cells(c.Index).Value))).ToList()
         Next
         Return r
+    End Function
+
+    ''' <summary>The text lines of a PDF that a stand-in wrote (ReportViewer, WebDanfe), wrapped lines joined.</summary>
+    Friend Function TextoDoPdf(arquivo As String) As String
+        Dim bruto = Encoding.GetEncoding(1252).GetString(File.ReadAllBytes(arquivo))
+        Assert.StartsWith("%PDF-", bruto)
+        Dim linhas = Regex.Matches(bruto, "\((.*)\) Tj T\*").Cast(Of Match)().Select(
+            Function(m) m.Groups(1).Value.Replace("\(", "(").Replace("\)", ")").Replace("\\", "\"))
+        Return String.Join(vbLf, linhas).Replace(vbLf & "    ", " ")
     End Function
 End Module
