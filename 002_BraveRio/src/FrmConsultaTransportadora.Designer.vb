@@ -288,7 +288,7 @@ Partial Class FrmConsultaTransportadora
         '
         'ControleCadTranspTextBox
         '
-        Me.ControleCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "ControleCadTransp", True))
+        Me.ControleCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "ControleCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.ControleCadTranspTextBox.Location = New System.Drawing.Point(199, 44)
         Me.ControleCadTranspTextBox.Name = "ControleCadTranspTextBox"
         Me.ControleCadTranspTextBox.Size = New System.Drawing.Size(140, 23)
@@ -306,7 +306,7 @@ Partial Class FrmConsultaTransportadora
         '
         'CNPJCadTranspMaskedTextBox
         '
-        Me.CNPJCadTranspMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "CNPJCadTransp", True))
+        Me.CNPJCadTranspMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "CNPJCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.CNPJCadTranspMaskedTextBox.Location = New System.Drawing.Point(199, 74)
         Me.CNPJCadTranspMaskedTextBox.Name = "CNPJCadTranspMaskedTextBox"
         Me.CNPJCadTranspMaskedTextBox.Size = New System.Drawing.Size(140, 23)
@@ -314,7 +314,7 @@ Partial Class FrmConsultaTransportadora
         '
         'NomeCadTranspTextBox
         '
-        Me.NomeCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "NomeCadTransp", True))
+        Me.NomeCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "NomeCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.NomeCadTranspTextBox.Location = New System.Drawing.Point(199, 104)
         Me.NomeCadTranspTextBox.Name = "NomeCadTranspTextBox"
         Me.NomeCadTranspTextBox.Size = New System.Drawing.Size(140, 23)
@@ -322,7 +322,7 @@ Partial Class FrmConsultaTransportadora
         '
         'IECadTranspMaskedTextBox
         '
-        Me.IECadTranspMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "IECadTransp", True))
+        Me.IECadTranspMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "IECadTransp", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.IECadTranspMaskedTextBox.Location = New System.Drawing.Point(199, 134)
         Me.IECadTranspMaskedTextBox.Name = "IECadTranspMaskedTextBox"
         Me.IECadTranspMaskedTextBox.Size = New System.Drawing.Size(140, 23)
@@ -330,7 +330,7 @@ Partial Class FrmConsultaTransportadora
         '
         'EnderecoCadTranspTextBox
         '
-        Me.EnderecoCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "EnderecoCadTransp", True))
+        Me.EnderecoCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "EnderecoCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.EnderecoCadTranspTextBox.Location = New System.Drawing.Point(199, 164)
         Me.EnderecoCadTranspTextBox.Name = "EnderecoCadTranspTextBox"
         Me.EnderecoCadTranspTextBox.Size = New System.Drawing.Size(140, 23)
@@ -338,7 +338,7 @@ Partial Class FrmConsultaTransportadora
         '
         'MunicipioCadTranspTextBox
         '
-        Me.MunicipioCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "MunicipioCadTransp", True))
+        Me.MunicipioCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "MunicipioCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.MunicipioCadTranspTextBox.Location = New System.Drawing.Point(199, 194)
         Me.MunicipioCadTranspTextBox.Name = "MunicipioCadTranspTextBox"
         Me.MunicipioCadTranspTextBox.Size = New System.Drawing.Size(140, 23)
@@ -346,7 +346,7 @@ Partial Class FrmConsultaTransportadora
         '
         'UFCadTranspComboBox
         '
-        Me.UFCadTranspComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "UFCadTransp", True))
+        Me.UFCadTranspComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "UFCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.UFCadTranspComboBox.FormattingEnabled = True
         Me.UFCadTranspComboBox.Location = New System.Drawing.Point(199, 224)
         Me.UFCadTranspComboBox.Name = "UFCadTranspComboBox"
@@ -355,7 +355,7 @@ Partial Class FrmConsultaTransportadora
         '
         'PlacaVeicCadTranspTextBox
         '
-        Me.PlacaVeicCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "PlacaVeicCadTransp", True))
+        Me.PlacaVeicCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "PlacaVeicCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.PlacaVeicCadTranspTextBox.Location = New System.Drawing.Point(199, 255)
         Me.PlacaVeicCadTranspTextBox.Name = "PlacaVeicCadTranspTextBox"
         Me.PlacaVeicCadTranspTextBox.Size = New System.Drawing.Size(140, 23)
@@ -363,7 +363,7 @@ Partial Class FrmConsultaTransportadora
         '
         'UFVeicCadTranspComboBox
         '
-        Me.UFVeicCadTranspComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "UFVeicCadTransp", True))
+        Me.UFVeicCadTranspComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "UFVeicCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.UFVeicCadTranspComboBox.FormattingEnabled = True
         Me.UFVeicCadTranspComboBox.Location = New System.Drawing.Point(199, 285)
         Me.UFVeicCadTranspComboBox.Name = "UFVeicCadTranspComboBox"
@@ -372,7 +372,7 @@ Partial Class FrmConsultaTransportadora
         '
         'RNTCVeicCadTranspTextBox
         '
-        Me.RNTCVeicCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "RNTCVeicCadTransp", True))
+        Me.RNTCVeicCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "RNTCVeicCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.RNTCVeicCadTranspTextBox.Location = New System.Drawing.Point(199, 316)
         Me.RNTCVeicCadTranspTextBox.Name = "RNTCVeicCadTranspTextBox"
         Me.RNTCVeicCadTranspTextBox.Size = New System.Drawing.Size(140, 23)
@@ -380,7 +380,7 @@ Partial Class FrmConsultaTransportadora
         '
         'QVolumesVolCadTranspTextBox
         '
-        Me.QVolumesVolCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "qVolumesVolCadTransp", True))
+        Me.QVolumesVolCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "qVolumesVolCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.QVolumesVolCadTranspTextBox.Location = New System.Drawing.Point(199, 346)
         Me.QVolumesVolCadTranspTextBox.Name = "QVolumesVolCadTranspTextBox"
         Me.QVolumesVolCadTranspTextBox.Size = New System.Drawing.Size(140, 23)
@@ -388,7 +388,7 @@ Partial Class FrmConsultaTransportadora
         '
         'EspecieVolCadTranspComboBox
         '
-        Me.EspecieVolCadTranspComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "EspecieVolCadTransp", True))
+        Me.EspecieVolCadTranspComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "EspecieVolCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.EspecieVolCadTranspComboBox.FormattingEnabled = True
         Me.EspecieVolCadTranspComboBox.Location = New System.Drawing.Point(199, 376)
         Me.EspecieVolCadTranspComboBox.Name = "EspecieVolCadTranspComboBox"
@@ -397,7 +397,7 @@ Partial Class FrmConsultaTransportadora
         '
         'MarcaVolCadTranspComboBox
         '
-        Me.MarcaVolCadTranspComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "MarcaVolCadTransp", True))
+        Me.MarcaVolCadTranspComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "MarcaVolCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.MarcaVolCadTranspComboBox.FormattingEnabled = True
         Me.MarcaVolCadTranspComboBox.Location = New System.Drawing.Point(199, 407)
         Me.MarcaVolCadTranspComboBox.Name = "MarcaVolCadTranspComboBox"
@@ -406,7 +406,7 @@ Partial Class FrmConsultaTransportadora
         '
         'NVolumesCadTranspTextBox
         '
-        Me.NVolumesCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "nVolumesCadTransp", True))
+        Me.NVolumesCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "nVolumesCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.NVolumesCadTranspTextBox.Location = New System.Drawing.Point(199, 438)
         Me.NVolumesCadTranspTextBox.Name = "NVolumesCadTranspTextBox"
         Me.NVolumesCadTranspTextBox.Size = New System.Drawing.Size(140, 23)
@@ -414,7 +414,7 @@ Partial Class FrmConsultaTransportadora
         '
         'PesoLiqCadTranspTextBox
         '
-        Me.PesoLiqCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "PesoLiqCadTransp", True))
+        Me.PesoLiqCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "PesoLiqCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.PesoLiqCadTranspTextBox.Location = New System.Drawing.Point(199, 468)
         Me.PesoLiqCadTranspTextBox.Name = "PesoLiqCadTranspTextBox"
         Me.PesoLiqCadTranspTextBox.Size = New System.Drawing.Size(140, 23)
@@ -422,7 +422,7 @@ Partial Class FrmConsultaTransportadora
         '
         'PesoBrutoCadTranspTextBox
         '
-        Me.PesoBrutoCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "PesoBrutoCadTransp", True))
+        Me.PesoBrutoCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "PesoBrutoCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.PesoBrutoCadTranspTextBox.Location = New System.Drawing.Point(199, 498)
         Me.PesoBrutoCadTranspTextBox.Name = "PesoBrutoCadTranspTextBox"
         Me.PesoBrutoCadTranspTextBox.Size = New System.Drawing.Size(140, 23)

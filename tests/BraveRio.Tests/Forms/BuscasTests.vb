@@ -97,4 +97,21 @@ Public Class BuscasTests
         Janelas.Fecha(cadastro)
     End Sub
 
+    <Fact>
+    Public Sub CarrierSearchBringsTheCarrierBackToItsRegister()
+        Dim nome = "TRANSPORTADORA " & Janelas.Marca()
+        Janelas.Consulta("INSERT INTO Transportadora_NFe (NomeCadTransp, UFCadTransp) VALUES (@p0, 'PA')", nome)
+        Dim transportadoras = Janelas.Padrao(Of FrmTransportadora)()
+        transportadoras.Show()
+        Janelas.Durante(Of FrmConsultaTransportadora)(DialogResult.OK,
+            Sub(busca)
+                busca.TextBox1.Text = nome.Substring(15)
+                busca.Button2.PerformClick()
+            End Sub,
+            Sub() transportadoras.BtnLocalizar.PerformClick())
+        Assert.Equal(1, transportadoras.DadosNFeDataSet.Transportadora_NFe.Count)
+        Assert.Equal(nome, transportadoras.NomeCadTranspTextBox.Text)
+        Janelas.Fecha(transportadoras)
+    End Sub
+
 End Class
