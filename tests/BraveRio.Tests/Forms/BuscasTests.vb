@@ -114,4 +114,20 @@ Public Class BuscasTests
         Janelas.Fecha(transportadoras)
     End Sub
 
+    <Fact>
+    Public Sub RecipientSearchBringsTheRecipientBackToItsRegister()
+        Dim nome = "DESTINATARIO " & Janelas.Marca()
+        Janelas.Consulta("INSERT INTO Destinatario_NFe (NomeCadDest, CNPJCadDest) VALUES (@p0, '11222333000181')", nome)
+        Dim destinatarios = Janelas.Padrao(Of FrmDestinatarios)()
+        destinatarios.Show()
+        Janelas.Durante(Of FrmConsultaDestinatarios)(DialogResult.OK,
+            Sub(busca)
+                busca.TextBoxPesquisa.Text = nome.Substring(13)
+                Janelas.Tecla(busca.Destinatario_NFeDataGridView, Keys.Return)
+            End Sub,
+            Sub() destinatarios.BtnLocalizar.PerformClick())
+        Assert.Equal(nome, destinatarios.NomeCadDestTextBox.Text)
+        Janelas.Fecha(destinatarios)
+    End Sub
+
 End Class
