@@ -2078,7 +2078,7 @@ Partial Class FrmNotaFiscal
         Me.VICMSDIFImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VICMSDIFImpItensNFeTextBox.TabIndex = 12
         'MotDestICMSImpItensNFeTextBox
-        Me.MotDestICMSImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "MotDestICMSImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.MotDestICMSImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "MotDestICMSImpItensNFe", True))
         Me.MotDestICMSImpItensNFeTextBox.Location = New System.Drawing.Point(166, 56)
         Me.MotDestICMSImpItensNFeTextBox.Name = "MotDestICMSImpItensNFeTextBox"
         Me.MotDestICMSImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
@@ -2104,7 +2104,7 @@ Partial Class FrmNotaFiscal
         Me.GroupBox10.TabIndex = 16
         Me.GroupBox10.Text = "ICMS ST"
         'ModBaseCalcSTImpItensNFeTextBox
-        Me.ModBaseCalcSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "ModBaseCalcSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ModBaseCalcSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "ModBaseCalcSTImpItensNFe", True))
         Me.ModBaseCalcSTImpItensNFeTextBox.Location = New System.Drawing.Point(6, 20)
         Me.ModBaseCalcSTImpItensNFeTextBox.Name = "ModBaseCalcSTImpItensNFeTextBox"
         Me.ModBaseCalcSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)

@@ -130,4 +130,32 @@ Public Class BuscasTests
         Janelas.Fecha(destinatarios)
     End Sub
 
+    <Fact>
+    Public Sub ProductChosenInTheSearchGoesOnTheInvoice()
+        Dim nome = "PRODUTO " & Janelas.Marca()
+        Janelas.Consulta("INSERT INTO CadastroItens_NFe (cProdutoCadItensNFe, NomeProdutoCadItensNFe, NCMCadItensNFe, CFOPCadItensNFe, uComercializacaoCadItensNFe, qComercializacaoCadItensNFe, vUnComercializacaoCadItensNFe) VALUES ('77', @p0, '00000000', 5102, 'UN', 1, 12.5)", nome)
+        Janelas.Consulta("INSERT INTO Emitente_NFe (CnpjEmitente, NomeEmitente, UFEmitente, RegimeContabilCRTEmitente, IdCertEmitente) VALUES ('44555666000177', @p0, 'PA', '3', '')", "EMPRESA " & nome)
+        Dim emitente = CInt(Janelas.Consulta("SELECT ControleEmitente FROM Emitente_NFe WHERE NomeEmitente = @p0", "EMPRESA " & nome))
+        Janelas.Consulta("INSERT INTO Cabecalho_NFe (NumeroNFeCab, ControleEmitNFeCab, NomeDestNFeCab, ModFreteTranspNFeCab, TipoAmbienteNFeCab, PendenteNFeCab, AutorizadaNFeCab) VALUES (1, @p0, 'CLIENTE', '9 - Sem Frete.', '2 - HOMOLOGAÇÃO', 1, 0)", emitente)
+        Dim anterior = Global.BraveRio.My.MySettings.Default.EmitenteUltimo
+        Global.BraveRio.My.MySettings.Default.EmitenteUltimo = emitente
+        Dim nota = Janelas.Padrao(Of FrmNotaFiscal)()
+        Try
+            Janelas.Respondendo(DialogResult.OK, Sub() nota.Show())
+            nota.TextBoxProdutoFB.Text = nome
+            Janelas.Durante(Of FrmConsultaProdutos)(DialogResult.OK,
+                Sub(busca)
+                    busca.TextBoxPesquisa.Text = nome.Substring(8)
+                    Janelas.Tecla(busca.CadastroItens_NFeDataGridView, Keys.Return)
+                End Sub,
+                Sub() Janelas.Tecla(nota.TextBoxProdutoFB, Keys.Enter))
+            Assert.Equal(nome, nota.NomeProdutoItensNFeTextBox.Text)
+            Assert.Equal("77", nota.CProdutoItensNFeTextBox.Text)
+        Finally
+            Global.BraveRio.My.MySettings.Default.EmitenteUltimo = anterior
+            Janelas.Respondendo(DialogResult.No, Sub() Janelas.Fecha(nota))
+            Janelas.Fecha(Janelas.Padrao(Of FrmPrincipalNFe)())
+        End Try
+    End Sub
+
 End Class
