@@ -158,4 +158,37 @@ Public Class BuscasTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub CustomerChosenInTheSearchBecomesTheInvoiceRecipient()
+        Dim nome = "CLIENTE " & Janelas.Marca()
+        Janelas.Consulta("INSERT INTO TAB_CLIENTE (NomeCliente, CGCCliente, JuridicaCliente, FisicaCliente, CidadeCliente, EstadoCliente) VALUES (@p0, '11222333000181', 1, 0, 'BELEM', 'PA')", nome)
+        Janelas.Consulta("INSERT INTO Emitente_NFe (CnpjEmitente, NomeEmitente, UFEmitente, RegimeContabilCRTEmitente, IdCertEmitente) VALUES ('44555666000177', @p0, 'PA', '3', '')", "EMPRESA " & nome)
+        Dim emitente = CInt(Janelas.Consulta("SELECT ControleEmitente FROM Emitente_NFe WHERE NomeEmitente = @p0", "EMPRESA " & nome))
+        Janelas.Consulta("INSERT INTO Cabecalho_NFe (NumeroNFeCab, ControleEmitNFeCab, NomeDestNFeCab, ModFreteTranspNFeCab, TipoAmbienteNFeCab, PendenteNFeCab, AutorizadaNFeCab) VALUES (1, @p0, 'ANTIGO', '9 - Sem Frete.', '2 - HOMOLOGAÇÃO', 1, 0)", emitente)
+        Dim ajustes = Global.BraveRio.My.MySettings.Default
+        Dim anterior = ajustes.EmitenteUltimo
+        ajustes.EmitenteUltimo = emitente
+        ajustes.IntegrarNFeSistema = True
+        Dim nota = Janelas.Padrao(Of FrmNotaFiscal)()
+        Try
+            Janelas.Respondendo(DialogResult.OK, Sub() nota.Show())
+            Janelas.Durante(Of FrmConsultaClientes)(DialogResult.OK,
+                Sub(busca)
+                    busca.TextBoxPesquisa.Text = nome.Substring(8)
+                    Janelas.Tecla(busca.TAB_CLIENTEDataGridView, Keys.Return)
+                End Sub,
+                Sub()
+                    Janelas.NaFrente(nota.BtnLocalizarDest)
+                    nota.BtnLocalizarDest.PerformClick()
+                End Sub)
+            Assert.Equal(nome, nota.NomeDestNFeCabTextBox.Text)
+            Assert.Equal("11222333000181", nota.CNPJDestNFeCabMaskedTextBox.Text)
+        Finally
+            ajustes.EmitenteUltimo = anterior
+            ajustes.IntegrarNFeSistema = False
+            Janelas.Respondendo(DialogResult.No, Sub() Janelas.Fecha(nota))
+            Janelas.Fecha(Janelas.Padrao(Of FrmPrincipalNFe)())
+        End Try
+    End Sub
+
 End Class

@@ -77,6 +77,15 @@ Public Module Janelas
         Next
     End Sub
 
+    ' The tab pages that hold a control brought to the front, as the user does before using it.
+    Public Sub NaFrente(controle As Control)
+        Dim pai = controle.Parent
+        While pai IsNot Nothing
+            If TypeOf pai Is TabPage Then CType(pai.Parent, TabControl).SelectedTab = CType(pai, TabPage)
+            pai = pai.Parent
+        End While
+    End Sub
+
     ' A key pressed in a control (its KeyDown event), as the keyboard sends it.
     Public Sub Tecla(controle As Control, tecla As Keys)
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(controle, {New KeyEventArgs(tecla)})
