@@ -39,12 +39,12 @@ Public Class LerXml
         ' the exception reaches the click handler.
         xmlDoc.Load(ArquivoALer)
 
-        ' Only direct children of the root are scanned. A file whose root is itself NFe matches
-        ' nothing, and every grid stays empty.
-        Dim elemList As XmlNodeList = xmlDoc.DocumentElement.ChildNodes
+        ' The NFe elements are scanned wherever they stand: the signed file's root itself, or the
+        ' child of an nfeProc.
+        Dim elemList As XmlNodeList = xmlDoc.GetElementsByTagName("NFe")
         Dim elem As XmlElement, elem2 As XmlElement, elem3 As XmlElement, elem4 As XmlElement, elem5 As XmlElement, elem6 As XmlElement, elem7 As XmlElement
-        ' The grids are cleared so a second read does not duplicate rows. The bound Xml_NFe table
-        ' is not cleared, so its rows accumulate across reads, and the sums include them.
+        ' The grids and the Xml_NFe rows are cleared so a second read does not add up again.
+        Me.DadosNFeDataSet.Xml_NFe.Clear()
         Me.dgvCobrancas.Rows.Clear()
         Me.dgvDadosAdicionais.Rows.Clear()
         Me.dgvDadosDoDestinatario.Rows.Clear()
@@ -339,8 +339,9 @@ Public Class LerXml
 
         xmlDoc.Load(ArquivoALer)
 
-        Dim elemList As XmlNodeList = xmlDoc.DocumentElement.ChildNodes
+        Dim elemList As XmlNodeList = xmlDoc.GetElementsByTagName("NFe")
         Dim elem As XmlElement, elem2 As XmlElement, elem3 As XmlElement, elem4 As XmlElement, elem5 As XmlElement, elem6 As XmlElement, elem7 As XmlElement
+        Me.DadosNFeDataSet.Xml_NFe.Clear()
         Me.dgvCobrancas.Rows.Clear()
         Me.dgvDadosAdicionais.Rows.Clear()
         Me.dgvDadosDoDestinatario.Rows.Clear()

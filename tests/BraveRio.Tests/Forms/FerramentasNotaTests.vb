@@ -1,0 +1,108 @@
+Imports System.Windows.Forms
+Imports BraveRio
+
+' Issue 10: the tools the invoice window opens (NCM lookup, ERP sales, the IBGE table) and the customer
+' register's Receita Federal lookup, driven as the user does.
+<Collection("DadosNFe sozinho")>
+Public Class FerramentasNotaTests
+    Implements IDisposable
+
+    Private ReadOnly cultura As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+    Private ReadOnly anterior As Integer = Global.BraveRio.My.MySettings.Default.EmitenteUltimo
+    Private nota As FrmNotaFiscal
+
+    Public Sub New()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
+        Call New SQLServer2014().criarTabelaeCampos()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Global.BraveRio.My.MySettings.Default.EmitenteUltimo = anterior
+        If nota IsNot Nothing Then
+            Janelas.Respondendo(DialogResult.No, Sub() Janelas.Fecha(nota))
+            Janelas.Fecha(Janelas.Padrao(Of FrmPrincipalNFe)())
+        End If
+        Call New SQLServer2014().criarTabelaeCampos()
+        Threading.Thread.CurrentThread.CurrentCulture = cultura
+    End Sub
+
+    ' The invoice window open on a new invoice of a new emitter (CNPJ given), as the user leaves it.
+    Private Function AbreNota(cnpj As String, id As String, total As String) As FrmNotaFiscal
+        Dim nome = "EMPRESA " & Janelas.Marca()
+        Janelas.Consulta("INSERT INTO Emitente_NFe (CnpjEmitente, NomeEmitente, UFEmitente, RegimeContabilCRTEmitente, IdCertEmitente) VALUES (@p0, @p1, 'PA', '3', '')", cnpj, nome)
+        Dim emitente = CInt(Janelas.Consulta("SELECT ControleEmitente FROM Emitente_NFe WHERE NomeEmitente = @p0", nome))
+        Janelas.Consulta("INSERT INTO Cabecalho_NFe (NumeroNFeCab, IdNFeCab, ControleEmitNFeCab, NomeDestNFeCab, ModFreteTranspNFeCab, TipoAmbienteNFeCab, PendenteNFeCab, AutorizadaNFeCab, vNotaFiscalNFeCab) VALUES (1, @p0, @p1, 'CLIENTE', '9 - Sem Frete.', '2 - HOMOLOGAÇÃO', 1, 0, @p2)", id, emitente, total)
+        Global.BraveRio.My.MySettings.Default.EmitenteUltimo = emitente
+        nota = Janelas.Padrao(Of FrmNotaFiscal)()
+        Janelas.Respondendo(DialogResult.OK, Sub() nota.Show())
+        Return nota
+    End Function
+
+    <Fact>
+    Public Sub NcmFoundByItsCodeGoesOnTheItem()
+        Dim descricao = "NCM " & Janelas.Marca()
+        Janelas.Consulta("INSERT INTO IBPTAX_NFe (Codigo, Descricao) VALUES (87654321, @p0)", descricao)
+        AbreNota("44555666000177", "NFe1", "10")
+        nota.NCMItensNFeTextBox.Text = ""
+        Janelas.Durante(Of FrmNCM)(DialogResult.OK,
+            Sub(busca)
+                busca.TextBox1.Text = "87654321"
+                Janelas.Tecla(busca.IBPTAX_NFeDataGridView, Keys.Return)
+            End Sub,
+            Sub() Janelas.Tecla(nota.NCMItensNFeTextBox, Keys.Enter))
+        Assert.Equal("87654321", nota.NCMItensNFeTextBox.Text)
+        Janelas.Consulta("DELETE FROM IBPTAX_NFe WHERE Descricao = @p0", descricao)
+    End Sub
+
+    <Fact>
+    Public Sub ErpSalesListShowsTheSales()
+        Dim cliente = "CLIENTE " & Janelas.Marca()
+        Janelas.Consulta("INSERT INTO TAB_VENDA (NomeCliVenda, ItemVenda) VALUES (@p0, 1)", cliente)
+        AbreNota("44555666000177", "NFe2", "10")
+        Dim clientes As New List(Of String)
+        Janelas.Durante(Of FrmConsultaVendasRM)(DialogResult.OK,
+            Sub(vendas)
+                clientes.AddRange(vendas.DadosNFeDataSet.TAB_VENDA.Select(Function(v) v.NomeCliVenda))
+                vendas.Button2.PerformClick()
+            End Sub,
+            Sub()
+                Janelas.NaFrente(nota.ButtonBuscarVendas)
+                nota.ButtonBuscarVendas.PerformClick()
+            End Sub)
+        Assert.Contains(cliente, clientes)
+    End Sub
+
+    <Fact>
+    Public Sub ExcluirTabelaIbgeDropsTheCityTable()
+        AbreNota("44555666000177", "NFe3", "10")
+        Janelas.NaFrente(nota.Button3)
+        nota.Button3.PerformClick()
+        Assert.Throws(Of Data.SqlClient.SqlException)(Function() Janelas.Consulta("SELECT COUNT(*) FROM Cad_Cidade_IBGE"))
+    End Sub
+
+    <Fact>
+    Public Sub ReceitaLookupSavesTheCustomerAndOpensForTyping()
+        Dim nome = "CLIENTE " & Janelas.Marca()
+        Dim clientes = Janelas.Padrao(Of FrmClientes)()
+        clientes.Show()
+        Janelas.Respondendo(DialogResult.Yes, Sub() clientes.BtnNovo.PerformClick())
+        Janelas.Digita(clientes.NomeCadDestTextBox, nome)
+        Janelas.Digita(clientes.CNPJCadDestMaskedTextBox, "11222333000181")
+        Dim editavel = False
+        Janelas.Durante(Of ConsultaCNPJ.frmConsultaCNPJ)(DialogResult.OK,
+            Sub(consulta)
+                ' The stand-in's fields are its own (Friend): reached by name, as they show.
+                Dim razao = CType(consulta.Controls("TextBoxRazaoSocial"), TextBox)
+                consulta.Controls("MaskedTextBoxCNPJ").Text = "11222333000181"
+                CType(consulta.Controls("ButtonConsultar"), Button).PerformClick()
+                editavel = Not razao.ReadOnly
+                razao.Text = nome
+                CType(consulta.Controls("ButtonFechar"), Button).PerformClick()
+            End Sub,
+            Sub() clientes.ButtonPesquisa.PerformClick())
+        Assert.True(editavel)
+        Assert.Equal(1, CInt(Janelas.Consulta("SELECT COUNT(*) FROM TAB_CLIENTE WHERE NomeCliente = @p0 AND CGCCliente = '11222333000181'", nome)))
+        Janelas.Fecha(clientes)
+    End Sub
+
+End Class
