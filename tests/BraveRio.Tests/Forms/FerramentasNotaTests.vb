@@ -63,7 +63,9 @@ Public Class FerramentasNotaTests
         Janelas.Durante(Of FrmConsultaVendasRM)(DialogResult.OK,
             Sub(vendas)
                 clientes.AddRange(vendas.DadosNFeDataSet.TAB_VENDA.Select(Function(v) v.NomeCliVenda))
-                vendas.Button2.PerformClick()
+                ' Its Sair (Close) is refused under Mono while a bound number box is blank (README): the
+                ' dialog is ended as the window manager's close does.
+                vendas.DialogResult = DialogResult.Cancel
             End Sub,
             Sub()
                 Janelas.NaFrente(nota.ButtonBuscarVendas)
