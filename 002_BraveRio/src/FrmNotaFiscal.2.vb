@@ -158,7 +158,11 @@ Partial Public Class FrmNotaFiscal
   End Sub
   Private Sub incluirItens()
     Itens_NFeBindingSource.AddNew()
+    ' Mono's AddNew leaves the binding on the record shown before; the new row is the last one.
+    Itens_NFeBindingSource.MoveLast()
     Itens_NFeBindingSource.EndEdit()
+    ' Mono's grid counts the new row twice (added, then committed); a reset leaves one row a record.
+    Itens_NFeBindingSource.ResetBindings(False)
   End Sub
 
   Private Sub ExcluirItens()
@@ -191,7 +195,11 @@ Partial Public Class FrmNotaFiscal
 
   Private Sub IncluirDuplicatas()
     Duplicatas_NFeBindingSource.AddNew()
+    ' Mono's AddNew leaves the binding on the record shown before; the new row is the last one.
+    Duplicatas_NFeBindingSource.MoveLast()
     Duplicatas_NFeBindingSource.EndEdit()
+    ' Mono's grid counts the new row twice (added, then committed); a reset leaves one row a record.
+    Duplicatas_NFeBindingSource.ResetBindings(False)
   End Sub
   Private Sub GravarDuplicatas()
     Me.Validate()

@@ -111,6 +111,10 @@ Partial Public Class FrmNotaFiscal
             FrmWait.Refresh()
             Me.StatusInfoProt_NFeTableAdapter.Fill(Me.DadosNFeDataSet.StatusInfoProt_NFe)
             FrmWait.Refresh()
+            ' Mono maps a grid's columns only when it is bound: bind the detail grids again now that their lists hold rows.
+            Itens_NFeDataGridView.DataSource = Nothing : Itens_NFeDataGridView.DataSource = Itens_NFeBindingSource
+            Duplicatas_NFeDataGridView.DataSource = Nothing : Duplicatas_NFeDataGridView.DataSource = Duplicatas_NFeBindingSource
+            StatusInfoProt_NFeDataGridView.DataSource = Nothing : StatusInfoProt_NFeDataGridView.DataSource = StatusInfoProt_NFeBindingSource
             ' Only pending invoices take the current emitter. Every other status keeps the emitter
             ' stored on the header.
             If PendenteNFeCabRadioButton.Checked = True Then
@@ -153,6 +157,10 @@ Partial Public Class FrmNotaFiscal
             FrmWait.Refresh()
             Me.StatusInfoProt_NFeTableAdapter.Fill(Me.DadosNFeDataSet.StatusInfoProt_NFe)
             FrmWait.Refresh()
+            ' Mono maps a grid's columns only when it is bound: bind the detail grids again now that their lists hold rows.
+            Itens_NFeDataGridView.DataSource = Nothing : Itens_NFeDataGridView.DataSource = Itens_NFeBindingSource
+            Duplicatas_NFeDataGridView.DataSource = Nothing : Duplicatas_NFeDataGridView.DataSource = Duplicatas_NFeBindingSource
+            StatusInfoProt_NFeDataGridView.DataSource = Nothing : StatusInfoProt_NFeDataGridView.DataSource = StatusInfoProt_NFeBindingSource
 
             FrmWait.Refresh()
             AtualizaTabControlsImpostos()

@@ -620,6 +620,7 @@ Partial Class FrmNotaFiscal
         'DadosNFeDataSet
         Me.DadosNFeDataSet.DataSetName = "DadosNFeDataSet"
         Me.DadosNFeDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        'The fields are bound through DataBindings.Add(..., formattingEnabled, ...): Mono's Binding constructor drops formattingEnabled, and without it an empty or decimal text in a number field throws.
         'Cabecalho_NFeBindingSource
         Me.Cabecalho_NFeBindingSource.DataMember = "Cabecalho_NFe"
         Me.Cabecalho_NFeBindingSource.DataSource = Me.DadosNFeDataSet
@@ -967,175 +968,175 @@ Partial Class FrmNotaFiscal
         Me.GroupBox1.TabIndex = 1
         Me.GroupBox1.Text = "Identificação"
         'ControleNFeCabTextBox
-        Me.ControleNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "ControleNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ControleNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "ControleNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ControleNFeCabTextBox.Location = New System.Drawing.Point(6, 20)
         Me.ControleNFeCabTextBox.Name = "ControleNFeCabTextBox"
         Me.ControleNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ControleNFeCabTextBox.TabIndex = 0
         'InfNFeVersaoNFeCabTextBox
-        Me.InfNFeVersaoNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "InfNFeVersaoNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.InfNFeVersaoNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "InfNFeVersaoNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.InfNFeVersaoNFeCabTextBox.Location = New System.Drawing.Point(166, 20)
         Me.InfNFeVersaoNFeCabTextBox.Name = "InfNFeVersaoNFeCabTextBox"
         Me.InfNFeVersaoNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.InfNFeVersaoNFeCabTextBox.TabIndex = 1
         'IdNFeCabTextBox
-        Me.IdNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "IdNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.IdNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "IdNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.IdNFeCabTextBox.Location = New System.Drawing.Point(326, 20)
         Me.IdNFeCabTextBox.Name = "IdNFeCabTextBox"
         Me.IdNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.IdNFeCabTextBox.TabIndex = 2
         'CodUfNFeCabComboBox
-        Me.CodUfNFeCabComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "CodUfNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CodUfNFeCabComboBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "CodUfNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CodUfNFeCabComboBox.Location = New System.Drawing.Point(486, 20)
         Me.CodUfNFeCabComboBox.Name = "CodUfNFeCabComboBox"
         Me.CodUfNFeCabComboBox.Size = New System.Drawing.Size(150, 20)
         Me.CodUfNFeCabComboBox.TabIndex = 3
         'CodNfNFeCabTextBox
-        Me.CodNfNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "CodNfNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CodNfNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "CodNfNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CodNfNFeCabTextBox.Location = New System.Drawing.Point(646, 20)
         Me.CodNfNFeCabTextBox.Name = "CodNfNFeCabTextBox"
         Me.CodNfNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CodNfNFeCabTextBox.TabIndex = 4
         'NatOperacNFeCabComboBox
         Me.NatOperacNFeCabComboBox.Items.AddRange(New Object() {"VENDA", "VENDA FORA DO ESTADO", "Venda de Mercadorias a Terceiros", "Venda de Mercadorias Fora do Estado/Madeiras", "DEVOLUÇÃO DE VENDA", "DEVOLUÇÃO DE VENDA FORA DO ESTADO", "DEVOLUÇÃO DE VENDA PARA INDUSTRIALIZAÇÃO", "DEVOLUÇÃO DE MERCADORIAS DENTRO DO ESTADO", "DEVOLUÇÃO DE MERCADORIAS FORA DO ESTADO", "NFe de Entrada/Compra para Industrialização", "3102 Compra para Revenda/Comercializacao", "REMESSA P/ BENEFICIAMENTO DENTRO ESTADO", "REMESSA P/ BENEFICIAMENTO FORA ESTADO", "Remessa vasilhame para acondicionamento"})
-        Me.NatOperacNFeCabComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "NatOperacNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.NatOperacNFeCabComboBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "NatOperacNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.NatOperacNFeCabComboBox.Location = New System.Drawing.Point(806, 20)
         Me.NatOperacNFeCabComboBox.Name = "NatOperacNFeCabComboBox"
         Me.NatOperacNFeCabComboBox.Size = New System.Drawing.Size(150, 20)
         Me.NatOperacNFeCabComboBox.TabIndex = 5
         'IndicadorPagNFeCabComboBox
         Me.IndicadorPagNFeCabComboBox.Items.AddRange(New Object() {"0 - pagamento à vista;", "1 - pagamento à prazo;", "2 - outros."})
-        Me.IndicadorPagNFeCabComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "IndicadorPagNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.IndicadorPagNFeCabComboBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "IndicadorPagNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.IndicadorPagNFeCabComboBox.Location = New System.Drawing.Point(6, 46)
         Me.IndicadorPagNFeCabComboBox.Name = "IndicadorPagNFeCabComboBox"
         Me.IndicadorPagNFeCabComboBox.Size = New System.Drawing.Size(150, 20)
         Me.IndicadorPagNFeCabComboBox.TabIndex = 6
         'ModNFeCabComboBox
         Me.ModNFeCabComboBox.Items.AddRange(New Object() {"55", "65"})
-        Me.ModNFeCabComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "ModNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ModNFeCabComboBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "ModNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ModNFeCabComboBox.Location = New System.Drawing.Point(166, 46)
         Me.ModNFeCabComboBox.Name = "ModNFeCabComboBox"
         Me.ModNFeCabComboBox.Size = New System.Drawing.Size(150, 20)
         Me.ModNFeCabComboBox.TabIndex = 7
         'SerieNFeCabComboBox
-        Me.SerieNFeCabComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "SerieNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.SerieNFeCabComboBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "SerieNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.SerieNFeCabComboBox.Location = New System.Drawing.Point(326, 46)
         Me.SerieNFeCabComboBox.Name = "SerieNFeCabComboBox"
         Me.SerieNFeCabComboBox.Size = New System.Drawing.Size(150, 20)
         Me.SerieNFeCabComboBox.TabIndex = 8
         'NumeroNFeCabTextBox
-        Me.NumeroNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "NumeroNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.NumeroNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "NumeroNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.NumeroNFeCabTextBox.Location = New System.Drawing.Point(486, 46)
         Me.NumeroNFeCabTextBox.Name = "NumeroNFeCabTextBox"
         Me.NumeroNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NumeroNFeCabTextBox.TabIndex = 9
         'DhEmissaoNFeCabMaskedTextBox
-        Me.DhEmissaoNFeCabMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "DhEmissaoNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DhEmissaoNFeCabMaskedTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "DhEmissaoNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.DhEmissaoNFeCabMaskedTextBox.Location = New System.Drawing.Point(646, 46)
         Me.DhEmissaoNFeCabMaskedTextBox.Name = "DhEmissaoNFeCabMaskedTextBox"
         Me.DhEmissaoNFeCabMaskedTextBox.Size = New System.Drawing.Size(150, 20)
         Me.DhEmissaoNFeCabMaskedTextBox.TabIndex = 10
         'DhSaidaEntNFeCabMaskedTextBox
-        Me.DhSaidaEntNFeCabMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "DhSaidaEntNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DhSaidaEntNFeCabMaskedTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "DhSaidaEntNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.DhSaidaEntNFeCabMaskedTextBox.Location = New System.Drawing.Point(806, 46)
         Me.DhSaidaEntNFeCabMaskedTextBox.Name = "DhSaidaEntNFeCabMaskedTextBox"
         Me.DhSaidaEntNFeCabMaskedTextBox.Size = New System.Drawing.Size(150, 20)
         Me.DhSaidaEntNFeCabMaskedTextBox.TabIndex = 11
         'TpNFNfeCabComboBox
         Me.TpNFNfeCabComboBox.Items.AddRange(New Object() {"0 - ENTRADA", "1 - SAÍDA"})
-        Me.TpNFNfeCabComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "TpNFNfeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.TpNFNfeCabComboBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "TpNFNfeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.TpNFNfeCabComboBox.Location = New System.Drawing.Point(6, 72)
         Me.TpNFNfeCabComboBox.Name = "TpNFNfeCabComboBox"
         Me.TpNFNfeCabComboBox.Size = New System.Drawing.Size(150, 20)
         Me.TpNFNfeCabComboBox.TabIndex = 12
         'IdDestNFeCabComboBox
         Me.IdDestNFeCabComboBox.Items.AddRange(New Object() {"1", "2", "3"})
-        Me.IdDestNFeCabComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "IdDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.IdDestNFeCabComboBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "IdDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.IdDestNFeCabComboBox.Location = New System.Drawing.Point(166, 72)
         Me.IdDestNFeCabComboBox.Name = "IdDestNFeCabComboBox"
         Me.IdDestNFeCabComboBox.Size = New System.Drawing.Size(150, 20)
         Me.IdDestNFeCabComboBox.TabIndex = 13
         'CodMunFGNFeCabTextBox
-        Me.CodMunFGNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "CodMunFGNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CodMunFGNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "CodMunFGNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CodMunFGNFeCabTextBox.Location = New System.Drawing.Point(326, 72)
         Me.CodMunFGNFeCabTextBox.Name = "CodMunFGNFeCabTextBox"
         Me.CodMunFGNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CodMunFGNFeCabTextBox.TabIndex = 14
         'TipoImpressNFeCabComboBox
         Me.TipoImpressNFeCabComboBox.Items.AddRange(New Object() {"0 - Sem geração de DANFE;", "1 - DANFE normal, Retrato;", "2 - DANFE normal, Paisagem;", "3 - DANFE Simplificado;", "4 - DANFE NFC-e;", "5 - DANFE NFC-e em mensagem eletrônica;"})
-        Me.TipoImpressNFeCabComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "TipoImpressNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.TipoImpressNFeCabComboBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "TipoImpressNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.TipoImpressNFeCabComboBox.Location = New System.Drawing.Point(486, 72)
         Me.TipoImpressNFeCabComboBox.Name = "TipoImpressNFeCabComboBox"
         Me.TipoImpressNFeCabComboBox.Size = New System.Drawing.Size(150, 20)
         Me.TipoImpressNFeCabComboBox.TabIndex = 15
         'TipoEmissaoNFeCabComboBox
         Me.TipoEmissaoNFeCabComboBox.Items.AddRange(New Object() {"1 - Normal - emissão normal;", "2 - Contingência FS-IA;", "3 - Contingência SCAN;", "4 - Contingência EPEC;", "5 - Contingência FS-DA;", "6 - Contingência SVC-AN;", "7 - Contingência SVC-RS;"})
-        Me.TipoEmissaoNFeCabComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "TipoEmissaoNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.TipoEmissaoNFeCabComboBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "TipoEmissaoNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.TipoEmissaoNFeCabComboBox.Location = New System.Drawing.Point(646, 72)
         Me.TipoEmissaoNFeCabComboBox.Name = "TipoEmissaoNFeCabComboBox"
         Me.TipoEmissaoNFeCabComboBox.Size = New System.Drawing.Size(150, 20)
         Me.TipoEmissaoNFeCabComboBox.TabIndex = 16
         'CDVerificadorNFeCabTextBox
-        Me.CDVerificadorNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "CDVerificadorNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CDVerificadorNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "CDVerificadorNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CDVerificadorNFeCabTextBox.Location = New System.Drawing.Point(806, 72)
         Me.CDVerificadorNFeCabTextBox.Name = "CDVerificadorNFeCabTextBox"
         Me.CDVerificadorNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CDVerificadorNFeCabTextBox.TabIndex = 17
         'TipoAmbienteNFeCabComboBox
         Me.TipoAmbienteNFeCabComboBox.Items.AddRange(New Object() {"1 - PRODUÇÃO", "2 - HOMOLOGAÇÃO"})
-        Me.TipoAmbienteNFeCabComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "TipoAmbienteNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.TipoAmbienteNFeCabComboBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "TipoAmbienteNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.TipoAmbienteNFeCabComboBox.Location = New System.Drawing.Point(6, 98)
         Me.TipoAmbienteNFeCabComboBox.Name = "TipoAmbienteNFeCabComboBox"
         Me.TipoAmbienteNFeCabComboBox.Size = New System.Drawing.Size(150, 20)
         Me.TipoAmbienteNFeCabComboBox.TabIndex = 18
         'FinalidadeNFeCabComboBox
         Me.FinalidadeNFeCabComboBox.Items.AddRange(New Object() {"1 - NF-e normal;", "2 - NF-e complementar;", "3 - NF-e de ajuste;", "4 - Devolução"})
-        Me.FinalidadeNFeCabComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "FinalidadeNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.FinalidadeNFeCabComboBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "FinalidadeNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.FinalidadeNFeCabComboBox.Location = New System.Drawing.Point(166, 98)
         Me.FinalidadeNFeCabComboBox.Name = "FinalidadeNFeCabComboBox"
         Me.FinalidadeNFeCabComboBox.Size = New System.Drawing.Size(150, 20)
         Me.FinalidadeNFeCabComboBox.TabIndex = 19
         'IndConsFinalNFeCabComboBox
         Me.IndConsFinalNFeCabComboBox.Items.AddRange(New Object() {"0 - Não;", "1 - Sim;"})
-        Me.IndConsFinalNFeCabComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "IndConsFinalNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.IndConsFinalNFeCabComboBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "IndConsFinalNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.IndConsFinalNFeCabComboBox.Location = New System.Drawing.Point(326, 98)
         Me.IndConsFinalNFeCabComboBox.Name = "IndConsFinalNFeCabComboBox"
         Me.IndConsFinalNFeCabComboBox.Size = New System.Drawing.Size(150, 20)
         Me.IndConsFinalNFeCabComboBox.TabIndex = 20
         'IndPresencaNFeCabComboBox
         Me.IndPresencaNFeCabComboBox.Items.AddRange(New Object() {"0 - Não se aplica;", "1 - Operação presencial;", "2 - Operação não presencial, pela Internet;", "3 - Operação não presencial, Teleatendimento;", "4 - NFC-e em operação com entrega a domicílio;", "5 - Operação presencial, fora do estabelecimento;", "9 - Operação não presencial, outros."})
-        Me.IndPresencaNFeCabComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "IndPresencaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.IndPresencaNFeCabComboBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "IndPresencaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.IndPresencaNFeCabComboBox.Location = New System.Drawing.Point(486, 98)
         Me.IndPresencaNFeCabComboBox.Name = "IndPresencaNFeCabComboBox"
         Me.IndPresencaNFeCabComboBox.Size = New System.Drawing.Size(150, 20)
         Me.IndPresencaNFeCabComboBox.TabIndex = 21
         'ProcEmissaoNFeCabComboBox
         Me.ProcEmissaoNFeCabComboBox.Items.AddRange(New Object() {"0 - emissão de NF-e com aplicativo do contribuinte", "1 - emissão de NF-e avulsa pelo Fisco;", "2 - emissão de NF-e avulsa, pelo contribuinte com seu certificado digital, através do site do Fisco;", "3 - emissão NF-e pelo contribuinte com aplicativo fornecido pelo Fisco."})
-        Me.ProcEmissaoNFeCabComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "ProcEmissaoNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ProcEmissaoNFeCabComboBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "ProcEmissaoNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ProcEmissaoNFeCabComboBox.Location = New System.Drawing.Point(646, 98)
         Me.ProcEmissaoNFeCabComboBox.Name = "ProcEmissaoNFeCabComboBox"
         Me.ProcEmissaoNFeCabComboBox.Size = New System.Drawing.Size(150, 20)
         Me.ProcEmissaoNFeCabComboBox.TabIndex = 22
         'VersaoProcNFeCabTextBox
-        Me.VersaoProcNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "VersaoProcNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VersaoProcNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "VersaoProcNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VersaoProcNFeCabTextBox.Location = New System.Drawing.Point(806, 98)
         Me.VersaoProcNFeCabTextBox.Name = "VersaoProcNFeCabTextBox"
         Me.VersaoProcNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VersaoProcNFeCabTextBox.TabIndex = 23
         'ReferenciaNFeCabTextBox
-        Me.ReferenciaNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "ReferenciaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ReferenciaNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "ReferenciaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ReferenciaNFeCabTextBox.Location = New System.Drawing.Point(6, 124)
         Me.ReferenciaNFeCabTextBox.Name = "ReferenciaNFeCabTextBox"
         Me.ReferenciaNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ReferenciaNFeCabTextBox.TabIndex = 24
         'NomeEmitNFeCabTextBox
-        Me.NomeEmitNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "NomeEmitNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.NomeEmitNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "NomeEmitNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.NomeEmitNFeCabTextBox.Location = New System.Drawing.Point(166, 124)
         Me.NomeEmitNFeCabTextBox.Name = "NomeEmitNFeCabTextBox"
         Me.NomeEmitNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NomeEmitNFeCabTextBox.TabIndex = 25
         'ControleEmitNFeCabTextBox
-        Me.ControleEmitNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "ControleEmitNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ControleEmitNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "ControleEmitNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ControleEmitNFeCabTextBox.Location = New System.Drawing.Point(326, 124)
         Me.ControleEmitNFeCabTextBox.Name = "ControleEmitNFeCabTextBox"
         Me.ControleEmitNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
@@ -1148,97 +1149,97 @@ Partial Class FrmNotaFiscal
         Me.GroupBox4.TabIndex = 2
         Me.GroupBox4.Text = "Totais"
         'VBaseCalcNFeCabTextBox
-        Me.VBaseCalcNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vBaseCalcNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VBaseCalcNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "vBaseCalcNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VBaseCalcNFeCabTextBox.Location = New System.Drawing.Point(6, 20)
         Me.VBaseCalcNFeCabTextBox.Name = "VBaseCalcNFeCabTextBox"
         Me.VBaseCalcNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VBaseCalcNFeCabTextBox.TabIndex = 0
         'VICMSNFeCabTextBox
-        Me.VICMSNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vICMSNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VICMSNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "vICMSNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VICMSNFeCabTextBox.Location = New System.Drawing.Point(166, 20)
         Me.VICMSNFeCabTextBox.Name = "VICMSNFeCabTextBox"
         Me.VICMSNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VICMSNFeCabTextBox.TabIndex = 1
         'VICMSDesonNFeCabTextBox
-        Me.VICMSDesonNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vICMSDesonNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VICMSDesonNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "vICMSDesonNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VICMSDesonNFeCabTextBox.Location = New System.Drawing.Point(326, 20)
         Me.VICMSDesonNFeCabTextBox.Name = "VICMSDesonNFeCabTextBox"
         Me.VICMSDesonNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VICMSDesonNFeCabTextBox.TabIndex = 2
         'VBCSTNFeCabTextBox
-        Me.VBCSTNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vBCSTNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VBCSTNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "vBCSTNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VBCSTNFeCabTextBox.Location = New System.Drawing.Point(486, 20)
         Me.VBCSTNFeCabTextBox.Name = "VBCSTNFeCabTextBox"
         Me.VBCSTNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VBCSTNFeCabTextBox.TabIndex = 3
         'VSubsTribNFeCabTextBox
-        Me.VSubsTribNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vSubsTribNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VSubsTribNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "vSubsTribNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VSubsTribNFeCabTextBox.Location = New System.Drawing.Point(646, 20)
         Me.VSubsTribNFeCabTextBox.Name = "VSubsTribNFeCabTextBox"
         Me.VSubsTribNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VSubsTribNFeCabTextBox.TabIndex = 4
         'VProdutosNFeCabTextBox
-        Me.VProdutosNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vProdutosNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VProdutosNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "vProdutosNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VProdutosNFeCabTextBox.Location = New System.Drawing.Point(806, 20)
         Me.VProdutosNFeCabTextBox.Name = "VProdutosNFeCabTextBox"
         Me.VProdutosNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VProdutosNFeCabTextBox.TabIndex = 5
         'VFreteNFeCabTextBox
-        Me.VFreteNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vFreteNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VFreteNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "vFreteNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VFreteNFeCabTextBox.Location = New System.Drawing.Point(6, 46)
         Me.VFreteNFeCabTextBox.Name = "VFreteNFeCabTextBox"
         Me.VFreteNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VFreteNFeCabTextBox.TabIndex = 6
         'VSeguroNFeCabTextBox
-        Me.VSeguroNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vSeguroNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VSeguroNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "vSeguroNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VSeguroNFeCabTextBox.Location = New System.Drawing.Point(166, 46)
         Me.VSeguroNFeCabTextBox.Name = "VSeguroNFeCabTextBox"
         Me.VSeguroNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VSeguroNFeCabTextBox.TabIndex = 7
         'VDescontoNFeCabTextBox
-        Me.VDescontoNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vDescontoNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VDescontoNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "vDescontoNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VDescontoNFeCabTextBox.Location = New System.Drawing.Point(326, 46)
         Me.VDescontoNFeCabTextBox.Name = "VDescontoNFeCabTextBox"
         Me.VDescontoNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VDescontoNFeCabTextBox.TabIndex = 8
         'VIINFeCabTextBox
-        Me.VIINFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vIINFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VIINFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "vIINFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VIINFeCabTextBox.Location = New System.Drawing.Point(486, 46)
         Me.VIINFeCabTextBox.Name = "VIINFeCabTextBox"
         Me.VIINFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VIINFeCabTextBox.TabIndex = 9
         'VIPINFeCabTextBox
-        Me.VIPINFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vIPINFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VIPINFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "vIPINFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VIPINFeCabTextBox.Location = New System.Drawing.Point(646, 46)
         Me.VIPINFeCabTextBox.Name = "VIPINFeCabTextBox"
         Me.VIPINFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VIPINFeCabTextBox.TabIndex = 10
         'VPISNFeCabTextBox
-        Me.VPISNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vPISNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VPISNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "vPISNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VPISNFeCabTextBox.Location = New System.Drawing.Point(806, 46)
         Me.VPISNFeCabTextBox.Name = "VPISNFeCabTextBox"
         Me.VPISNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VPISNFeCabTextBox.TabIndex = 11
         'VConfinsNFeCabTextBox
-        Me.VConfinsNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vConfinsNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VConfinsNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "vConfinsNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VConfinsNFeCabTextBox.Location = New System.Drawing.Point(6, 72)
         Me.VConfinsNFeCabTextBox.Name = "VConfinsNFeCabTextBox"
         Me.VConfinsNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VConfinsNFeCabTextBox.TabIndex = 12
         'VOutroNFeCabTextBox
-        Me.VOutroNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vOutroNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VOutroNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "vOutroNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VOutroNFeCabTextBox.Location = New System.Drawing.Point(166, 72)
         Me.VOutroNFeCabTextBox.Name = "VOutroNFeCabTextBox"
         Me.VOutroNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VOutroNFeCabTextBox.TabIndex = 13
         'VNotaFiscalNFeCabTextBox
-        Me.VNotaFiscalNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vNotaFiscalNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VNotaFiscalNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "vNotaFiscalNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VNotaFiscalNFeCabTextBox.Location = New System.Drawing.Point(326, 72)
         Me.VNotaFiscalNFeCabTextBox.Name = "VNotaFiscalNFeCabTextBox"
         Me.VNotaFiscalNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VNotaFiscalNFeCabTextBox.TabIndex = 14
         'VTotalTributosNFeCabTextBox
-        Me.VTotalTributosNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "vTotalTributosNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VTotalTributosNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "vTotalTributosNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VTotalTributosNFeCabTextBox.Location = New System.Drawing.Point(486, 72)
         Me.VTotalTributosNFeCabTextBox.Name = "VTotalTributosNFeCabTextBox"
         Me.VTotalTributosNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
@@ -1251,13 +1252,13 @@ Partial Class FrmNotaFiscal
         Me.GroupBox6.TabIndex = 3
         Me.GroupBox6.Text = "Informações Adicionais"
         'InfComplementarNFeCabRichTextBox
-        Me.InfComplementarNFeCabRichTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "InfComplementarNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.InfComplementarNFeCabRichTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "InfComplementarNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.InfComplementarNFeCabRichTextBox.Location = New System.Drawing.Point(6, 20)
         Me.InfComplementarNFeCabRichTextBox.Name = "InfComplementarNFeCabRichTextBox"
         Me.InfComplementarNFeCabRichTextBox.Size = New System.Drawing.Size(470, 60)
         Me.InfComplementarNFeCabRichTextBox.TabIndex = 0
         'InfAdicionalFiscalRichTextBox
-        Me.InfAdicionalFiscalRichTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "InfAdicionalFiscal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.InfAdicionalFiscalRichTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "InfAdicionalFiscal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.InfAdicionalFiscalRichTextBox.Location = New System.Drawing.Point(6, 86)
         Me.InfAdicionalFiscalRichTextBox.Name = "InfAdicionalFiscalRichTextBox"
         Me.InfAdicionalFiscalRichTextBox.Size = New System.Drawing.Size(470, 60)
@@ -1289,43 +1290,43 @@ Partial Class FrmNotaFiscal
         Me.BtnLocalizarDest.TabIndex = 1
         Me.BtnLocalizarDest.Text = "Localizar Destinatário"
         'CNPJDestNFeCabMaskedTextBox
-        Me.CNPJDestNFeCabMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "CNPJDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CNPJDestNFeCabMaskedTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "CNPJDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CNPJDestNFeCabMaskedTextBox.Location = New System.Drawing.Point(326, 20)
         Me.CNPJDestNFeCabMaskedTextBox.Name = "CNPJDestNFeCabMaskedTextBox"
         Me.CNPJDestNFeCabMaskedTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CNPJDestNFeCabMaskedTextBox.TabIndex = 2
         'NomeDestNFeCabTextBox
-        Me.NomeDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "NomeDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.NomeDestNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "NomeDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.NomeDestNFeCabTextBox.Location = New System.Drawing.Point(486, 20)
         Me.NomeDestNFeCabTextBox.Name = "NomeDestNFeCabTextBox"
         Me.NomeDestNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NomeDestNFeCabTextBox.TabIndex = 3
         'LogradouroDestNFeCabTextBox
-        Me.LogradouroDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "LogradouroDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.LogradouroDestNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "LogradouroDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.LogradouroDestNFeCabTextBox.Location = New System.Drawing.Point(646, 20)
         Me.LogradouroDestNFeCabTextBox.Name = "LogradouroDestNFeCabTextBox"
         Me.LogradouroDestNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.LogradouroDestNFeCabTextBox.TabIndex = 4
         'ComplementoDestNFeCabTextBox
-        Me.ComplementoDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "ComplementoDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ComplementoDestNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "ComplementoDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ComplementoDestNFeCabTextBox.Location = New System.Drawing.Point(806, 20)
         Me.ComplementoDestNFeCabTextBox.Name = "ComplementoDestNFeCabTextBox"
         Me.ComplementoDestNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ComplementoDestNFeCabTextBox.TabIndex = 5
         'BairroDestNFeCabTextBox
-        Me.BairroDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "BairroDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.BairroDestNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "BairroDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.BairroDestNFeCabTextBox.Location = New System.Drawing.Point(6, 49)
         Me.BairroDestNFeCabTextBox.Name = "BairroDestNFeCabTextBox"
         Me.BairroDestNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.BairroDestNFeCabTextBox.TabIndex = 6
         'CodMunDestNFeCabTextBox
-        Me.CodMunDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "CodMunDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CodMunDestNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "CodMunDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CodMunDestNFeCabTextBox.Location = New System.Drawing.Point(166, 49)
         Me.CodMunDestNFeCabTextBox.Name = "CodMunDestNFeCabTextBox"
         Me.CodMunDestNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CodMunDestNFeCabTextBox.TabIndex = 7
         'MunicipioDestNFeCabTextBox
-        Me.MunicipioDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "MunicipioDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.MunicipioDestNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "MunicipioDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.MunicipioDestNFeCabTextBox.Location = New System.Drawing.Point(326, 49)
         Me.MunicipioDestNFeCabTextBox.Name = "MunicipioDestNFeCabTextBox"
         Me.MunicipioDestNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
@@ -1338,62 +1339,62 @@ Partial Class FrmNotaFiscal
         Me.Button4.Text = "Cidades IBGE"
         'UFDestNFeCabComboBox
         Me.UFDestNFeCabComboBox.Items.AddRange(New Object() {"AC", "AL", "AM", "AP", "BA", "CE", "DF", "ES", "GO", "MA", "MG", "MS", "MT", "PA", "PB", "PE", "PI", "PR", "RJ", "RN", "RO", "RR", "RS", "SC", "SE", "SP", "TO"})
-        Me.UFDestNFeCabComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "UFDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.UFDestNFeCabComboBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "UFDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.UFDestNFeCabComboBox.Location = New System.Drawing.Point(646, 49)
         Me.UFDestNFeCabComboBox.Name = "UFDestNFeCabComboBox"
         Me.UFDestNFeCabComboBox.Size = New System.Drawing.Size(150, 20)
         Me.UFDestNFeCabComboBox.TabIndex = 10
         'CepDestNFeCabTextBox
-        Me.CepDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "CepDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CepDestNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "CepDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CepDestNFeCabTextBox.Location = New System.Drawing.Point(806, 49)
         Me.CepDestNFeCabTextBox.Name = "CepDestNFeCabTextBox"
         Me.CepDestNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CepDestNFeCabTextBox.TabIndex = 11
         'CodPaisDestNFeCabTextBox
-        Me.CodPaisDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "CodPaisDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CodPaisDestNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "CodPaisDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CodPaisDestNFeCabTextBox.Location = New System.Drawing.Point(6, 78)
         Me.CodPaisDestNFeCabTextBox.Name = "CodPaisDestNFeCabTextBox"
         Me.CodPaisDestNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CodPaisDestNFeCabTextBox.TabIndex = 12
         'NomePaisDestNFeCabTextBox
-        Me.NomePaisDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "NomePaisDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.NomePaisDestNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "NomePaisDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.NomePaisDestNFeCabTextBox.Location = New System.Drawing.Point(166, 78)
         Me.NomePaisDestNFeCabTextBox.Name = "NomePaisDestNFeCabTextBox"
         Me.NomePaisDestNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NomePaisDestNFeCabTextBox.TabIndex = 13
         'FoneDestNFeCabTextBox
-        Me.FoneDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "FoneDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.FoneDestNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "FoneDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.FoneDestNFeCabTextBox.Location = New System.Drawing.Point(326, 78)
         Me.FoneDestNFeCabTextBox.Name = "FoneDestNFeCabTextBox"
         Me.FoneDestNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.FoneDestNFeCabTextBox.TabIndex = 14
         'IndInscEstadualDestNFeCabTextBox
         Me.IndInscEstadualDestNFeCabTextBox.Items.AddRange(New Object() {"1=Contribuinte ICMS (informar a IE do destinatário);", "2=Contribuinte isento de Inscrição no cadastro de Contribuintes do ICMS;", "9=Não Contribuinte, que pode ou não possuir Inscrição Estadual no Cadastro de Contribuintes do ICMS."})
-        Me.IndInscEstadualDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "IndInscEstadualDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.IndInscEstadualDestNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "IndInscEstadualDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.IndInscEstadualDestNFeCabTextBox.Location = New System.Drawing.Point(486, 78)
         Me.IndInscEstadualDestNFeCabTextBox.Name = "IndInscEstadualDestNFeCabTextBox"
         Me.IndInscEstadualDestNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.IndInscEstadualDestNFeCabTextBox.TabIndex = 15
         'InscricaoEstadualCadDestTextBox
-        Me.InscricaoEstadualCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "InscricaoEstadualCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.InscricaoEstadualCadDestTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "InscricaoEstadualCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.InscricaoEstadualCadDestTextBox.Location = New System.Drawing.Point(646, 78)
         Me.InscricaoEstadualCadDestTextBox.Name = "InscricaoEstadualCadDestTextBox"
         Me.InscricaoEstadualCadDestTextBox.Size = New System.Drawing.Size(150, 20)
         Me.InscricaoEstadualCadDestTextBox.TabIndex = 16
         'InscricaoEstadualSufDestNFeCabTextBox
-        Me.InscricaoEstadualSufDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "InscricaoEstadualSufDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.InscricaoEstadualSufDestNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "InscricaoEstadualSufDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.InscricaoEstadualSufDestNFeCabTextBox.Location = New System.Drawing.Point(806, 78)
         Me.InscricaoEstadualSufDestNFeCabTextBox.Name = "InscricaoEstadualSufDestNFeCabTextBox"
         Me.InscricaoEstadualSufDestNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.InscricaoEstadualSufDestNFeCabTextBox.TabIndex = 17
         'EmailDestNFeCabTextBox
-        Me.EmailDestNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "EmailDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.EmailDestNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "EmailDestNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.EmailDestNFeCabTextBox.Location = New System.Drawing.Point(6, 104)
         Me.EmailDestNFeCabTextBox.Name = "EmailDestNFeCabTextBox"
         Me.EmailDestNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.EmailDestNFeCabTextBox.TabIndex = 18
         'CodigoTextBox1
-        Me.CodigoTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadCidadeIBGEBindingSource, "Codigo", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CodigoTextBox1.DataBindings.Add("Text", Me.CadCidadeIBGEBindingSource, "Codigo", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CodigoTextBox1.Location = New System.Drawing.Point(166, 104)
         Me.CodigoTextBox1.Name = "CodigoTextBox1"
         Me.CodigoTextBox1.Size = New System.Drawing.Size(150, 20)
@@ -1423,98 +1424,98 @@ Partial Class FrmNotaFiscal
         Me.Label6.TabIndex = 0
         Me.Label6.Text = "Cadastro do Destinatário"
         'ControleCadDestTextBox
-        Me.ControleCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "ControleCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ControleCadDestTextBox.DataBindings.Add("Text", Me.Destinatario_NFeBindingSource, "ControleCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ControleCadDestTextBox.Location = New System.Drawing.Point(166, 4)
         Me.ControleCadDestTextBox.Name = "ControleCadDestTextBox"
         Me.ControleCadDestTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ControleCadDestTextBox.TabIndex = 1
         'CNPJCadDestMaskedTextBox
-        Me.CNPJCadDestMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "CNPJCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CNPJCadDestMaskedTextBox.DataBindings.Add("Text", Me.Destinatario_NFeBindingSource, "CNPJCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CNPJCadDestMaskedTextBox.Location = New System.Drawing.Point(326, 4)
         Me.CNPJCadDestMaskedTextBox.Name = "CNPJCadDestMaskedTextBox"
         Me.CNPJCadDestMaskedTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CNPJCadDestMaskedTextBox.TabIndex = 2
         'NomeCadDestTextBox
-        Me.NomeCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "NomeCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.NomeCadDestTextBox.DataBindings.Add("Text", Me.Destinatario_NFeBindingSource, "NomeCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.NomeCadDestTextBox.Location = New System.Drawing.Point(486, 4)
         Me.NomeCadDestTextBox.Name = "NomeCadDestTextBox"
         Me.NomeCadDestTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NomeCadDestTextBox.TabIndex = 3
         'LogradouroCadDestTextBox
-        Me.LogradouroCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "LogradouroCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.LogradouroCadDestTextBox.DataBindings.Add("Text", Me.Destinatario_NFeBindingSource, "LogradouroCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.LogradouroCadDestTextBox.Location = New System.Drawing.Point(646, 4)
         Me.LogradouroCadDestTextBox.Name = "LogradouroCadDestTextBox"
         Me.LogradouroCadDestTextBox.Size = New System.Drawing.Size(150, 20)
         Me.LogradouroCadDestTextBox.TabIndex = 4
         'ComplementoCadDestTextBox
-        Me.ComplementoCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "ComplementoCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ComplementoCadDestTextBox.DataBindings.Add("Text", Me.Destinatario_NFeBindingSource, "ComplementoCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ComplementoCadDestTextBox.Location = New System.Drawing.Point(806, 4)
         Me.ComplementoCadDestTextBox.Name = "ComplementoCadDestTextBox"
         Me.ComplementoCadDestTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ComplementoCadDestTextBox.TabIndex = 5
         'BairroCadDestTextBox
-        Me.BairroCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "BairroCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.BairroCadDestTextBox.DataBindings.Add("Text", Me.Destinatario_NFeBindingSource, "BairroCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.BairroCadDestTextBox.Location = New System.Drawing.Point(6, 30)
         Me.BairroCadDestTextBox.Name = "BairroCadDestTextBox"
         Me.BairroCadDestTextBox.Size = New System.Drawing.Size(150, 20)
         Me.BairroCadDestTextBox.TabIndex = 6
         'CodMunCadDestTextBox
-        Me.CodMunCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "CodMunCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CodMunCadDestTextBox.DataBindings.Add("Text", Me.Destinatario_NFeBindingSource, "CodMunCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CodMunCadDestTextBox.Location = New System.Drawing.Point(166, 30)
         Me.CodMunCadDestTextBox.Name = "CodMunCadDestTextBox"
         Me.CodMunCadDestTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CodMunCadDestTextBox.TabIndex = 7
         'MunicipioCadDestTextBox
-        Me.MunicipioCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "MunicipioCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.MunicipioCadDestTextBox.DataBindings.Add("Text", Me.Destinatario_NFeBindingSource, "MunicipioCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.MunicipioCadDestTextBox.Location = New System.Drawing.Point(326, 30)
         Me.MunicipioCadDestTextBox.Name = "MunicipioCadDestTextBox"
         Me.MunicipioCadDestTextBox.Size = New System.Drawing.Size(150, 20)
         Me.MunicipioCadDestTextBox.TabIndex = 8
         'UFCadDestComboBox
         Me.UFCadDestComboBox.Items.AddRange(New Object() {"AC", "AL", "AM", "AP", "BA", "CE", "DF", "ES", "GO", "MA", "MG", "MS", "MT", "PA", "PB", "PE", "PI", "PR", "RJ", "RN", "RO", "RR", "RS", "SC", "SE", "SP", "TO"})
-        Me.UFCadDestComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "UFCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.UFCadDestComboBox.DataBindings.Add("Text", Me.Destinatario_NFeBindingSource, "UFCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.UFCadDestComboBox.Location = New System.Drawing.Point(486, 30)
         Me.UFCadDestComboBox.Name = "UFCadDestComboBox"
         Me.UFCadDestComboBox.Size = New System.Drawing.Size(150, 20)
         Me.UFCadDestComboBox.TabIndex = 9
         'CepCadDestMaskedTextBox
-        Me.CepCadDestMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "CepCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CepCadDestMaskedTextBox.DataBindings.Add("Text", Me.Destinatario_NFeBindingSource, "CepCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CepCadDestMaskedTextBox.Location = New System.Drawing.Point(646, 30)
         Me.CepCadDestMaskedTextBox.Name = "CepCadDestMaskedTextBox"
         Me.CepCadDestMaskedTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CepCadDestMaskedTextBox.TabIndex = 10
         'CodPaisCadDestTextBox
-        Me.CodPaisCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "CodPaisCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CodPaisCadDestTextBox.DataBindings.Add("Text", Me.Destinatario_NFeBindingSource, "CodPaisCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CodPaisCadDestTextBox.Location = New System.Drawing.Point(806, 30)
         Me.CodPaisCadDestTextBox.Name = "CodPaisCadDestTextBox"
         Me.CodPaisCadDestTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CodPaisCadDestTextBox.TabIndex = 11
         'NomePaisCadDestTextBox
-        Me.NomePaisCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "NomePaisCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.NomePaisCadDestTextBox.DataBindings.Add("Text", Me.Destinatario_NFeBindingSource, "NomePaisCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.NomePaisCadDestTextBox.Location = New System.Drawing.Point(6, 56)
         Me.NomePaisCadDestTextBox.Name = "NomePaisCadDestTextBox"
         Me.NomePaisCadDestTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NomePaisCadDestTextBox.TabIndex = 12
         'FoneCadDestMaskedTextBox
-        Me.FoneCadDestMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "FoneCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.FoneCadDestMaskedTextBox.DataBindings.Add("Text", Me.Destinatario_NFeBindingSource, "FoneCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.FoneCadDestMaskedTextBox.Location = New System.Drawing.Point(166, 56)
         Me.FoneCadDestMaskedTextBox.Name = "FoneCadDestMaskedTextBox"
         Me.FoneCadDestMaskedTextBox.Size = New System.Drawing.Size(150, 20)
         Me.FoneCadDestMaskedTextBox.TabIndex = 13
         'IndInscricaoEstadualCadDestTextBox
-        Me.IndInscricaoEstadualCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "IndInscricaoEstadualCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.IndInscricaoEstadualCadDestTextBox.DataBindings.Add("Text", Me.Destinatario_NFeBindingSource, "IndInscricaoEstadualCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.IndInscricaoEstadualCadDestTextBox.Location = New System.Drawing.Point(326, 56)
         Me.IndInscricaoEstadualCadDestTextBox.Name = "IndInscricaoEstadualCadDestTextBox"
         Me.IndInscricaoEstadualCadDestTextBox.Size = New System.Drawing.Size(150, 20)
         Me.IndInscricaoEstadualCadDestTextBox.TabIndex = 14
         'InscricaoEstadualSFCadDestTextBox
-        Me.InscricaoEstadualSFCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "InscricaoEstadualSFCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.InscricaoEstadualSFCadDestTextBox.DataBindings.Add("Text", Me.Destinatario_NFeBindingSource, "InscricaoEstadualSFCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.InscricaoEstadualSFCadDestTextBox.Location = New System.Drawing.Point(486, 56)
         Me.InscricaoEstadualSFCadDestTextBox.Name = "InscricaoEstadualSFCadDestTextBox"
         Me.InscricaoEstadualSFCadDestTextBox.Size = New System.Drawing.Size(150, 20)
         Me.InscricaoEstadualSFCadDestTextBox.TabIndex = 15
         'EmailCadDestTextBox
-        Me.EmailCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "EmailCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.EmailCadDestTextBox.DataBindings.Add("Text", Me.Destinatario_NFeBindingSource, "EmailCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.EmailCadDestTextBox.Location = New System.Drawing.Point(646, 56)
         Me.EmailCadDestTextBox.Name = "EmailCadDestTextBox"
         Me.EmailCadDestTextBox.Size = New System.Drawing.Size(150, 20)
@@ -1528,7 +1529,7 @@ Partial Class FrmNotaFiscal
         Me.GroupBox5.Text = "Transporte"
         'ModFreteTranspNFeCabComboBox
         Me.ModFreteTranspNFeCabComboBox.Items.AddRange(New Object() {"0 - Por conta do emitente;", "1 - Por conta do destinatário/remetente;", "2 - Por conta de terceiros;", "3 - Transporte próprio por conta do remetente;", "4 - Transporte próprio por conta do destinatário;", "9 - Sem Frete."})
-        Me.ModFreteTranspNFeCabComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "ModFreteTranspNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ModFreteTranspNFeCabComboBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "ModFreteTranspNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ModFreteTranspNFeCabComboBox.Location = New System.Drawing.Point(6, 20)
         Me.ModFreteTranspNFeCabComboBox.Name = "ModFreteTranspNFeCabComboBox"
         Me.ModFreteTranspNFeCabComboBox.Size = New System.Drawing.Size(150, 20)
@@ -1565,93 +1566,93 @@ Partial Class FrmNotaFiscal
         Me.BtnBuscarTransporta.TabIndex = 3
         Me.BtnBuscarTransporta.Text = "Buscar Transportadora"
         'CnpjTransportaNFeCabTextBox
-        Me.CnpjTransportaNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "CnpjTransportaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CnpjTransportaNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "CnpjTransportaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CnpjTransportaNFeCabTextBox.Location = New System.Drawing.Point(646, 4)
         Me.CnpjTransportaNFeCabTextBox.Name = "CnpjTransportaNFeCabTextBox"
         Me.CnpjTransportaNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CnpjTransportaNFeCabTextBox.TabIndex = 4
         'NomeTransportaNFeCabTextBox
-        Me.NomeTransportaNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "NomeTransportaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.NomeTransportaNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "NomeTransportaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.NomeTransportaNFeCabTextBox.Location = New System.Drawing.Point(806, 4)
         Me.NomeTransportaNFeCabTextBox.Name = "NomeTransportaNFeCabTextBox"
         Me.NomeTransportaNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NomeTransportaNFeCabTextBox.TabIndex = 5
         'InscEstadualTransportaNFeCabTextBox
-        Me.InscEstadualTransportaNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "InscEstadualTransportaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.InscEstadualTransportaNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "InscEstadualTransportaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.InscEstadualTransportaNFeCabTextBox.Location = New System.Drawing.Point(6, 33)
         Me.InscEstadualTransportaNFeCabTextBox.Name = "InscEstadualTransportaNFeCabTextBox"
         Me.InscEstadualTransportaNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.InscEstadualTransportaNFeCabTextBox.TabIndex = 6
         'EnderecoTransportaNFeCabTextBox
-        Me.EnderecoTransportaNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "EnderecoTransportaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.EnderecoTransportaNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "EnderecoTransportaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.EnderecoTransportaNFeCabTextBox.Location = New System.Drawing.Point(166, 33)
         Me.EnderecoTransportaNFeCabTextBox.Name = "EnderecoTransportaNFeCabTextBox"
         Me.EnderecoTransportaNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.EnderecoTransportaNFeCabTextBox.TabIndex = 7
         'MunicipioTransportaNFeCabTextBox
-        Me.MunicipioTransportaNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "MunicipioTransportaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.MunicipioTransportaNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "MunicipioTransportaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.MunicipioTransportaNFeCabTextBox.Location = New System.Drawing.Point(326, 33)
         Me.MunicipioTransportaNFeCabTextBox.Name = "MunicipioTransportaNFeCabTextBox"
         Me.MunicipioTransportaNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.MunicipioTransportaNFeCabTextBox.TabIndex = 8
         'UFTransportaNFeCabComboBox
         Me.UFTransportaNFeCabComboBox.Items.AddRange(New Object() {"AC", "AL", "AM", "AP", "BA", "CE", "DF", "ES", "GO", "MA", "MG", "MS", "MT", "PA", "PB", "PE", "PI", "PR", "RJ", "RN", "RO", "RR", "RS", "SC", "SE", "SP", "TO"})
-        Me.UFTransportaNFeCabComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "UFTransportaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.UFTransportaNFeCabComboBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "UFTransportaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.UFTransportaNFeCabComboBox.Location = New System.Drawing.Point(486, 33)
         Me.UFTransportaNFeCabComboBox.Name = "UFTransportaNFeCabComboBox"
         Me.UFTransportaNFeCabComboBox.Size = New System.Drawing.Size(150, 20)
         Me.UFTransportaNFeCabComboBox.TabIndex = 9
         'PlacaVeicNFeCabTextBox
-        Me.PlacaVeicNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "PlacaVeicNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.PlacaVeicNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "PlacaVeicNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PlacaVeicNFeCabTextBox.Location = New System.Drawing.Point(646, 33)
         Me.PlacaVeicNFeCabTextBox.Name = "PlacaVeicNFeCabTextBox"
         Me.PlacaVeicNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.PlacaVeicNFeCabTextBox.TabIndex = 10
         'UFVeicNFeCabComboBox
         Me.UFVeicNFeCabComboBox.Items.AddRange(New Object() {"AC", "AL", "AM", "AP", "BA", "CE", "DF", "ES", "GO", "MA", "MG", "MS", "MT", "PA", "PB", "PE", "PI", "PR", "RJ", "RN", "RO", "RR", "RS", "SC", "SE", "SP", "TO"})
-        Me.UFVeicNFeCabComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "UFVeicNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.UFVeicNFeCabComboBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "UFVeicNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.UFVeicNFeCabComboBox.Location = New System.Drawing.Point(806, 33)
         Me.UFVeicNFeCabComboBox.Name = "UFVeicNFeCabComboBox"
         Me.UFVeicNFeCabComboBox.Size = New System.Drawing.Size(150, 20)
         Me.UFVeicNFeCabComboBox.TabIndex = 11
         'RNTCVeicNFeCabTextBox
-        Me.RNTCVeicNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "RNTCVeicNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.RNTCVeicNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "RNTCVeicNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.RNTCVeicNFeCabTextBox.Location = New System.Drawing.Point(6, 59)
         Me.RNTCVeicNFeCabTextBox.Name = "RNTCVeicNFeCabTextBox"
         Me.RNTCVeicNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.RNTCVeicNFeCabTextBox.TabIndex = 12
         'QVolumesVolNFeCabTextBox
-        Me.QVolumesVolNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "qVolumesVolNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.QVolumesVolNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "qVolumesVolNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.QVolumesVolNFeCabTextBox.Location = New System.Drawing.Point(166, 59)
         Me.QVolumesVolNFeCabTextBox.Name = "QVolumesVolNFeCabTextBox"
         Me.QVolumesVolNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.QVolumesVolNFeCabTextBox.TabIndex = 13
         'EspecieVolNFeCabComboBox
-        Me.EspecieVolNFeCabComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "EspecieVolNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.EspecieVolNFeCabComboBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "EspecieVolNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.EspecieVolNFeCabComboBox.Location = New System.Drawing.Point(326, 59)
         Me.EspecieVolNFeCabComboBox.Name = "EspecieVolNFeCabComboBox"
         Me.EspecieVolNFeCabComboBox.Size = New System.Drawing.Size(150, 20)
         Me.EspecieVolNFeCabComboBox.TabIndex = 14
         'MarcaVolNFeCabTextBox
-        Me.MarcaVolNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "MarcaVolNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.MarcaVolNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "MarcaVolNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.MarcaVolNFeCabTextBox.Location = New System.Drawing.Point(486, 59)
         Me.MarcaVolNFeCabTextBox.Name = "MarcaVolNFeCabTextBox"
         Me.MarcaVolNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.MarcaVolNFeCabTextBox.TabIndex = 15
         'NVolumesVolNFeCabTextBox
-        Me.NVolumesVolNFeCabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "nVolumesVolNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.NVolumesVolNFeCabTextBox.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "nVolumesVolNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.NVolumesVolNFeCabTextBox.Location = New System.Drawing.Point(646, 59)
         Me.NVolumesVolNFeCabTextBox.Name = "NVolumesVolNFeCabTextBox"
         Me.NVolumesVolNFeCabTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NVolumesVolNFeCabTextBox.TabIndex = 16
         'TextBox1PesoTrans
-        Me.TextBox1PesoTrans.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "PesoBrutoVolNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.TextBox1PesoTrans.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "PesoBrutoVolNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.TextBox1PesoTrans.Location = New System.Drawing.Point(806, 59)
         Me.TextBox1PesoTrans.Name = "TextBox1PesoTrans"
         Me.TextBox1PesoTrans.Size = New System.Drawing.Size(150, 20)
         Me.TextBox1PesoTrans.TabIndex = 17
         'TextBox2LiquidoTrans
-        Me.TextBox2LiquidoTrans.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cabecalho_NFeBindingSource, "PesoLiqVolNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.TextBox2LiquidoTrans.DataBindings.Add("Text", Me.Cabecalho_NFeBindingSource, "PesoLiqVolNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.TextBox2LiquidoTrans.Location = New System.Drawing.Point(6, 85)
         Me.TextBox2LiquidoTrans.Name = "TextBox2LiquidoTrans"
         Me.TextBox2LiquidoTrans.Size = New System.Drawing.Size(150, 20)
@@ -1719,7 +1720,7 @@ Partial Class FrmNotaFiscal
         Me.CheckBoxCSToutros.TabIndex = 0
         Me.CheckBoxCSToutros.Text = "CST Outros"
         'CheckBoxGeraTributo
-        Me.CheckBoxGeraTributo.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Emitente_NFeBindingSource, "GeraTributoEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
+        Me.CheckBoxGeraTributo.DataBindings.Add("Checked", Me.Emitente_NFeBindingSource, "GeraTributoEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False)
         Me.CheckBoxGeraTributo.Location = New System.Drawing.Point(166, 20)
         Me.CheckBoxGeraTributo.Name = "CheckBoxGeraTributo"
         Me.CheckBoxGeraTributo.Size = New System.Drawing.Size(150, 20)
@@ -1757,7 +1758,7 @@ Partial Class FrmNotaFiscal
         Me.LabelIndTotalSimNao.Text = "Ind. Total (1 Sim, 0 Não)"
         'IndicadorTotalComboBox
         Me.IndicadorTotalComboBox.Items.AddRange(New Object() {"0", "1"})
-        Me.IndicadorTotalComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "IndicadorTotal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.IndicadorTotalComboBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "IndicadorTotal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.IndicadorTotalComboBox.Location = New System.Drawing.Point(166, 46)
         Me.IndicadorTotalComboBox.Name = "IndicadorTotalComboBox"
         Me.IndicadorTotalComboBox.Size = New System.Drawing.Size(150, 20)
@@ -1770,217 +1771,217 @@ Partial Class FrmNotaFiscal
         Me.GroupBox13.TabIndex = 7
         Me.GroupBox13.Text = "Produto"
         'ControleItensNFeTextBox
-        Me.ControleItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "ControleItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ControleItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "ControleItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ControleItensNFeTextBox.Location = New System.Drawing.Point(6, 20)
         Me.ControleItensNFeTextBox.Name = "ControleItensNFeTextBox"
         Me.ControleItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ControleItensNFeTextBox.TabIndex = 0
         'ControleNFeCabItensNFeTextBox
-        Me.ControleNFeCabItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "ControleNFeCabItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ControleNFeCabItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "ControleNFeCabItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ControleNFeCabItensNFeTextBox.Location = New System.Drawing.Point(166, 20)
         Me.ControleNFeCabItensNFeTextBox.Name = "ControleNFeCabItensNFeTextBox"
         Me.ControleNFeCabItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ControleNFeCabItensNFeTextBox.TabIndex = 1
         'NumeroNFeCabItensNFeTextBox
-        Me.NumeroNFeCabItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "NumeroNFeCabItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.NumeroNFeCabItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "NumeroNFeCabItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.NumeroNFeCabItensNFeTextBox.Location = New System.Drawing.Point(326, 20)
         Me.NumeroNFeCabItensNFeTextBox.Name = "NumeroNFeCabItensNFeTextBox"
         Me.NumeroNFeCabItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NumeroNFeCabItensNFeTextBox.TabIndex = 2
         'NItemNFeTextBox
-        Me.NItemNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "nItemNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.NItemNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "nItemNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.NItemNFeTextBox.Location = New System.Drawing.Point(486, 20)
         Me.NItemNFeTextBox.Name = "NItemNFeTextBox"
         Me.NItemNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NItemNFeTextBox.TabIndex = 3
         'CProdutoItensNFeTextBox
-        Me.CProdutoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "cProdutoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CProdutoItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "cProdutoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CProdutoItensNFeTextBox.Location = New System.Drawing.Point(646, 20)
         Me.CProdutoItensNFeTextBox.Name = "CProdutoItensNFeTextBox"
         Me.CProdutoItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CProdutoItensNFeTextBox.TabIndex = 4
         'CEANItensNFeTextBox
-        Me.CEANItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "cEANItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CEANItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "cEANItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CEANItensNFeTextBox.Location = New System.Drawing.Point(806, 20)
         Me.CEANItensNFeTextBox.Name = "CEANItensNFeTextBox"
         Me.CEANItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CEANItensNFeTextBox.TabIndex = 5
         'NomeProdutoItensNFeTextBox
-        Me.NomeProdutoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "NomeProdutoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.NomeProdutoItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "NomeProdutoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.NomeProdutoItensNFeTextBox.Location = New System.Drawing.Point(6, 46)
         Me.NomeProdutoItensNFeTextBox.Name = "NomeProdutoItensNFeTextBox"
         Me.NomeProdutoItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NomeProdutoItensNFeTextBox.TabIndex = 6
         'NCMItensNFeTextBox
-        Me.NCMItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "NCMItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.NCMItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "NCMItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.NCMItensNFeTextBox.Location = New System.Drawing.Point(166, 46)
         Me.NCMItensNFeTextBox.Name = "NCMItensNFeTextBox"
         Me.NCMItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NCMItensNFeTextBox.TabIndex = 7
         'CESTItensNFeTextBox
-        Me.CESTItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "CESTItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CESTItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "CESTItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CESTItensNFeTextBox.Location = New System.Drawing.Point(326, 46)
         Me.CESTItensNFeTextBox.Name = "CESTItensNFeTextBox"
         Me.CESTItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CESTItensNFeTextBox.TabIndex = 8
         'NveOpcItensNFeTextBox
-        Me.NveOpcItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "NveOpcItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.NveOpcItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "NveOpcItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.NveOpcItensNFeTextBox.Location = New System.Drawing.Point(486, 46)
         Me.NveOpcItensNFeTextBox.Name = "NveOpcItensNFeTextBox"
         Me.NveOpcItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NveOpcItensNFeTextBox.TabIndex = 9
         'EXTIPEItensNFeTextBox
-        Me.EXTIPEItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "EXTIPEItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.EXTIPEItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "EXTIPEItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.EXTIPEItensNFeTextBox.Location = New System.Drawing.Point(646, 46)
         Me.EXTIPEItensNFeTextBox.Name = "EXTIPEItensNFeTextBox"
         Me.EXTIPEItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.EXTIPEItensNFeTextBox.TabIndex = 10
         'CFOPItensNFeTextBox
-        Me.CFOPItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "CFOPItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CFOPItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "CFOPItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CFOPItensNFeTextBox.Location = New System.Drawing.Point(806, 46)
         Me.CFOPItensNFeTextBox.Name = "CFOPItensNFeTextBox"
         Me.CFOPItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CFOPItensNFeTextBox.TabIndex = 11
         'UComercializacaoItensNFeTextBox
-        Me.UComercializacaoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "uComercializacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.UComercializacaoItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "uComercializacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.UComercializacaoItensNFeTextBox.Location = New System.Drawing.Point(6, 72)
         Me.UComercializacaoItensNFeTextBox.Name = "UComercializacaoItensNFeTextBox"
         Me.UComercializacaoItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.UComercializacaoItensNFeTextBox.TabIndex = 12
         'QComercializacaoItensNFeTextBox
-        Me.QComercializacaoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "qComercializacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.QComercializacaoItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "qComercializacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.QComercializacaoItensNFeTextBox.Location = New System.Drawing.Point(166, 72)
         Me.QComercializacaoItensNFeTextBox.Name = "QComercializacaoItensNFeTextBox"
         Me.QComercializacaoItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.QComercializacaoItensNFeTextBox.TabIndex = 13
         'VUnComercializacaoItensNFeTextBox
-        Me.VUnComercializacaoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vUnComercializacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VUnComercializacaoItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vUnComercializacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VUnComercializacaoItensNFeTextBox.Location = New System.Drawing.Point(326, 72)
         Me.VUnComercializacaoItensNFeTextBox.Name = "VUnComercializacaoItensNFeTextBox"
         Me.VUnComercializacaoItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VUnComercializacaoItensNFeTextBox.TabIndex = 14
         'VProdutosItensNFeTextBox
-        Me.VProdutosItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vProdutosItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VProdutosItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vProdutosItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VProdutosItensNFeTextBox.Location = New System.Drawing.Point(486, 72)
         Me.VProdutosItensNFeTextBox.Name = "VProdutosItensNFeTextBox"
         Me.VProdutosItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VProdutosItensNFeTextBox.TabIndex = 15
         'CEANTributacaoItensNFeTextBox
-        Me.CEANTributacaoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "cEANTributacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CEANTributacaoItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "cEANTributacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CEANTributacaoItensNFeTextBox.Location = New System.Drawing.Point(646, 72)
         Me.CEANTributacaoItensNFeTextBox.Name = "CEANTributacaoItensNFeTextBox"
         Me.CEANTributacaoItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CEANTributacaoItensNFeTextBox.TabIndex = 16
         'UTributacaoItensNFeTextBox
-        Me.UTributacaoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "uTributacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.UTributacaoItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "uTributacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.UTributacaoItensNFeTextBox.Location = New System.Drawing.Point(806, 72)
         Me.UTributacaoItensNFeTextBox.Name = "UTributacaoItensNFeTextBox"
         Me.UTributacaoItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.UTributacaoItensNFeTextBox.TabIndex = 17
         'QTributacaoItensNFeTextBox
-        Me.QTributacaoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "qTributacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.QTributacaoItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "qTributacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.QTributacaoItensNFeTextBox.Location = New System.Drawing.Point(6, 98)
         Me.QTributacaoItensNFeTextBox.Name = "QTributacaoItensNFeTextBox"
         Me.QTributacaoItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.QTributacaoItensNFeTextBox.TabIndex = 18
         'VUnTributacaoItensNFeTextBox
-        Me.VUnTributacaoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vUnTributacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VUnTributacaoItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vUnTributacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VUnTributacaoItensNFeTextBox.Location = New System.Drawing.Point(166, 98)
         Me.VUnTributacaoItensNFeTextBox.Name = "VUnTributacaoItensNFeTextBox"
         Me.VUnTributacaoItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VUnTributacaoItensNFeTextBox.TabIndex = 19
         'VFreteItensNFeTextBox
-        Me.VFreteItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vFreteItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VFreteItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vFreteItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VFreteItensNFeTextBox.Location = New System.Drawing.Point(326, 98)
         Me.VFreteItensNFeTextBox.Name = "VFreteItensNFeTextBox"
         Me.VFreteItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VFreteItensNFeTextBox.TabIndex = 20
         'VSeguroItensNFeTextBox
-        Me.VSeguroItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vSeguroItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VSeguroItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vSeguroItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VSeguroItensNFeTextBox.Location = New System.Drawing.Point(486, 98)
         Me.VSeguroItensNFeTextBox.Name = "VSeguroItensNFeTextBox"
         Me.VSeguroItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VSeguroItensNFeTextBox.TabIndex = 21
         'VDescontoItensNFeTextBox
-        Me.VDescontoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vDescontoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VDescontoItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vDescontoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VDescontoItensNFeTextBox.Location = New System.Drawing.Point(646, 98)
         Me.VDescontoItensNFeTextBox.Name = "VDescontoItensNFeTextBox"
         Me.VDescontoItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VDescontoItensNFeTextBox.TabIndex = 22
         'VOutrosItensNFeTextBox
-        Me.VOutrosItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vOutrosItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VOutrosItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vOutrosItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VOutrosItensNFeTextBox.Location = New System.Drawing.Point(806, 98)
         Me.VOutrosItensNFeTextBox.Name = "VOutrosItensNFeTextBox"
         Me.VOutrosItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VOutrosItensNFeTextBox.TabIndex = 23
         'VTotalTribItensNFeTextBox
-        Me.VTotalTribItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vTotalTribItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VTotalTribItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vTotalTribItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VTotalTribItensNFeTextBox.Location = New System.Drawing.Point(6, 124)
         Me.VTotalTribItensNFeTextBox.Name = "VTotalTribItensNFeTextBox"
         Me.VTotalTribItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VTotalTribItensNFeTextBox.TabIndex = 24
         'DadosImportacaoItensNFeTextBox
-        Me.DadosImportacaoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "DadosImportacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DadosImportacaoItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "DadosImportacaoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.DadosImportacaoItensNFeTextBox.Location = New System.Drawing.Point(166, 124)
         Me.DadosImportacaoItensNFeTextBox.Name = "DadosImportacaoItensNFeTextBox"
         Me.DadosImportacaoItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.DadosImportacaoItensNFeTextBox.TabIndex = 25
         'DetExportacaoOpcItensNFeTextBox
-        Me.DetExportacaoOpcItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "DetExportacaoOpcItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetExportacaoOpcItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "DetExportacaoOpcItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.DetExportacaoOpcItensNFeTextBox.Location = New System.Drawing.Point(326, 124)
         Me.DetExportacaoOpcItensNFeTextBox.Name = "DetExportacaoOpcItensNFeTextBox"
         Me.DetExportacaoOpcItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.DetExportacaoOpcItensNFeTextBox.TabIndex = 26
         'DetEspecificoItensNFeTextBox
-        Me.DetEspecificoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "DetEspecificoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetEspecificoItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "DetEspecificoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.DetEspecificoItensNFeTextBox.Location = New System.Drawing.Point(486, 124)
         Me.DetEspecificoItensNFeTextBox.Name = "DetEspecificoItensNFeTextBox"
         Me.DetEspecificoItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.DetEspecificoItensNFeTextBox.TabIndex = 27
         'XPedidoItensNFeTextBox
-        Me.XPedidoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "xPedidoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.XPedidoItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "xPedidoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.XPedidoItensNFeTextBox.Location = New System.Drawing.Point(646, 124)
         Me.XPedidoItensNFeTextBox.Name = "XPedidoItensNFeTextBox"
         Me.XPedidoItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.XPedidoItensNFeTextBox.TabIndex = 28
         'NItemPedidoItensNFeTextBox
-        Me.NItemPedidoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "nItemPedidoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.NItemPedidoItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "nItemPedidoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.NItemPedidoItensNFeTextBox.Location = New System.Drawing.Point(806, 124)
         Me.NItemPedidoItensNFeTextBox.Name = "NItemPedidoItensNFeTextBox"
         Me.NItemPedidoItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NItemPedidoItensNFeTextBox.TabIndex = 29
         'NFCIOpcItensNFeTextBox
-        Me.NFCIOpcItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "nFCIOpcItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.NFCIOpcItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "nFCIOpcItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.NFCIOpcItensNFeTextBox.Location = New System.Drawing.Point(6, 150)
         Me.NFCIOpcItensNFeTextBox.Name = "NFCIOpcItensNFeTextBox"
         Me.NFCIOpcItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NFCIOpcItensNFeTextBox.TabIndex = 30
         'VeiculoProdItensNFeTextBox
-        Me.VeiculoProdItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "VeiculoProdItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VeiculoProdItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "VeiculoProdItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VeiculoProdItensNFeTextBox.Location = New System.Drawing.Point(166, 150)
         Me.VeiculoProdItensNFeTextBox.Name = "VeiculoProdItensNFeTextBox"
         Me.VeiculoProdItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VeiculoProdItensNFeTextBox.TabIndex = 31
         'MedicamentoItensNFeTextBox
-        Me.MedicamentoItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "MedicamentoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.MedicamentoItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "MedicamentoItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.MedicamentoItensNFeTextBox.Location = New System.Drawing.Point(326, 150)
         Me.MedicamentoItensNFeTextBox.Name = "MedicamentoItensNFeTextBox"
         Me.MedicamentoItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.MedicamentoItensNFeTextBox.TabIndex = 32
         'ArmamentosItensNFeTextBox
-        Me.ArmamentosItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "ArmamentosItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ArmamentosItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "ArmamentosItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ArmamentosItensNFeTextBox.Location = New System.Drawing.Point(486, 150)
         Me.ArmamentosItensNFeTextBox.Name = "ArmamentosItensNFeTextBox"
         Me.ArmamentosItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ArmamentosItensNFeTextBox.TabIndex = 33
         'CombustiveisItensNFeTextBox
-        Me.CombustiveisItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "CombustiveisItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CombustiveisItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "CombustiveisItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CombustiveisItensNFeTextBox.Location = New System.Drawing.Point(646, 150)
         Me.CombustiveisItensNFeTextBox.Name = "CombustiveisItensNFeTextBox"
         Me.CombustiveisItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CombustiveisItensNFeTextBox.TabIndex = 34
         'NRECOPITextBox
-        Me.NRECOPITextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "nRECOPI", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.NRECOPITextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "nRECOPI", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.NRECOPITextBox.Location = New System.Drawing.Point(806, 150)
         Me.NRECOPITextBox.Name = "NRECOPITextBox"
         Me.NRECOPITextBox.Size = New System.Drawing.Size(150, 20)
@@ -2000,98 +2001,98 @@ Partial Class FrmNotaFiscal
         Me.TabPageICMSItens.Text = "ICMS"
         Me.TabPageICMSItens.UseVisualStyleBackColor = True
         'OrigemImpItensNFeTextBox
-        Me.OrigemImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "OrigemImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.OrigemImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "OrigemImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.OrigemImpItensNFeTextBox.Location = New System.Drawing.Point(6, 4)
         Me.OrigemImpItensNFeTextBox.Name = "OrigemImpItensNFeTextBox"
         Me.OrigemImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.OrigemImpItensNFeTextBox.TabIndex = 0
         'CSTImpItensNFeTextBox
-        Me.CSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "CSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CSTImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "CSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CSTImpItensNFeTextBox.Location = New System.Drawing.Point(166, 4)
         Me.CSTImpItensNFeTextBox.Name = "CSTImpItensNFeTextBox"
         Me.CSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CSTImpItensNFeTextBox.TabIndex = 1
         'ModBaseCalcImpItensNFeTextBox
-        Me.ModBaseCalcImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "ModBaseCalcImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ModBaseCalcImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "ModBaseCalcImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ModBaseCalcImpItensNFeTextBox.Location = New System.Drawing.Point(326, 4)
         Me.ModBaseCalcImpItensNFeTextBox.Name = "ModBaseCalcImpItensNFeTextBox"
         Me.ModBaseCalcImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ModBaseCalcImpItensNFeTextBox.TabIndex = 2
         'PRedBCImpItensNFeTextBox
-        Me.PRedBCImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pRedBCImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.PRedBCImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "pRedBCImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PRedBCImpItensNFeTextBox.Location = New System.Drawing.Point(486, 4)
         Me.PRedBCImpItensNFeTextBox.Name = "PRedBCImpItensNFeTextBox"
         Me.PRedBCImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.PRedBCImpItensNFeTextBox.TabIndex = 3
         'VBaseCalcImpItensNFeTextBox
-        Me.VBaseCalcImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBaseCalcImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VBaseCalcImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vBaseCalcImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VBaseCalcImpItensNFeTextBox.Location = New System.Drawing.Point(646, 4)
         Me.VBaseCalcImpItensNFeTextBox.Name = "VBaseCalcImpItensNFeTextBox"
         Me.VBaseCalcImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VBaseCalcImpItensNFeTextBox.TabIndex = 4
         'PICMSImpItensNFeTextBox
-        Me.PICMSImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pICMSImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.PICMSImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "pICMSImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PICMSImpItensNFeTextBox.Location = New System.Drawing.Point(806, 4)
         Me.PICMSImpItensNFeTextBox.Name = "PICMSImpItensNFeTextBox"
         Me.PICMSImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.PICMSImpItensNFeTextBox.TabIndex = 5
         'VICMSImpItensNFeTextBox
-        Me.VICMSImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vICMSImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VICMSImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vICMSImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VICMSImpItensNFeTextBox.Location = New System.Drawing.Point(6, 30)
         Me.VICMSImpItensNFeTextBox.Name = "VICMSImpItensNFeTextBox"
         Me.VICMSImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VICMSImpItensNFeTextBox.TabIndex = 6
         'PCredSNImpItensNFeTextBox
-        Me.PCredSNImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pCredSNImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.PCredSNImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "pCredSNImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PCredSNImpItensNFeTextBox.Location = New System.Drawing.Point(166, 30)
         Me.PCredSNImpItensNFeTextBox.Name = "PCredSNImpItensNFeTextBox"
         Me.PCredSNImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.PCredSNImpItensNFeTextBox.TabIndex = 7
         'VCredICMSSNImpItensNFeTextBox
-        Me.VCredICMSSNImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vCredICMSSNImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VCredICMSSNImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vCredICMSSNImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VCredICMSSNImpItensNFeTextBox.Location = New System.Drawing.Point(326, 30)
         Me.VCredICMSSNImpItensNFeTextBox.Name = "VCredICMSSNImpItensNFeTextBox"
         Me.VCredICMSSNImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VCredICMSSNImpItensNFeTextBox.TabIndex = 8
         'VICMSDesonImpItensNFeTextBox
-        Me.VICMSDesonImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vICMSDesonImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VICMSDesonImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vICMSDesonImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VICMSDesonImpItensNFeTextBox.Location = New System.Drawing.Point(486, 30)
         Me.VICMSDesonImpItensNFeTextBox.Name = "VICMSDesonImpItensNFeTextBox"
         Me.VICMSDesonImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VICMSDesonImpItensNFeTextBox.TabIndex = 9
         'VICMSOpImpItensNFeTextBox
-        Me.VICMSOpImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vICMSOpImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VICMSOpImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vICMSOpImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VICMSOpImpItensNFeTextBox.Location = New System.Drawing.Point(646, 30)
         Me.VICMSOpImpItensNFeTextBox.Name = "VICMSOpImpItensNFeTextBox"
         Me.VICMSOpImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VICMSOpImpItensNFeTextBox.TabIndex = 10
         'PDifImpItensNFeTextBox
-        Me.PDifImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pDifImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.PDifImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "pDifImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PDifImpItensNFeTextBox.Location = New System.Drawing.Point(806, 30)
         Me.PDifImpItensNFeTextBox.Name = "PDifImpItensNFeTextBox"
         Me.PDifImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.PDifImpItensNFeTextBox.TabIndex = 11
         'VICMSDIFImpItensNFeTextBox
-        Me.VICMSDIFImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vICMSDIFImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VICMSDIFImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vICMSDIFImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VICMSDIFImpItensNFeTextBox.Location = New System.Drawing.Point(6, 56)
         Me.VICMSDIFImpItensNFeTextBox.Name = "VICMSDIFImpItensNFeTextBox"
         Me.VICMSDIFImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VICMSDIFImpItensNFeTextBox.TabIndex = 12
         'MotDestICMSImpItensNFeTextBox
-        Me.MotDestICMSImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "MotDestICMSImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.MotDestICMSImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "MotDestICMSImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.MotDestICMSImpItensNFeTextBox.Location = New System.Drawing.Point(166, 56)
         Me.MotDestICMSImpItensNFeTextBox.Name = "MotDestICMSImpItensNFeTextBox"
         Me.MotDestICMSImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.MotDestICMSImpItensNFeTextBox.TabIndex = 13
         'PBCOpImpItensNFeTextBox
-        Me.PBCOpImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pBCOpImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.PBCOpImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "pBCOpImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PBCOpImpItensNFeTextBox.Location = New System.Drawing.Point(326, 56)
         Me.PBCOpImpItensNFeTextBox.Name = "PBCOpImpItensNFeTextBox"
         Me.PBCOpImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.PBCOpImpItensNFeTextBox.TabIndex = 14
         'UFSTImpItensNFeComboBox
         Me.UFSTImpItensNFeComboBox.Items.AddRange(New Object() {"AC", "AL", "AM", "AP", "BA", "CE", "DF", "ES", "GO", "MA", "MG", "MS", "MT", "PA", "PB", "PE", "PI", "PR", "RJ", "RN", "RO", "RR", "RS", "SC", "SE", "SP", "TO"})
-        Me.UFSTImpItensNFeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "UFSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.UFSTImpItensNFeComboBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "UFSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.UFSTImpItensNFeComboBox.Location = New System.Drawing.Point(486, 56)
         Me.UFSTImpItensNFeComboBox.Name = "UFSTImpItensNFeComboBox"
         Me.UFSTImpItensNFeComboBox.Size = New System.Drawing.Size(150, 20)
@@ -2104,61 +2105,61 @@ Partial Class FrmNotaFiscal
         Me.GroupBox10.TabIndex = 16
         Me.GroupBox10.Text = "ICMS ST"
         'ModBaseCalcSTImpItensNFeTextBox
-        Me.ModBaseCalcSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "ModBaseCalcSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ModBaseCalcSTImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "ModBaseCalcSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ModBaseCalcSTImpItensNFeTextBox.Location = New System.Drawing.Point(6, 20)
         Me.ModBaseCalcSTImpItensNFeTextBox.Name = "ModBaseCalcSTImpItensNFeTextBox"
         Me.ModBaseCalcSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ModBaseCalcSTImpItensNFeTextBox.TabIndex = 0
         'PMVASTImpItensNFeTextBox
-        Me.PMVASTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pMVASTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.PMVASTImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "pMVASTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PMVASTImpItensNFeTextBox.Location = New System.Drawing.Point(166, 20)
         Me.PMVASTImpItensNFeTextBox.Name = "PMVASTImpItensNFeTextBox"
         Me.PMVASTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.PMVASTImpItensNFeTextBox.TabIndex = 1
         'PRedBCSTImpItensNFeTextBox
-        Me.PRedBCSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pRedBCSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.PRedBCSTImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "pRedBCSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PRedBCSTImpItensNFeTextBox.Location = New System.Drawing.Point(326, 20)
         Me.PRedBCSTImpItensNFeTextBox.Name = "PRedBCSTImpItensNFeTextBox"
         Me.PRedBCSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.PRedBCSTImpItensNFeTextBox.TabIndex = 2
         'VBaseCalcSTImpItensNFeTextBox
-        Me.VBaseCalcSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBaseCalcSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VBaseCalcSTImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vBaseCalcSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VBaseCalcSTImpItensNFeTextBox.Location = New System.Drawing.Point(486, 20)
         Me.VBaseCalcSTImpItensNFeTextBox.Name = "VBaseCalcSTImpItensNFeTextBox"
         Me.VBaseCalcSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VBaseCalcSTImpItensNFeTextBox.TabIndex = 3
         'PICMSSTImpItensNFeTextBox
-        Me.PICMSSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pICMSSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.PICMSSTImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "pICMSSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PICMSSTImpItensNFeTextBox.Location = New System.Drawing.Point(646, 20)
         Me.PICMSSTImpItensNFeTextBox.Name = "PICMSSTImpItensNFeTextBox"
         Me.PICMSSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.PICMSSTImpItensNFeTextBox.TabIndex = 4
         'VICMSSTImpItensNFeTextBox
-        Me.VICMSSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vICMSSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VICMSSTImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vICMSSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VICMSSTImpItensNFeTextBox.Location = New System.Drawing.Point(806, 20)
         Me.VICMSSTImpItensNFeTextBox.Name = "VICMSSTImpItensNFeTextBox"
         Me.VICMSSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VICMSSTImpItensNFeTextBox.TabIndex = 5
         'VBaseCalcSTRetImpItensNFeTextBox
-        Me.VBaseCalcSTRetImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBaseCalcSTRetImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VBaseCalcSTRetImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vBaseCalcSTRetImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VBaseCalcSTRetImpItensNFeTextBox.Location = New System.Drawing.Point(6, 46)
         Me.VBaseCalcSTRetImpItensNFeTextBox.Name = "VBaseCalcSTRetImpItensNFeTextBox"
         Me.VBaseCalcSTRetImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VBaseCalcSTRetImpItensNFeTextBox.TabIndex = 6
         'VICMSRetImpItensNFeTextBox
-        Me.VICMSRetImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vICMSRetImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VICMSRetImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vICMSRetImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VICMSRetImpItensNFeTextBox.Location = New System.Drawing.Point(166, 46)
         Me.VICMSRetImpItensNFeTextBox.Name = "VICMSRetImpItensNFeTextBox"
         Me.VICMSRetImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VICMSRetImpItensNFeTextBox.TabIndex = 7
         'VBCSTDestImpItensNFeTextBox
-        Me.VBCSTDestImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBCSTDestImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VBCSTDestImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vBCSTDestImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VBCSTDestImpItensNFeTextBox.Location = New System.Drawing.Point(326, 46)
         Me.VBCSTDestImpItensNFeTextBox.Name = "VBCSTDestImpItensNFeTextBox"
         Me.VBCSTDestImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VBCSTDestImpItensNFeTextBox.TabIndex = 8
         'VICMSSTDestImpItensNFeTextBox
-        Me.VICMSSTDestImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vICMSSTDestImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VICMSSTDestImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vICMSSTDestImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VICMSSTDestImpItensNFeTextBox.Location = New System.Drawing.Point(486, 46)
         Me.VICMSSTDestImpItensNFeTextBox.Name = "VICMSSTDestImpItensNFeTextBox"
         Me.VICMSSTDestImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
@@ -2172,61 +2173,61 @@ Partial Class FrmNotaFiscal
         Me.TabPageIPIItens.Text = "IPI"
         Me.TabPageIPIItens.UseVisualStyleBackColor = True
         'ClEnqImpItensNFeTextBox
-        Me.ClEnqImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "clEnqImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ClEnqImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "clEnqImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ClEnqImpItensNFeTextBox.Location = New System.Drawing.Point(6, 4)
         Me.ClEnqImpItensNFeTextBox.Name = "ClEnqImpItensNFeTextBox"
         Me.ClEnqImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ClEnqImpItensNFeTextBox.TabIndex = 0
         'CNPJProdImpItensNFeTextBox
-        Me.CNPJProdImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "CNPJProdImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CNPJProdImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "CNPJProdImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CNPJProdImpItensNFeTextBox.Location = New System.Drawing.Point(166, 4)
         Me.CNPJProdImpItensNFeTextBox.Name = "CNPJProdImpItensNFeTextBox"
         Me.CNPJProdImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CNPJProdImpItensNFeTextBox.TabIndex = 1
         'CSeloImpItensNFeTextBox
-        Me.CSeloImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "cSeloImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CSeloImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "cSeloImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CSeloImpItensNFeTextBox.Location = New System.Drawing.Point(326, 4)
         Me.CSeloImpItensNFeTextBox.Name = "CSeloImpItensNFeTextBox"
         Me.CSeloImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CSeloImpItensNFeTextBox.TabIndex = 2
         'CEnqImpItensNFeTextBox
-        Me.CEnqImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "cEnqImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CEnqImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "cEnqImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CEnqImpItensNFeTextBox.Location = New System.Drawing.Point(486, 4)
         Me.CEnqImpItensNFeTextBox.Name = "CEnqImpItensNFeTextBox"
         Me.CEnqImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CEnqImpItensNFeTextBox.TabIndex = 3
         'CSTIPIImpItensNFeTextBox
-        Me.CSTIPIImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "CSTIPIImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CSTIPIImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "CSTIPIImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CSTIPIImpItensNFeTextBox.Location = New System.Drawing.Point(646, 4)
         Me.CSTIPIImpItensNFeTextBox.Name = "CSTIPIImpItensNFeTextBox"
         Me.CSTIPIImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CSTIPIImpItensNFeTextBox.TabIndex = 4
         'VBaseCalcIPIImpItensNFeTextBox
-        Me.VBaseCalcIPIImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBaseCalcIPIImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VBaseCalcIPIImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vBaseCalcIPIImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VBaseCalcIPIImpItensNFeTextBox.Location = New System.Drawing.Point(806, 4)
         Me.VBaseCalcIPIImpItensNFeTextBox.Name = "VBaseCalcIPIImpItensNFeTextBox"
         Me.VBaseCalcIPIImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VBaseCalcIPIImpItensNFeTextBox.TabIndex = 5
         'PIPIImpItensNFeTextBox
-        Me.PIPIImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pIPIImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.PIPIImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "pIPIImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PIPIImpItensNFeTextBox.Location = New System.Drawing.Point(6, 30)
         Me.PIPIImpItensNFeTextBox.Name = "PIPIImpItensNFeTextBox"
         Me.PIPIImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.PIPIImpItensNFeTextBox.TabIndex = 6
         'VIPIImpItensNFeTextBox
-        Me.VIPIImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vIPIImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VIPIImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vIPIImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VIPIImpItensNFeTextBox.Location = New System.Drawing.Point(166, 30)
         Me.VIPIImpItensNFeTextBox.Name = "VIPIImpItensNFeTextBox"
         Me.VIPIImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VIPIImpItensNFeTextBox.TabIndex = 7
         'QUnidImpItensNFeTextBox
-        Me.QUnidImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "qUnidImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.QUnidImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "qUnidImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.QUnidImpItensNFeTextBox.Location = New System.Drawing.Point(326, 30)
         Me.QUnidImpItensNFeTextBox.Name = "QUnidImpItensNFeTextBox"
         Me.QUnidImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.QUnidImpItensNFeTextBox.TabIndex = 8
         'VUnidImpItensNFeTextBox
-        Me.VUnidImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vUnidImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VUnidImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vUnidImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VUnidImpItensNFeTextBox.Location = New System.Drawing.Point(486, 30)
         Me.VUnidImpItensNFeTextBox.Name = "VUnidImpItensNFeTextBox"
         Me.VUnidImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
@@ -2240,25 +2241,25 @@ Partial Class FrmNotaFiscal
         Me.TabPageIIitens.Text = "II"
         Me.TabPageIIitens.UseVisualStyleBackColor = True
         'VBaseCalcIInfoImpItensNFeTextBox
-        Me.VBaseCalcIInfoImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBaseCalcIInfoImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VBaseCalcIInfoImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vBaseCalcIInfoImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VBaseCalcIInfoImpItensNFeTextBox.Location = New System.Drawing.Point(6, 4)
         Me.VBaseCalcIInfoImpItensNFeTextBox.Name = "VBaseCalcIInfoImpItensNFeTextBox"
         Me.VBaseCalcIInfoImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VBaseCalcIInfoImpItensNFeTextBox.TabIndex = 0
         'VDespAduImpItensNFeTextBox
-        Me.VDespAduImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vDespAduImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VDespAduImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vDespAduImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VDespAduImpItensNFeTextBox.Location = New System.Drawing.Point(166, 4)
         Me.VDespAduImpItensNFeTextBox.Name = "VDespAduImpItensNFeTextBox"
         Me.VDespAduImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VDespAduImpItensNFeTextBox.TabIndex = 1
         'VIInfoImpItensNFeTextBox
-        Me.VIInfoImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vIInfoImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VIInfoImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vIInfoImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VIInfoImpItensNFeTextBox.Location = New System.Drawing.Point(326, 4)
         Me.VIInfoImpItensNFeTextBox.Name = "VIInfoImpItensNFeTextBox"
         Me.VIInfoImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VIInfoImpItensNFeTextBox.TabIndex = 2
         'VIOFImpItensNFeTextBox
-        Me.VIOFImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vIOFImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VIOFImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vIOFImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VIOFImpItensNFeTextBox.Location = New System.Drawing.Point(486, 4)
         Me.VIOFImpItensNFeTextBox.Name = "VIOFImpItensNFeTextBox"
         Me.VIOFImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
@@ -2272,67 +2273,67 @@ Partial Class FrmNotaFiscal
         Me.TabPagePISItens.Text = "PIS"
         Me.TabPagePISItens.UseVisualStyleBackColor = True
         'CSTPISImpItensNFeTextBox
-        Me.CSTPISImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "CSTPISImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CSTPISImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "CSTPISImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CSTPISImpItensNFeTextBox.Location = New System.Drawing.Point(6, 4)
         Me.CSTPISImpItensNFeTextBox.Name = "CSTPISImpItensNFeTextBox"
         Me.CSTPISImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CSTPISImpItensNFeTextBox.TabIndex = 0
         'VBaseCalcPISImpItensNFeTextBox
-        Me.VBaseCalcPISImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBaseCalcPISImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VBaseCalcPISImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vBaseCalcPISImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VBaseCalcPISImpItensNFeTextBox.Location = New System.Drawing.Point(166, 4)
         Me.VBaseCalcPISImpItensNFeTextBox.Name = "VBaseCalcPISImpItensNFeTextBox"
         Me.VBaseCalcPISImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VBaseCalcPISImpItensNFeTextBox.TabIndex = 1
         'PPISImpItensNFeTextBox
-        Me.PPISImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pPISImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.PPISImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "pPISImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PPISImpItensNFeTextBox.Location = New System.Drawing.Point(326, 4)
         Me.PPISImpItensNFeTextBox.Name = "PPISImpItensNFeTextBox"
         Me.PPISImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.PPISImpItensNFeTextBox.TabIndex = 2
         'VPISImpItensNFeTextBox
-        Me.VPISImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vPISImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VPISImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vPISImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VPISImpItensNFeTextBox.Location = New System.Drawing.Point(486, 4)
         Me.VPISImpItensNFeTextBox.Name = "VPISImpItensNFeTextBox"
         Me.VPISImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VPISImpItensNFeTextBox.TabIndex = 3
         'QBaseCalcProdPISImpItensNFeTextBox
-        Me.QBaseCalcProdPISImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "qBaseCalcProdPISImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.QBaseCalcProdPISImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "qBaseCalcProdPISImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.QBaseCalcProdPISImpItensNFeTextBox.Location = New System.Drawing.Point(646, 4)
         Me.QBaseCalcProdPISImpItensNFeTextBox.Name = "QBaseCalcProdPISImpItensNFeTextBox"
         Me.QBaseCalcProdPISImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.QBaseCalcProdPISImpItensNFeTextBox.TabIndex = 4
         'VAliqProdPISImpItensNFeTextBox
-        Me.VAliqProdPISImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vAliqProdPISImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VAliqProdPISImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vAliqProdPISImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VAliqProdPISImpItensNFeTextBox.Location = New System.Drawing.Point(806, 4)
         Me.VAliqProdPISImpItensNFeTextBox.Name = "VAliqProdPISImpItensNFeTextBox"
         Me.VAliqProdPISImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VAliqProdPISImpItensNFeTextBox.TabIndex = 5
         'VBaseCalcPISSTImpItensNFeTextBox
-        Me.VBaseCalcPISSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBaseCalcPISSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VBaseCalcPISSTImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vBaseCalcPISSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VBaseCalcPISSTImpItensNFeTextBox.Location = New System.Drawing.Point(6, 30)
         Me.VBaseCalcPISSTImpItensNFeTextBox.Name = "VBaseCalcPISSTImpItensNFeTextBox"
         Me.VBaseCalcPISSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VBaseCalcPISSTImpItensNFeTextBox.TabIndex = 6
         'PPISSTImpItensNFeTextBox
-        Me.PPISSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pPISSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.PPISSTImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "pPISSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PPISSTImpItensNFeTextBox.Location = New System.Drawing.Point(166, 30)
         Me.PPISSTImpItensNFeTextBox.Name = "PPISSTImpItensNFeTextBox"
         Me.PPISSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.PPISSTImpItensNFeTextBox.TabIndex = 7
         'VPISSTImpItensNFeTextBox
-        Me.VPISSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vPISSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VPISSTImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vPISSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VPISSTImpItensNFeTextBox.Location = New System.Drawing.Point(326, 30)
         Me.VPISSTImpItensNFeTextBox.Name = "VPISSTImpItensNFeTextBox"
         Me.VPISSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VPISSTImpItensNFeTextBox.TabIndex = 8
         'QBaseCalcProdPISSTImpItensNFeTextBox
-        Me.QBaseCalcProdPISSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "qBaseCalcProdPISSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.QBaseCalcProdPISSTImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "qBaseCalcProdPISSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.QBaseCalcProdPISSTImpItensNFeTextBox.Location = New System.Drawing.Point(486, 30)
         Me.QBaseCalcProdPISSTImpItensNFeTextBox.Name = "QBaseCalcProdPISSTImpItensNFeTextBox"
         Me.QBaseCalcProdPISSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.QBaseCalcProdPISSTImpItensNFeTextBox.TabIndex = 9
         'VAliqProdPISSTImpItensNFeTextBox
-        Me.VAliqProdPISSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vAliqProdPISSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VAliqProdPISSTImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vAliqProdPISSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VAliqProdPISSTImpItensNFeTextBox.Location = New System.Drawing.Point(646, 30)
         Me.VAliqProdPISSTImpItensNFeTextBox.Name = "VAliqProdPISSTImpItensNFeTextBox"
         Me.VAliqProdPISSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
@@ -2346,67 +2347,67 @@ Partial Class FrmNotaFiscal
         Me.TabPageCofinsItens.Text = "COFINS"
         Me.TabPageCofinsItens.UseVisualStyleBackColor = True
         'CSTCofinsImpItensNFeTextBox
-        Me.CSTCofinsImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "CSTCofinsImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CSTCofinsImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "CSTCofinsImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CSTCofinsImpItensNFeTextBox.Location = New System.Drawing.Point(6, 4)
         Me.CSTCofinsImpItensNFeTextBox.Name = "CSTCofinsImpItensNFeTextBox"
         Me.CSTCofinsImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CSTCofinsImpItensNFeTextBox.TabIndex = 0
         'VBaseCalcCofinsImpItensNFeTextBox
-        Me.VBaseCalcCofinsImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBaseCalcCofinsImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VBaseCalcCofinsImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vBaseCalcCofinsImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VBaseCalcCofinsImpItensNFeTextBox.Location = New System.Drawing.Point(166, 4)
         Me.VBaseCalcCofinsImpItensNFeTextBox.Name = "VBaseCalcCofinsImpItensNFeTextBox"
         Me.VBaseCalcCofinsImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VBaseCalcCofinsImpItensNFeTextBox.TabIndex = 1
         'PCofinsImpItensNFeTextBox
-        Me.PCofinsImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pCofinsImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.PCofinsImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "pCofinsImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PCofinsImpItensNFeTextBox.Location = New System.Drawing.Point(326, 4)
         Me.PCofinsImpItensNFeTextBox.Name = "PCofinsImpItensNFeTextBox"
         Me.PCofinsImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.PCofinsImpItensNFeTextBox.TabIndex = 2
         'VCofinsImpItensNFeTextBox
-        Me.VCofinsImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vCofinsImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VCofinsImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vCofinsImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VCofinsImpItensNFeTextBox.Location = New System.Drawing.Point(486, 4)
         Me.VCofinsImpItensNFeTextBox.Name = "VCofinsImpItensNFeTextBox"
         Me.VCofinsImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VCofinsImpItensNFeTextBox.TabIndex = 3
         'QBaseCalcProdCofinsImpItensNFeTextBox
-        Me.QBaseCalcProdCofinsImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "qBaseCalcProdCofinsImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.QBaseCalcProdCofinsImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "qBaseCalcProdCofinsImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.QBaseCalcProdCofinsImpItensNFeTextBox.Location = New System.Drawing.Point(646, 4)
         Me.QBaseCalcProdCofinsImpItensNFeTextBox.Name = "QBaseCalcProdCofinsImpItensNFeTextBox"
         Me.QBaseCalcProdCofinsImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.QBaseCalcProdCofinsImpItensNFeTextBox.TabIndex = 4
         'VAliqProdCofinsImpItensNFeTextBox
-        Me.VAliqProdCofinsImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vAliqProdCofinsImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VAliqProdCofinsImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vAliqProdCofinsImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VAliqProdCofinsImpItensNFeTextBox.Location = New System.Drawing.Point(806, 4)
         Me.VAliqProdCofinsImpItensNFeTextBox.Name = "VAliqProdCofinsImpItensNFeTextBox"
         Me.VAliqProdCofinsImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VAliqProdCofinsImpItensNFeTextBox.TabIndex = 5
         'VBaseCalcCofinsSTImpItensNFeTextBox
-        Me.VBaseCalcCofinsSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBaseCalcCofinsSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VBaseCalcCofinsSTImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vBaseCalcCofinsSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VBaseCalcCofinsSTImpItensNFeTextBox.Location = New System.Drawing.Point(6, 30)
         Me.VBaseCalcCofinsSTImpItensNFeTextBox.Name = "VBaseCalcCofinsSTImpItensNFeTextBox"
         Me.VBaseCalcCofinsSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VBaseCalcCofinsSTImpItensNFeTextBox.TabIndex = 6
         'PCofinsSTImpItensNFeTextBox
-        Me.PCofinsSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "pCofinsSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.PCofinsSTImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "pCofinsSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PCofinsSTImpItensNFeTextBox.Location = New System.Drawing.Point(166, 30)
         Me.PCofinsSTImpItensNFeTextBox.Name = "PCofinsSTImpItensNFeTextBox"
         Me.PCofinsSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.PCofinsSTImpItensNFeTextBox.TabIndex = 7
         'VCofinsSTImpItensNFeTextBox
-        Me.VCofinsSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vCofinsSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VCofinsSTImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vCofinsSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VCofinsSTImpItensNFeTextBox.Location = New System.Drawing.Point(326, 30)
         Me.VCofinsSTImpItensNFeTextBox.Name = "VCofinsSTImpItensNFeTextBox"
         Me.VCofinsSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VCofinsSTImpItensNFeTextBox.TabIndex = 8
         'QBaseCalcCofinsSTImpItensNFeTextBox
-        Me.QBaseCalcCofinsSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "qBaseCalcCofinsSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.QBaseCalcCofinsSTImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "qBaseCalcCofinsSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.QBaseCalcCofinsSTImpItensNFeTextBox.Location = New System.Drawing.Point(486, 30)
         Me.QBaseCalcCofinsSTImpItensNFeTextBox.Name = "QBaseCalcCofinsSTImpItensNFeTextBox"
         Me.QBaseCalcCofinsSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.QBaseCalcCofinsSTImpItensNFeTextBox.TabIndex = 9
         'VAliqProdCofinsSTImpItensNFeTextBox
-        Me.VAliqProdCofinsSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vAliqProdCofinsSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VAliqProdCofinsSTImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vAliqProdCofinsSTImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VAliqProdCofinsSTImpItensNFeTextBox.Location = New System.Drawing.Point(646, 30)
         Me.VAliqProdCofinsSTImpItensNFeTextBox.Name = "VAliqProdCofinsSTImpItensNFeTextBox"
         Me.VAliqProdCofinsSTImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
@@ -2420,31 +2421,31 @@ Partial Class FrmNotaFiscal
         Me.TabPageISSQNitens.Text = "ISSQN"
         Me.TabPageISSQNitens.UseVisualStyleBackColor = True
         'VBaseCalcISSQNImpItensNFeTextBox
-        Me.VBaseCalcISSQNImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vBaseCalcISSQNImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VBaseCalcISSQNImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vBaseCalcISSQNImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VBaseCalcISSQNImpItensNFeTextBox.Location = New System.Drawing.Point(6, 4)
         Me.VBaseCalcISSQNImpItensNFeTextBox.Name = "VBaseCalcISSQNImpItensNFeTextBox"
         Me.VBaseCalcISSQNImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VBaseCalcISSQNImpItensNFeTextBox.TabIndex = 0
         'VAliqSSQNImpItensNFeTextBox
-        Me.VAliqSSQNImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "vAliqSSQNImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VAliqSSQNImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "vAliqSSQNImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VAliqSSQNImpItensNFeTextBox.Location = New System.Drawing.Point(166, 4)
         Me.VAliqSSQNImpItensNFeTextBox.Name = "VAliqSSQNImpItensNFeTextBox"
         Me.VAliqSSQNImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VAliqSSQNImpItensNFeTextBox.TabIndex = 1
         'CMunFGSSQNImpItensNFeTextBox
-        Me.CMunFGSSQNImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "cMunFGSSQNImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CMunFGSSQNImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "cMunFGSSQNImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CMunFGSSQNImpItensNFeTextBox.Location = New System.Drawing.Point(326, 4)
         Me.CMunFGSSQNImpItensNFeTextBox.Name = "CMunFGSSQNImpItensNFeTextBox"
         Me.CMunFGSSQNImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CMunFGSSQNImpItensNFeTextBox.TabIndex = 2
         'CLisServSSQNImpItensNFeTextBox
-        Me.CLisServSSQNImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "cLisServSSQNImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CLisServSSQNImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "cLisServSSQNImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CLisServSSQNImpItensNFeTextBox.Location = New System.Drawing.Point(486, 4)
         Me.CLisServSSQNImpItensNFeTextBox.Name = "CLisServSSQNImpItensNFeTextBox"
         Me.CLisServSSQNImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CLisServSSQNImpItensNFeTextBox.TabIndex = 3
         'CSitTribSSQNImpItensNFeTextBox
-        Me.CSitTribSSQNImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "cSitTribSSQNImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CSitTribSSQNImpItensNFeTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "cSitTribSSQNImpItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CSitTribSSQNImpItensNFeTextBox.Location = New System.Drawing.Point(646, 4)
         Me.CSitTribSSQNImpItensNFeTextBox.Name = "CSitTribSSQNImpItensNFeTextBox"
         Me.CSitTribSSQNImpItensNFeTextBox.Size = New System.Drawing.Size(150, 20)
@@ -2458,7 +2459,7 @@ Partial Class FrmNotaFiscal
         Me.TabPageInfoAdprod.Text = "Inf. Adicional"
         Me.TabPageInfoAdprod.UseVisualStyleBackColor = True
         'InfoAdicionalProdItensNFeRichTextBox
-        Me.InfoAdicionalProdItensNFeRichTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Itens_NFeBindingSource, "InfoAdicionalProdItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.InfoAdicionalProdItensNFeRichTextBox.DataBindings.Add("Text", Me.Itens_NFeBindingSource, "InfoAdicionalProdItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.InfoAdicionalProdItensNFeRichTextBox.Location = New System.Drawing.Point(6, 4)
         Me.InfoAdicionalProdItensNFeRichTextBox.Name = "InfoAdicionalProdItensNFeRichTextBox"
         Me.InfoAdicionalProdItensNFeRichTextBox.Size = New System.Drawing.Size(470, 60)
@@ -2471,79 +2472,79 @@ Partial Class FrmNotaFiscal
         Me.GroupBox15.TabIndex = 9
         Me.GroupBox15.Text = "IBPT"
         'CodigoTextBox
-        Me.CodigoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IBPTAX_NFeBindingSource, "Codigo", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CodigoTextBox.DataBindings.Add("Text", Me.IBPTAX_NFeBindingSource, "Codigo", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CodigoTextBox.Location = New System.Drawing.Point(6, 20)
         Me.CodigoTextBox.Name = "CodigoTextBox"
         Me.CodigoTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CodigoTextBox.TabIndex = 0
         'ExTextBox
-        Me.ExTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IBPTAX_NFeBindingSource, "Ex", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ExTextBox.DataBindings.Add("Text", Me.IBPTAX_NFeBindingSource, "Ex", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ExTextBox.Location = New System.Drawing.Point(166, 20)
         Me.ExTextBox.Name = "ExTextBox"
         Me.ExTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ExTextBox.TabIndex = 1
         'TipoTextBox
-        Me.TipoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IBPTAX_NFeBindingSource, "Tipo", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.TipoTextBox.DataBindings.Add("Text", Me.IBPTAX_NFeBindingSource, "Tipo", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.TipoTextBox.Location = New System.Drawing.Point(326, 20)
         Me.TipoTextBox.Name = "TipoTextBox"
         Me.TipoTextBox.Size = New System.Drawing.Size(150, 20)
         Me.TipoTextBox.TabIndex = 2
         'DescricaoTextBox
-        Me.DescricaoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IBPTAX_NFeBindingSource, "Descricao", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DescricaoTextBox.DataBindings.Add("Text", Me.IBPTAX_NFeBindingSource, "Descricao", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.DescricaoTextBox.Location = New System.Drawing.Point(486, 20)
         Me.DescricaoTextBox.Name = "DescricaoTextBox"
         Me.DescricaoTextBox.Size = New System.Drawing.Size(150, 20)
         Me.DescricaoTextBox.TabIndex = 3
         'NacionalFederalTextBox
-        Me.NacionalFederalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IBPTAX_NFeBindingSource, "NacionalFederal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.NacionalFederalTextBox.DataBindings.Add("Text", Me.IBPTAX_NFeBindingSource, "NacionalFederal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.NacionalFederalTextBox.Location = New System.Drawing.Point(646, 20)
         Me.NacionalFederalTextBox.Name = "NacionalFederalTextBox"
         Me.NacionalFederalTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NacionalFederalTextBox.TabIndex = 4
         'ImportadosFederalTextBox
-        Me.ImportadosFederalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IBPTAX_NFeBindingSource, "ImportadosFederal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ImportadosFederalTextBox.DataBindings.Add("Text", Me.IBPTAX_NFeBindingSource, "ImportadosFederal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ImportadosFederalTextBox.Location = New System.Drawing.Point(806, 20)
         Me.ImportadosFederalTextBox.Name = "ImportadosFederalTextBox"
         Me.ImportadosFederalTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ImportadosFederalTextBox.TabIndex = 5
         'EstadualTextBox
-        Me.EstadualTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IBPTAX_NFeBindingSource, "Estadual", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.EstadualTextBox.DataBindings.Add("Text", Me.IBPTAX_NFeBindingSource, "Estadual", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.EstadualTextBox.Location = New System.Drawing.Point(6, 46)
         Me.EstadualTextBox.Name = "EstadualTextBox"
         Me.EstadualTextBox.Size = New System.Drawing.Size(150, 20)
         Me.EstadualTextBox.TabIndex = 6
         'MunicipalTextBox
-        Me.MunicipalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IBPTAX_NFeBindingSource, "Municipal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.MunicipalTextBox.DataBindings.Add("Text", Me.IBPTAX_NFeBindingSource, "Municipal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.MunicipalTextBox.Location = New System.Drawing.Point(166, 46)
         Me.MunicipalTextBox.Name = "MunicipalTextBox"
         Me.MunicipalTextBox.Size = New System.Drawing.Size(150, 20)
         Me.MunicipalTextBox.TabIndex = 7
         'VigenciaInicioMaskedTextBox
-        Me.VigenciaInicioMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IBPTAX_NFeBindingSource, "VigenciaInicio", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VigenciaInicioMaskedTextBox.DataBindings.Add("Text", Me.IBPTAX_NFeBindingSource, "VigenciaInicio", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VigenciaInicioMaskedTextBox.Location = New System.Drawing.Point(326, 46)
         Me.VigenciaInicioMaskedTextBox.Name = "VigenciaInicioMaskedTextBox"
         Me.VigenciaInicioMaskedTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VigenciaInicioMaskedTextBox.TabIndex = 8
         'VigenciaFimMaskedTextBox
-        Me.VigenciaFimMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IBPTAX_NFeBindingSource, "VigenciaFim", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VigenciaFimMaskedTextBox.DataBindings.Add("Text", Me.IBPTAX_NFeBindingSource, "VigenciaFim", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VigenciaFimMaskedTextBox.Location = New System.Drawing.Point(486, 46)
         Me.VigenciaFimMaskedTextBox.Name = "VigenciaFimMaskedTextBox"
         Me.VigenciaFimMaskedTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VigenciaFimMaskedTextBox.TabIndex = 9
         'ChaveTextBox
-        Me.ChaveTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IBPTAX_NFeBindingSource, "Chave", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ChaveTextBox.DataBindings.Add("Text", Me.IBPTAX_NFeBindingSource, "Chave", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ChaveTextBox.Location = New System.Drawing.Point(646, 46)
         Me.ChaveTextBox.Name = "ChaveTextBox"
         Me.ChaveTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ChaveTextBox.TabIndex = 10
         'VersaoTextBox
-        Me.VersaoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IBPTAX_NFeBindingSource, "Versao", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VersaoTextBox.DataBindings.Add("Text", Me.IBPTAX_NFeBindingSource, "Versao", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VersaoTextBox.Location = New System.Drawing.Point(806, 46)
         Me.VersaoTextBox.Name = "VersaoTextBox"
         Me.VersaoTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VersaoTextBox.TabIndex = 11
         'FonteTextBox
-        Me.FonteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IBPTAX_NFeBindingSource, "Fonte", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.FonteTextBox.DataBindings.Add("Text", Me.IBPTAX_NFeBindingSource, "Fonte", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.FonteTextBox.Location = New System.Drawing.Point(6, 72)
         Me.FonteTextBox.Name = "FonteTextBox"
         Me.FonteTextBox.Size = New System.Drawing.Size(150, 20)
@@ -2924,141 +2925,141 @@ Partial Class FrmNotaFiscal
         Me.TextBoxBuscarEmitente.Size = New System.Drawing.Size(150, 20)
         Me.TextBoxBuscarEmitente.TabIndex = 0
         'ControleEmitenteTextBox
-        Me.ControleEmitenteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emitente_NFeBindingSource, "ControleEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ControleEmitenteTextBox.DataBindings.Add("Text", Me.Emitente_NFeBindingSource, "ControleEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ControleEmitenteTextBox.Location = New System.Drawing.Point(166, 20)
         Me.ControleEmitenteTextBox.Name = "ControleEmitenteTextBox"
         Me.ControleEmitenteTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ControleEmitenteTextBox.TabIndex = 1
         'CnpjEmitenteTextBox
-        Me.CnpjEmitenteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emitente_NFeBindingSource, "CnpjEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CnpjEmitenteTextBox.DataBindings.Add("Text", Me.Emitente_NFeBindingSource, "CnpjEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CnpjEmitenteTextBox.Location = New System.Drawing.Point(326, 20)
         Me.CnpjEmitenteTextBox.Name = "CnpjEmitenteTextBox"
         Me.CnpjEmitenteTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CnpjEmitenteTextBox.TabIndex = 2
         'NomeEmitenteTextBox
-        Me.NomeEmitenteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emitente_NFeBindingSource, "NomeEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.NomeEmitenteTextBox.DataBindings.Add("Text", Me.Emitente_NFeBindingSource, "NomeEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.NomeEmitenteTextBox.Location = New System.Drawing.Point(486, 20)
         Me.NomeEmitenteTextBox.Name = "NomeEmitenteTextBox"
         Me.NomeEmitenteTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NomeEmitenteTextBox.TabIndex = 3
         'FantasiaEmitenteTextBox
-        Me.FantasiaEmitenteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emitente_NFeBindingSource, "FantasiaEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.FantasiaEmitenteTextBox.DataBindings.Add("Text", Me.Emitente_NFeBindingSource, "FantasiaEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.FantasiaEmitenteTextBox.Location = New System.Drawing.Point(646, 20)
         Me.FantasiaEmitenteTextBox.Name = "FantasiaEmitenteTextBox"
         Me.FantasiaEmitenteTextBox.Size = New System.Drawing.Size(150, 20)
         Me.FantasiaEmitenteTextBox.TabIndex = 4
         'LogradouroEmitenteTextBox
-        Me.LogradouroEmitenteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emitente_NFeBindingSource, "LogradouroEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.LogradouroEmitenteTextBox.DataBindings.Add("Text", Me.Emitente_NFeBindingSource, "LogradouroEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.LogradouroEmitenteTextBox.Location = New System.Drawing.Point(806, 20)
         Me.LogradouroEmitenteTextBox.Name = "LogradouroEmitenteTextBox"
         Me.LogradouroEmitenteTextBox.Size = New System.Drawing.Size(150, 20)
         Me.LogradouroEmitenteTextBox.TabIndex = 5
         'NumeroEmitenteTextBox
-        Me.NumeroEmitenteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emitente_NFeBindingSource, "NumeroEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.NumeroEmitenteTextBox.DataBindings.Add("Text", Me.Emitente_NFeBindingSource, "NumeroEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.NumeroEmitenteTextBox.Location = New System.Drawing.Point(6, 46)
         Me.NumeroEmitenteTextBox.Name = "NumeroEmitenteTextBox"
         Me.NumeroEmitenteTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NumeroEmitenteTextBox.TabIndex = 6
         'ComplEmitenteTextBox
-        Me.ComplEmitenteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emitente_NFeBindingSource, "ComplEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ComplEmitenteTextBox.DataBindings.Add("Text", Me.Emitente_NFeBindingSource, "ComplEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ComplEmitenteTextBox.Location = New System.Drawing.Point(166, 46)
         Me.ComplEmitenteTextBox.Name = "ComplEmitenteTextBox"
         Me.ComplEmitenteTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ComplEmitenteTextBox.TabIndex = 7
         'BairroEmitenteTextBox
-        Me.BairroEmitenteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emitente_NFeBindingSource, "BairroEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.BairroEmitenteTextBox.DataBindings.Add("Text", Me.Emitente_NFeBindingSource, "BairroEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.BairroEmitenteTextBox.Location = New System.Drawing.Point(326, 46)
         Me.BairroEmitenteTextBox.Name = "BairroEmitenteTextBox"
         Me.BairroEmitenteTextBox.Size = New System.Drawing.Size(150, 20)
         Me.BairroEmitenteTextBox.TabIndex = 8
         'CodMunEmitenteTextBox
-        Me.CodMunEmitenteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emitente_NFeBindingSource, "CodMunEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CodMunEmitenteTextBox.DataBindings.Add("Text", Me.Emitente_NFeBindingSource, "CodMunEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CodMunEmitenteTextBox.Location = New System.Drawing.Point(486, 46)
         Me.CodMunEmitenteTextBox.Name = "CodMunEmitenteTextBox"
         Me.CodMunEmitenteTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CodMunEmitenteTextBox.TabIndex = 9
         'MunicipioEmitenteTextBox
-        Me.MunicipioEmitenteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emitente_NFeBindingSource, "MunicipioEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.MunicipioEmitenteTextBox.DataBindings.Add("Text", Me.Emitente_NFeBindingSource, "MunicipioEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.MunicipioEmitenteTextBox.Location = New System.Drawing.Point(646, 46)
         Me.MunicipioEmitenteTextBox.Name = "MunicipioEmitenteTextBox"
         Me.MunicipioEmitenteTextBox.Size = New System.Drawing.Size(150, 20)
         Me.MunicipioEmitenteTextBox.TabIndex = 10
         'UFEmitenteComboBox
         Me.UFEmitenteComboBox.Items.AddRange(New Object() {"AC", "AL", "AM", "AP", "BA", "CE", "DF", "ES", "GO", "MA", "MG", "MS", "MT", "PA", "PB", "PE", "PI", "PR", "RJ", "RN", "RO", "RR", "RS", "SC", "SE", "SP", "TO"})
-        Me.UFEmitenteComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emitente_NFeBindingSource, "UFEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.UFEmitenteComboBox.DataBindings.Add("Text", Me.Emitente_NFeBindingSource, "UFEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.UFEmitenteComboBox.Location = New System.Drawing.Point(806, 46)
         Me.UFEmitenteComboBox.Name = "UFEmitenteComboBox"
         Me.UFEmitenteComboBox.Size = New System.Drawing.Size(150, 20)
         Me.UFEmitenteComboBox.TabIndex = 11
         'CepEmitenteTextBox
-        Me.CepEmitenteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emitente_NFeBindingSource, "CepEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CepEmitenteTextBox.DataBindings.Add("Text", Me.Emitente_NFeBindingSource, "CepEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CepEmitenteTextBox.Location = New System.Drawing.Point(6, 72)
         Me.CepEmitenteTextBox.Name = "CepEmitenteTextBox"
         Me.CepEmitenteTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CepEmitenteTextBox.TabIndex = 12
         'CodPaisEmitenteTextBox
-        Me.CodPaisEmitenteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emitente_NFeBindingSource, "CodPaisEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CodPaisEmitenteTextBox.DataBindings.Add("Text", Me.Emitente_NFeBindingSource, "CodPaisEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CodPaisEmitenteTextBox.Location = New System.Drawing.Point(166, 72)
         Me.CodPaisEmitenteTextBox.Name = "CodPaisEmitenteTextBox"
         Me.CodPaisEmitenteTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CodPaisEmitenteTextBox.TabIndex = 13
         'NomePaisEmitenteTextBox
-        Me.NomePaisEmitenteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emitente_NFeBindingSource, "NomePaisEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.NomePaisEmitenteTextBox.DataBindings.Add("Text", Me.Emitente_NFeBindingSource, "NomePaisEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.NomePaisEmitenteTextBox.Location = New System.Drawing.Point(326, 72)
         Me.NomePaisEmitenteTextBox.Name = "NomePaisEmitenteTextBox"
         Me.NomePaisEmitenteTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NomePaisEmitenteTextBox.TabIndex = 14
         'Fone1EmitenteMaskedTextBox
-        Me.Fone1EmitenteMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emitente_NFeBindingSource, "Fone1Emitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.Fone1EmitenteMaskedTextBox.DataBindings.Add("Text", Me.Emitente_NFeBindingSource, "Fone1Emitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.Fone1EmitenteMaskedTextBox.Location = New System.Drawing.Point(486, 72)
         Me.Fone1EmitenteMaskedTextBox.Name = "Fone1EmitenteMaskedTextBox"
         Me.Fone1EmitenteMaskedTextBox.Size = New System.Drawing.Size(150, 20)
         Me.Fone1EmitenteMaskedTextBox.TabIndex = 15
         'Fone2EmitenteMaskedTextBox
-        Me.Fone2EmitenteMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emitente_NFeBindingSource, "Fone2Emitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.Fone2EmitenteMaskedTextBox.DataBindings.Add("Text", Me.Emitente_NFeBindingSource, "Fone2Emitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.Fone2EmitenteMaskedTextBox.Location = New System.Drawing.Point(646, 72)
         Me.Fone2EmitenteMaskedTextBox.Name = "Fone2EmitenteMaskedTextBox"
         Me.Fone2EmitenteMaskedTextBox.Size = New System.Drawing.Size(150, 20)
         Me.Fone2EmitenteMaskedTextBox.TabIndex = 16
         'IEEmitenteTextBox
-        Me.IEEmitenteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emitente_NFeBindingSource, "IEEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.IEEmitenteTextBox.DataBindings.Add("Text", Me.Emitente_NFeBindingSource, "IEEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.IEEmitenteTextBox.Location = New System.Drawing.Point(806, 72)
         Me.IEEmitenteTextBox.Name = "IEEmitenteTextBox"
         Me.IEEmitenteTextBox.Size = New System.Drawing.Size(150, 20)
         Me.IEEmitenteTextBox.TabIndex = 17
         'IMEmitenteTextBox
-        Me.IMEmitenteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emitente_NFeBindingSource, "IMEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.IMEmitenteTextBox.DataBindings.Add("Text", Me.Emitente_NFeBindingSource, "IMEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.IMEmitenteTextBox.Location = New System.Drawing.Point(6, 98)
         Me.IMEmitenteTextBox.Name = "IMEmitenteTextBox"
         Me.IMEmitenteTextBox.Size = New System.Drawing.Size(150, 20)
         Me.IMEmitenteTextBox.TabIndex = 18
         'CNAEEmitenteTextBox
-        Me.CNAEEmitenteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emitente_NFeBindingSource, "CNAEEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CNAEEmitenteTextBox.DataBindings.Add("Text", Me.Emitente_NFeBindingSource, "CNAEEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CNAEEmitenteTextBox.Location = New System.Drawing.Point(166, 98)
         Me.CNAEEmitenteTextBox.Name = "CNAEEmitenteTextBox"
         Me.CNAEEmitenteTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CNAEEmitenteTextBox.TabIndex = 19
         'RegimeContabilCRTEmitenteComboBox
         Me.RegimeContabilCRTEmitenteComboBox.Items.AddRange(New Object() {"1", "2", "3"})
-        Me.RegimeContabilCRTEmitenteComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emitente_NFeBindingSource, "RegimeContabilCRTEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.RegimeContabilCRTEmitenteComboBox.DataBindings.Add("Text", Me.Emitente_NFeBindingSource, "RegimeContabilCRTEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.RegimeContabilCRTEmitenteComboBox.Location = New System.Drawing.Point(326, 98)
         Me.RegimeContabilCRTEmitenteComboBox.Name = "RegimeContabilCRTEmitenteComboBox"
         Me.RegimeContabilCRTEmitenteComboBox.Size = New System.Drawing.Size(150, 20)
         Me.RegimeContabilCRTEmitenteComboBox.TabIndex = 20
         'ResponsEmitenteTextBox
-        Me.ResponsEmitenteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emitente_NFeBindingSource, "ResponsEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ResponsEmitenteTextBox.DataBindings.Add("Text", Me.Emitente_NFeBindingSource, "ResponsEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ResponsEmitenteTextBox.Location = New System.Drawing.Point(486, 98)
         Me.ResponsEmitenteTextBox.Name = "ResponsEmitenteTextBox"
         Me.ResponsEmitenteTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ResponsEmitenteTextBox.TabIndex = 21
         'EmailEmitenteTextBox
-        Me.EmailEmitenteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emitente_NFeBindingSource, "EmailEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.EmailEmitenteTextBox.DataBindings.Add("Text", Me.Emitente_NFeBindingSource, "EmailEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.EmailEmitenteTextBox.Location = New System.Drawing.Point(646, 98)
         Me.EmailEmitenteTextBox.Name = "EmailEmitenteTextBox"
         Me.EmailEmitenteTextBox.Size = New System.Drawing.Size(150, 20)
         Me.EmailEmitenteTextBox.TabIndex = 22
         'IdCertEmitenteTextBox
-        Me.IdCertEmitenteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Emitente_NFeBindingSource, "IdCertEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.IdCertEmitenteTextBox.DataBindings.Add("Text", Me.Emitente_NFeBindingSource, "IdCertEmitente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.IdCertEmitenteTextBox.Location = New System.Drawing.Point(806, 98)
         Me.IdCertEmitenteTextBox.Name = "IdCertEmitenteTextBox"
         Me.IdCertEmitenteTextBox.Size = New System.Drawing.Size(150, 20)
@@ -3103,37 +3104,37 @@ Partial Class FrmNotaFiscal
         Me.Panel2.Size = New System.Drawing.Size(972, 34)
         Me.Panel2.TabIndex = 2
         'ControleFatTextBox
-        Me.ControleFatTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fatura_NFeBindingSource, "ControleFat", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ControleFatTextBox.DataBindings.Add("Text", Me.Fatura_NFeBindingSource, "ControleFat", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ControleFatTextBox.Location = New System.Drawing.Point(6, 4)
         Me.ControleFatTextBox.Name = "ControleFatTextBox"
         Me.ControleFatTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ControleFatTextBox.TabIndex = 0
         'ControleNFeCabFatTextBox
-        Me.ControleNFeCabFatTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fatura_NFeBindingSource, "ControleNFeCabFat", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ControleNFeCabFatTextBox.DataBindings.Add("Text", Me.Fatura_NFeBindingSource, "ControleNFeCabFat", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ControleNFeCabFatTextBox.Location = New System.Drawing.Point(166, 4)
         Me.ControleNFeCabFatTextBox.Name = "ControleNFeCabFatTextBox"
         Me.ControleNFeCabFatTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ControleNFeCabFatTextBox.TabIndex = 1
         'NFaturaFatTextBox
-        Me.NFaturaFatTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fatura_NFeBindingSource, "nFaturaFat", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.NFaturaFatTextBox.DataBindings.Add("Text", Me.Fatura_NFeBindingSource, "nFaturaFat", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.NFaturaFatTextBox.Location = New System.Drawing.Point(326, 4)
         Me.NFaturaFatTextBox.Name = "NFaturaFatTextBox"
         Me.NFaturaFatTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NFaturaFatTextBox.TabIndex = 2
         'VOrigemFatTextBox
-        Me.VOrigemFatTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fatura_NFeBindingSource, "vOrigemFat", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VOrigemFatTextBox.DataBindings.Add("Text", Me.Fatura_NFeBindingSource, "vOrigemFat", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VOrigemFatTextBox.Location = New System.Drawing.Point(486, 4)
         Me.VOrigemFatTextBox.Name = "VOrigemFatTextBox"
         Me.VOrigemFatTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VOrigemFatTextBox.TabIndex = 3
         'VDescFatTextBox
-        Me.VDescFatTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fatura_NFeBindingSource, "vDescFat", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VDescFatTextBox.DataBindings.Add("Text", Me.Fatura_NFeBindingSource, "vDescFat", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VDescFatTextBox.Location = New System.Drawing.Point(646, 4)
         Me.VDescFatTextBox.Name = "VDescFatTextBox"
         Me.VDescFatTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VDescFatTextBox.TabIndex = 4
         'VLiquidoFatTextBox
-        Me.VLiquidoFatTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Fatura_NFeBindingSource, "vLiquidoFat", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VLiquidoFatTextBox.DataBindings.Add("Text", Me.Fatura_NFeBindingSource, "vLiquidoFat", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VLiquidoFatTextBox.Location = New System.Drawing.Point(806, 4)
         Me.VLiquidoFatTextBox.Name = "VLiquidoFatTextBox"
         Me.VLiquidoFatTextBox.Size = New System.Drawing.Size(150, 20)
@@ -3177,37 +3178,37 @@ Partial Class FrmNotaFiscal
         Me.GroupBox8.TabIndex = 1
         Me.GroupBox8.Text = "Duplicatas"
         'ControleDupTextBox
-        Me.ControleDupTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Duplicatas_NFeBindingSource, "ControleDup", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ControleDupTextBox.DataBindings.Add("Text", Me.Duplicatas_NFeBindingSource, "ControleDup", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ControleDupTextBox.Location = New System.Drawing.Point(6, 20)
         Me.ControleDupTextBox.Name = "ControleDupTextBox"
         Me.ControleDupTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ControleDupTextBox.TabIndex = 0
         'ControleNFeCabDupTextBox
-        Me.ControleNFeCabDupTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Duplicatas_NFeBindingSource, "ControleNFeCabDup", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ControleNFeCabDupTextBox.DataBindings.Add("Text", Me.Duplicatas_NFeBindingSource, "ControleNFeCabDup", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ControleNFeCabDupTextBox.Location = New System.Drawing.Point(166, 20)
         Me.ControleNFeCabDupTextBox.Name = "ControleNFeCabDupTextBox"
         Me.ControleNFeCabDupTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ControleNFeCabDupTextBox.TabIndex = 1
         'ControleFatDupTextBox
-        Me.ControleFatDupTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Duplicatas_NFeBindingSource, "ControleFatDup", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ControleFatDupTextBox.DataBindings.Add("Text", Me.Duplicatas_NFeBindingSource, "ControleFatDup", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ControleFatDupTextBox.Location = New System.Drawing.Point(326, 20)
         Me.ControleFatDupTextBox.Name = "ControleFatDupTextBox"
         Me.ControleFatDupTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ControleFatDupTextBox.TabIndex = 2
         'NDuplicataDupTextBox
-        Me.NDuplicataDupTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Duplicatas_NFeBindingSource, "nDuplicataDup", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.NDuplicataDupTextBox.DataBindings.Add("Text", Me.Duplicatas_NFeBindingSource, "nDuplicataDup", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.NDuplicataDupTextBox.Location = New System.Drawing.Point(486, 20)
         Me.NDuplicataDupTextBox.Name = "NDuplicataDupTextBox"
         Me.NDuplicataDupTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NDuplicataDupTextBox.TabIndex = 3
         'DVencimentoDupMaskedTextBox
-        Me.DVencimentoDupMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Duplicatas_NFeBindingSource, "dVencimentoDup", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DVencimentoDupMaskedTextBox.DataBindings.Add("Text", Me.Duplicatas_NFeBindingSource, "dVencimentoDup", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.DVencimentoDupMaskedTextBox.Location = New System.Drawing.Point(646, 20)
         Me.DVencimentoDupMaskedTextBox.Name = "DVencimentoDupMaskedTextBox"
         Me.DVencimentoDupMaskedTextBox.Size = New System.Drawing.Size(150, 20)
         Me.DVencimentoDupMaskedTextBox.TabIndex = 4
         'VDuplicataDupTextBox
-        Me.VDuplicataDupTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Duplicatas_NFeBindingSource, "vDuplicataDup", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VDuplicataDupTextBox.DataBindings.Add("Text", Me.Duplicatas_NFeBindingSource, "vDuplicataDup", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VDuplicataDupTextBox.Location = New System.Drawing.Point(806, 20)
         Me.VDuplicataDupTextBox.Name = "VDuplicataDupTextBox"
         Me.VDuplicataDupTextBox.Size = New System.Drawing.Size(150, 20)
@@ -3249,49 +3250,49 @@ Partial Class FrmNotaFiscal
         Me.GroupBox9.TabIndex = 2
         Me.GroupBox9.Text = "Status"
         'PendenteNFeCabRadioButton
-        Me.PendenteNFeCabRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Cabecalho_NFeBindingSource, "PendenteNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
+        Me.PendenteNFeCabRadioButton.DataBindings.Add("Checked", Me.Cabecalho_NFeBindingSource, "PendenteNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False)
         Me.PendenteNFeCabRadioButton.Location = New System.Drawing.Point(6, 20)
         Me.PendenteNFeCabRadioButton.Name = "PendenteNFeCabRadioButton"
         Me.PendenteNFeCabRadioButton.Size = New System.Drawing.Size(150, 20)
         Me.PendenteNFeCabRadioButton.TabIndex = 0
         Me.PendenteNFeCabRadioButton.Text = "Pendente"
         'SemRetornoNFeCabRadioButton
-        Me.SemRetornoNFeCabRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Cabecalho_NFeBindingSource, "SemRetornoNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
+        Me.SemRetornoNFeCabRadioButton.DataBindings.Add("Checked", Me.Cabecalho_NFeBindingSource, "SemRetornoNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False)
         Me.SemRetornoNFeCabRadioButton.Location = New System.Drawing.Point(166, 20)
         Me.SemRetornoNFeCabRadioButton.Name = "SemRetornoNFeCabRadioButton"
         Me.SemRetornoNFeCabRadioButton.Size = New System.Drawing.Size(150, 20)
         Me.SemRetornoNFeCabRadioButton.TabIndex = 1
         Me.SemRetornoNFeCabRadioButton.Text = "Sem Retorno"
         'AutorizadaNFeCabRadioButton
-        Me.AutorizadaNFeCabRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Cabecalho_NFeBindingSource, "AutorizadaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
+        Me.AutorizadaNFeCabRadioButton.DataBindings.Add("Checked", Me.Cabecalho_NFeBindingSource, "AutorizadaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False)
         Me.AutorizadaNFeCabRadioButton.Location = New System.Drawing.Point(326, 20)
         Me.AutorizadaNFeCabRadioButton.Name = "AutorizadaNFeCabRadioButton"
         Me.AutorizadaNFeCabRadioButton.Size = New System.Drawing.Size(150, 20)
         Me.AutorizadaNFeCabRadioButton.TabIndex = 2
         Me.AutorizadaNFeCabRadioButton.Text = "Autorizada"
         'DenegadaNFeCabRadioButton
-        Me.DenegadaNFeCabRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Cabecalho_NFeBindingSource, "DenegadaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
+        Me.DenegadaNFeCabRadioButton.DataBindings.Add("Checked", Me.Cabecalho_NFeBindingSource, "DenegadaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False)
         Me.DenegadaNFeCabRadioButton.Location = New System.Drawing.Point(486, 20)
         Me.DenegadaNFeCabRadioButton.Name = "DenegadaNFeCabRadioButton"
         Me.DenegadaNFeCabRadioButton.Size = New System.Drawing.Size(150, 20)
         Me.DenegadaNFeCabRadioButton.TabIndex = 3
         Me.DenegadaNFeCabRadioButton.Text = "Denegada"
         'RejeitadaNFeCabRadioButton
-        Me.RejeitadaNFeCabRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Cabecalho_NFeBindingSource, "RejeitadaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
+        Me.RejeitadaNFeCabRadioButton.DataBindings.Add("Checked", Me.Cabecalho_NFeBindingSource, "RejeitadaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False)
         Me.RejeitadaNFeCabRadioButton.Location = New System.Drawing.Point(646, 20)
         Me.RejeitadaNFeCabRadioButton.Name = "RejeitadaNFeCabRadioButton"
         Me.RejeitadaNFeCabRadioButton.Size = New System.Drawing.Size(150, 20)
         Me.RejeitadaNFeCabRadioButton.TabIndex = 4
         Me.RejeitadaNFeCabRadioButton.Text = "Rejeitada"
         'CanceladaNFeCabRadioButton
-        Me.CanceladaNFeCabRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Cabecalho_NFeBindingSource, "CanceladaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
+        Me.CanceladaNFeCabRadioButton.DataBindings.Add("Checked", Me.Cabecalho_NFeBindingSource, "CanceladaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False)
         Me.CanceladaNFeCabRadioButton.Location = New System.Drawing.Point(806, 20)
         Me.CanceladaNFeCabRadioButton.Name = "CanceladaNFeCabRadioButton"
         Me.CanceladaNFeCabRadioButton.Size = New System.Drawing.Size(150, 20)
         Me.CanceladaNFeCabRadioButton.TabIndex = 5
         Me.CanceladaNFeCabRadioButton.Text = "Cancelada"
         'InultilizadaNFeCabRadioButton
-        Me.InultilizadaNFeCabRadioButton.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Cabecalho_NFeBindingSource, "InultilizadaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
+        Me.InultilizadaNFeCabRadioButton.DataBindings.Add("Checked", Me.Cabecalho_NFeBindingSource, "InultilizadaNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False)
         Me.InultilizadaNFeCabRadioButton.Location = New System.Drawing.Point(6, 46)
         Me.InultilizadaNFeCabRadioButton.Name = "InultilizadaNFeCabRadioButton"
         Me.InultilizadaNFeCabRadioButton.Size = New System.Drawing.Size(150, 20)
@@ -3311,55 +3312,55 @@ Partial Class FrmNotaFiscal
         Me.Panel1.Size = New System.Drawing.Size(972, 60)
         Me.Panel1.TabIndex = 0
         'ControleInfoProtTextBox
-        Me.ControleInfoProtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StatusInfoProt_NFeBindingSource, "ControleInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ControleInfoProtTextBox.DataBindings.Add("Text", Me.StatusInfoProt_NFeBindingSource, "ControleInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ControleInfoProtTextBox.Location = New System.Drawing.Point(6, 4)
         Me.ControleInfoProtTextBox.Name = "ControleInfoProtTextBox"
         Me.ControleInfoProtTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ControleInfoProtTextBox.TabIndex = 0
         'ControleNFeCabInfoProtTextBox
-        Me.ControleNFeCabInfoProtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StatusInfoProt_NFeBindingSource, "ControleNFeCabInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ControleNFeCabInfoProtTextBox.DataBindings.Add("Text", Me.StatusInfoProt_NFeBindingSource, "ControleNFeCabInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ControleNFeCabInfoProtTextBox.Location = New System.Drawing.Point(166, 4)
         Me.ControleNFeCabInfoProtTextBox.Name = "ControleNFeCabInfoProtTextBox"
         Me.ControleNFeCabInfoProtTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ControleNFeCabInfoProtTextBox.TabIndex = 1
         'VersaoAplicacaoInfoProtTextBox
-        Me.VersaoAplicacaoInfoProtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StatusInfoProt_NFeBindingSource, "VersaoAplicacaoInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VersaoAplicacaoInfoProtTextBox.DataBindings.Add("Text", Me.StatusInfoProt_NFeBindingSource, "VersaoAplicacaoInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VersaoAplicacaoInfoProtTextBox.Location = New System.Drawing.Point(326, 4)
         Me.VersaoAplicacaoInfoProtTextBox.Name = "VersaoAplicacaoInfoProtTextBox"
         Me.VersaoAplicacaoInfoProtTextBox.Size = New System.Drawing.Size(150, 20)
         Me.VersaoAplicacaoInfoProtTextBox.TabIndex = 2
         'ChaveNFeInfoProtTextBox
-        Me.ChaveNFeInfoProtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StatusInfoProt_NFeBindingSource, "ChaveNFeInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ChaveNFeInfoProtTextBox.DataBindings.Add("Text", Me.StatusInfoProt_NFeBindingSource, "ChaveNFeInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ChaveNFeInfoProtTextBox.Location = New System.Drawing.Point(486, 4)
         Me.ChaveNFeInfoProtTextBox.Name = "ChaveNFeInfoProtTextBox"
         Me.ChaveNFeInfoProtTextBox.Size = New System.Drawing.Size(150, 20)
         Me.ChaveNFeInfoProtTextBox.TabIndex = 3
         'DhRecbtoInfoProtMaskedTextBox
-        Me.DhRecbtoInfoProtMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StatusInfoProt_NFeBindingSource, "DhRecbtoInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DhRecbtoInfoProtMaskedTextBox.DataBindings.Add("Text", Me.StatusInfoProt_NFeBindingSource, "DhRecbtoInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.DhRecbtoInfoProtMaskedTextBox.Location = New System.Drawing.Point(646, 4)
         Me.DhRecbtoInfoProtMaskedTextBox.Name = "DhRecbtoInfoProtMaskedTextBox"
         Me.DhRecbtoInfoProtMaskedTextBox.Size = New System.Drawing.Size(150, 20)
         Me.DhRecbtoInfoProtMaskedTextBox.TabIndex = 4
         'NProtocoloInfoProtTextBox
-        Me.NProtocoloInfoProtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StatusInfoProt_NFeBindingSource, "nProtocoloInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.NProtocoloInfoProtTextBox.DataBindings.Add("Text", Me.StatusInfoProt_NFeBindingSource, "nProtocoloInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.NProtocoloInfoProtTextBox.Location = New System.Drawing.Point(806, 4)
         Me.NProtocoloInfoProtTextBox.Name = "NProtocoloInfoProtTextBox"
         Me.NProtocoloInfoProtTextBox.Size = New System.Drawing.Size(150, 20)
         Me.NProtocoloInfoProtTextBox.TabIndex = 5
         'DigValidadorInfoProtTextBox
-        Me.DigValidadorInfoProtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StatusInfoProt_NFeBindingSource, "DigValidadorInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DigValidadorInfoProtTextBox.DataBindings.Add("Text", Me.StatusInfoProt_NFeBindingSource, "DigValidadorInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.DigValidadorInfoProtTextBox.Location = New System.Drawing.Point(6, 30)
         Me.DigValidadorInfoProtTextBox.Name = "DigValidadorInfoProtTextBox"
         Me.DigValidadorInfoProtTextBox.Size = New System.Drawing.Size(150, 20)
         Me.DigValidadorInfoProtTextBox.TabIndex = 6
         'CStatusInfoProtTextBox
-        Me.CStatusInfoProtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StatusInfoProt_NFeBindingSource, "cStatusInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CStatusInfoProtTextBox.DataBindings.Add("Text", Me.StatusInfoProt_NFeBindingSource, "cStatusInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CStatusInfoProtTextBox.Location = New System.Drawing.Point(166, 30)
         Me.CStatusInfoProtTextBox.Name = "CStatusInfoProtTextBox"
         Me.CStatusInfoProtTextBox.Size = New System.Drawing.Size(150, 20)
         Me.CStatusInfoProtTextBox.TabIndex = 7
         'MotivoInfoProtTextBox
-        Me.MotivoInfoProtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StatusInfoProt_NFeBindingSource, "MotivoInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.MotivoInfoProtTextBox.DataBindings.Add("Text", Me.StatusInfoProt_NFeBindingSource, "MotivoInfoProt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.MotivoInfoProtTextBox.Location = New System.Drawing.Point(326, 30)
         Me.MotivoInfoProtTextBox.Name = "MotivoInfoProtTextBox"
         Me.MotivoInfoProtTextBox.Size = New System.Drawing.Size(150, 20)
