@@ -24,6 +24,19 @@ Partial Public Class FrmNotaFiscal
     InitializeComponent()
 
     ' Adicione qualquer inicialização após a chamada InitializeComponent().
+    ' Mono's ComboBox raises no TextChanged when an item is chosen, and keeps its old choice when a
+    ' record shows an empty value: write the choice to the record, and drop the old one.
+    Dim pilha As New Stack(Of Control)({Me})
+    While pilha.Count > 0
+      For Each controle As Control In pilha.Pop().Controls
+        pilha.Push(controle)
+        Dim lista = TryCast(controle, ComboBox)
+        If lista Is Nothing OrElse lista.DataBindings.Count = 0 Then Continue For
+        Dim escolha = lista.DataBindings(0)
+        AddHandler lista.SelectedIndexChanged, Sub() If lista.SelectedIndex <> -1 Then escolha.WriteValue()
+        AddHandler lista.TextChanged, Sub() If lista.Text = "" AndAlso lista.SelectedIndex <> -1 Then lista.SelectedIndex = -1
+      Next
+    End While
 
 
   End Sub
@@ -35,6 +48,8 @@ Partial Public Class FrmNotaFiscal
   ''' </summary>
   Public Sub NovaNFe()
     Cabecalho_NFeBindingSource.AddNew()
+    ' Mono's AddNew leaves the binding on the record shown before; the new row is the last one.
+    Cabecalho_NFeBindingSource.MoveLast()
     PreencheCamposIDe()
     PreencheTotaisNFe()
     CarregaConfiguracao()
@@ -149,6 +164,8 @@ Partial Public Class FrmNotaFiscal
     Me.Validate()
     Me.Cabecalho_NFeBindingSource.EndEdit()
     Me.Cabecalho_NFeTableAdapter.Update(Me.DadosNFeDataSet.Cabecalho_NFe)
+    ' Mono's bindings miss the number the insert gives the new row; show the saved row again.
+    Me.Cabecalho_NFeBindingSource.ResetBindings(False)
 
   End Sub
 
