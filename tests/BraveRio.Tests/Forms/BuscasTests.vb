@@ -27,8 +27,10 @@ Public Class BuscasTests
         Janelas.Digita(clientes.CNPJCadDestMaskedTextBox, "11222333000181")
         clientes.BtnGravar.PerformClick()
 
-        ' Another record is current; Localizar finds the customer by name and Enter brings it back.
-        Janelas.Respondendo(DialogResult.Yes, Sub() clientes.BtnNovo.PerformClick())
+        ' Opened again on the first record, Localizar finds the customer by name and Enter brings it back.
+        Janelas.Fecha(clientes)
+        clientes = Janelas.Padrao(Of FrmClientes)()
+        clientes.Show()
         Dim linhas = 0
         Janelas.Durante(Of FrmConsultaClientes)(DialogResult.OK,
             Sub(busca)
@@ -39,7 +41,7 @@ Public Class BuscasTests
             Sub() clientes.BtnLocalizar.PerformClick())
         Assert.Equal(1, linhas)
         Assert.Equal(nome, clientes.NomeCadDestTextBox.Text)
-        clientes.Close()
+        Janelas.Fecha(clientes)
     End Sub
 
     <Fact>
@@ -51,7 +53,9 @@ Public Class BuscasTests
         Janelas.Digita(cadastro.NomeProdutoCadItensNFeTextBox, nome)
         Janelas.Respondendo(DialogResult.OK, Sub() cadastro.BtnGravar.PerformClick())
 
-        cadastro.CadastroItensNFeBindingSource.MoveFirst()
+        Janelas.Fecha(cadastro)
+        cadastro = Janelas.Padrao(Of FrmCadastroProdutos)()
+        cadastro.Show()
         Dim linhas = 0
         Janelas.Durante(Of FrmConsultaProdutos)(DialogResult.OK,
             Sub(busca)
@@ -62,7 +66,7 @@ Public Class BuscasTests
             Sub() cadastro.BtnLocalizar.PerformClick())
         Assert.Equal(1, linhas)
         Assert.Equal(nome, cadastro.NomeProdutoCadItensNFeTextBox.Text)
-        cadastro.Close()
+        Janelas.Fecha(cadastro)
     End Sub
 
     <Fact>
@@ -74,7 +78,9 @@ Public Class BuscasTests
         Janelas.Digita(cadastro.NomeProdutoCadItensNFeTextBox, nome)
         Janelas.Respondendo(DialogResult.Yes, Sub() cadastro.BtnGravar.PerformClick())
 
-        cadastro.TABESTOQUEBindingSource.MoveFirst()
+        Janelas.Fecha(cadastro)
+        cadastro = Janelas.Padrao(Of FrmCadProdutos)()
+        cadastro.Show()
         Dim linhas = 0
         Janelas.Durante(Of FrmConsultaProdutosLORVETRA)(DialogResult.OK,
             Sub(busca)
@@ -85,7 +91,7 @@ Public Class BuscasTests
             Sub() cadastro.BtnLocalizar.PerformClick())
         Assert.Equal(1, linhas)
         Assert.Equal(nome, cadastro.NomeProdutoCadItensNFeTextBox.Text)
-        cadastro.Close()
+        Janelas.Fecha(cadastro)
     End Sub
 
 End Class

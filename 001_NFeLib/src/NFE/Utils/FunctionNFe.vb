@@ -195,12 +195,14 @@ Namespace NFE.Utils
         Public Shared Sub SalvarXml(xmlDoc As XmlDocument, pathDir As String,
                                     nameFile As String)
             If Not Directory.Exists(pathDir) Then
-                ' Also creates any missing parent directories.
-                Directory.CreateDirectory(pathDir)
+                ' Also creates any missing parent directories. The program's paths use "\", which
+                ' becomes the system's separator so that the folders nest under Mono as well.
+                Directory.CreateDirectory(pathDir.Replace("\"c, Path.DirectorySeparatorChar))
 
             End If
-            ' An existing file with this name is overwritten.
-            Using xmlWriter As New XmlTextWriter(pathDir & "\" & nameFile, Encoding.UTF8)
+            ' An existing file with this name is overwritten. A name given as "\name" (so "\\" in the
+            ' path) is the same file.
+            Using xmlWriter As New XmlTextWriter((pathDir & "\" & nameFile).Replace("\"c, Path.DirectorySeparatorChar), Encoding.UTF8)
                 ' No indentation or line breaks are added, so the saved text keeps the document's
                 ' own whitespace.
                 xmlWriter.Formatting = Formatting.None
