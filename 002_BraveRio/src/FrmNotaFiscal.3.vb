@@ -110,12 +110,9 @@ Partial Public Class FrmNotaFiscal
             Me.Fatura_NFeTableAdapter.Fill(Me.DadosNFeDataSet.Fatura_NFe)
             FrmWait.Refresh()
             Me.StatusInfoProt_NFeTableAdapter.Fill(Me.DadosNFeDataSet.StatusInfoProt_NFe)
-            ' Under Mono the item grid keeps the empty list it was first bound to; bound again it
-            ' shows the items (GerarEnviarNFe40 reads them from the grid).
-            Itens_NFeDataGridView.DataSource = Nothing
-            Itens_NFeDataGridView.DataSource = Itens_NFeBindingSource
             FrmWait.Refresh()
-            ' Mono maps a grid's columns only when it is bound: bind the detail grids again now that their lists hold rows.
+            ' Mono maps a grid's columns only when it is bound: bind the detail grids again now that their lists
+            ' hold rows (GerarEnviarNFe40, SomarTotalNFe and the tax jobs read the items from the grid).
             Itens_NFeDataGridView.DataSource = Nothing : Itens_NFeDataGridView.DataSource = Itens_NFeBindingSource
             Duplicatas_NFeDataGridView.DataSource = Nothing : Duplicatas_NFeDataGridView.DataSource = Duplicatas_NFeBindingSource
             StatusInfoProt_NFeDataGridView.DataSource = Nothing : StatusInfoProt_NFeDataGridView.DataSource = StatusInfoProt_NFeBindingSource
@@ -160,12 +157,9 @@ Partial Public Class FrmNotaFiscal
             Me.Fatura_NFeTableAdapter.Fill(Me.DadosNFeDataSet.Fatura_NFe)
             FrmWait.Refresh()
             Me.StatusInfoProt_NFeTableAdapter.Fill(Me.DadosNFeDataSet.StatusInfoProt_NFe)
-            ' Under Mono the item grid keeps the empty list it was first bound to; bound again it
-            ' shows the items (GerarEnviarNFe40 reads them from the grid).
-            Itens_NFeDataGridView.DataSource = Nothing
-            Itens_NFeDataGridView.DataSource = Itens_NFeBindingSource
             FrmWait.Refresh()
-            ' Mono maps a grid's columns only when it is bound: bind the detail grids again now that their lists hold rows.
+            ' Mono maps a grid's columns only when it is bound: bind the detail grids again now that their lists
+            ' hold rows (GerarEnviarNFe40, SomarTotalNFe and the tax jobs read the items from the grid).
             Itens_NFeDataGridView.DataSource = Nothing : Itens_NFeDataGridView.DataSource = Itens_NFeBindingSource
             Duplicatas_NFeDataGridView.DataSource = Nothing : Duplicatas_NFeDataGridView.DataSource = Duplicatas_NFeBindingSource
             StatusInfoProt_NFeDataGridView.DataSource = Nothing : StatusInfoProt_NFeDataGridView.DataSource = StatusInfoProt_NFeBindingSource
