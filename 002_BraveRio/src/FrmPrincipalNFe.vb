@@ -28,16 +28,16 @@ Public Class FrmPrincipalNFe
         FrmConsultaNFe.Show()
     End Sub
 
+    Private Sub DanfeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DanfeToolStripMenuItem.Click
+        TabDanfeNFe.Show()
+    End Sub
+
     Private Sub CancelamentoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CancelamentoToolStripMenuItem.Click
         CancelamentoNFeChave.Show()
     End Sub
 
     Private Sub InutilizacaoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InutilizacaoToolStripMenuItem.Click
         FrmInultilizar.Show()
-    End Sub
-
-    Private Sub DanfeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DanfeToolStripMenuItem.Click
-        TabDanfeNFe.Show()
     End Sub
 
     Private Sub NotasPorEmpresaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NotasPorEmpresaToolStripMenuItem.Click

@@ -1,8 +1,9 @@
 Imports System.Windows.Forms
 Imports BraveRio
 
-' Issue 10: the search windows find a record by name and bring it back into its register.
-<Collection("DadosNFe")>
+' Issue 10: the search windows find a record by name and bring it back into its register (run alone,
+' after the other windows' tests: their modal windows leave the default instances as the user would).
+<Collection("DadosNFe sozinho")>
 Public Class BuscasTests
     Implements IDisposable
 
@@ -14,6 +15,8 @@ Public Class BuscasTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        ' The searches look at FrmNotaFiscal.Visible, which makes its default instance: left hidden.
+        Janelas.Fecha(Janelas.Padrao(Of FrmNotaFiscal)())
         Threading.Thread.CurrentThread.CurrentCulture = cultura
     End Sub
 
@@ -92,6 +95,100 @@ Public Class BuscasTests
         Assert.Equal(1, linhas)
         Assert.Equal(nome, cadastro.NomeProdutoCadItensNFeTextBox.Text)
         Janelas.Fecha(cadastro)
+    End Sub
+
+    <Fact>
+    Public Sub CarrierSearchBringsTheCarrierBackToItsRegister()
+        Dim nome = "TRANSPORTADORA " & Janelas.Marca()
+        Janelas.Consulta("INSERT INTO Transportadora_NFe (NomeCadTransp, UFCadTransp) VALUES (@p0, 'PA')", nome)
+        Dim transportadoras = Janelas.Padrao(Of FrmTransportadora)()
+        transportadoras.Show()
+        Janelas.Durante(Of FrmConsultaTransportadora)(DialogResult.OK,
+            Sub(busca)
+                busca.TextBox1.Text = nome.Substring(15)
+                busca.Button2.PerformClick()
+            End Sub,
+            Sub() transportadoras.BtnLocalizar.PerformClick())
+        Assert.Equal(1, transportadoras.DadosNFeDataSet.Transportadora_NFe.Count)
+        Assert.Equal(nome, transportadoras.NomeCadTranspTextBox.Text)
+        Janelas.Fecha(transportadoras)
+    End Sub
+
+    <Fact>
+    Public Sub RecipientSearchBringsTheRecipientBackToItsRegister()
+        Dim nome = "DESTINATARIO " & Janelas.Marca()
+        Janelas.Consulta("INSERT INTO Destinatario_NFe (NomeCadDest, CNPJCadDest) VALUES (@p0, '11222333000181')", nome)
+        Dim destinatarios = Janelas.Padrao(Of FrmDestinatarios)()
+        destinatarios.Show()
+        Janelas.Durante(Of FrmConsultaDestinatarios)(DialogResult.OK,
+            Sub(busca)
+                busca.TextBoxPesquisa.Text = nome.Substring(13)
+                Janelas.Tecla(busca.Destinatario_NFeDataGridView, Keys.Return)
+            End Sub,
+            Sub() destinatarios.BtnLocalizar.PerformClick())
+        Assert.Equal(nome, destinatarios.NomeCadDestTextBox.Text)
+        Janelas.Fecha(destinatarios)
+    End Sub
+
+    <Fact>
+    Public Sub ProductChosenInTheSearchGoesOnTheInvoice()
+        Dim nome = "PRODUTO " & Janelas.Marca()
+        Janelas.Consulta("INSERT INTO CadastroItens_NFe (cProdutoCadItensNFe, NomeProdutoCadItensNFe, NCMCadItensNFe, CFOPCadItensNFe, uComercializacaoCadItensNFe, qComercializacaoCadItensNFe, vUnComercializacaoCadItensNFe) VALUES ('77', @p0, '00000000', 5102, 'UN', 1, 12.5)", nome)
+        Janelas.Consulta("INSERT INTO Emitente_NFe (CnpjEmitente, NomeEmitente, UFEmitente, RegimeContabilCRTEmitente, IdCertEmitente) VALUES ('44555666000177', @p0, 'PA', '3', '')", "EMPRESA " & nome)
+        Dim emitente = CInt(Janelas.Consulta("SELECT ControleEmitente FROM Emitente_NFe WHERE NomeEmitente = @p0", "EMPRESA " & nome))
+        Janelas.Consulta("INSERT INTO Cabecalho_NFe (NumeroNFeCab, ControleEmitNFeCab, NomeDestNFeCab, ModFreteTranspNFeCab, TipoAmbienteNFeCab, PendenteNFeCab, AutorizadaNFeCab) VALUES (1, @p0, 'CLIENTE', '9 - Sem Frete.', '2 - HOMOLOGAÇÃO', 1, 0)", emitente)
+        Dim anterior = Global.BraveRio.My.MySettings.Default.EmitenteUltimo
+        Global.BraveRio.My.MySettings.Default.EmitenteUltimo = emitente
+        Dim nota = Janelas.Padrao(Of FrmNotaFiscal)()
+        Try
+            Janelas.Respondendo(DialogResult.OK, Sub() nota.Show())
+            nota.TextBoxProdutoFB.Text = nome
+            Janelas.Durante(Of FrmConsultaProdutos)(DialogResult.OK,
+                Sub(busca)
+                    busca.TextBoxPesquisa.Text = nome.Substring(8)
+                    Janelas.Tecla(busca.CadastroItens_NFeDataGridView, Keys.Return)
+                End Sub,
+                Sub() Janelas.Tecla(nota.TextBoxProdutoFB, Keys.Enter))
+            Assert.Equal(nome, nota.NomeProdutoItensNFeTextBox.Text)
+            Assert.Equal("77", nota.CProdutoItensNFeTextBox.Text)
+        Finally
+            Global.BraveRio.My.MySettings.Default.EmitenteUltimo = anterior
+            Janelas.Respondendo(DialogResult.No, Sub() Janelas.Fecha(nota))
+            Janelas.Fecha(Janelas.Padrao(Of FrmPrincipalNFe)())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CustomerChosenInTheSearchBecomesTheInvoiceRecipient()
+        Dim nome = "CLIENTE " & Janelas.Marca()
+        Janelas.Consulta("INSERT INTO TAB_CLIENTE (NomeCliente, CGCCliente, JuridicaCliente, FisicaCliente, CidadeCliente, EstadoCliente) VALUES (@p0, '11222333000181', 1, 0, 'BELEM', 'PA')", nome)
+        Janelas.Consulta("INSERT INTO Emitente_NFe (CnpjEmitente, NomeEmitente, UFEmitente, RegimeContabilCRTEmitente, IdCertEmitente) VALUES ('44555666000177', @p0, 'PA', '3', '')", "EMPRESA " & nome)
+        Dim emitente = CInt(Janelas.Consulta("SELECT ControleEmitente FROM Emitente_NFe WHERE NomeEmitente = @p0", "EMPRESA " & nome))
+        Janelas.Consulta("INSERT INTO Cabecalho_NFe (NumeroNFeCab, ControleEmitNFeCab, NomeDestNFeCab, ModFreteTranspNFeCab, TipoAmbienteNFeCab, PendenteNFeCab, AutorizadaNFeCab) VALUES (1, @p0, 'ANTIGO', '9 - Sem Frete.', '2 - HOMOLOGAÇÃO', 1, 0)", emitente)
+        Dim ajustes = Global.BraveRio.My.MySettings.Default
+        Dim anterior = ajustes.EmitenteUltimo
+        ajustes.EmitenteUltimo = emitente
+        ajustes.IntegrarNFeSistema = True
+        Dim nota = Janelas.Padrao(Of FrmNotaFiscal)()
+        Try
+            Janelas.Respondendo(DialogResult.OK, Sub() nota.Show())
+            Janelas.Durante(Of FrmConsultaClientes)(DialogResult.OK,
+                Sub(busca)
+                    busca.TextBoxPesquisa.Text = nome.Substring(8)
+                    Janelas.Tecla(busca.TAB_CLIENTEDataGridView, Keys.Return)
+                End Sub,
+                Sub()
+                    Janelas.NaFrente(nota.BtnLocalizarDest)
+                    nota.BtnLocalizarDest.PerformClick()
+                End Sub)
+            Assert.Equal(nome, nota.NomeDestNFeCabTextBox.Text)
+            Assert.Equal("11222333000181", nota.CNPJDestNFeCabMaskedTextBox.Text)
+        Finally
+            ajustes.EmitenteUltimo = anterior
+            ajustes.IntegrarNFeSistema = False
+            Janelas.Respondendo(DialogResult.No, Sub() Janelas.Fecha(nota))
+            Janelas.Fecha(Janelas.Padrao(Of FrmPrincipalNFe)())
+        End Try
     End Sub
 
 End Class

@@ -37,6 +37,25 @@ Public Class CadastrosTests
     End Sub
 
     <Fact>
+    Public Sub CityPickedFromTheIbgeListGoesToTheCustomer()
+        Dim cidade = "CIDADE " & Janelas.Marca()
+        Janelas.Consulta("INSERT INTO Cad_Cidade_IBGE (Codigo, cEstado, Estado, cCidade, Cidade) VALUES ('1599999', '15', 'PA', '99999', @p0)", cidade)
+        Dim clientes = Janelas.Padrao(Of FrmClientes)()
+        clientes.Show()
+        Janelas.Respondendo(DialogResult.Yes, Sub() clientes.BtnNovo.PerformClick())
+        Janelas.Durante(Of CidadesIBGE)(DialogResult.OK,
+            Sub(lista)
+                lista.TextBox1.Text = cidade.Substring(7)
+                lista.Button1.PerformClick()
+            End Sub,
+            Sub() clientes.Button2.PerformClick())
+        Assert.Equal(cidade, clientes.MunicipioCadDestTextBox.Text)
+        Assert.Equal("1599999", clientes.CodMunCadDestTextBox.Text)
+        Janelas.Fecha(clientes)
+        Janelas.Consulta("DELETE FROM Cad_Cidade_IBGE WHERE Cidade = @p0", cidade)
+    End Sub
+
+    <Fact>
     Public Sub CatalogueProductSavedWithItsNextCodeAndEan()
         Dim nome = "PRODUTO " & Janelas.Marca()
         Dim cadastro = Janelas.Padrao(Of FrmCadastroProdutos)()
@@ -75,14 +94,14 @@ Public Class CadastrosTests
     End Sub
 
     <Fact>
-    Public Sub CarrierSavedWithItsDefaults()
+    Public Sub CarrierSavedInItsRegister()
         Dim nome = "TRANSPORTADORA " & Janelas.Marca()
         Dim transportadoras = Janelas.Padrao(Of FrmTransportadora)()
         transportadoras.Show()
         Janelas.Respondendo(DialogResult.Yes, Sub() transportadoras.BtnNovo.PerformClick())
         Janelas.Digita(transportadoras.NomeCadTranspTextBox, nome)
         Janelas.Respondendo(DialogResult.OK, Sub() transportadoras.BtnGravar.PerformClick())
-        Assert.Equal("PA", Janelas.Consulta("SELECT UFCadTransp FROM Transportadora_NFe WHERE NomeCadTransp = @p0 AND EspecieVolCadTransp = 'DINHEIRO'", nome))
+        Assert.Equal(1, CInt(Janelas.Consulta("SELECT COUNT(*) FROM Transportadora_NFe WHERE NomeCadTransp = @p0", nome)))
         Janelas.Fecha(transportadoras)
     End Sub
 

@@ -32,7 +32,8 @@ Public Module Janelas
                     Try
                         For Each janela As Form In Application.OpenForms.Cast(Of Form)().ToList()
                             If janela.Modal AndAlso (acao Is Nothing OrElse Not TypeOf janela Is T) Then
-                                textos.Add(String.Join(" ", janela.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
+                                Dim texto = janela.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                                textos.Add(If(texto Is Nothing, janela.Text, CStr(texto.GetValue(janela))))
                                 janela.DialogResult = If(janela.GetType().Name = "MessageBoxForm", resposta, DialogResult.Cancel)
                             End If
                         Next
@@ -74,6 +75,15 @@ Public Module Janelas
         For Each ligacao As Binding In controle.DataBindings
             ligacao.WriteValue()
         Next
+    End Sub
+
+    ' The tab pages that hold a control brought to the front, as the user does before using it.
+    Public Sub NaFrente(controle As Control)
+        Dim pai = controle.Parent
+        While pai IsNot Nothing
+            If TypeOf pai Is TabPage Then CType(pai.Parent, TabControl).SelectedTab = CType(pai, TabPage)
+            pai = pai.Parent
+        End While
     End Sub
 
     ' A key pressed in a control (its KeyDown event), as the keyboard sends it.
