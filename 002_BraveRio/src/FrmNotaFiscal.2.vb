@@ -178,7 +178,7 @@ Partial Public Class FrmNotaFiscal
     ' Mono's AddNew leaves the binding on the record shown before; the new row is the last one.
     Itens_NFeBindingSource.MoveLast()
     Itens_NFeBindingSource.EndEdit()
-    ' Mono's grid counts the new row twice (added, then committed); a reset leaves one row a record.
+    ' Mono's grid counts the new row twice (added, then committed); a reset shows one row per record.
     Itens_NFeBindingSource.ResetBindings(False)
   End Sub
 
@@ -215,7 +215,7 @@ Partial Public Class FrmNotaFiscal
     ' Mono's AddNew leaves the binding on the record shown before; the new row is the last one.
     Duplicatas_NFeBindingSource.MoveLast()
     Duplicatas_NFeBindingSource.EndEdit()
-    ' Mono's grid counts the new row twice (added, then committed); a reset leaves one row a record.
+    ' Mono's grid counts the new row twice (added, then committed); a reset shows one row per record.
     Duplicatas_NFeBindingSource.ResetBindings(False)
   End Sub
   Private Sub GravarDuplicatas()
