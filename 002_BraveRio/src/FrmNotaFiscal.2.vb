@@ -60,6 +60,8 @@ Partial Public Class FrmNotaFiscal
     CarregaDadosAtual()
     ConsultaDestinatario()
     ConsultaProdutos()
+    ' Under Mono the searches above, opened while the options window is hidden, leave this window disabled.
+    Me.Enabled = True
   End Sub
   Private Sub AbreOpçõesNota()
     FrmOpcoesTipoNota.ShowDialog()
