@@ -2,7 +2,8 @@
 ' value that a config file already holds in place, which Mono's configuration does not count as a change (user.config
 ' is written as "<userSettings />"), and it writes a setting not yet read as empty (after Reload UF, Ambiente, Modelo
 ' read blank). Under Mono this provider writes every user-scoped value itself, as XML, to the same user.config that
-' Mono's provider reads them back from; on .NET it is LocalFileSettingsProvider unchanged.
+' Mono's provider reads them back from (with the section's declaration, which a host's own .config, e.g. the tests',
+' may lack); on .NET it is LocalFileSettingsProvider unchanged.
 Imports System.Configuration
 Imports System.Reflection
 

@@ -29,8 +29,8 @@ Public Module JanelasSefaz
             Call New Emitente_NFeTableAdapter().Update(ds.Emitente_NFe)
             _emitente = emitente.ControleEmitente
         End If
-        ' The program's settings as installed (under Mono a Save by an earlier job writes the settings it never read
-        ' as empty, and its Reload reads them back so), with the test company as the current one.
+        ' The program's settings as installed (an earlier job may have saved others), with the test company as the
+        ' current one.
         Dim settings = GetType(SQLServer2014).Assembly.GetType("BraveRio.My.MySettings")
         Dim padrao = settings.GetProperty("Default").GetValue(Nothing)
         settings.GetMethod("Reset").Invoke(padrao, Nothing)
