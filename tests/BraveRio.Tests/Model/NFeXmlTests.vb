@@ -40,7 +40,7 @@ Public Class NFeXmlTests
             DiretorioPublico.ItensDetNFe = New Global.RM.MontarXml.det With {.nItem = i.ToString}
             DiretorioPublico.ItensDetNFe.prod = New prod With {.cProd = "P" & i, .cEAN = "SEM GTIN", .xProd = "PRODUTO " & i, .NCM = "94036000", .CEST = "", .indEscala = "S", .CFOP = "5102", .uCom = "UN", .qCom = 2, .vUnCom = 50, .vProd = CDec(String.Format("{0:0.00}", 100)), .cEANTrib = "SEM GTIN", .uTrib = "UN", .qTrib = 2, .vUnTrib = 50, .indTot = "1"}
             If i = 1 Then
-                DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = 31.5, .ICMS = New ICMS With {.ICMS00 = New ICMS00 With {.CST = "00", .orig = "0", .modBC = "3", .pICMS = CDec("17.00"), .vBC = CDec("100.00"), .vICMS = CDec("17.00")}}, .IPI = New Global.RM.MontarXml.IPI With {.cEnq = "999", .cSelo = "0", .qSelo = "0", .IPITrib = New IPITrib With {.CST = "50", .vBC = CDec("100.00"), .pIPI = CDec("5.00"), .vIPI = CDec("5.00")}}, .PIS = New Global.RM.MontarXml.PIS With {.PISAliq = New PISAliq With {.CST = "01", .pPIS = CDec("1.65"), .vBC = CDec("100.00"), .vPIS = CDec("1.65")}}, .COFINS = New COFINS With {.COFINSAliq = New COFINSAliq With {.CST = "01", .pCOFINS = CDec("7.60"), .vBC = CDec("100.00"), .vCOFINS = CDec("7.60")}}}
+                DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = 31.5, .ICMS = New ICMS With {.ICMS00 = New ICMS00 With {.CST = "00", .orig = "0", .modBC = "3", .pICMS = 17.00D, .vBC = 100.00D, .vICMS = 17.00D}}, .IPI = New Global.RM.MontarXml.IPI With {.cEnq = "999", .cSelo = "0", .qSelo = "0", .IPITrib = New IPITrib With {.CST = "50", .vBC = 100.00D, .pIPI = 5.00D, .vIPI = 5.00D}}, .PIS = New Global.RM.MontarXml.PIS With {.PISAliq = New PISAliq With {.CST = "01", .pPIS = 1.65D, .vBC = 100.00D, .vPIS = 1.65D}}, .COFINS = New COFINS With {.COFINSAliq = New COFINSAliq With {.CST = "01", .pCOFINS = 7.60D, .vBC = 100.00D, .vCOFINS = 7.60D}}}
             Else
                 DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = 0, .ICMS = New ICMS With {.ICMS40 = New ICMS40 With {.CST = "40", .orig = "0"}}, .IPI = New Global.RM.MontarXml.IPI With {.cEnq = "999", .IPITrib = New IPITrib With {.CST = "50"}}, .PIS = New Global.RM.MontarXml.PIS With {.PISAliq = New PISAliq With {.CST = "01", .pPIS = "0", .vBC = "0", .vPIS = "0"}}, .COFINS = New COFINS With {.COFINSAliq = New COFINSAliq With {.CST = "01"}}}
             End If
@@ -56,7 +56,7 @@ Public Class NFeXmlTests
         DiretorioPublico.TranspNFe.modFrete = "9"
         DiretorioPublico.FaturaNFe.nFat = CStr(Convert.ToInt32("42"))
         DiretorioPublico.FaturaNFe.vOrig = "205.00" : DiretorioPublico.FaturaNFe.vDesc = 0 : DiretorioPublico.FaturaNFe.vLiq = "205.00"
-        DiretorioPublico.dupNFe = New dup() With {.nDup = "001", .dVenc = New Date(2027, 1, 15), .vDup = CDec("205.00")}
+        DiretorioPublico.dupNFe = New dup() With {.nDup = "001", .dVenc = New Date(2027, 1, 15), .vDup = 205.00D}
         DiretorioPublico.ListDup.Add(DiretorioPublico.dupNFe)
         DiretorioPublico.PagNFe = New Global.RM.MontarXml.pag() With {.detPag = New DetPag}
         DiretorioPublico.PagNFe.detPag.tPag = "01" : DiretorioPublico.PagNFe.detPag.vPag = FormatNumber(205.0) : DiretorioPublico.PagNFe.vTroco = "0"
