@@ -35,6 +35,7 @@ Friend Class NotaDeTeste
         cab.NomeDestNFeCab = "Cliente " & Marca
         cab.vNotaFiscalNFeCab = 30.75D
         cab.vProdutosNFeCab = 30.75D
+        cab.vSubsTribNFeCab = 0D
         cab.DhEmissaoNFeCab = Date.Today
         cab.ModFreteTranspNFeCab = "9 - Sem Frete."
         cab.TipoAmbienteNFeCab = "2 - HOMOLOGAÇÃO"

@@ -33,14 +33,19 @@ Public Class RelatoriosTests
     End Sub
 
     <Fact>
-    Public Sub DanfeMenuShowsHeaderItemsBillStatusAndIssuer()
-        Dim visto = Mostrado(Sub() Campo(Of ToolStripMenuItem)(nf, "DanfeNFeToolStripMenuItem").PerformClick())
+    Public Sub DanfeButtonAndMenuShowHeaderItemsBillStatusAndIssuer()
+        ' The Danfe button is on the "Cobrança / Status" tab.
+        Campo(Of TabControl)(nf, "TabControl1").SelectedTab = Campo(Of TabPage)(nf, "TabPage6")
+        For Each abre As Action In {Sub() Campo(Of Button)(nf, "Button1").PerformClick(),
+                                     Sub() Campo(Of ToolStripMenuItem)(nf, "DanfeNFeToolStripMenuItem").PerformClick()}
+            Dim visto = Mostrado(abre)
 
-        Assert.Equal("NFe" & nota.Chave, visto("CABECALHO").Single()("IdNFeCab"))
-        Assert.Equal(nota.Numero.ToString(), visto("FATURA").Single()("nFaturaFat"))
-        Assert.Equal(nota.Protocolo, visto("STATUSINFOPROTOCOLO").Single()("nProtocoloInfoProt"))
-        Assert.Equal(2, visto("ITENSDANFE").Count)
-        Assert.Equal("Empresa " & nota.Marca, visto("EMPRESA").Single()("NomeEmitente"))
+            Assert.Equal("NFe" & nota.Chave, visto("CABECALHO").Single()("IdNFeCab"))
+            Assert.Equal(nota.Numero.ToString(), visto("FATURA").Single()("nFaturaFat"))
+            Assert.Equal(nota.Protocolo, visto("STATUSINFOPROTOCOLO").Single()("nProtocoloInfoProt"))
+            Assert.Equal(2, visto("ITENSDANFE").Count)
+            Assert.Equal("Empresa " & nota.Marca, visto("EMPRESA").Single()("NomeEmitente"))
+        Next
     End Sub
 
     <Fact>
