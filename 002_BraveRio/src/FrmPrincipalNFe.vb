@@ -29,6 +29,8 @@ Public Class FrmPrincipalNFe
     End Sub
 
     Private Sub DanfeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DanfeToolStripMenuItem.Click
+        ' The DANFE is the one of the invoice open in the invoice window, which opens on the last invoice.
+        If Not FrmNotaFiscal.Visible Then FrmNotaFiscal.Show()
         TabDanfeNFe.Show()
     End Sub
 

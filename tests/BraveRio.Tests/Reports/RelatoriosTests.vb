@@ -55,9 +55,12 @@ Public Class RelatoriosTests
         Dim antes = Directory.GetCurrentDirectory()
         Directory.SetCurrentDirectory(pasta)
         Try
-            ' Shown as the main window's Danfe item shows it, while the invoice window holds the invoice.
+            ' Opened from the main window's Danfe item, for the invoice the invoice window opens on.
+            nf.Hide()
+            FechaMensagens.Durante(Sub() Padrao(Of FrmPrincipalNFe)().DanfeToolStripMenuItem.PerformClick())
+            Assert.True(nf.Visible)
             Dim tela = Padrao(Of TabDanfeNFe)()
-            FechaMensagens.Durante(Sub() tela.Show())
+            Assert.True(tela.Visible)
             Dim visto = Mostra(tela)
             FechaMensagens.Durante(Sub() Campo(Of Button)(tela, "Button1").PerformClick())
             If Not tela.IsDisposed Then tela.Close()
