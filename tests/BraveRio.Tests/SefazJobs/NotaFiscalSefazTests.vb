@@ -168,6 +168,7 @@ Public Class NotaFiscalSefazTests
 
         Assert.True(Marcada("CanceladaNFeCab"))
         Assert.Contains(Protocolos(), Function(p) p.StartsWith("135 "))
+        Assert.Contains(Protocolos(), Function(p) p.StartsWith("100 "))
         Assert.Single(Arquivos("7 - Canceladas"), Function(f) f.EndsWith("CancNFe" & Chave & ".xml"))
         Dim consulta As New ProtocoloNFe(TesteSefaz.Certificado(), TesteSefaz.Ambiente, Chave, TesteSefaz.CodUF, TesteSefaz.UF)
         consulta.EnviarSefaz()
