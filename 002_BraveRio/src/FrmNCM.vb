@@ -23,8 +23,6 @@ Public Class FrmNCM
 
                 IBPTAX_NFeTableAdapter.FillNomeNCM(Me.DadosNFeDataSet.IBPTAX_NFe, TextBox1.Text)
             End If
-            ' Mono leaves the bound boxes on the rows of the previous fill until the bindings are reset.
-            IBPTAX_NFeBindingSource.ResetBindings(False)
 
         Catch ex As Exception
 

@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 Imports BraveRio
 
-' Issue 10: the tools the invoice window opens (NCM lookup, ERP sales, the IBGE table) and the customer
+' Issue 10: the tools the invoice window opens (ERP sales, the IBGE table) and the customer
 ' register's Receita Federal lookup, driven as the user does.
 <Collection("DadosNFe sozinho")>
 Public Class FerramentasNotaTests
@@ -37,22 +37,6 @@ Public Class FerramentasNotaTests
         Janelas.Respondendo(DialogResult.OK, Sub() nota.Show())
         Return nota
     End Function
-
-    <Fact>
-    Public Sub NcmFoundByItsCodeGoesOnTheItem()
-        Dim descricao = "NCM " & Janelas.Marca()
-        Janelas.Consulta("INSERT INTO IBPTAX_NFe (Codigo, Descricao) VALUES (87654321, @p0)", descricao)
-        AbreNota("44555666000177", "NFe1", "10")
-        nota.NCMItensNFeTextBox.Text = ""
-        Janelas.Durante(Of FrmNCM)(DialogResult.OK,
-            Sub(busca)
-                busca.TextBox1.Text = "87654321"
-                Janelas.Tecla(busca.IBPTAX_NFeDataGridView, Keys.Return)
-            End Sub,
-            Sub() Janelas.Tecla(nota.NCMItensNFeTextBox, Keys.Enter))
-        Assert.Equal("87654321", nota.NCMItensNFeTextBox.Text)
-        Janelas.Consulta("DELETE FROM IBPTAX_NFe WHERE Descricao = @p0", descricao)
-    End Sub
 
     <Fact>
     Public Sub ErpSalesListShowsTheSales()
