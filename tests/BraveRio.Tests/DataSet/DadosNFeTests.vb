@@ -27,12 +27,7 @@ Public Class DadosNFeTests
     End Property
 
     Friend Shared Function Executa(sql As String) As Object
-        Using conexao As New SqlConnection(ConexaoDoPrograma)
-            conexao.Open()
-            Using comando As New SqlCommand(sql, conexao)
-                Return comando.ExecuteScalar()
-            End Using
-        End Using
+        Return Janelas.Consulta(sql)
     End Function
 
     <Fact>

@@ -96,9 +96,7 @@ Public Module Janelas
     End Function
 
     Public Function Consulta(sql As String, ParamArray valores() As Object) As Object
-        Dim settings = GetType(BraveRio.FrmPrincipalNFe).Assembly.GetType("BraveRio.My.MySettings")
-        Dim padrao = settings.GetProperty("Default").GetValue(Nothing)
-        Using conexao As New SqlConnection(CStr(settings.GetProperty("DadosNFeConnectionString").GetValue(padrao)))
+        Using conexao As New SqlConnection(DadosNFeTests.ConexaoDoPrograma)
             conexao.Open()
             Using comando As New SqlCommand(sql, conexao)
                 For i = 0 To valores.Length - 1
