@@ -1514,7 +1514,7 @@ Partial Class FrmCadProdutos
         'CSTImpItensNFeTextBox
         '
         Me.CSTImpItensNFeTextBox.BackColor = System.Drawing.Color.Gold
-        Me.CSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "SituacaoTrbEstoque", True))
+        Me.CSTImpItensNFeTextBox.DataBindings.Add("Text", Me.TABESTOQUEBindingSource, "SituacaoTrbEstoque", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CSTImpItensNFeTextBox.Location = New System.Drawing.Point(59, 37)
         Me.CSTImpItensNFeTextBox.Name = "CSTImpItensNFeTextBox"
         Me.CSTImpItensNFeTextBox.Size = New System.Drawing.Size(41, 23)
@@ -1529,11 +1529,12 @@ Partial Class FrmCadProdutos
         '
         Me.DadosNFeDataSet.DataSetName = "DadosNFeDataSet"
         Me.DadosNFeDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        'Mono's Close validates every bound box and a blank number box cancels it: number boxes are bound through DataBindings.Add(..., formattingEnabled, OnPropertyChanged) (Mono's Binding constructor drops formattingEnabled), so a blank is left unparsed.
         '
         'OrigemImpItensNFeTextBox
         '
         Me.OrigemImpItensNFeTextBox.BackColor = System.Drawing.Color.Gold
-        Me.OrigemImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "OrigemTrbEstoque", True))
+        Me.OrigemImpItensNFeTextBox.DataBindings.Add("Text", Me.TABESTOQUEBindingSource, "OrigemTrbEstoque", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.OrigemImpItensNFeTextBox.Location = New System.Drawing.Point(9, 37)
         Me.OrigemImpItensNFeTextBox.Name = "OrigemImpItensNFeTextBox"
         Me.OrigemImpItensNFeTextBox.Size = New System.Drawing.Size(44, 23)
@@ -1674,7 +1675,7 @@ Partial Class FrmCadProdutos
         '
         Me.VUnComercializacaoCadItensNFeTextBox.BackColor = System.Drawing.Color.Gold
         Me.VUnComercializacaoCadItensNFeTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.VUnComercializacaoCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "PrVendaVarejo1Estoque", True))
+        Me.VUnComercializacaoCadItensNFeTextBox.DataBindings.Add("Text", Me.TABESTOQUEBindingSource, "PrVendaVarejo1Estoque", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VUnComercializacaoCadItensNFeTextBox.Font = New System.Drawing.Font("Segoe UI", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VUnComercializacaoCadItensNFeTextBox.Location = New System.Drawing.Point(829, 70)
         Me.VUnComercializacaoCadItensNFeTextBox.Name = "VUnComercializacaoCadItensNFeTextBox"
@@ -1685,7 +1686,7 @@ Partial Class FrmCadProdutos
         '
         Me.QComercializacaoCadItensNFeTextBox.BackColor = System.Drawing.Color.Gold
         Me.QComercializacaoCadItensNFeTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.QComercializacaoCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "SaldoQtdEstoque", True))
+        Me.QComercializacaoCadItensNFeTextBox.DataBindings.Add("Text", Me.TABESTOQUEBindingSource, "SaldoQtdEstoque", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.QComercializacaoCadItensNFeTextBox.Location = New System.Drawing.Point(386, 81)
         Me.QComercializacaoCadItensNFeTextBox.Name = "QComercializacaoCadItensNFeTextBox"
         Me.QComercializacaoCadItensNFeTextBox.Size = New System.Drawing.Size(114, 23)
@@ -1706,7 +1707,7 @@ Partial Class FrmCadProdutos
         '
         Me.CFOPCadItensNFeTextBox.BackColor = System.Drawing.Color.Gold
         Me.CFOPCadItensNFeTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.CFOPCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "CFOPSaidaPdEstoque", True))
+        Me.CFOPCadItensNFeTextBox.DataBindings.Add("Text", Me.TABESTOQUEBindingSource, "CFOPSaidaPdEstoque", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CFOPCadItensNFeTextBox.Location = New System.Drawing.Point(221, 81)
         Me.CFOPCadItensNFeTextBox.Name = "CFOPCadItensNFeTextBox"
         Me.CFOPCadItensNFeTextBox.Size = New System.Drawing.Size(50, 23)
@@ -2190,7 +2191,7 @@ Partial Class FrmCadProdutos
         '
         'IdEmpresaEstoqueTextBox
         '
-        Me.IdEmpresaEstoqueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "IdEmpresaEstoque", True))
+        Me.IdEmpresaEstoqueTextBox.DataBindings.Add("Text", Me.TABESTOQUEBindingSource, "IdEmpresaEstoque", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.IdEmpresaEstoqueTextBox.Location = New System.Drawing.Point(749, 1)
         Me.IdEmpresaEstoqueTextBox.Name = "IdEmpresaEstoqueTextBox"
         Me.IdEmpresaEstoqueTextBox.Size = New System.Drawing.Size(100, 23)

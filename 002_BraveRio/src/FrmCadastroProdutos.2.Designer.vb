@@ -1252,7 +1252,7 @@ Partial Class FrmCadastroProdutos
         '
         'VICMSDIFImpItensNFeTextBox
         '
-        Me.VICMSDIFImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItensNFeBindingSource, "vICMSDIFImpCadItensNFe", True))
+        Me.VICMSDIFImpItensNFeTextBox.DataBindings.Add("Text", Me.CadastroItensNFeBindingSource, "vICMSDIFImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VICMSDIFImpItensNFeTextBox.Location = New System.Drawing.Point(863, 110)
         Me.VICMSDIFImpItensNFeTextBox.Name = "VICMSDIFImpItensNFeTextBox"
         Me.VICMSDIFImpItensNFeTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1267,10 +1267,11 @@ Partial Class FrmCadastroProdutos
         '
         Me.DadosNFeDataSet.DataSetName = "DadosNFeDataSet"
         Me.DadosNFeDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        'Mono's Close validates every bound box and a blank number box cancels it: number boxes are bound through DataBindings.Add(..., formattingEnabled, OnPropertyChanged) (Mono's Binding constructor drops formattingEnabled), so a blank is left unparsed.
         '
         'PDifImpItensNFeTextBox
         '
-        Me.PDifImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItensNFeBindingSource, "pDifImpCadItensNFe", True))
+        Me.PDifImpItensNFeTextBox.DataBindings.Add("Text", Me.CadastroItensNFeBindingSource, "pDifImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PDifImpItensNFeTextBox.Location = New System.Drawing.Point(680, 110)
         Me.PDifImpItensNFeTextBox.Name = "PDifImpItensNFeTextBox"
         Me.PDifImpItensNFeTextBox.Size = New System.Drawing.Size(84, 23)
@@ -1278,7 +1279,7 @@ Partial Class FrmCadastroProdutos
         '
         'VICMSOpImpItensNFeTextBox
         '
-        Me.VICMSOpImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItensNFeBindingSource, "vICMSOpImpCadItensNFe", True))
+        Me.VICMSOpImpItensNFeTextBox.DataBindings.Add("Text", Me.CadastroItensNFeBindingSource, "vICMSOpImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VICMSOpImpItensNFeTextBox.Location = New System.Drawing.Point(543, 110)
         Me.VICMSOpImpItensNFeTextBox.Name = "VICMSOpImpItensNFeTextBox"
         Me.VICMSOpImpItensNFeTextBox.Size = New System.Drawing.Size(86, 23)
@@ -1287,7 +1288,7 @@ Partial Class FrmCadastroProdutos
         'VICMSDesonImpItensNFeTextBox
         '
         Me.VICMSDesonImpItensNFeTextBox.BackColor = System.Drawing.Color.Gold
-        Me.VICMSDesonImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItensNFeBindingSource, "vICMSDesonImpCadItensNFe", True))
+        Me.VICMSDesonImpItensNFeTextBox.DataBindings.Add("Text", Me.CadastroItensNFeBindingSource, "vICMSDesonImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VICMSDesonImpItensNFeTextBox.Location = New System.Drawing.Point(334, 111)
         Me.VICMSDesonImpItensNFeTextBox.Name = "VICMSDesonImpItensNFeTextBox"
         Me.VICMSDesonImpItensNFeTextBox.Size = New System.Drawing.Size(97, 23)
@@ -1296,7 +1297,7 @@ Partial Class FrmCadastroProdutos
         'VCredICMSSNImpItensNFeTextBox
         '
         Me.VCredICMSSNImpItensNFeTextBox.BackColor = System.Drawing.Color.Gold
-        Me.VCredICMSSNImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItensNFeBindingSource, "vCredICMSSNImpCadItensNFe", True))
+        Me.VCredICMSSNImpItensNFeTextBox.DataBindings.Add("Text", Me.CadastroItensNFeBindingSource, "vCredICMSSNImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VCredICMSSNImpItensNFeTextBox.Location = New System.Drawing.Point(114, 110)
         Me.VCredICMSSNImpItensNFeTextBox.Name = "VCredICMSSNImpItensNFeTextBox"
         Me.VCredICMSSNImpItensNFeTextBox.Size = New System.Drawing.Size(92, 23)
@@ -1304,7 +1305,7 @@ Partial Class FrmCadastroProdutos
         '
         'PCredSNImpItensNFeTextBox
         '
-        Me.PCredSNImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItensNFeBindingSource, "pCredSNImpCadItensNFe", True))
+        Me.PCredSNImpItensNFeTextBox.DataBindings.Add("Text", Me.CadastroItensNFeBindingSource, "pCredSNImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PCredSNImpItensNFeTextBox.Location = New System.Drawing.Point(911, 81)
         Me.PCredSNImpItensNFeTextBox.Name = "PCredSNImpItensNFeTextBox"
         Me.PCredSNImpItensNFeTextBox.Size = New System.Drawing.Size(53, 23)
@@ -1321,7 +1322,7 @@ Partial Class FrmCadastroProdutos
         '
         'PBCOpImpItensNFeTextBox
         '
-        Me.PBCOpImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItensNFeBindingSource, "pBCOpImpCadItensNFe", True))
+        Me.PBCOpImpItensNFeTextBox.DataBindings.Add("Text", Me.CadastroItensNFeBindingSource, "pBCOpImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PBCOpImpItensNFeTextBox.Location = New System.Drawing.Point(771, 81)
         Me.PBCOpImpItensNFeTextBox.Name = "PBCOpImpItensNFeTextBox"
         Me.PBCOpImpItensNFeTextBox.Size = New System.Drawing.Size(87, 23)
@@ -1329,7 +1330,7 @@ Partial Class FrmCadastroProdutos
         '
         'MotDestICMSImpItensNFeTextBox
         '
-        Me.MotDestICMSImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItensNFeBindingSource, "MotDestICMSImpCadItensNFe", True))
+        Me.MotDestICMSImpItensNFeTextBox.DataBindings.Add("Text", Me.CadastroItensNFeBindingSource, "MotDestICMSImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.MotDestICMSImpItensNFeTextBox.Location = New System.Drawing.Point(680, 81)
         Me.MotDestICMSImpItensNFeTextBox.Name = "MotDestICMSImpItensNFeTextBox"
         Me.MotDestICMSImpItensNFeTextBox.Size = New System.Drawing.Size(85, 23)
@@ -1337,7 +1338,7 @@ Partial Class FrmCadastroProdutos
         '
         'VICMSSTDestImpItensNFeTextBox
         '
-        Me.VICMSSTDestImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItensNFeBindingSource, "vICMSSTDestImpCadItensNFe", True))
+        Me.VICMSSTDestImpItensNFeTextBox.DataBindings.Add("Text", Me.CadastroItensNFeBindingSource, "vICMSSTDestImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VICMSSTDestImpItensNFeTextBox.Location = New System.Drawing.Point(565, 81)
         Me.VICMSSTDestImpItensNFeTextBox.Name = "VICMSSTDestImpItensNFeTextBox"
         Me.VICMSSTDestImpItensNFeTextBox.Size = New System.Drawing.Size(109, 23)
@@ -1345,7 +1346,7 @@ Partial Class FrmCadastroProdutos
         '
         'VBCSTDestImpItensNFeTextBox
         '
-        Me.VBCSTDestImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItensNFeBindingSource, "vBCSTDestImpCadItensNFe", True))
+        Me.VBCSTDestImpItensNFeTextBox.DataBindings.Add("Text", Me.CadastroItensNFeBindingSource, "vBCSTDestImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VBCSTDestImpItensNFeTextBox.Location = New System.Drawing.Point(437, 81)
         Me.VBCSTDestImpItensNFeTextBox.Name = "VBCSTDestImpItensNFeTextBox"
         Me.VBCSTDestImpItensNFeTextBox.Size = New System.Drawing.Size(122, 23)
@@ -1353,7 +1354,7 @@ Partial Class FrmCadastroProdutos
         '
         'VICMSRetImpItensNFeTextBox
         '
-        Me.VICMSRetImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItensNFeBindingSource, "vICMSRetImpCadItensNFe", True))
+        Me.VICMSRetImpItensNFeTextBox.DataBindings.Add("Text", Me.CadastroItensNFeBindingSource, "vICMSRetImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VICMSRetImpItensNFeTextBox.Location = New System.Drawing.Point(333, 81)
         Me.VICMSRetImpItensNFeTextBox.Name = "VICMSRetImpItensNFeTextBox"
         Me.VICMSRetImpItensNFeTextBox.Size = New System.Drawing.Size(98, 23)
@@ -1361,7 +1362,7 @@ Partial Class FrmCadastroProdutos
         '
         'VBaseCalcSTRetImpItensNFeTextBox
         '
-        Me.VBaseCalcSTRetImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItensNFeBindingSource, "vBaseCalcSTRetImpCadItensNFe", True))
+        Me.VBaseCalcSTRetImpItensNFeTextBox.DataBindings.Add("Text", Me.CadastroItensNFeBindingSource, "vBaseCalcSTRetImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VBaseCalcSTRetImpItensNFeTextBox.Location = New System.Drawing.Point(213, 81)
         Me.VBaseCalcSTRetImpItensNFeTextBox.Name = "VBaseCalcSTRetImpItensNFeTextBox"
         Me.VBaseCalcSTRetImpItensNFeTextBox.Size = New System.Drawing.Size(114, 23)
@@ -1369,7 +1370,7 @@ Partial Class FrmCadastroProdutos
         '
         'VICMSSTImpItensNFeTextBox
         '
-        Me.VICMSSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItensNFeBindingSource, "vICMSSTImpCadItensNFe", True))
+        Me.VICMSSTImpItensNFeTextBox.DataBindings.Add("Text", Me.CadastroItensNFeBindingSource, "vICMSSTImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VICMSSTImpItensNFeTextBox.Location = New System.Drawing.Point(106, 81)
         Me.VICMSSTImpItensNFeTextBox.Name = "VICMSSTImpItensNFeTextBox"
         Me.VICMSSTImpItensNFeTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1377,7 +1378,7 @@ Partial Class FrmCadastroProdutos
         '
         'PICMSSTImpItensNFeTextBox
         '
-        Me.PICMSSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItensNFeBindingSource, "pICMSSTImpCadItensNFe", True))
+        Me.PICMSSTImpItensNFeTextBox.DataBindings.Add("Text", Me.CadastroItensNFeBindingSource, "pICMSSTImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PICMSSTImpItensNFeTextBox.Location = New System.Drawing.Point(9, 81)
         Me.PICMSSTImpItensNFeTextBox.Name = "PICMSSTImpItensNFeTextBox"
         Me.PICMSSTImpItensNFeTextBox.Size = New System.Drawing.Size(91, 23)
@@ -1385,7 +1386,7 @@ Partial Class FrmCadastroProdutos
         '
         'VBaseCalcSTImpItensNFeTextBox
         '
-        Me.VBaseCalcSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItensNFeBindingSource, "vBaseCalcSTImpCadItensNFe", True))
+        Me.VBaseCalcSTImpItensNFeTextBox.DataBindings.Add("Text", Me.CadastroItensNFeBindingSource, "vBaseCalcSTImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VBaseCalcSTImpItensNFeTextBox.Location = New System.Drawing.Point(864, 36)
         Me.VBaseCalcSTImpItensNFeTextBox.Name = "VBaseCalcSTImpItensNFeTextBox"
         Me.VBaseCalcSTImpItensNFeTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1393,7 +1394,7 @@ Partial Class FrmCadastroProdutos
         '
         'PRedBCSTImpItensNFeTextBox
         '
-        Me.PRedBCSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItensNFeBindingSource, "pRedBCSTImpCadItensNFe", True))
+        Me.PRedBCSTImpItensNFeTextBox.DataBindings.Add("Text", Me.CadastroItensNFeBindingSource, "pRedBCSTImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PRedBCSTImpItensNFeTextBox.Location = New System.Drawing.Point(786, 36)
         Me.PRedBCSTImpItensNFeTextBox.Name = "PRedBCSTImpItensNFeTextBox"
         Me.PRedBCSTImpItensNFeTextBox.Size = New System.Drawing.Size(72, 23)
@@ -1402,7 +1403,7 @@ Partial Class FrmCadastroProdutos
         'PMVASTImpItensNFeTextBox
         '
         Me.PMVASTImpItensNFeTextBox.BackColor = System.Drawing.Color.Gold
-        Me.PMVASTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItensNFeBindingSource, "pMVASTImpCadItensNFe", True))
+        Me.PMVASTImpItensNFeTextBox.DataBindings.Add("Text", Me.CadastroItensNFeBindingSource, "pMVASTImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PMVASTImpItensNFeTextBox.Location = New System.Drawing.Point(700, 36)
         Me.PMVASTImpItensNFeTextBox.Name = "PMVASTImpItensNFeTextBox"
         Me.PMVASTImpItensNFeTextBox.Size = New System.Drawing.Size(80, 23)
@@ -1410,7 +1411,7 @@ Partial Class FrmCadastroProdutos
         '
         'ModBaseCalcSTImpItensNFeTextBox
         '
-        Me.ModBaseCalcSTImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItensNFeBindingSource, "ModBaseCalcSTImpCadItensNFe", True))
+        Me.ModBaseCalcSTImpItensNFeTextBox.DataBindings.Add("Text", Me.CadastroItensNFeBindingSource, "ModBaseCalcSTImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ModBaseCalcSTImpItensNFeTextBox.Location = New System.Drawing.Point(593, 37)
         Me.ModBaseCalcSTImpItensNFeTextBox.Name = "ModBaseCalcSTImpItensNFeTextBox"
         Me.ModBaseCalcSTImpItensNFeTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1419,7 +1420,7 @@ Partial Class FrmCadastroProdutos
         'VICMSImpItensNFeTextBox
         '
         Me.VICMSImpItensNFeTextBox.BackColor = System.Drawing.Color.Gold
-        Me.VICMSImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItensNFeBindingSource, "vICMSImpCadItensNFe", True))
+        Me.VICMSImpItensNFeTextBox.DataBindings.Add("Text", Me.CadastroItensNFeBindingSource, "vICMSImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VICMSImpItensNFeTextBox.Location = New System.Drawing.Point(501, 37)
         Me.VICMSImpItensNFeTextBox.Name = "VICMSImpItensNFeTextBox"
         Me.VICMSImpItensNFeTextBox.Size = New System.Drawing.Size(86, 23)
@@ -1428,7 +1429,7 @@ Partial Class FrmCadastroProdutos
         'PICMSImpItensNFeTextBox
         '
         Me.PICMSImpItensNFeTextBox.BackColor = System.Drawing.Color.Gold
-        Me.PICMSImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItensNFeBindingSource, "pICMSImpCadItensNFe", True))
+        Me.PICMSImpItensNFeTextBox.DataBindings.Add("Text", Me.CadastroItensNFeBindingSource, "pICMSImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PICMSImpItensNFeTextBox.Location = New System.Drawing.Point(423, 37)
         Me.PICMSImpItensNFeTextBox.Name = "PICMSImpItensNFeTextBox"
         Me.PICMSImpItensNFeTextBox.Size = New System.Drawing.Size(72, 23)
@@ -1436,7 +1437,7 @@ Partial Class FrmCadastroProdutos
         '
         'VBaseCalcImpItensNFeTextBox
         '
-        Me.VBaseCalcImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItensNFeBindingSource, "vBaseCalcImpCadItensNFe", True))
+        Me.VBaseCalcImpItensNFeTextBox.DataBindings.Add("Text", Me.CadastroItensNFeBindingSource, "vBaseCalcImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VBaseCalcImpItensNFeTextBox.Location = New System.Drawing.Point(317, 37)
         Me.VBaseCalcImpItensNFeTextBox.Name = "VBaseCalcImpItensNFeTextBox"
         Me.VBaseCalcImpItensNFeTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1444,7 +1445,7 @@ Partial Class FrmCadastroProdutos
         '
         'PRedBCImpItensNFeTextBox
         '
-        Me.PRedBCImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItensNFeBindingSource, "pRedBCImpCadItensNFe", True))
+        Me.PRedBCImpItensNFeTextBox.DataBindings.Add("Text", Me.CadastroItensNFeBindingSource, "pRedBCImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PRedBCImpItensNFeTextBox.Location = New System.Drawing.Point(213, 37)
         Me.PRedBCImpItensNFeTextBox.Name = "PRedBCImpItensNFeTextBox"
         Me.PRedBCImpItensNFeTextBox.Size = New System.Drawing.Size(98, 23)
@@ -1452,7 +1453,7 @@ Partial Class FrmCadastroProdutos
         '
         'ModBaseCalcImpItensNFeTextBox
         '
-        Me.ModBaseCalcImpItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItensNFeBindingSource, "ModBaseCalcImpCadItensNFe", True))
+        Me.ModBaseCalcImpItensNFeTextBox.DataBindings.Add("Text", Me.CadastroItensNFeBindingSource, "ModBaseCalcImpCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ModBaseCalcImpItensNFeTextBox.Location = New System.Drawing.Point(107, 37)
         Me.ModBaseCalcImpItensNFeTextBox.Name = "ModBaseCalcImpItensNFeTextBox"
         Me.ModBaseCalcImpItensNFeTextBox.Size = New System.Drawing.Size(99, 23)
@@ -1954,7 +1955,7 @@ Partial Class FrmCadastroProdutos
         'VUnComercializacaoCadItensNFeTextBox
         '
         Me.VUnComercializacaoCadItensNFeTextBox.BackColor = System.Drawing.Color.Gold
-        Me.VUnComercializacaoCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItensNFeBindingSource, "vUnComercializacaoCadItensNFe", True))
+        Me.VUnComercializacaoCadItensNFeTextBox.DataBindings.Add("Text", Me.CadastroItensNFeBindingSource, "vUnComercializacaoCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VUnComercializacaoCadItensNFeTextBox.Location = New System.Drawing.Point(508, 81)
         Me.VUnComercializacaoCadItensNFeTextBox.Name = "VUnComercializacaoCadItensNFeTextBox"
         Me.VUnComercializacaoCadItensNFeTextBox.Size = New System.Drawing.Size(129, 23)
@@ -1983,7 +1984,7 @@ Partial Class FrmCadastroProdutos
         'CFOPCadItensNFeTextBox
         '
         Me.CFOPCadItensNFeTextBox.BackColor = System.Drawing.Color.Gold
-        Me.CFOPCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItensNFeBindingSource, "CFOPCadItensNFe", True))
+        Me.CFOPCadItensNFeTextBox.DataBindings.Add("Text", Me.CadastroItensNFeBindingSource, "CFOPCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CFOPCadItensNFeTextBox.Location = New System.Drawing.Point(221, 81)
         Me.CFOPCadItensNFeTextBox.Name = "CFOPCadItensNFeTextBox"
         Me.CFOPCadItensNFeTextBox.Size = New System.Drawing.Size(50, 23)
@@ -2097,7 +2098,7 @@ Partial Class FrmCadastroProdutos
         'VUnTributacaoCadItensNFeTextBox
         '
         Me.VUnTributacaoCadItensNFeTextBox.BackColor = System.Drawing.Color.Gold
-        Me.VUnTributacaoCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CadastroItensNFeBindingSource, "vUnTributacaoCadItensNFe", True))
+        Me.VUnTributacaoCadItensNFeTextBox.DataBindings.Add("Text", Me.CadastroItensNFeBindingSource, "vUnTributacaoCadItensNFe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VUnTributacaoCadItensNFeTextBox.Location = New System.Drawing.Point(345, 39)
         Me.VUnTributacaoCadItensNFeTextBox.Name = "VUnTributacaoCadItensNFeTextBox"
         Me.VUnTributacaoCadItensNFeTextBox.Size = New System.Drawing.Size(107, 23)

@@ -297,6 +297,7 @@ Partial Class FrmClientes
         '
         Me.DadosNFeDataSet.DataSetName = "DadosNFeDataSet"
         Me.DadosNFeDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        'Mono's Close validates every bound box and a blank number box cancels it: number boxes are bound through DataBindings.Add(..., formattingEnabled, OnPropertyChanged) (Mono's Binding constructor drops formattingEnabled), so a blank is left unparsed.
         '
         'NomeCadDestTextBox
         '
@@ -538,7 +539,7 @@ Partial Class FrmClientes
         '
         Me.CodMunCadDestTextBox.BackColor = System.Drawing.Color.Gold
         Me.CodMunCadDestTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.CodMunCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABCLIENTEBindingSource, "CodMunicipioCliente", True))
+        Me.CodMunCadDestTextBox.DataBindings.Add("Text", Me.TABCLIENTEBindingSource, "CodMunicipioCliente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CodMunCadDestTextBox.Location = New System.Drawing.Point(133, 241)
         Me.CodMunCadDestTextBox.Name = "CodMunCadDestTextBox"
         Me.CodMunCadDestTextBox.Size = New System.Drawing.Size(72, 25)
@@ -728,7 +729,7 @@ Partial Class FrmClientes
         '
         'IdEmpresaClienteTextBox
         '
-        Me.IdEmpresaClienteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABCLIENTEBindingSource, "IdEmpresaCliente", True))
+        Me.IdEmpresaClienteTextBox.DataBindings.Add("Text", Me.TABCLIENTEBindingSource, "IdEmpresaCliente", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.IdEmpresaClienteTextBox.Location = New System.Drawing.Point(509, 0)
         Me.IdEmpresaClienteTextBox.Name = "IdEmpresaClienteTextBox"
         Me.IdEmpresaClienteTextBox.Size = New System.Drawing.Size(100, 23)

@@ -374,6 +374,7 @@ Partial Class FrmTransportadora
         '
         Me.DadosNFeDataSet.DataSetName = "DadosNFeDataSet"
         Me.DadosNFeDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        'Mono's Close validates every bound box and a blank number box cancels it: number boxes are bound through DataBindings.Add(..., formattingEnabled, OnPropertyChanged) (Mono's Binding constructor drops formattingEnabled), so a blank is left unparsed.
         '
         'CNPJCadTranspMaskedTextBox
         '
@@ -464,7 +465,7 @@ Partial Class FrmTransportadora
         'QVolumesVolCadTranspTextBox
         '
         Me.QVolumesVolCadTranspTextBox.BackColor = System.Drawing.Color.AliceBlue
-        Me.QVolumesVolCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "qVolumesVolCadTransp", True))
+        Me.QVolumesVolCadTranspTextBox.DataBindings.Add("Text", Me.Transportadora_NFeBindingSource, "qVolumesVolCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.QVolumesVolCadTranspTextBox.Location = New System.Drawing.Point(10, 125)
         Me.QVolumesVolCadTranspTextBox.Name = "QVolumesVolCadTranspTextBox"
         Me.QVolumesVolCadTranspTextBox.Size = New System.Drawing.Size(121, 23)
@@ -495,7 +496,7 @@ Partial Class FrmTransportadora
         'NVolumesCadTranspTextBox
         '
         Me.NVolumesCadTranspTextBox.BackColor = System.Drawing.Color.AliceBlue
-        Me.NVolumesCadTranspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Transportadora_NFeBindingSource, "nVolumesCadTransp", True))
+        Me.NVolumesCadTranspTextBox.DataBindings.Add("Text", Me.Transportadora_NFeBindingSource, "nVolumesCadTransp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.NVolumesCadTranspTextBox.Location = New System.Drawing.Point(524, 125)
         Me.NVolumesCadTranspTextBox.Name = "NVolumesCadTranspTextBox"
         Me.NVolumesCadTranspTextBox.Size = New System.Drawing.Size(121, 23)

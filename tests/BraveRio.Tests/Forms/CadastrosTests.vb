@@ -33,7 +33,8 @@ Public Class CadastrosTests
         clientes.Button1.PerformClick()
         Assert.Equal(1, clientes.DadosNFeDataSet.TAB_CLIENTE.Count)
         Assert.Equal(nome, clientes.NomeCadDestTextBox.Text)
-        Janelas.Fecha(clientes)
+        clientes.BtnSair.PerformClick()
+        Assert.True(clientes.IsDisposed)
     End Sub
 
     <Fact>
@@ -51,7 +52,8 @@ Public Class CadastrosTests
             Sub() clientes.Button2.PerformClick())
         Assert.Equal(cidade, clientes.MunicipioCadDestTextBox.Text)
         Assert.Equal("1599999", clientes.CodMunCadDestTextBox.Text)
-        Janelas.Fecha(clientes)
+        clientes.BtnSair.PerformClick()
+        Assert.True(clientes.IsDisposed)
         Janelas.Consulta("DELETE FROM Cad_Cidade_IBGE WHERE Cidade = @p0", cidade)
     End Sub
 
@@ -65,7 +67,8 @@ Public Class CadastrosTests
         Janelas.Digita(cadastro.NomeProdutoCadItensNFeTextBox, nome)
         Janelas.Respondendo(DialogResult.OK, Sub() cadastro.BtnGravar.PerformClick())
         Assert.Equal(String.Format("{0:7890000000000}", CInt(codigo)), Janelas.Consulta("SELECT cEANCadItensNFe FROM CadastroItens_NFe WHERE NomeProdutoCadItensNFe = @p0 AND cProdutoCadItensNFe = @p1", nome, CStr(codigo)))
-        Janelas.Fecha(cadastro)
+        cadastro.BtnSair.PerformClick()
+        Assert.True(cadastro.IsDisposed)
     End Sub
 
     <Fact>
@@ -77,7 +80,8 @@ Public Class CadastrosTests
         Janelas.Digita(cadastro.NomeProdutoCadItensNFeTextBox, nome)
         Janelas.Respondendo(DialogResult.Yes, Sub() cadastro.BtnGravar.PerformClick())
         Assert.Equal("00000000", Janelas.Consulta("SELECT NCMSHEstoque FROM TAB_ESTOQUE WHERE ProdutoEstoque = @p0", nome))
-        Janelas.Fecha(cadastro)
+        cadastro.BtnSair.PerformClick()
+        Assert.True(cadastro.IsDisposed)
     End Sub
 
     <Fact>
@@ -102,7 +106,8 @@ Public Class CadastrosTests
         Janelas.Digita(transportadoras.NomeCadTranspTextBox, nome)
         Janelas.Respondendo(DialogResult.OK, Sub() transportadoras.BtnGravar.PerformClick())
         Assert.Equal(1, CInt(Janelas.Consulta("SELECT COUNT(*) FROM Transportadora_NFe WHERE NomeCadTransp = @p0", nome)))
-        Janelas.Fecha(transportadoras)
+        transportadoras.BtnSair.PerformClick()
+        Assert.True(transportadoras.IsDisposed)
     End Sub
 
     <Fact>
