@@ -492,6 +492,7 @@ Partial Public Class FrmNotaFiscal
         ' Only an authorised invoice can be turned into a return. Otherwise only the message below
         ' is shown.
         If AutorizadaNFeCabRadioButton.Checked = True Then   ' verificar se esta autorizada pra cancelar
+            CopiaNFeAtual()
             Dim Codigo As String
             Codigo = IdNFeCabTextBox.Text
             ' Strips the "NFe" prefix from the Id, leaving the bare access key, which becomes the
@@ -529,6 +530,28 @@ Partial Public Class FrmNotaFiscal
         End If
 
 
+    End Sub
+
+    ' The authorized invoice stays as it is: its header and items are copied to a new invoice, shown in its place.
+    Private Sub CopiaNFeAtual()
+        Dim original As DataRow = CType(Cabecalho_NFeBindingSource.Current, DataRowView).Row
+        Dim copia As DataRow = DadosNFeDataSet.Cabecalho_NFe.NewRow()
+        For Each coluna As DataColumn In original.Table.Columns
+            If Not coluna.ReadOnly Then copia(coluna) = original(coluna)
+        Next
+        DadosNFeDataSet.Cabecalho_NFe.Rows.Add(copia)
+        Cabecalho_NFeBindingSource.MoveLast()
+        GravarNFe()
+        For Each item As DataRow In original.GetChildRows("Cabecalho_NFe_Itens_NFe")
+            Dim novo As DataRow = DadosNFeDataSet.Itens_NFe.NewRow()
+            For Each coluna As DataColumn In item.Table.Columns
+                If Not coluna.ReadOnly Then novo(coluna) = item(coluna)
+            Next
+            novo("ControleNFeCabItensNFe") = copia("ControleNFeCab")
+            DadosNFeDataSet.Itens_NFe.Rows.Add(novo)
+        Next
+        GravarItens()
+        CarregaDadosAtual()
     End Sub
 
     Sub EnviaEmailrm()
