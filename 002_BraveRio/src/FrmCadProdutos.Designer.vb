@@ -1806,7 +1806,7 @@ Partial Class FrmCadProdutos
         'VUnTributacaoCadItensNFeTextBox
         '
         Me.VUnTributacaoCadItensNFeTextBox.BackColor = System.Drawing.Color.Gold
-        Me.VUnTributacaoCadItensNFeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TABESTOQUEBindingSource, "PrVendaVarejo1Estoque", True))
+        Me.VUnTributacaoCadItensNFeTextBox.DataBindings.Add("Text", Me.TABESTOQUEBindingSource, "PrVendaVarejo1Estoque", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VUnTributacaoCadItensNFeTextBox.Enabled = False
         Me.VUnTributacaoCadItensNFeTextBox.Location = New System.Drawing.Point(345, 39)
         Me.VUnTributacaoCadItensNFeTextBox.Name = "VUnTributacaoCadItensNFeTextBox"
