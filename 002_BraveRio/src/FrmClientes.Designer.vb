@@ -297,7 +297,7 @@ Partial Class FrmClientes
         '
         Me.DadosNFeDataSet.DataSetName = "DadosNFeDataSet"
         Me.DadosNFeDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
-        'Mono's Close validates every bound box and a blank number box cancels it: number boxes are bound through DataBindings.Add(..., formattingEnabled, OnPropertyChanged) (Mono's Binding constructor drops formattingEnabled), so a blank is left unparsed.
+        'Mono's Close validates every bound box, disabled ones too, and a blank number box cancels it: the number boxes a record may leave blank are bound through DataBindings.Add(..., formattingEnabled, OnPropertyChanged) (Mono's Binding constructor drops formattingEnabled), so a blank is left unparsed.
         '
         'NomeCadDestTextBox
         '
