@@ -529,10 +529,11 @@ Partial Class LerXml
         '
         Me.DadosNFeDataSet.DataSetName = "DadosNFeDataSet"
         Me.DadosNFeDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        'The fields the code sets update their row on change (Mono's EndEdit and Validate do not read a box), through DataBindings.Add(..., formattingEnabled, ...): Mono's Binding constructor drops formattingEnabled.
         '
         'NumeroNFeXmlTextBox
         '
-        Me.NumeroNFeXmlTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Xml_NFeBindingSource, "NumeroNFeXml", True))
+        Me.NumeroNFeXmlTextBox.DataBindings.Add("Text", Me.Xml_NFeBindingSource, "NumeroNFeXml", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.NumeroNFeXmlTextBox.Location = New System.Drawing.Point(201, 65)
         Me.NumeroNFeXmlTextBox.Name = "NumeroNFeXmlTextBox"
         Me.NumeroNFeXmlTextBox.Size = New System.Drawing.Size(100, 20)
@@ -540,7 +541,7 @@ Partial Class LerXml
         '
         'ValorProdNFeXmlTextBox
         '
-        Me.ValorProdNFeXmlTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Xml_NFeBindingSource, "ValorProdNFeXml", True))
+        Me.ValorProdNFeXmlTextBox.DataBindings.Add("Text", Me.Xml_NFeBindingSource, "ValorProdNFeXml", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ValorProdNFeXmlTextBox.Location = New System.Drawing.Point(201, 91)
         Me.ValorProdNFeXmlTextBox.Name = "ValorProdNFeXmlTextBox"
         Me.ValorProdNFeXmlTextBox.Size = New System.Drawing.Size(100, 20)
@@ -548,7 +549,7 @@ Partial Class LerXml
         '
         'CFOPProdNFeXmlTextBox
         '
-        Me.CFOPProdNFeXmlTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Xml_NFeBindingSource, "CFOPProdNFeXml", True))
+        Me.CFOPProdNFeXmlTextBox.DataBindings.Add("Text", Me.Xml_NFeBindingSource, "CFOPProdNFeXml", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CFOPProdNFeXmlTextBox.Location = New System.Drawing.Point(201, 117)
         Me.CFOPProdNFeXmlTextBox.Name = "CFOPProdNFeXmlTextBox"
         Me.CFOPProdNFeXmlTextBox.Size = New System.Drawing.Size(100, 20)
@@ -556,7 +557,7 @@ Partial Class LerXml
         '
         'ICMSProdNFeXmlTextBox
         '
-        Me.ICMSProdNFeXmlTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Xml_NFeBindingSource, "ICMSProdNFeXml", True))
+        Me.ICMSProdNFeXmlTextBox.DataBindings.Add("Text", Me.Xml_NFeBindingSource, "ICMSProdNFeXml", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ICMSProdNFeXmlTextBox.Location = New System.Drawing.Point(201, 143)
         Me.ICMSProdNFeXmlTextBox.Name = "ICMSProdNFeXmlTextBox"
         Me.ICMSProdNFeXmlTextBox.Size = New System.Drawing.Size(100, 20)
@@ -564,7 +565,7 @@ Partial Class LerXml
         '
         'OrigICMSProdNFeXmlTextBox
         '
-        Me.OrigICMSProdNFeXmlTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Xml_NFeBindingSource, "OrigICMSProdNFeXml", True))
+        Me.OrigICMSProdNFeXmlTextBox.DataBindings.Add("Text", Me.Xml_NFeBindingSource, "OrigICMSProdNFeXml", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.OrigICMSProdNFeXmlTextBox.Location = New System.Drawing.Point(201, 169)
         Me.OrigICMSProdNFeXmlTextBox.Name = "OrigICMSProdNFeXmlTextBox"
         Me.OrigICMSProdNFeXmlTextBox.Size = New System.Drawing.Size(100, 20)
@@ -572,7 +573,7 @@ Partial Class LerXml
         '
         'COSNCSTICMSProdNFeXmlTextBox
         '
-        Me.COSNCSTICMSProdNFeXmlTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Xml_NFeBindingSource, "COSNCSTICMSProdNFeXml", True))
+        Me.COSNCSTICMSProdNFeXmlTextBox.DataBindings.Add("Text", Me.Xml_NFeBindingSource, "COSNCSTICMSProdNFeXml", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.COSNCSTICMSProdNFeXmlTextBox.Location = New System.Drawing.Point(201, 195)
         Me.COSNCSTICMSProdNFeXmlTextBox.Name = "COSNCSTICMSProdNFeXmlTextBox"
         Me.COSNCSTICMSProdNFeXmlTextBox.Size = New System.Drawing.Size(100, 20)
@@ -580,7 +581,7 @@ Partial Class LerXml
         '
         'ModBCICMSProdNFeXmlTextBox
         '
-        Me.ModBCICMSProdNFeXmlTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Xml_NFeBindingSource, "ModBCICMSProdNFeXml", True))
+        Me.ModBCICMSProdNFeXmlTextBox.DataBindings.Add("Text", Me.Xml_NFeBindingSource, "ModBCICMSProdNFeXml", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ModBCICMSProdNFeXmlTextBox.Location = New System.Drawing.Point(201, 221)
         Me.ModBCICMSProdNFeXmlTextBox.Name = "ModBCICMSProdNFeXmlTextBox"
         Me.ModBCICMSProdNFeXmlTextBox.Size = New System.Drawing.Size(100, 20)
@@ -588,7 +589,7 @@ Partial Class LerXml
         '
         'VBCICMSProdNFeXmlTextBox
         '
-        Me.VBCICMSProdNFeXmlTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Xml_NFeBindingSource, "VBCICMSProdNFeXml", True))
+        Me.VBCICMSProdNFeXmlTextBox.DataBindings.Add("Text", Me.Xml_NFeBindingSource, "VBCICMSProdNFeXml", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VBCICMSProdNFeXmlTextBox.Location = New System.Drawing.Point(201, 247)
         Me.VBCICMSProdNFeXmlTextBox.Name = "VBCICMSProdNFeXmlTextBox"
         Me.VBCICMSProdNFeXmlTextBox.Size = New System.Drawing.Size(100, 20)
@@ -596,7 +597,7 @@ Partial Class LerXml
         '
         'PICMSProdNFeXmlTextBox
         '
-        Me.PICMSProdNFeXmlTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Xml_NFeBindingSource, "pICMSProdNFeXml", True))
+        Me.PICMSProdNFeXmlTextBox.DataBindings.Add("Text", Me.Xml_NFeBindingSource, "pICMSProdNFeXml", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PICMSProdNFeXmlTextBox.Location = New System.Drawing.Point(201, 273)
         Me.PICMSProdNFeXmlTextBox.Name = "PICMSProdNFeXmlTextBox"
         Me.PICMSProdNFeXmlTextBox.Size = New System.Drawing.Size(100, 20)
@@ -604,7 +605,7 @@ Partial Class LerXml
         '
         'VICMSProdNFeXmlTextBox
         '
-        Me.VICMSProdNFeXmlTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Xml_NFeBindingSource, "vICMSProdNFeXml", True))
+        Me.VICMSProdNFeXmlTextBox.DataBindings.Add("Text", Me.Xml_NFeBindingSource, "vICMSProdNFeXml", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VICMSProdNFeXmlTextBox.Location = New System.Drawing.Point(201, 299)
         Me.VICMSProdNFeXmlTextBox.Name = "VICMSProdNFeXmlTextBox"
         Me.VICMSProdNFeXmlTextBox.Size = New System.Drawing.Size(100, 20)
@@ -628,7 +629,7 @@ Partial Class LerXml
         '
         'CSTIPIProdNFeXMLTextBox
         '
-        Me.CSTIPIProdNFeXMLTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Xml_NFeBindingSource, "CSTIPIProdNFeXML", True))
+        Me.CSTIPIProdNFeXMLTextBox.DataBindings.Add("Text", Me.Xml_NFeBindingSource, "CSTIPIProdNFeXML", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CSTIPIProdNFeXMLTextBox.Location = New System.Drawing.Point(201, 377)
         Me.CSTIPIProdNFeXMLTextBox.Name = "CSTIPIProdNFeXMLTextBox"
         Me.CSTIPIProdNFeXMLTextBox.Size = New System.Drawing.Size(100, 20)
@@ -636,7 +637,7 @@ Partial Class LerXml
         '
         'VBCIPIProdNFeXmlTextBox
         '
-        Me.VBCIPIProdNFeXmlTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Xml_NFeBindingSource, "VBCIPIProdNFeXml", True))
+        Me.VBCIPIProdNFeXmlTextBox.DataBindings.Add("Text", Me.Xml_NFeBindingSource, "VBCIPIProdNFeXml", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VBCIPIProdNFeXmlTextBox.Location = New System.Drawing.Point(201, 403)
         Me.VBCIPIProdNFeXmlTextBox.Name = "VBCIPIProdNFeXmlTextBox"
         Me.VBCIPIProdNFeXmlTextBox.Size = New System.Drawing.Size(100, 20)
@@ -644,7 +645,7 @@ Partial Class LerXml
         '
         'PIPIProdNFeXmlTextBox
         '
-        Me.PIPIProdNFeXmlTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Xml_NFeBindingSource, "pIPIProdNFeXml", True))
+        Me.PIPIProdNFeXmlTextBox.DataBindings.Add("Text", Me.Xml_NFeBindingSource, "pIPIProdNFeXml", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PIPIProdNFeXmlTextBox.Location = New System.Drawing.Point(201, 429)
         Me.PIPIProdNFeXmlTextBox.Name = "PIPIProdNFeXmlTextBox"
         Me.PIPIProdNFeXmlTextBox.Size = New System.Drawing.Size(100, 20)
@@ -652,7 +653,7 @@ Partial Class LerXml
         '
         'VIPIProdNFeXmlTextBox
         '
-        Me.VIPIProdNFeXmlTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Xml_NFeBindingSource, "vIPIProdNFeXml", True))
+        Me.VIPIProdNFeXmlTextBox.DataBindings.Add("Text", Me.Xml_NFeBindingSource, "vIPIProdNFeXml", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VIPIProdNFeXmlTextBox.Location = New System.Drawing.Point(201, 455)
         Me.VIPIProdNFeXmlTextBox.Name = "VIPIProdNFeXmlTextBox"
         Me.VIPIProdNFeXmlTextBox.Size = New System.Drawing.Size(100, 20)
@@ -660,7 +661,7 @@ Partial Class LerXml
         '
         'CSTPISProdNFeXmlTextBox
         '
-        Me.CSTPISProdNFeXmlTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Xml_NFeBindingSource, "CSTPISProdNFeXml", True))
+        Me.CSTPISProdNFeXmlTextBox.DataBindings.Add("Text", Me.Xml_NFeBindingSource, "CSTPISProdNFeXml", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CSTPISProdNFeXmlTextBox.Location = New System.Drawing.Point(201, 481)
         Me.CSTPISProdNFeXmlTextBox.Name = "CSTPISProdNFeXmlTextBox"
         Me.CSTPISProdNFeXmlTextBox.Size = New System.Drawing.Size(100, 20)
@@ -668,7 +669,7 @@ Partial Class LerXml
         '
         'VBCPISProdNFeXmlTextBox
         '
-        Me.VBCPISProdNFeXmlTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Xml_NFeBindingSource, "VBCPISProdNFeXml", True))
+        Me.VBCPISProdNFeXmlTextBox.DataBindings.Add("Text", Me.Xml_NFeBindingSource, "VBCPISProdNFeXml", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VBCPISProdNFeXmlTextBox.Location = New System.Drawing.Point(201, 507)
         Me.VBCPISProdNFeXmlTextBox.Name = "VBCPISProdNFeXmlTextBox"
         Me.VBCPISProdNFeXmlTextBox.Size = New System.Drawing.Size(100, 20)
@@ -676,7 +677,7 @@ Partial Class LerXml
         '
         'PPISIProdNFeXmlTextBox
         '
-        Me.PPISIProdNFeXmlTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Xml_NFeBindingSource, "pPISIProdNFeXml", True))
+        Me.PPISIProdNFeXmlTextBox.DataBindings.Add("Text", Me.Xml_NFeBindingSource, "pPISIProdNFeXml", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PPISIProdNFeXmlTextBox.Location = New System.Drawing.Point(201, 533)
         Me.PPISIProdNFeXmlTextBox.Name = "PPISIProdNFeXmlTextBox"
         Me.PPISIProdNFeXmlTextBox.Size = New System.Drawing.Size(100, 20)
@@ -684,7 +685,7 @@ Partial Class LerXml
         '
         'VPISProdNFeXmlTextBox
         '
-        Me.VPISProdNFeXmlTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Xml_NFeBindingSource, "vPISProdNFeXml", True))
+        Me.VPISProdNFeXmlTextBox.DataBindings.Add("Text", Me.Xml_NFeBindingSource, "vPISProdNFeXml", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VPISProdNFeXmlTextBox.Location = New System.Drawing.Point(201, 559)
         Me.VPISProdNFeXmlTextBox.Name = "VPISProdNFeXmlTextBox"
         Me.VPISProdNFeXmlTextBox.Size = New System.Drawing.Size(100, 20)
@@ -692,7 +693,7 @@ Partial Class LerXml
         '
         'CSTCofinsProdNFeXmlTextBox
         '
-        Me.CSTCofinsProdNFeXmlTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Xml_NFeBindingSource, "CSTCofinsProdNFeXml", True))
+        Me.CSTCofinsProdNFeXmlTextBox.DataBindings.Add("Text", Me.Xml_NFeBindingSource, "CSTCofinsProdNFeXml", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CSTCofinsProdNFeXmlTextBox.Location = New System.Drawing.Point(201, 585)
         Me.CSTCofinsProdNFeXmlTextBox.Name = "CSTCofinsProdNFeXmlTextBox"
         Me.CSTCofinsProdNFeXmlTextBox.Size = New System.Drawing.Size(100, 20)
@@ -700,7 +701,7 @@ Partial Class LerXml
         '
         'VBCCofinsProdNFeXmlTextBox
         '
-        Me.VBCCofinsProdNFeXmlTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Xml_NFeBindingSource, "VBCCofinsProdNFeXml", True))
+        Me.VBCCofinsProdNFeXmlTextBox.DataBindings.Add("Text", Me.Xml_NFeBindingSource, "VBCCofinsProdNFeXml", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VBCCofinsProdNFeXmlTextBox.Location = New System.Drawing.Point(201, 611)
         Me.VBCCofinsProdNFeXmlTextBox.Name = "VBCCofinsProdNFeXmlTextBox"
         Me.VBCCofinsProdNFeXmlTextBox.Size = New System.Drawing.Size(100, 20)
@@ -708,7 +709,7 @@ Partial Class LerXml
         '
         'PCofinsProdNFeXmlTextBox
         '
-        Me.PCofinsProdNFeXmlTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Xml_NFeBindingSource, "pCofinsProdNFeXml", True))
+        Me.PCofinsProdNFeXmlTextBox.DataBindings.Add("Text", Me.Xml_NFeBindingSource, "pCofinsProdNFeXml", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PCofinsProdNFeXmlTextBox.Location = New System.Drawing.Point(201, 637)
         Me.PCofinsProdNFeXmlTextBox.Name = "PCofinsProdNFeXmlTextBox"
         Me.PCofinsProdNFeXmlTextBox.Size = New System.Drawing.Size(100, 20)
@@ -716,7 +717,7 @@ Partial Class LerXml
         '
         'VCofinsProdNFeXmlTextBox
         '
-        Me.VCofinsProdNFeXmlTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Xml_NFeBindingSource, "vCofinsProdNFeXml", True))
+        Me.VCofinsProdNFeXmlTextBox.DataBindings.Add("Text", Me.Xml_NFeBindingSource, "vCofinsProdNFeXml", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VCofinsProdNFeXmlTextBox.Location = New System.Drawing.Point(201, 663)
         Me.VCofinsProdNFeXmlTextBox.Name = "VCofinsProdNFeXmlTextBox"
         Me.VCofinsProdNFeXmlTextBox.Size = New System.Drawing.Size(100, 20)
@@ -724,7 +725,7 @@ Partial Class LerXml
         '
         'DadosXmlTextBox
         '
-        Me.DadosXmlTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Xml_NFeBindingSource, "DadosXml", True))
+        Me.DadosXmlTextBox.DataBindings.Add("Text", Me.Xml_NFeBindingSource, "DadosXml", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.DadosXmlTextBox.Location = New System.Drawing.Point(201, 689)
         Me.DadosXmlTextBox.Name = "DadosXmlTextBox"
         Me.DadosXmlTextBox.Size = New System.Drawing.Size(100, 20)

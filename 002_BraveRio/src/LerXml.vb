@@ -315,6 +315,8 @@ Public Class LerXml
 
         End If
 
+        ' Mono's grid counts each new row twice (added, then committed); a reset shows one row per record.
+        Me.Xml_NFeBindingSource.ResetBindings(False)
 
         SomarNFe()
 
@@ -823,6 +825,8 @@ Public Class LerXml
 
         End If
 
+        ' Mono's grid counts each new row twice (added, then committed); a reset shows one row per record.
+        Me.Xml_NFeBindingSource.ResetBindings(False)
 
         SomarNFe()
 
