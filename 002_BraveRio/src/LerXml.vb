@@ -378,8 +378,8 @@ Public Class LerXml
                                             Dim elem4Tratado As String
                                             elem4Tratado = elem4.InnerText
                                             ' Written to the bound box before any AddNew in this
-                                            ' pass, so it goes to whichever row is current at that
-                                            ' moment.
+                                            ' pass; after the Clear above no row is current, so the
+                                            ' number reaches no row.
                                             Me.NumeroNFeXmlTextBox.Text = elem4Tratado
                                         End If
                                         Me.dgvIdentificacaoNFE.Rows.Add(elem4.InnerText)
@@ -669,8 +669,8 @@ Public Class LerXml
 
                                                                     Dim ValorTEXTO As String = elem7.InnerText
                                                                     ' The IPI, PIS and COFINS assignments have no
-                                                                    ' EndEdit. Their text sits in the boxes until the
-                                                                    ' current row is next committed.
+                                                                    ' EndEdit. Their text goes into the current row as
+                                                                    ' it is set (the bindings update on change).
                                                                     CSTIPIProdNFeXMLTextBox.Text = ValorTEXTO
                                                                 End If
                                                                 If elem7.Name = "vBC" Then
