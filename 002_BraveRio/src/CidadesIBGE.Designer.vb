@@ -142,6 +142,7 @@ Partial Class CidadesIBGE
         '
         Me.DadosNFeDataSet.DataSetName = "DadosNFeDataSet"
         Me.DadosNFeDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        'Mono's Close validates every bound box, disabled ones too, and a blank number box cancels it: the number boxes a record may leave blank are bound through DataBindings.Add(..., formattingEnabled, OnPropertyChanged) (Mono's Binding constructor drops formattingEnabled), so a blank is left unparsed.
         '
         'Cad_Cidade_IBGEBindingSource
         '
@@ -283,7 +284,7 @@ Partial Class CidadesIBGE
         '
         'CodigoTextBox
         '
-        Me.CodigoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cad_Cidade_IBGEBindingSource, "Codigo", True))
+        Me.CodigoTextBox.DataBindings.Add("Text", Me.Cad_Cidade_IBGEBindingSource, "Codigo", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CodigoTextBox.Location = New System.Drawing.Point(330, 272)
         Me.CodigoTextBox.Name = "CodigoTextBox"
         Me.CodigoTextBox.Size = New System.Drawing.Size(100, 23)
@@ -291,7 +292,7 @@ Partial Class CidadesIBGE
         '
         'CEstadoTextBox
         '
-        Me.CEstadoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cad_Cidade_IBGEBindingSource, "cEstado", True))
+        Me.CEstadoTextBox.DataBindings.Add("Text", Me.Cad_Cidade_IBGEBindingSource, "cEstado", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CEstadoTextBox.Location = New System.Drawing.Point(330, 301)
         Me.CEstadoTextBox.Name = "CEstadoTextBox"
         Me.CEstadoTextBox.Size = New System.Drawing.Size(100, 23)
@@ -307,7 +308,7 @@ Partial Class CidadesIBGE
         '
         'CCidadeTextBox
         '
-        Me.CCidadeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Cad_Cidade_IBGEBindingSource, "cCidade", True))
+        Me.CCidadeTextBox.DataBindings.Add("Text", Me.Cad_Cidade_IBGEBindingSource, "cCidade", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CCidadeTextBox.Location = New System.Drawing.Point(161, 248)
         Me.CCidadeTextBox.Name = "CCidadeTextBox"
         Me.CCidadeTextBox.Size = New System.Drawing.Size(100, 23)

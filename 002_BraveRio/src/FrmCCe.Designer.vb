@@ -261,10 +261,11 @@ Partial Class FrmCCe
         '
         Me.DadosNFeDataSet.DataSetName = "DadosNFeDataSet"
         Me.DadosNFeDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        'Mono's Close validates every bound box, disabled ones too, and a blank number or date box cancels it: the number and date boxes a record may leave blank are bound through DataBindings.Add(..., formattingEnabled, OnPropertyChanged) (Mono's Binding constructor drops formattingEnabled), so a blank is left unparsed.
         '
         'ControleCCeTextBox
         '
-        Me.ControleCCeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CCe_NFeBindingSource, "ControleCCe", True))
+        Me.ControleCCeTextBox.DataBindings.Add("Text", Me.CCe_NFeBindingSource, "ControleCCe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ControleCCeTextBox.Location = New System.Drawing.Point(331, 1)
         Me.ControleCCeTextBox.Name = "ControleCCeTextBox"
         Me.ControleCCeTextBox.Size = New System.Drawing.Size(77, 23)
@@ -272,7 +273,7 @@ Partial Class FrmCCe
         '
         'ControleNFeCabCCeTextBox
         '
-        Me.ControleNFeCabCCeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CCe_NFeBindingSource, "ControleNFeCabCCe", True))
+        Me.ControleNFeCabCCeTextBox.DataBindings.Add("Text", Me.CCe_NFeBindingSource, "ControleNFeCabCCe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ControleNFeCabCCeTextBox.Enabled = False
         Me.ControleNFeCabCCeTextBox.Location = New System.Drawing.Point(147, 153)
         Me.ControleNFeCabCCeTextBox.Name = "ControleNFeCabCCeTextBox"
@@ -282,7 +283,7 @@ Partial Class FrmCCe
         'SeqEventoCCeTextBox
         '
         Me.SeqEventoCCeTextBox.BackColor = System.Drawing.Color.Gold
-        Me.SeqEventoCCeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CCe_NFeBindingSource, "SeqEventoCCe", True))
+        Me.SeqEventoCCeTextBox.DataBindings.Add("Text", Me.CCe_NFeBindingSource, "SeqEventoCCe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.SeqEventoCCeTextBox.Location = New System.Drawing.Point(341, 153)
         Me.SeqEventoCCeTextBox.Name = "SeqEventoCCeTextBox"
         Me.SeqEventoCCeTextBox.Size = New System.Drawing.Size(77, 23)
@@ -486,7 +487,7 @@ Partial Class FrmCCe
         '
         'CStatusCCeTextBox
         '
-        Me.CStatusCCeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CCe_NFeBindingSource, "cStatusCCe", True))
+        Me.CStatusCCeTextBox.DataBindings.Add("Text", Me.CCe_NFeBindingSource, "cStatusCCe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CStatusCCeTextBox.Location = New System.Drawing.Point(101, 44)
         Me.CStatusCCeTextBox.Name = "CStatusCCeTextBox"
         Me.CStatusCCeTextBox.Size = New System.Drawing.Size(116, 23)
@@ -518,7 +519,7 @@ Partial Class FrmCCe
         '
         'DhRecbtoCCeMaskedTextBox
         '
-        Me.DhRecbtoCCeMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CCe_NFeBindingSource, "DhRecbtoCCe", True))
+        Me.DhRecbtoCCeMaskedTextBox.DataBindings.Add("Text", Me.CCe_NFeBindingSource, "DhRecbtoCCe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.DhRecbtoCCeMaskedTextBox.Location = New System.Drawing.Point(131, 68)
         Me.DhRecbtoCCeMaskedTextBox.Name = "DhRecbtoCCeMaskedTextBox"
         Me.DhRecbtoCCeMaskedTextBox.Size = New System.Drawing.Size(116, 23)

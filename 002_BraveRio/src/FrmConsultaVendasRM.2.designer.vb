@@ -1442,6 +1442,7 @@ Partial Class FrmConsultaVendasRM
         '
         Me.DadosNFeDataSet.DataSetName = "DadosNFeDataSet"
         Me.DadosNFeDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        'Mono's Close validates every bound box, disabled ones too, and a blank number or date box cancels it: the number and date boxes a record may leave blank are bound through DataBindings.Add(..., formattingEnabled, OnPropertyChanged) (Mono's Binding constructor drops formattingEnabled), so a blank is left unparsed.
         '
         'VendedorVendaTextBox
         '
@@ -1453,7 +1454,7 @@ Partial Class FrmConsultaVendasRM
         '
         'ItemVendaTextBox
         '
-        Me.ItemVendaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDABindingSource, "ItemVenda", True))
+        Me.ItemVendaTextBox.DataBindings.Add("Text", Me.TAB_VENDABindingSource, "ItemVenda", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ItemVendaTextBox.Location = New System.Drawing.Point(192, 81)
         Me.ItemVendaTextBox.Name = "ItemVendaTextBox"
         Me.ItemVendaTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1461,7 +1462,7 @@ Partial Class FrmConsultaVendasRM
         '
         'DataVendaMaskedTextBox
         '
-        Me.DataVendaMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDABindingSource, "DataVenda", True))
+        Me.DataVendaMaskedTextBox.DataBindings.Add("Text", Me.TAB_VENDABindingSource, "DataVenda", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.DataVendaMaskedTextBox.Location = New System.Drawing.Point(192, 110)
         Me.DataVendaMaskedTextBox.Name = "DataVendaMaskedTextBox"
         Me.DataVendaMaskedTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1557,7 +1558,7 @@ Partial Class FrmConsultaVendasRM
         '
         'HoraVendaTextBox
         '
-        Me.HoraVendaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDABindingSource, "HoraVenda", True))
+        Me.HoraVendaTextBox.DataBindings.Add("Text", Me.TAB_VENDABindingSource, "HoraVenda", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.HoraVendaTextBox.Location = New System.Drawing.Point(192, 458)
         Me.HoraVendaTextBox.Name = "HoraVendaTextBox"
         Me.HoraVendaTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1565,7 +1566,7 @@ Partial Class FrmConsultaVendasRM
         '
         'ServicosVendaTextBox
         '
-        Me.ServicosVendaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDABindingSource, "ServicosVenda", True))
+        Me.ServicosVendaTextBox.DataBindings.Add("Text", Me.TAB_VENDABindingSource, "ServicosVenda", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ServicosVendaTextBox.Location = New System.Drawing.Point(192, 487)
         Me.ServicosVendaTextBox.Name = "ServicosVendaTextBox"
         Me.ServicosVendaTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1581,7 +1582,7 @@ Partial Class FrmConsultaVendasRM
         '
         'VolumesVendaTextBox
         '
-        Me.VolumesVendaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDABindingSource, "VolumesVenda", True))
+        Me.VolumesVendaTextBox.DataBindings.Add("Text", Me.TAB_VENDABindingSource, "VolumesVenda", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VolumesVendaTextBox.Location = New System.Drawing.Point(192, 545)
         Me.VolumesVendaTextBox.Name = "VolumesVendaTextBox"
         Me.VolumesVendaTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1605,7 +1606,7 @@ Partial Class FrmConsultaVendasRM
         '
         'ParcelasVendasTextBox
         '
-        Me.ParcelasVendasTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDABindingSource, "ParcelasVendas", True))
+        Me.ParcelasVendasTextBox.DataBindings.Add("Text", Me.TAB_VENDABindingSource, "ParcelasVendas", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ParcelasVendasTextBox.Location = New System.Drawing.Point(192, 632)
         Me.ParcelasVendasTextBox.Name = "ParcelasVendasTextBox"
         Me.ParcelasVendasTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1621,7 +1622,7 @@ Partial Class FrmConsultaVendasRM
         '
         'ImpostosVendaTextBox
         '
-        Me.ImpostosVendaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDABindingSource, "ImpostosVenda", True))
+        Me.ImpostosVendaTextBox.DataBindings.Add("Text", Me.TAB_VENDABindingSource, "ImpostosVenda", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ImpostosVendaTextBox.Location = New System.Drawing.Point(192, 690)
         Me.ImpostosVendaTextBox.Name = "ImpostosVendaTextBox"
         Me.ImpostosVendaTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1646,7 +1647,7 @@ Partial Class FrmConsultaVendasRM
         '
         'ControleCaixa1VendaTextBox
         '
-        Me.ControleCaixa1VendaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDABindingSource, "ControleCaixa1Venda", True))
+        Me.ControleCaixa1VendaTextBox.DataBindings.Add("Text", Me.TAB_VENDABindingSource, "ControleCaixa1Venda", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ControleCaixa1VendaTextBox.Location = New System.Drawing.Point(192, 804)
         Me.ControleCaixa1VendaTextBox.Name = "ControleCaixa1VendaTextBox"
         Me.ControleCaixa1VendaTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1654,7 +1655,7 @@ Partial Class FrmConsultaVendasRM
         '
         'PedidoVendaTextBox
         '
-        Me.PedidoVendaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDABindingSource, "PedidoVenda", True))
+        Me.PedidoVendaTextBox.DataBindings.Add("Text", Me.TAB_VENDABindingSource, "PedidoVenda", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PedidoVendaTextBox.Location = New System.Drawing.Point(192, 833)
         Me.PedidoVendaTextBox.Name = "PedidoVendaTextBox"
         Me.PedidoVendaTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1670,7 +1671,7 @@ Partial Class FrmConsultaVendasRM
         '
         'SubTotalVendaTextBox
         '
-        Me.SubTotalVendaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDABindingSource, "SubTotalVenda", True))
+        Me.SubTotalVendaTextBox.DataBindings.Add("Text", Me.TAB_VENDABindingSource, "SubTotalVenda", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.SubTotalVendaTextBox.Location = New System.Drawing.Point(192, 891)
         Me.SubTotalVendaTextBox.Name = "SubTotalVendaTextBox"
         Me.SubTotalVendaTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1678,7 +1679,7 @@ Partial Class FrmConsultaVendasRM
         '
         'DescontoVendaTextBox
         '
-        Me.DescontoVendaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDABindingSource, "DescontoVenda", True))
+        Me.DescontoVendaTextBox.DataBindings.Add("Text", Me.TAB_VENDABindingSource, "DescontoVenda", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.DescontoVendaTextBox.Location = New System.Drawing.Point(192, 920)
         Me.DescontoVendaTextBox.Name = "DescontoVendaTextBox"
         Me.DescontoVendaTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1686,7 +1687,7 @@ Partial Class FrmConsultaVendasRM
         '
         'AcrescimoVendaTextBox
         '
-        Me.AcrescimoVendaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDABindingSource, "AcrescimoVenda", True))
+        Me.AcrescimoVendaTextBox.DataBindings.Add("Text", Me.TAB_VENDABindingSource, "AcrescimoVenda", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.AcrescimoVendaTextBox.Location = New System.Drawing.Point(192, 949)
         Me.AcrescimoVendaTextBox.Name = "AcrescimoVendaTextBox"
         Me.AcrescimoVendaTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1694,7 +1695,7 @@ Partial Class FrmConsultaVendasRM
         '
         'TotalComDescVendaTextBox
         '
-        Me.TotalComDescVendaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDABindingSource, "TotalComDescVenda", True))
+        Me.TotalComDescVendaTextBox.DataBindings.Add("Text", Me.TAB_VENDABindingSource, "TotalComDescVenda", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.TotalComDescVendaTextBox.Location = New System.Drawing.Point(192, 978)
         Me.TotalComDescVendaTextBox.Name = "TotalComDescVendaTextBox"
         Me.TotalComDescVendaTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1702,7 +1703,7 @@ Partial Class FrmConsultaVendasRM
         '
         'AVistaVendaTextBox
         '
-        Me.AVistaVendaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDABindingSource, "AVistaVenda", True))
+        Me.AVistaVendaTextBox.DataBindings.Add("Text", Me.TAB_VENDABindingSource, "AVistaVenda", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.AVistaVendaTextBox.Location = New System.Drawing.Point(192, 1007)
         Me.AVistaVendaTextBox.Name = "AVistaVendaTextBox"
         Me.AVistaVendaTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1710,7 +1711,7 @@ Partial Class FrmConsultaVendasRM
         '
         'ValorPagoVendaTextBox
         '
-        Me.ValorPagoVendaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDABindingSource, "ValorPagoVenda", True))
+        Me.ValorPagoVendaTextBox.DataBindings.Add("Text", Me.TAB_VENDABindingSource, "ValorPagoVenda", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ValorPagoVendaTextBox.Location = New System.Drawing.Point(192, 1036)
         Me.ValorPagoVendaTextBox.Name = "ValorPagoVendaTextBox"
         Me.ValorPagoVendaTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1718,7 +1719,7 @@ Partial Class FrmConsultaVendasRM
         '
         'APrazoVendaTextBox
         '
-        Me.APrazoVendaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDABindingSource, "APrazoVenda", True))
+        Me.APrazoVendaTextBox.DataBindings.Add("Text", Me.TAB_VENDABindingSource, "APrazoVenda", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.APrazoVendaTextBox.Location = New System.Drawing.Point(192, 1065)
         Me.APrazoVendaTextBox.Name = "APrazoVendaTextBox"
         Me.APrazoVendaTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1726,7 +1727,7 @@ Partial Class FrmConsultaVendasRM
         '
         'TrocoVendaTextBox
         '
-        Me.TrocoVendaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDABindingSource, "TrocoVenda", True))
+        Me.TrocoVendaTextBox.DataBindings.Add("Text", Me.TAB_VENDABindingSource, "TrocoVenda", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.TrocoVendaTextBox.Location = New System.Drawing.Point(192, 1094)
         Me.TrocoVendaTextBox.Name = "TrocoVendaTextBox"
         Me.TrocoVendaTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1742,7 +1743,7 @@ Partial Class FrmConsultaVendasRM
         '
         'TributosVendaTextBox
         '
-        Me.TributosVendaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDABindingSource, "TributosVenda", True))
+        Me.TributosVendaTextBox.DataBindings.Add("Text", Me.TAB_VENDABindingSource, "TributosVenda", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.TributosVendaTextBox.Location = New System.Drawing.Point(192, 1152)
         Me.TributosVendaTextBox.Name = "TributosVendaTextBox"
         Me.TributosVendaTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1750,7 +1751,7 @@ Partial Class FrmConsultaVendasRM
         '
         'DescPercentualVendaTextBox
         '
-        Me.DescPercentualVendaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDABindingSource, "DescPercentualVenda", True))
+        Me.DescPercentualVendaTextBox.DataBindings.Add("Text", Me.TAB_VENDABindingSource, "DescPercentualVenda", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.DescPercentualVendaTextBox.Location = New System.Drawing.Point(192, 1181)
         Me.DescPercentualVendaTextBox.Name = "DescPercentualVendaTextBox"
         Me.DescPercentualVendaTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1758,7 +1759,7 @@ Partial Class FrmConsultaVendasRM
         '
         'PercComissaoVendaTextBox
         '
-        Me.PercComissaoVendaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDABindingSource, "PercComissaoVenda", True))
+        Me.PercComissaoVendaTextBox.DataBindings.Add("Text", Me.TAB_VENDABindingSource, "PercComissaoVenda", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PercComissaoVendaTextBox.Location = New System.Drawing.Point(192, 1210)
         Me.PercComissaoVendaTextBox.Name = "PercComissaoVendaTextBox"
         Me.PercComissaoVendaTextBox.Size = New System.Drawing.Size(100, 23)
@@ -1766,7 +1767,7 @@ Partial Class FrmConsultaVendasRM
         '
         'ValorComissaoVendaTextBox
         '
-        Me.ValorComissaoVendaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDABindingSource, "ValorComissaoVenda", True))
+        Me.ValorComissaoVendaTextBox.DataBindings.Add("Text", Me.TAB_VENDABindingSource, "ValorComissaoVenda", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ValorComissaoVendaTextBox.Location = New System.Drawing.Point(192, 1239)
         Me.ValorComissaoVendaTextBox.Name = "ValorComissaoVendaTextBox"
         Me.ValorComissaoVendaTextBox.Size = New System.Drawing.Size(100, 23)
@@ -2008,7 +2009,7 @@ Partial Class FrmConsultaVendasRM
         '
         'QuantVarejoProdTextBox
         '
-        Me.QuantVarejoProdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "QuantVarejoProd", True))
+        Me.QuantVarejoProdTextBox.DataBindings.Add("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "QuantVarejoProd", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.QuantVarejoProdTextBox.Location = New System.Drawing.Point(232, 287)
         Me.QuantVarejoProdTextBox.Name = "QuantVarejoProdTextBox"
         Me.QuantVarejoProdTextBox.Size = New System.Drawing.Size(200, 23)
@@ -2016,7 +2017,7 @@ Partial Class FrmConsultaVendasRM
         '
         'QuantDepositoProdTextBox
         '
-        Me.QuantDepositoProdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "QuantDepositoProd", True))
+        Me.QuantDepositoProdTextBox.DataBindings.Add("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "QuantDepositoProd", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.QuantDepositoProdTextBox.Location = New System.Drawing.Point(232, 316)
         Me.QuantDepositoProdTextBox.Name = "QuantDepositoProdTextBox"
         Me.QuantDepositoProdTextBox.Size = New System.Drawing.Size(200, 23)
@@ -2024,7 +2025,7 @@ Partial Class FrmConsultaVendasRM
         '
         'DescPercentualItemProdTextBox
         '
-        Me.DescPercentualItemProdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "DescPercentualItemProd", True))
+        Me.DescPercentualItemProdTextBox.DataBindings.Add("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "DescPercentualItemProd", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.DescPercentualItemProdTextBox.Location = New System.Drawing.Point(232, 345)
         Me.DescPercentualItemProdTextBox.Name = "DescPercentualItemProdTextBox"
         Me.DescPercentualItemProdTextBox.Size = New System.Drawing.Size(200, 23)
@@ -2040,7 +2041,7 @@ Partial Class FrmConsultaVendasRM
         '
         'CasasDecimaisProdTextBox
         '
-        Me.CasasDecimaisProdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "CasasDecimaisProd", True))
+        Me.CasasDecimaisProdTextBox.DataBindings.Add("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "CasasDecimaisProd", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CasasDecimaisProdTextBox.Location = New System.Drawing.Point(232, 403)
         Me.CasasDecimaisProdTextBox.Name = "CasasDecimaisProdTextBox"
         Me.CasasDecimaisProdTextBox.Size = New System.Drawing.Size(200, 23)
@@ -2088,7 +2089,7 @@ Partial Class FrmConsultaVendasRM
         '
         'DataCancelProdMaskedTextBox
         '
-        Me.DataCancelProdMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "DataCancelProd", True))
+        Me.DataCancelProdMaskedTextBox.DataBindings.Add("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "DataCancelProd", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.DataCancelProdMaskedTextBox.Location = New System.Drawing.Point(232, 577)
         Me.DataCancelProdMaskedTextBox.Name = "DataCancelProdMaskedTextBox"
         Me.DataCancelProdMaskedTextBox.Size = New System.Drawing.Size(200, 23)
@@ -2104,7 +2105,7 @@ Partial Class FrmConsultaVendasRM
         '
         'NItemProdTextBox
         '
-        Me.NItemProdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "nItemProd", True))
+        Me.NItemProdTextBox.DataBindings.Add("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "nItemProd", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.NItemProdTextBox.Location = New System.Drawing.Point(232, 635)
         Me.NItemProdTextBox.Name = "NItemProdTextBox"
         Me.NItemProdTextBox.Size = New System.Drawing.Size(200, 23)
@@ -2120,7 +2121,7 @@ Partial Class FrmConsultaVendasRM
         '
         'PreSaldoProdTextBox
         '
-        Me.PreSaldoProdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "PreSaldoProd", True))
+        Me.PreSaldoProdTextBox.DataBindings.Add("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "PreSaldoProd", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PreSaldoProdTextBox.Location = New System.Drawing.Point(232, 693)
         Me.PreSaldoProdTextBox.Name = "PreSaldoProdTextBox"
         Me.PreSaldoProdTextBox.Size = New System.Drawing.Size(200, 23)
@@ -2128,7 +2129,7 @@ Partial Class FrmConsultaVendasRM
         '
         'VolumesVendaProdTextBox
         '
-        Me.VolumesVendaProdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "VolumesVendaProd", True))
+        Me.VolumesVendaProdTextBox.DataBindings.Add("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "VolumesVendaProd", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VolumesVendaProdTextBox.Location = New System.Drawing.Point(232, 722)
         Me.VolumesVendaProdTextBox.Name = "VolumesVendaProdTextBox"
         Me.VolumesVendaProdTextBox.Size = New System.Drawing.Size(200, 23)
@@ -2136,7 +2137,7 @@ Partial Class FrmConsultaVendasRM
         '
         'PedidoVendaProdutoTextBox
         '
-        Me.PedidoVendaProdutoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "PedidoVendaProduto", True))
+        Me.PedidoVendaProdutoTextBox.DataBindings.Add("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "PedidoVendaProduto", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PedidoVendaProdutoTextBox.Location = New System.Drawing.Point(232, 751)
         Me.PedidoVendaProdutoTextBox.Name = "PedidoVendaProdutoTextBox"
         Me.PedidoVendaProdutoTextBox.Size = New System.Drawing.Size(200, 23)
@@ -2144,7 +2145,7 @@ Partial Class FrmConsultaVendasRM
         '
         'ControleProdutoTextBox
         '
-        Me.ControleProdutoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "ControleProduto", True))
+        Me.ControleProdutoTextBox.DataBindings.Add("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "ControleProduto", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ControleProdutoTextBox.Location = New System.Drawing.Point(232, 780)
         Me.ControleProdutoTextBox.Name = "ControleProdutoTextBox"
         Me.ControleProdutoTextBox.Size = New System.Drawing.Size(200, 23)
@@ -2152,7 +2153,7 @@ Partial Class FrmConsultaVendasRM
         '
         'QuantidadeProdTextBox
         '
-        Me.QuantidadeProdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "QuantidadeProd", True))
+        Me.QuantidadeProdTextBox.DataBindings.Add("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "QuantidadeProd", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.QuantidadeProdTextBox.Location = New System.Drawing.Point(232, 809)
         Me.QuantidadeProdTextBox.Name = "QuantidadeProdTextBox"
         Me.QuantidadeProdTextBox.Size = New System.Drawing.Size(200, 23)
@@ -2160,7 +2161,7 @@ Partial Class FrmConsultaVendasRM
         '
         'PrecoUntProdTextBox
         '
-        Me.PrecoUntProdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "PrecoUntProd", True))
+        Me.PrecoUntProdTextBox.DataBindings.Add("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "PrecoUntProd", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PrecoUntProdTextBox.Location = New System.Drawing.Point(232, 838)
         Me.PrecoUntProdTextBox.Name = "PrecoUntProdTextBox"
         Me.PrecoUntProdTextBox.Size = New System.Drawing.Size(200, 23)
@@ -2168,7 +2169,7 @@ Partial Class FrmConsultaVendasRM
         '
         'PrecoTotalProdTextBox
         '
-        Me.PrecoTotalProdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "PrecoTotalProd", True))
+        Me.PrecoTotalProdTextBox.DataBindings.Add("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "PrecoTotalProd", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.PrecoTotalProdTextBox.Location = New System.Drawing.Point(232, 867)
         Me.PrecoTotalProdTextBox.Name = "PrecoTotalProdTextBox"
         Me.PrecoTotalProdTextBox.Size = New System.Drawing.Size(200, 23)
@@ -2176,7 +2177,7 @@ Partial Class FrmConsultaVendasRM
         '
         'DescontoProdTextBox
         '
-        Me.DescontoProdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "DescontoProd", True))
+        Me.DescontoProdTextBox.DataBindings.Add("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "DescontoProd", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.DescontoProdTextBox.Location = New System.Drawing.Point(232, 896)
         Me.DescontoProdTextBox.Name = "DescontoProdTextBox"
         Me.DescontoProdTextBox.Size = New System.Drawing.Size(200, 23)
@@ -2192,7 +2193,7 @@ Partial Class FrmConsultaVendasRM
         '
         'AliquotaProdTextBox
         '
-        Me.AliquotaProdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "AliquotaProd", True))
+        Me.AliquotaProdTextBox.DataBindings.Add("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "AliquotaProd", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.AliquotaProdTextBox.Location = New System.Drawing.Point(232, 954)
         Me.AliquotaProdTextBox.Name = "AliquotaProdTextBox"
         Me.AliquotaProdTextBox.Size = New System.Drawing.Size(200, 23)
@@ -2200,7 +2201,7 @@ Partial Class FrmConsultaVendasRM
         '
         'TributosProdTextBox
         '
-        Me.TributosProdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "TributosProd", True))
+        Me.TributosProdTextBox.DataBindings.Add("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "TributosProd", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.TributosProdTextBox.Location = New System.Drawing.Point(232, 983)
         Me.TributosProdTextBox.Name = "TributosProdTextBox"
         Me.TributosProdTextBox.Size = New System.Drawing.Size(200, 23)
@@ -2208,7 +2209,7 @@ Partial Class FrmConsultaVendasRM
         '
         'ImpostosProdTextBox
         '
-        Me.ImpostosProdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "ImpostosProd", True))
+        Me.ImpostosProdTextBox.DataBindings.Add("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "ImpostosProd", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ImpostosProdTextBox.Location = New System.Drawing.Point(232, 1012)
         Me.ImpostosProdTextBox.Name = "ImpostosProdTextBox"
         Me.ImpostosProdTextBox.Size = New System.Drawing.Size(200, 23)
@@ -2216,7 +2217,7 @@ Partial Class FrmConsultaVendasRM
         '
         'QtdAtualEstoqueProdTextBox
         '
-        Me.QtdAtualEstoqueProdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "QtdAtualEstoqueProd", True))
+        Me.QtdAtualEstoqueProdTextBox.DataBindings.Add("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "QtdAtualEstoqueProd", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.QtdAtualEstoqueProdTextBox.Location = New System.Drawing.Point(232, 1041)
         Me.QtdAtualEstoqueProdTextBox.Name = "QtdAtualEstoqueProdTextBox"
         Me.QtdAtualEstoqueProdTextBox.Size = New System.Drawing.Size(200, 23)
@@ -2224,7 +2225,7 @@ Partial Class FrmConsultaVendasRM
         '
         'ValorLiquidoProdTextBox
         '
-        Me.ValorLiquidoProdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "ValorLiquidoProd", True))
+        Me.ValorLiquidoProdTextBox.DataBindings.Add("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "ValorLiquidoProd", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ValorLiquidoProdTextBox.Location = New System.Drawing.Point(232, 1070)
         Me.ValorLiquidoProdTextBox.Name = "ValorLiquidoProdTextBox"
         Me.ValorLiquidoProdTextBox.Size = New System.Drawing.Size(200, 23)
@@ -2232,7 +2233,7 @@ Partial Class FrmConsultaVendasRM
         '
         'CustoMedioEstoqueProdTextBox
         '
-        Me.CustoMedioEstoqueProdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "CustoMedioEstoqueProd", True))
+        Me.CustoMedioEstoqueProdTextBox.DataBindings.Add("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "CustoMedioEstoqueProd", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CustoMedioEstoqueProdTextBox.Location = New System.Drawing.Point(232, 1099)
         Me.CustoMedioEstoqueProdTextBox.Name = "CustoMedioEstoqueProdTextBox"
         Me.CustoMedioEstoqueProdTextBox.Size = New System.Drawing.Size(200, 23)
@@ -2240,7 +2241,7 @@ Partial Class FrmConsultaVendasRM
         '
         'MargemMediaLucroEstoqueProdTextBox
         '
-        Me.MargemMediaLucroEstoqueProdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "MargemMediaLucroEstoqueProd", True))
+        Me.MargemMediaLucroEstoqueProdTextBox.DataBindings.Add("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "MargemMediaLucroEstoqueProd", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.MargemMediaLucroEstoqueProdTextBox.Location = New System.Drawing.Point(232, 1128)
         Me.MargemMediaLucroEstoqueProdTextBox.Name = "MargemMediaLucroEstoqueProdTextBox"
         Me.MargemMediaLucroEstoqueProdTextBox.Size = New System.Drawing.Size(200, 23)

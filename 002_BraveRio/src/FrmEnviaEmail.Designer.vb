@@ -146,6 +146,7 @@ Partial Class FrmEnviaEmail
         '
         Me.DadosNFeDataSet.DataSetName = "DadosNFeDataSet"
         Me.DadosNFeDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        'Mono's Close validates every bound box, disabled ones too, and a blank number box cancels it: the number boxes a record may leave blank are bound through DataBindings.Add(..., formattingEnabled, OnPropertyChanged) (Mono's Binding constructor drops formattingEnabled), so a blank is left unparsed.
         '
         'Emitente_NFeBindingSource
         '
@@ -261,7 +262,7 @@ Partial Class FrmEnviaEmail
         '
         Me.TextBoxNumNFe.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.TextBoxNumNFe.BackColor = System.Drawing.Color.Gold
-        Me.TextBoxNumNFe.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CabecalhoNFeBindingSource, "NumeroNFeCab", True))
+        Me.TextBoxNumNFe.DataBindings.Add("Text", Me.CabecalhoNFeBindingSource, "NumeroNFeCab", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.TextBoxNumNFe.Font = New System.Drawing.Font("Segoe UI Semibold", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBoxNumNFe.Location = New System.Drawing.Point(17, 93)
         Me.TextBoxNumNFe.Name = "TextBoxNumNFe"

@@ -220,6 +220,7 @@ Partial Class FrmInultilizar
         '
         Me.DadosNFeDataSet.DataSetName = "DadosNFeDataSet"
         Me.DadosNFeDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        'Mono's Close validates every bound box, disabled ones too, and a blank number box cancels it: the number boxes a record may leave blank are bound through DataBindings.Add(..., formattingEnabled, OnPropertyChanged) (Mono's Binding constructor drops formattingEnabled), so a blank is left unparsed.
         '
         'TipoAmbienteNFeCabComboBox
         '
@@ -256,7 +257,7 @@ Partial Class FrmInultilizar
         'ModNFeInultComboBox
         '
         Me.ModNFeInultComboBox.BackColor = System.Drawing.Color.Gold
-        Me.ModNFeInultComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Inultilzacao_NFeBindingSource, "ModNFeInult", True))
+        Me.ModNFeInultComboBox.DataBindings.Add("Text", Me.Inultilzacao_NFeBindingSource, "ModNFeInult", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ModNFeInultComboBox.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.ModNFeInultComboBox.FormattingEnabled = True
         Me.ModNFeInultComboBox.Items.AddRange(New Object() {"55", "65"})
@@ -269,7 +270,7 @@ Partial Class FrmInultilizar
         '
         Me.SerieInultTextBox.BackColor = System.Drawing.Color.Gold
         Me.SerieInultTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.SerieInultTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Inultilzacao_NFeBindingSource, "SerieInult", True))
+        Me.SerieInultTextBox.DataBindings.Add("Text", Me.Inultilzacao_NFeBindingSource, "SerieInult", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.SerieInultTextBox.Location = New System.Drawing.Point(312, 37)
         Me.SerieInultTextBox.Name = "SerieInultTextBox"
         Me.SerieInultTextBox.Size = New System.Drawing.Size(45, 23)
@@ -278,7 +279,7 @@ Partial Class FrmInultilizar
         'NumInicialInultComboBox
         '
         Me.NumInicialInultComboBox.BackColor = System.Drawing.Color.Gold
-        Me.NumInicialInultComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Inultilzacao_NFeBindingSource, "NumInicialInult", True))
+        Me.NumInicialInultComboBox.DataBindings.Add("Text", Me.Inultilzacao_NFeBindingSource, "NumInicialInult", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.NumInicialInultComboBox.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.NumInicialInultComboBox.FormattingEnabled = True
         Me.NumInicialInultComboBox.Location = New System.Drawing.Point(366, 37)
@@ -289,7 +290,7 @@ Partial Class FrmInultilizar
         'NumFinalInultComboBox
         '
         Me.NumFinalInultComboBox.BackColor = System.Drawing.Color.Gold
-        Me.NumFinalInultComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Inultilzacao_NFeBindingSource, "NumFinalInult", True))
+        Me.NumFinalInultComboBox.DataBindings.Add("Text", Me.Inultilzacao_NFeBindingSource, "NumFinalInult", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.NumFinalInultComboBox.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.NumFinalInultComboBox.FormattingEnabled = True
         Me.NumFinalInultComboBox.Location = New System.Drawing.Point(441, 37)

@@ -144,7 +144,7 @@ Partial Class FrmNatOperacao
         '
         'CodCFOPTextBox
         '
-        Me.CodCFOPTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CFOP_NFeBindingSource, "CodCFOP", True))
+        Me.CodCFOPTextBox.DataBindings.Add("Text", Me.CFOP_NFeBindingSource, "CodCFOP", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CodCFOPTextBox.Location = New System.Drawing.Point(122, 71)
         Me.CodCFOPTextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.CodCFOPTextBox.Name = "CodCFOPTextBox"
@@ -160,6 +160,7 @@ Partial Class FrmNatOperacao
         '
         Me.DadosNFeDataSet.DataSetName = "DadosNFeDataSet"
         Me.DadosNFeDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        'Mono's Close validates every bound box, disabled ones too, and a blank number box cancels it: the number boxes a record may leave blank are bound through DataBindings.Add(..., formattingEnabled, OnPropertyChanged) (Mono's Binding constructor drops formattingEnabled), so a blank is left unparsed.
         '
         'DescricaoCFOPTextBox
         '
@@ -172,7 +173,7 @@ Partial Class FrmNatOperacao
         '
         'ControleCFOPTextBox
         '
-        Me.ControleCFOPTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CFOP_NFeBindingSource, "ControleCFOP", True))
+        Me.ControleCFOPTextBox.DataBindings.Add("Text", Me.CFOP_NFeBindingSource, "ControleCFOP", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ControleCFOPTextBox.Location = New System.Drawing.Point(122, 131)
         Me.ControleCFOPTextBox.Margin = New System.Windows.Forms.Padding(4)
         Me.ControleCFOPTextBox.Name = "ControleCFOPTextBox"

@@ -514,7 +514,7 @@ Partial Class LerXml
         '
         'IdXmlTextBox
         '
-        Me.IdXmlTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Xml_NFeBindingSource, "IdXml", True))
+        Me.IdXmlTextBox.DataBindings.Add("Text", Me.Xml_NFeBindingSource, "IdXml", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.IdXmlTextBox.Location = New System.Drawing.Point(201, 39)
         Me.IdXmlTextBox.Name = "IdXmlTextBox"
         Me.IdXmlTextBox.Size = New System.Drawing.Size(100, 20)
@@ -529,6 +529,7 @@ Partial Class LerXml
         '
         Me.DadosNFeDataSet.DataSetName = "DadosNFeDataSet"
         Me.DadosNFeDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        'Mono's Close validates every bound box, disabled ones too, and a blank number box cancels it: the number boxes a record may leave blank are bound through DataBindings.Add(..., formattingEnabled, OnPropertyChanged) (Mono's Binding constructor drops formattingEnabled), so a blank is left unparsed.
         'The fields the code sets update their row on change (Mono's EndEdit and Validate do not read a box), through DataBindings.Add(..., formattingEnabled, ...): Mono's Binding constructor drops formattingEnabled.
         '
         'NumeroNFeXmlTextBox
@@ -613,7 +614,7 @@ Partial Class LerXml
         '
         'VNotaFiscal1XmlTextBox
         '
-        Me.VNotaFiscal1XmlTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Xml_NFeBindingSource, "vNotaFiscal1Xml", True))
+        Me.VNotaFiscal1XmlTextBox.DataBindings.Add("Text", Me.Xml_NFeBindingSource, "vNotaFiscal1Xml", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VNotaFiscal1XmlTextBox.Location = New System.Drawing.Point(201, 325)
         Me.VNotaFiscal1XmlTextBox.Name = "VNotaFiscal1XmlTextBox"
         Me.VNotaFiscal1XmlTextBox.Size = New System.Drawing.Size(100, 20)
@@ -621,7 +622,7 @@ Partial Class LerXml
         '
         'VNotaFiscal2XmlTextBox
         '
-        Me.VNotaFiscal2XmlTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Xml_NFeBindingSource, "VNotaFiscal2Xml", True))
+        Me.VNotaFiscal2XmlTextBox.DataBindings.Add("Text", Me.Xml_NFeBindingSource, "VNotaFiscal2Xml", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VNotaFiscal2XmlTextBox.Location = New System.Drawing.Point(201, 351)
         Me.VNotaFiscal2XmlTextBox.Name = "VNotaFiscal2XmlTextBox"
         Me.VNotaFiscal2XmlTextBox.Size = New System.Drawing.Size(100, 20)
