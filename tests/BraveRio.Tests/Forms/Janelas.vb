@@ -62,11 +62,11 @@ Public Module Janelas
         Return Durante(Of Form)(resposta, Nothing, job)
     End Function
 
-    ' Closes a window as its Sair does; under Mono a window whose bound number boxes are blank
-    ' refuses to close (README), so it is then disposed, and its default instance made anew.
+    ' Closes a window as its Sair does; a window that refuses to close (Mono validates every bound
+    ' box on Close) fails the test. Its default instance is made anew when next named.
     Public Sub Fecha(janela As Form)
         janela.Close()
-        If Not janela.IsDisposed Then janela.Dispose()
+        Assert.True(janela.IsDisposed, janela.Name & " refused to close")
     End Sub
 
     ' Text typed into a field; leaving the field writes it to the bound record.
