@@ -265,7 +265,7 @@ Partial Class FrmCCe
         '
         'ControleCCeTextBox
         '
-        Me.ControleCCeTextBox.DataBindings.Add("Text", Me.CCe_NFeBindingSource, "ControleCCe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
+        Me.ControleCCeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CCe_NFeBindingSource, "ControleCCe", True))
         Me.ControleCCeTextBox.Location = New System.Drawing.Point(331, 1)
         Me.ControleCCeTextBox.Name = "ControleCCeTextBox"
         Me.ControleCCeTextBox.Size = New System.Drawing.Size(77, 23)

@@ -384,7 +384,6 @@ Partial Class FrmConsultaDestinatarios
         '
         Me.DadosNFeDataSet.DataSetName = "DadosNFeDataSet"
         Me.DadosNFeDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
-        'Mono's Close validates every bound box, disabled ones too, and a blank number box cancels it: the number boxes a record may leave blank are bound through DataBindings.Add(..., formattingEnabled, OnPropertyChanged) (Mono's Binding constructor drops formattingEnabled), so a blank is left unparsed.
         '
         'NomeCadDestTextBox
         '
@@ -501,7 +500,7 @@ Partial Class FrmConsultaDestinatarios
         '
         'ControleCadDestTextBox
         '
-        Me.ControleCadDestTextBox.DataBindings.Add("Text", Me.Destinatario_NFeBindingSource, "ControleCadDest", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
+        Me.ControleCadDestTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Destinatario_NFeBindingSource, "ControleCadDest", True))
         Me.ControleCadDestTextBox.Location = New System.Drawing.Point(198, 459)
         Me.ControleCadDestTextBox.Name = "ControleCadDestTextBox"
         Me.ControleCadDestTextBox.Size = New System.Drawing.Size(121, 23)

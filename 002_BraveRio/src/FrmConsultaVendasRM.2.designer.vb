@@ -1442,7 +1442,7 @@ Partial Class FrmConsultaVendasRM
         '
         Me.DadosNFeDataSet.DataSetName = "DadosNFeDataSet"
         Me.DadosNFeDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
-        'Mono's Close validates every bound box, disabled ones too, and a blank number or date box cancels it: the number and date boxes a record may leave blank are bound through DataBindings.Add(..., formattingEnabled, OnPropertyChanged) (Mono's Binding constructor drops formattingEnabled), so a blank is left unparsed.
+        'Mono's Close validates every bound box, disabled ones too, and a blank number or date box cancels it: the number and date boxes a record may leave blank are bound through DataBindings.Add(..., formattingEnabled, OnPropertyChanged) (Mono's Binding constructor drops formattingEnabled), so a blank is left unparsed; the picture and the date picker are bound through DataBindings.Add(..., formattingEnabled) as well, so a sale without an image or an item without a date shows empty instead of throwing.
         '
         'VendedorVendaTextBox
         '
@@ -1630,7 +1630,7 @@ Partial Class FrmConsultaVendasRM
         '
         'ImagemCliVendaPictureBox
         '
-        Me.ImagemCliVendaPictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.TAB_VENDABindingSource, "ImagemCliVenda", True))
+        Me.ImagemCliVendaPictureBox.DataBindings.Add("Image", Me.TAB_VENDABindingSource, "ImagemCliVenda", True)
         Me.ImagemCliVendaPictureBox.Location = New System.Drawing.Point(192, 719)
         Me.ImagemCliVendaPictureBox.Name = "ImagemCliVendaPictureBox"
         Me.ImagemCliVendaPictureBox.Size = New System.Drawing.Size(100, 50)
@@ -1655,7 +1655,7 @@ Partial Class FrmConsultaVendasRM
         '
         'PedidoVendaTextBox
         '
-        Me.PedidoVendaTextBox.DataBindings.Add("Text", Me.TAB_VENDABindingSource, "PedidoVenda", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
+        Me.PedidoVendaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDABindingSource, "PedidoVenda", True))
         Me.PedidoVendaTextBox.Location = New System.Drawing.Point(192, 833)
         Me.PedidoVendaTextBox.Name = "PedidoVendaTextBox"
         Me.PedidoVendaTextBox.Size = New System.Drawing.Size(100, 23)
@@ -2145,7 +2145,7 @@ Partial Class FrmConsultaVendasRM
         '
         'ControleProdutoTextBox
         '
-        Me.ControleProdutoTextBox.DataBindings.Add("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "ControleProduto", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
+        Me.ControleProdutoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TAB_VENDA_PRODUTOSBindingSource, "ControleProduto", True))
         Me.ControleProdutoTextBox.Location = New System.Drawing.Point(232, 780)
         Me.ControleProdutoTextBox.Name = "ControleProdutoTextBox"
         Me.ControleProdutoTextBox.Size = New System.Drawing.Size(200, 23)
@@ -2185,7 +2185,7 @@ Partial Class FrmConsultaVendasRM
         '
         'DataProdDateTimePicker
         '
-        Me.DataProdDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.TAB_VENDA_PRODUTOSBindingSource, "DataProd", True))
+        Me.DataProdDateTimePicker.DataBindings.Add("Value", Me.TAB_VENDA_PRODUTOSBindingSource, "DataProd", True)
         Me.DataProdDateTimePicker.Location = New System.Drawing.Point(232, 925)
         Me.DataProdDateTimePicker.Name = "DataProdDateTimePicker"
         Me.DataProdDateTimePicker.Size = New System.Drawing.Size(200, 23)

@@ -20,10 +20,15 @@ Partial Public Class FrmConsultaVendasRM
     End Sub
 
     Private Sub FrmConsultaVendasRM_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Mono drops the relation named in the designer while both binding sources initialize;
+        ' naming it again, and resetting the sales source once filled, lets the sold items follow
+        ' the sale there too.
+        TAB_VENDA_PRODUTOSBindingSource.DataMember = "TAB_VENDA_TAB_VENDA_PRODUTOS"
         ' Sold items are filled before the sales, so both tables in the dataset are loaded by the
         ' time the grid shows the sales.
         Me.TAB_VENDA_PRODUTOSTableAdapter.Fill(Me.DadosNFeDataSet.TAB_VENDA_PRODUTOS)
         Me.TAB_VENDATableAdapter.Fill(Me.DadosNFeDataSet.TAB_VENDA)
+        TAB_VENDABindingSource.ResetBindings(True)
 
     End Sub
 

@@ -514,7 +514,7 @@ Partial Class LerXml
         '
         'IdXmlTextBox
         '
-        Me.IdXmlTextBox.DataBindings.Add("Text", Me.Xml_NFeBindingSource, "IdXml", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
+        Me.IdXmlTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Xml_NFeBindingSource, "IdXml", True))
         Me.IdXmlTextBox.Location = New System.Drawing.Point(201, 39)
         Me.IdXmlTextBox.Name = "IdXmlTextBox"
         Me.IdXmlTextBox.Size = New System.Drawing.Size(100, 20)

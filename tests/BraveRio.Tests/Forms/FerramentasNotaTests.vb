@@ -47,9 +47,11 @@ Public Class FerramentasNotaTests
         Janelas.Durante(Of FrmConsultaVendasRM)(DialogResult.OK,
             Sub(vendas)
                 clientes.AddRange(vendas.DadosNFeDataSet.TAB_VENDA.Select(Function(v) v.NomeCliVenda))
-                ' Its Sair (Close) is refused under Mono while a bound number box is blank (README): the
-                ' dialog is ended as the window manager's close does.
-                vendas.DialogResult = DialogResult.Cancel
+                ' Its Sair (Close) ends the dialog; a Close that Mono refuses raises no FormClosed.
+                Dim fechou = False
+                AddHandler vendas.FormClosed, Sub() fechou = True
+                vendas.Button2.PerformClick()
+                Assert.True(fechou, "FrmConsultaVendasRM refused to close")
             End Sub,
             Sub()
                 Janelas.NaFrente(nota.ButtonBuscarVendas)

@@ -20,7 +20,8 @@ Public Module Janelas
 
     ' Runs a job while a timer watches the open windows: each message box is answered with the
     ' given button (its text kept), and once window T shows, acao runs in it as the user.
-    ' A failure inside the timer closes the modal windows and is thrown again after the job.
+    ' A failure inside the timer ends the modal windows (by their DialogResult, which unlike Close
+    ' a window cannot refuse) and is thrown again after the job.
     Public Function Durante(Of T As Form)(resposta As DialogResult, acao As Action(Of T), job As Action) As List(Of String)
         Dim textos As New List(Of String)
         Dim feito = acao Is Nothing
@@ -46,7 +47,7 @@ Public Module Janelas
                         falha = ex
                         relogio.Stop()
                         For Each janela As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                            If janela.Modal Then janela.Close()
+                            If janela.Modal Then janela.DialogResult = DialogResult.Cancel
                         Next
                     End Try
                 End Sub
