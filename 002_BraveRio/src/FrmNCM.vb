@@ -10,6 +10,9 @@ Public Class FrmNCM
         Try
             ' Search by description first. An empty bound description means no row matched, so the
             ' text is then tried as a numeric code.
+            ' Mono leaves the bound boxes on the last row shown when a search finds nothing; start them blank.
+            DescricaoTextBox.Text = ""
+            CodigoTextBox.Text = ""
             IBPTAX_NFeTableAdapter.FillNomeNCM(Me.DadosNFeDataSet.IBPTAX_NFe, TextBox1.Text)
 
             If DescricaoTextBox.Text = "" Then
