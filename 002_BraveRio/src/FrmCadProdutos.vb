@@ -99,4 +99,16 @@ Public Class FrmCadProdutos
             excluir()
         End If
     End Sub
+
+    ' Mono's ComboBox raises no TextChanged when an item is chosen in an empty box, and keeps its old choice when a
+    ' record shows an empty value: write the choice to the record, and drop the old one.
+    Private Sub Lista_SelectedIndexChanged(sender As Object, e As EventArgs) Handles UComercializacaoCadItensNFeComboBox.SelectedIndexChanged
+        Dim lista As ComboBox = sender
+        If lista.SelectedIndex <> -1 Then lista.DataBindings(0).WriteValue()
+    End Sub
+
+    Private Sub Lista_TextChanged(sender As Object, e As EventArgs) Handles UComercializacaoCadItensNFeComboBox.TextChanged
+        Dim lista As ComboBox = sender
+        If lista.Text = "" AndAlso lista.SelectedIndex <> -1 Then lista.SelectedIndex = -1
+    End Sub
 End Class

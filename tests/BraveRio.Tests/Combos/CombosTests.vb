@@ -1,0 +1,67 @@
+Imports System.Windows.Forms
+Imports BraveRio
+
+' Issue 10: list boxes of the registers under Mono. A new record after one that holds the same
+' list item must get it too (Mono raised no change, and the column stayed empty).
+<Collection("DadosNFe")>
+Public Class CombosTests
+    Implements IDisposable
+
+    Private ReadOnly cultura As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+
+    Public Sub New()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
+        Call New SQLServer2014().criarTabelaeCampos()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Threading.Thread.CurrentThread.CurrentCulture = cultura
+    End Sub
+
+    <Fact>
+    Public Sub SecondCarrierInARowKeepsTheUfPickedFromTheList()
+        Dim transportadoras = Janelas.Padrao(Of FrmTransportadora)()
+        transportadoras.Show()
+        Dim nome As String = Nothing
+        For i = 1 To 2
+            nome = "TRANSPORTADORA " & Janelas.Marca()
+            Janelas.Respondendo(DialogResult.Yes, Sub() transportadoras.BtnNovo.PerformClick())
+            Janelas.Digita(transportadoras.NomeCadTranspTextBox, nome)
+            transportadoras.UFCadTranspComboBox.SelectedIndex = transportadoras.UFCadTranspComboBox.FindStringExact("PA")
+            Janelas.Respondendo(DialogResult.OK, Sub() transportadoras.BtnGravar.PerformClick())
+        Next
+        Assert.Equal("PA", Janelas.Consulta("SELECT UFCadTransp FROM Transportadora_NFe WHERE NomeCadTransp = @p0", nome))
+        Janelas.Fecha(transportadoras)
+    End Sub
+
+    <Fact>
+    Public Sub SecondCatalogueProductInARowKeepsItsUnits()
+        Dim cadastro = Janelas.Padrao(Of FrmCadastroProdutos)()
+        cadastro.Show()
+        Dim nome As String = Nothing
+        For i = 1 To 2
+            nome = "PRODUTO " & Janelas.Marca()
+            cadastro.BtnNovo.PerformClick()
+            Janelas.Digita(cadastro.NomeProdutoCadItensNFeTextBox, nome)
+            Janelas.Respondendo(DialogResult.OK, Sub() cadastro.BtnGravar.PerformClick())
+        Next
+        Assert.Equal("UN UN", Janelas.Consulta("SELECT uComercializacaoCadItensNFe + ' ' + uTributacaoCadItensNFe FROM CadastroItens_NFe WHERE NomeProdutoCadItensNFe = @p0", nome))
+        Janelas.Fecha(cadastro)
+    End Sub
+
+    <Fact>
+    Public Sub SecondStockProductInARowKeepsItsUnit()
+        Dim cadastro = Janelas.Padrao(Of FrmCadProdutos)()
+        cadastro.Show()
+        Dim nome As String = Nothing
+        For i = 1 To 2
+            nome = "ESTOQUE " & Janelas.Marca()
+            cadastro.BtnNovo.PerformClick()
+            Janelas.Digita(cadastro.NomeProdutoCadItensNFeTextBox, nome)
+            Janelas.Respondendo(DialogResult.Yes, Sub() cadastro.BtnGravar.PerformClick())
+        Next
+        Assert.Equal("UN", Janelas.Consulta("SELECT UnidadeEstoque FROM TAB_ESTOQUE WHERE ProdutoEstoque = @p0", nome))
+        Janelas.Fecha(cadastro)
+    End Sub
+
+End Class
