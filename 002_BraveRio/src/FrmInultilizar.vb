@@ -16,6 +16,8 @@ Public Class FrmInultilizar
 
         ' A new range of the company, this year, the configured series.
         Inultilzacao_NFeBindingSource.AddNew()
+        ' Mono's AddNew leaves the binding on the record shown before; the new row is the last one.
+        Inultilzacao_NFeBindingSource.MoveLast()
         CnpjEmpresaInultMaskedTextBox.Text = Me.DadosNFeDataSet.Emitente_NFe(0).CnpjEmitente
         ModNFeInultComboBox.Text = My.Settings.Modelo
         AnoInultComboBox.Text = Date.Now.ToString("yy")

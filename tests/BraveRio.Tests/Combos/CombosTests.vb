@@ -64,4 +64,26 @@ Public Class CombosTests
         Janelas.Fecha(cadastro)
     End Sub
 
+    ' The voiding window: a second range voided keeps the first one's row (Mono's AddNew left the
+    ' window on the earlier voiding, which the new one overwrote).
+    <Fact>
+    Public Sub SecondVoidingWithTheModelPickedFromTheListKeepsTheFirst()
+        JanelasSefaz.Preparar()
+        Dim inicios As New List(Of Integer)
+        For i = 1 To 2
+            inicios.Add(TesteSefaz.ProximoNumero())
+            Using tela As New FrmInultilizar()
+                tela.Show()
+                tela.ModNFeInultComboBox.SelectedIndex = tela.ModNFeInultComboBox.FindStringExact("55")
+                tela.NumInicialInultComboBox.Text = inicios(i - 1).ToString()
+                tela.NumFinalInultComboBox.Text = inicios(i - 1).ToString()
+                tela.MotivoInultRichTextBox.Text = "Numeracao pulada por falha no sistema"
+                FechaMensagens.Durante(Sub() tela.BtnOK.PerformClick())
+            End Using
+        Next
+        For Each inicio In inicios
+            Assert.Equal(55, CInt(Janelas.Consulta("SELECT ModNFeInult FROM Inultilzacao_NFe WHERE NumInicialInult = @p0", inicio)))
+        Next
+    End Sub
+
 End Class
