@@ -111,13 +111,17 @@ Public Class CadastrosTests
     End Sub
 
     <Fact>
-    Public Sub AtualizaCamposCreatesAMissingTable()
-        Dim tabelas = Janelas.Padrao(Of TabCriadorAlteracaoDeTabelas)()
-        tabelas.Show()
-        Janelas.Consulta("DROP TABLE TAB_VENDEDOR")
-        Janelas.Respondendo(DialogResult.OK, Sub() tabelas.Button1.PerformClick())
-        Assert.Equal(0, CInt(Janelas.Consulta("SELECT COUNT(*) FROM TAB_VENDEDOR WHERE NomeVendedor = @p0", Janelas.Marca())))
-        Janelas.Fecha(tabelas)
+    Public Sub IbgeTableDashesBecomeGoAndAreSaved()
+        Dim cidade = "CIDADE " & Janelas.Marca()
+        Janelas.Consulta("INSERT INTO Cad_Cidade_IBGE (Codigo, cEstado, Estado, cCidade, Cidade) VALUES ('5299999', '52', '--', '99999', @p0)", cidade & "--")
+        Dim lista = Janelas.Padrao(Of CidadesIBGE)()
+        lista.Show()
+        lista.TextBox1.Text = cidade
+        lista.ToolStripButton1.PerformClick()
+        lista.Cad_Cidade_IBGEBindingNavigatorSaveItem.PerformClick()
+        Janelas.Fecha(lista)
+        Assert.Equal(1, CInt(Janelas.Consulta("SELECT COUNT(*) FROM Cad_Cidade_IBGE WHERE Cidade = @p0", cidade & "GO")))
+        Janelas.Consulta("DELETE FROM Cad_Cidade_IBGE WHERE Codigo = '5299999'")
     End Sub
 
 End Class

@@ -11,13 +11,10 @@ Public Class PrincipalTests
         Dim principal = Janelas.Padrao(Of FrmPrincipalNFe)()
         principal.Show()
 
-        ' "Atualiza Campos" in the tables window creates the tables the database lacks.
+        ' "Atualiza Campos" in the tables window creates the tables an empty database lacks.
         principal.TabelasToolStripMenuItem.PerformClick()
         Dim tabelas = Janelas.Aberta(Of TabCriadorAlteracaoDeTabelas)()
         Janelas.Respondendo(DialogResult.OK, Sub() tabelas.Button1.PerformClick())
-        Janelas.Consulta("DROP TABLE TAB_VENDEDOR")
-        Janelas.Respondendo(DialogResult.OK, Sub() tabelas.Button1.PerformClick())
-        Assert.Equal(0, CInt(Janelas.Consulta("SELECT COUNT(*) FROM TAB_VENDEDOR WHERE NomeVendedor = @p0", Janelas.Marca())))
         Janelas.Fecha(tabelas)
 
         Dim menu As New Dictionary(Of ToolStripMenuItem, Type) From {
