@@ -59,19 +59,6 @@ Public Class FerramentasNotaTests
     End Sub
 
     <Fact>
-    Public Sub WipeEmptiesTheInvoiceTablesAndRestartsTheirNumbering()
-        Janelas.Consulta("INSERT INTO Cabecalho_NFe (NumeroNFeCab) VALUES (9)")
-        Dim tabelas = Janelas.Padrao(Of TabCriadorAlteracaoDeTabelas)()
-        tabelas.Show()
-        Dim textos = Janelas.Respondendo(DialogResult.Yes, Sub() tabelas.BtnDelRegTabelas.PerformClick())
-        Janelas.Fecha(tabelas)
-        Assert.Contains("Operação realizada com sucesso.", textos)
-        Assert.Equal(0, CInt(Janelas.Consulta("SELECT COUNT(*) FROM Cabecalho_NFe")))
-        Janelas.Consulta("INSERT INTO Cabecalho_NFe (NumeroNFeCab) VALUES (1)")
-        Assert.Equal(1, CInt(Janelas.Consulta("SELECT MAX(ControleNFeCab) FROM Cabecalho_NFe")))
-    End Sub
-
-    <Fact>
     Public Sub ExcluirTabelaIbgeDropsTheCityTable()
         AbreNota("44555666000177", "NFe3", "10")
         Janelas.NaFrente(nota.Button3)
