@@ -264,10 +264,11 @@ Partial Class FrmNCM
         '
         Me.DadosNFeDataSet.DataSetName = "DadosNFeDataSet"
         Me.DadosNFeDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        'Mono's Close validates every bound box and a blank number box cancels it: the Ex box, which an NCM row may leave blank, is bound through DataBindings.Add(..., formattingEnabled, OnPropertyChanged) (Mono's Binding constructor drops formattingEnabled), so a blank is left unparsed.
         '
         'ExTextBox
         '
-        Me.ExTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IBPTAX_NFeBindingSource, "Ex", True))
+        Me.ExTextBox.DataBindings.Add("Text", Me.IBPTAX_NFeBindingSource, "Ex", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ExTextBox.Location = New System.Drawing.Point(135, 40)
         Me.ExTextBox.Name = "ExTextBox"
         Me.ExTextBox.Size = New System.Drawing.Size(100, 23)

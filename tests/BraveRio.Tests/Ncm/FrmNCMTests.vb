@@ -17,14 +17,14 @@ Public Class FrmNCMTests
         Threading.Thread.CurrentThread.CurrentCulture = cultura
     End Sub
 
-    ' A search by description shows one NCM; the other's code, typed next, matches no description, so
-    ' the window searches by code, and Enter on the grid puts the code found on the item.
+    ' Two NCMs without Ex, as most are. A search by description shows one; the other's code, typed next,
+    ' matches no description, so the window searches by code, and Enter on the grid puts that code on the item.
     <Fact>
     Public Sub NcmFoundByCodeAfterADescriptionSearchGoesOnTheItem()
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
         Call New SQLServer2014().criarTabelaeCampos()
         Dim marca = Janelas.Marca()
-        Janelas.Consulta("INSERT INTO IBPTAX_NFe (Codigo, Ex, Tipo, Descricao, NacionalFederal, ImportadosFederal, Estadual, Municipal) VALUES (87654321, 0, 0, @p0, 13.45, 15.45, 18, 0), (87654322, 0, 0, @p1, 13.45, 15.45, 18, 0)", "NCM A" & marca, "NCM B" & marca)
+        Janelas.Consulta("INSERT INTO IBPTAX_NFe (Codigo, Tipo, Descricao, NacionalFederal, ImportadosFederal, Estadual, Municipal) VALUES (87654321, 0, @p0, 13.45, 15.45, 18, 0), (87654322, 0, @p1, 13.45, 15.45, 18, 0)", "NCM A" & marca, "NCM B" & marca)
         Dim nome = "EMPRESA " & marca
         Janelas.Consulta("INSERT INTO Emitente_NFe (CnpjEmitente, NomeEmitente, UFEmitente, RegimeContabilCRTEmitente, IdCertEmitente) VALUES ('44555666000177', @p0, 'PA', '3', '')", nome)
         Dim emitente = CInt(Janelas.Consulta("SELECT ControleEmitente FROM Emitente_NFe WHERE NomeEmitente = @p0", nome))
