@@ -257,7 +257,7 @@ Partial Class FrmInultilizar
         'ModNFeInultComboBox
         '
         Me.ModNFeInultComboBox.BackColor = System.Drawing.Color.Gold
-        Me.ModNFeInultComboBox.DataBindings.Add("Text", Me.Inultilzacao_NFeBindingSource, "ModNFeInult", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
+        Me.ModNFeInultComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Inultilzacao_NFeBindingSource, "ModNFeInult", True))
         Me.ModNFeInultComboBox.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.ModNFeInultComboBox.FormattingEnabled = True
         Me.ModNFeInultComboBox.Items.AddRange(New Object() {"55", "65"})
