@@ -249,7 +249,7 @@ Partial Class FrmNCM
         '
         'CodigoTextBox
         '
-        Me.CodigoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IBPTAX_NFeBindingSource, "Codigo", True))
+        Me.CodigoTextBox.DataBindings.Add("Text", Me.IBPTAX_NFeBindingSource, "Codigo", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.CodigoTextBox.Location = New System.Drawing.Point(135, 11)
         Me.CodigoTextBox.Name = "CodigoTextBox"
         Me.CodigoTextBox.Size = New System.Drawing.Size(100, 23)
@@ -264,7 +264,7 @@ Partial Class FrmNCM
         '
         Me.DadosNFeDataSet.DataSetName = "DadosNFeDataSet"
         Me.DadosNFeDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
-        'Mono's Close validates every bound box and a blank number box cancels it: the Ex box, which an NCM row may leave blank, is bound through DataBindings.Add(..., formattingEnabled, OnPropertyChanged) (Mono's Binding constructor drops formattingEnabled), so a blank is left unparsed.
+        'Mono's Close validates every bound box and a blank number or date box cancels it: the code, Ex, type, rate and date boxes, which a search or an NCM row may leave blank, are bound through DataBindings.Add(..., formattingEnabled, OnPropertyChanged) (Mono's Binding constructor drops formattingEnabled), so a blank is left unparsed.
         '
         'ExTextBox
         '
@@ -276,7 +276,7 @@ Partial Class FrmNCM
         '
         'TipoTextBox
         '
-        Me.TipoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IBPTAX_NFeBindingSource, "Tipo", True))
+        Me.TipoTextBox.DataBindings.Add("Text", Me.IBPTAX_NFeBindingSource, "Tipo", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.TipoTextBox.Location = New System.Drawing.Point(135, 69)
         Me.TipoTextBox.Name = "TipoTextBox"
         Me.TipoTextBox.Size = New System.Drawing.Size(100, 23)
@@ -292,7 +292,7 @@ Partial Class FrmNCM
         '
         'NacionalFederalTextBox
         '
-        Me.NacionalFederalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IBPTAX_NFeBindingSource, "NacionalFederal", True))
+        Me.NacionalFederalTextBox.DataBindings.Add("Text", Me.IBPTAX_NFeBindingSource, "NacionalFederal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.NacionalFederalTextBox.Location = New System.Drawing.Point(135, 127)
         Me.NacionalFederalTextBox.Name = "NacionalFederalTextBox"
         Me.NacionalFederalTextBox.Size = New System.Drawing.Size(100, 23)
@@ -300,7 +300,7 @@ Partial Class FrmNCM
         '
         'ImportadosFederalTextBox
         '
-        Me.ImportadosFederalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IBPTAX_NFeBindingSource, "ImportadosFederal", True))
+        Me.ImportadosFederalTextBox.DataBindings.Add("Text", Me.IBPTAX_NFeBindingSource, "ImportadosFederal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.ImportadosFederalTextBox.Location = New System.Drawing.Point(135, 156)
         Me.ImportadosFederalTextBox.Name = "ImportadosFederalTextBox"
         Me.ImportadosFederalTextBox.Size = New System.Drawing.Size(100, 23)
@@ -308,7 +308,7 @@ Partial Class FrmNCM
         '
         'EstadualTextBox
         '
-        Me.EstadualTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IBPTAX_NFeBindingSource, "Estadual", True))
+        Me.EstadualTextBox.DataBindings.Add("Text", Me.IBPTAX_NFeBindingSource, "Estadual", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.EstadualTextBox.Location = New System.Drawing.Point(135, 185)
         Me.EstadualTextBox.Name = "EstadualTextBox"
         Me.EstadualTextBox.Size = New System.Drawing.Size(100, 23)
@@ -316,7 +316,7 @@ Partial Class FrmNCM
         '
         'MunicipalTextBox
         '
-        Me.MunicipalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IBPTAX_NFeBindingSource, "Municipal", True))
+        Me.MunicipalTextBox.DataBindings.Add("Text", Me.IBPTAX_NFeBindingSource, "Municipal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.MunicipalTextBox.Location = New System.Drawing.Point(135, 214)
         Me.MunicipalTextBox.Name = "MunicipalTextBox"
         Me.MunicipalTextBox.Size = New System.Drawing.Size(100, 23)
@@ -324,7 +324,7 @@ Partial Class FrmNCM
         '
         'VigenciaInicioMaskedTextBox
         '
-        Me.VigenciaInicioMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IBPTAX_NFeBindingSource, "VigenciaInicio", True))
+        Me.VigenciaInicioMaskedTextBox.DataBindings.Add("Text", Me.IBPTAX_NFeBindingSource, "VigenciaInicio", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VigenciaInicioMaskedTextBox.Location = New System.Drawing.Point(135, 243)
         Me.VigenciaInicioMaskedTextBox.Name = "VigenciaInicioMaskedTextBox"
         Me.VigenciaInicioMaskedTextBox.Size = New System.Drawing.Size(100, 23)
@@ -332,7 +332,7 @@ Partial Class FrmNCM
         '
         'VigenciaFimMaskedTextBox
         '
-        Me.VigenciaFimMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IBPTAX_NFeBindingSource, "VigenciaFim", True))
+        Me.VigenciaFimMaskedTextBox.DataBindings.Add("Text", Me.IBPTAX_NFeBindingSource, "VigenciaFim", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
         Me.VigenciaFimMaskedTextBox.Location = New System.Drawing.Point(135, 272)
         Me.VigenciaFimMaskedTextBox.Name = "VigenciaFimMaskedTextBox"
         Me.VigenciaFimMaskedTextBox.Size = New System.Drawing.Size(100, 23)

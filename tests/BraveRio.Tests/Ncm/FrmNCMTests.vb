@@ -39,7 +39,7 @@ Public Class FrmNCMTests
                 busca.TextBox1.Text = "NCM B" & marca
                 busca.TextBox1.Text = "87654321"
                 Janelas.Tecla(busca.IBPTAX_NFeDataGridView, Keys.Return)
-                ' A close refused (README) would leave ShowDialog waiting: it fails the test instead.
+                ' A close refused would leave ShowDialog waiting: it fails the test instead.
                 fechou = Not busca.Visible
                 If Not fechou Then busca.DialogResult = DialogResult.Cancel
             End Sub,

@@ -96,8 +96,8 @@ Public Class NotaFiscalSefazTests
         Next
     End Sub
 
-    ' The windows are disposed, not closed: under Mono the item boxes that follow the header through its relation keep
-    ' the window from validating and closing (issue 8).
+    ' The windows are disposed, not closed: closing the invoice window brings up the main window, which these jobs
+    ' don't use.
 
     ' The program's default instance of a window (My.Forms), the one its code names.
     Private Shared Function Padrao(nome As String) As Form
