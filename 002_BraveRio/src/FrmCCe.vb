@@ -8,8 +8,9 @@ Public Class FrmCCe
         CCe_NFeBindingSource.MoveLast()
         CCe_NFeBindingSource.EndEdit()
 
-        ' The "NFe" prefix is stripped so only the key digits remain.
-        ChaveNFeCCeTextBox.Text = FrmNotaFiscal.IdNFeCabTextBox.Text.Replace("NFe", "")
+        ' The "NFe" prefix is stripped so only the key digits remain; the key is the one of the
+        ' invoice this window holds.
+        ChaveNFeCCeTextBox.Text = IdNFeCabTextBox.Text.Replace("NFe", "")
 
         ' The list holds this invoice's corrections and the new one, so each new correction takes
         ' the next sequence: 1, 2, 3...
@@ -44,6 +45,9 @@ Public Class FrmCCe
             ' follows the Cabecalho_NFe_CCe_NFe relation, so both grids list only that invoice's
             ' corrections.
             Me.Cabecalho_NFeTableAdapter.FillControleNFeCab(Me.DadosNFeDataSet.Cabecalho_NFe, CInt(FrmNotaFiscal.ControleNFeCabTextBox.Text))
+        Else
+            ' Opened from the invoice list of the main menu: the invoice chosen there.
+            Me.Cabecalho_NFeTableAdapter.FillControleNFeCab(Me.DadosNFeDataSet.Cabecalho_NFe, CInt(FrmConsultaNFe.ControleNFeCabTextBox.Text))
         End If
         Me.CCe_NFeTableAdapter.Fill(Me.DadosNFeDataSet.CCe_NFe)
         Cabecalho_NFeBindingSource.ResetBindings(True)

@@ -383,15 +383,19 @@ Partial Public Class FrmNotaFiscal
 
     Public Sub ProcessarEventoNFe40(ByVal evento As String)
         ' "CCE": the correction letter open in FrmCCe, with its key, sequence and text, from the
-        ' company of this invoice.
+        ' company and environment of the invoice FrmCCe holds (this window may be hidden and empty
+        ' when FrmCCe comes from the main menu's invoice list).
+        Dim Nota As DadosNFeDataSet.Cabecalho_NFeRow = CType(CType(FrmCCe.Cabecalho_NFeBindingSource.Current, DataRowView).Row, DadosNFeDataSet.Cabecalho_NFeRow)
+        Dim Empresa As New DadosNFeDataSet.Emitente_NFeDataTable
+        Emitente_NFeTableAdapter.FillControle(Empresa, Nota.ControleEmitNFeCab)
         Dim parametros As New NFeLib.Classes.Structs.ParametrosEventoNFe
-        parametros.CertDigital = CertificadoDigital.SelecionarCertificado(IdCertEmitenteTextBox.Text)
+        parametros.CertDigital = CertificadoDigital.SelecionarCertificado(Empresa(0).IdCertEmitente)
         parametros.ChaveNFe = FrmCCe.ChaveNFeCCeTextBox.Text
-        parametros.CnpjEmpresa = FrmCCe.CNPJEmpresaCCeTextBox.Text
+        parametros.CnpjEmpresa = Empresa(0).CnpjEmitente
         ' The key begins with the UF code of the NF-e.
         parametros.CodUF = parametros.ChaveNFe.Substring(0, 2)
-        parametros.UF = UFEmitenteComboBox.Text
-        parametros.TipoAmbiente = TipoAmbienteNFeCabComboBox.SelectedIndex + 1
+        parametros.UF = Empresa(0).UFEmitente
+        parametros.TipoAmbiente = Val(Nota.TipoAmbienteNFeCab)
         parametros.VersaoDados = "1.00"
         parametros.SeqEvento = FrmCCe.SeqEventoCCeTextBox.Text
         parametros.TipoEvento = NFeLib.TipoEvento.CartaCorrecao
@@ -422,7 +426,7 @@ Partial Public Class FrmNotaFiscal
 
         If eventos.GetXmlProcEvento IsNot Nothing Then
             Dim DataFinal As String = System.DateTime.Now.ToString("MM") & "-" & System.DateTime.Now.ToString("yyyy")
-            NFeLib.NFE.Utils.FunctionNFe.SalvarXml(eventos.GetXmlProcEvento, CnpjEmitenteTextBox.Text & "\Xml\9 - CCe\" & "Mês " & DataFinal,
+            NFeLib.NFE.Utils.FunctionNFe.SalvarXml(eventos.GetXmlProcEvento, parametros.CnpjEmpresa & "\Xml\9 - CCe\" & "Mês " & DataFinal,
                                                    "CCe" & parametros.ChaveNFe & "-" & parametros.SeqEvento & ".xml")
         End If
         MessageBox.Show(retorno.cStat & " - " & retorno.xMotivo, "Mensagem CCe!", MessageBoxButtons.OK, MessageBoxIcon.Information)

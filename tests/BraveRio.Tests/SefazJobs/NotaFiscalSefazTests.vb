@@ -1,4 +1,4 @@
-Imports System.Reflection
+﻿Imports System.Reflection
 Imports System.Windows.Forms
 Imports BraveRio
 Imports BraveRio.DadosNFeDataSetTableAdapters
@@ -18,7 +18,8 @@ Public Class NotaFiscalSefazTests
     End Sub
 
     ' Opens the window (the program's default instance) on a new invoice of the company.
-    Private Function Nota(autorizada As Boolean, Optional comItem As Boolean = False) As Form
+    ' (aberta False: the invoice is only stored, for a job that starts elsewhere.)
+    Private Function Nota(autorizada As Boolean, Optional comItem As Boolean = False, Optional aberta As Boolean = True) As Form
         ' A window left open by an earlier job is put away first.
         For Each janelaAberta In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Name = "FrmNotaFiscal").ToList()
             janelaAberta.Dispose()
@@ -76,6 +77,7 @@ Public Class NotaFiscalSefazTests
             ds.StatusInfoProt_NFe.AddStatusInfoProt_NFeRow(status)
             Call New StatusInfoProt_NFeTableAdapter().Update(ds.StatusInfoProt_NFe)
         End If
+        If Not aberta Then Return Nothing
         Dim janela = Padrao("FrmNotaFiscal")
         Dim abertura = Mensagens.Respondendo(Sub() janela.Show())
         Assert.True(Controle.ToString() = NaJanela(Of TextBox)(janela, "ControleNFeCabTextBox").Text, Controle & "<>" & NaJanela(Of TextBox)(janela, "ControleNFeCabTextBox").Text & " " & String.Join(" | ", abertura))
@@ -199,6 +201,33 @@ Public Class NotaFiscalSefazTests
         Assert.Equal({1, 2}, cartas.Rows.Cast(Of Data.DataRow)().Select(Function(r) CInt(r(0))))
         Assert.All(cartas.Rows.Cast(Of Data.DataRow)(), Sub(r) Assert.Equal({"135", Controle.ToString()}, {r(1).ToString(), r(3).ToString()}))
         Assert.Equal(2, Arquivos("9 - CCe").Count(Function(f) f.Contains(Chave)))
+    End Sub
+
+    ' The same job from the main window: its menu opens the invoice list, Enter on the invoice opens FrmCCe.
+    <Fact>
+    Public Sub CartaDeCorrecaoPeloMenuPrincipal()
+        Nota(True, aberta:=False)
+        Dim principal As FrmPrincipalNFe = Padrao("FrmPrincipalNFe")
+        principal.Show()
+        principal.CartaCorrecaoToolStripMenuItem.PerformClick()
+        Dim lista As FrmConsultaNFe = Padrao("FrmConsultaNFe")
+        lista.Cabecalho_NFeBindingSource.Position = lista.Cabecalho_NFeBindingSource.Find("ControleNFeCab", Controle)
+        Janelas.Tecla(lista.Cabecalho_NFeDataGridView, Keys.Enter)
+        Dim carta As FrmCCe = Padrao("FrmCCe")
+        Clica(carta, "ButtonNovaNFe")
+        carta.TextoCorrecaoRichTextBox.Text = "Peso bruto correto: 12,5 kg"
+        Dim textos = Mensagens.Respondendo(Sub() Clica(carta, "BtnEnviar"))
+        carta.Dispose()
+        principal.Dispose()
+
+        Assert.Equal({"Mensagem CCe!: 135 - Evento registrado e vinculado a NF-e"}, textos)
+        Dim cartas As New Data.DataTable()
+        Using leitor As New SqlClient.SqlDataAdapter("SELECT SeqEventoCCe, cStatusCCe, ControleNFeCabCCe, ProtocoloCCe FROM CCe_NFe WHERE ChaveNFeCCe = '" & Chave & "'", DadosNFeTests.ConexaoDoPrograma)
+            leitor.Fill(cartas)
+        End Using
+        Assert.Equal({"1", "135", Controle.ToString()}, {cartas.Rows(0)(0).ToString(), cartas.Rows(0)(1).ToString(), cartas.Rows(0)(2).ToString()})
+        Assert.NotEqual("", cartas.Rows.Cast(Of Data.DataRow)().Single()(3).ToString())
+        Assert.Single(Arquivos("9 - CCe"), Function(f) f.Contains(Chave))
     End Sub
 
     <Fact>
