@@ -222,11 +222,12 @@ Public Class NotaFiscalSefazTests
 
         Assert.Equal({"Mensagem CCe!: 135 - Evento registrado e vinculado a NF-e"}, textos)
         Dim cartas As New Data.DataTable()
-        Using leitor As New SqlClient.SqlDataAdapter("SELECT SeqEventoCCe, cStatusCCe, ControleNFeCabCCe, ProtocoloCCe FROM CCe_NFe WHERE ChaveNFeCCe = '" & Chave & "'", DadosNFeTests.ConexaoDoPrograma)
+        Using leitor As New SqlClient.SqlDataAdapter("SELECT SeqEventoCCe, cStatusCCe, ControleNFeCabCCe, CNPJEmpresaCCe, ProtocoloCCe FROM CCe_NFe WHERE ChaveNFeCCe = '" & Chave & "'", DadosNFeTests.ConexaoDoPrograma)
             leitor.Fill(cartas)
         End Using
-        Assert.Equal({"1", "135", Controle.ToString()}, {cartas.Rows(0)(0).ToString(), cartas.Rows(0)(1).ToString(), cartas.Rows(0)(2).ToString()})
-        Assert.NotEqual("", cartas.Rows.Cast(Of Data.DataRow)().Single()(3).ToString())
+        Dim salva = cartas.Rows.Cast(Of Data.DataRow)().Single()
+        Assert.Equal({"1", "135", Controle.ToString(), TesteSefaz.Cnpj}, {salva(0).ToString(), salva(1).ToString(), salva(2).ToString(), salva(3).ToString()})
+        Assert.NotEqual("", salva(4).ToString())
         Assert.Single(Arquivos("9 - CCe"), Function(f) f.Contains(Chave))
     End Sub
 
