@@ -51,6 +51,8 @@ Public Class FrmCadProdutos
     End Sub
 
     Private Sub FrmCadProdutos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Mono needs the choice of these lists written to the record (EscolhaDaLista).
+        GravaEscolha(UComercializacaoCadItensNFeComboBox)
         Try
             Me.TAB_ESTOQUETableAdapter.Fill(Me.DadosNFeDataSet.TAB_ESTOQUE)
 
@@ -98,17 +100,5 @@ Public Class FrmCadProdutos
         If Result = vYes Then
             excluir()
         End If
-    End Sub
-
-    ' Mono's ComboBox raises no TextChanged when an item is chosen in an empty box, and keeps its old choice when a
-    ' record shows an empty value: write the choice to the record, and drop the old one.
-    Private Sub Lista_SelectedIndexChanged(sender As Object, e As EventArgs) Handles UComercializacaoCadItensNFeComboBox.SelectedIndexChanged
-        Dim lista As ComboBox = sender
-        If lista.SelectedIndex <> -1 Then lista.DataBindings(0).WriteValue()
-    End Sub
-
-    Private Sub Lista_TextChanged(sender As Object, e As EventArgs) Handles UComercializacaoCadItensNFeComboBox.TextChanged
-        Dim lista As ComboBox = sender
-        If lista.Text = "" AndAlso lista.SelectedIndex <> -1 Then lista.SelectedIndex = -1
     End Sub
 End Class

@@ -26,6 +26,9 @@ Partial Public Class FrmCadastroProdutos
     End Sub
 
     Private Sub FrmCadastroProdutos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Mono needs the choice of these lists written to the record (EscolhaDaLista).
+        GravaEscolha(UComercializacaoCadItensNFeComboBox)
+        GravaEscolha(UTributacaoCadItensNFeComboBox)
         'Carrega Dataset
         Me.CadastroItens_NFeTableAdapter.FillDesc(Me.DadosNFeDataSet.CadastroItens_NFe)
 
@@ -158,17 +161,5 @@ Partial Public Class FrmCadastroProdutos
         If e.KeyCode = Keys.Escape Then
             Me.Close()
         End If
-    End Sub
-
-    ' Mono's ComboBox raises no TextChanged when an item is chosen in an empty box, and keeps its old choice when a
-    ' record shows an empty value: write the choice to the record, and drop the old one.
-    Private Sub Lista_SelectedIndexChanged(sender As Object, e As EventArgs) Handles UComercializacaoCadItensNFeComboBox.SelectedIndexChanged, UTributacaoCadItensNFeComboBox.SelectedIndexChanged
-        Dim lista As ComboBox = sender
-        If lista.SelectedIndex <> -1 Then lista.DataBindings(0).WriteValue()
-    End Sub
-
-    Private Sub Lista_TextChanged(sender As Object, e As EventArgs) Handles UComercializacaoCadItensNFeComboBox.TextChanged, UTributacaoCadItensNFeComboBox.TextChanged
-        Dim lista As ComboBox = sender
-        If lista.Text = "" AndAlso lista.SelectedIndex <> -1 Then lista.SelectedIndex = -1
     End Sub
 End Class

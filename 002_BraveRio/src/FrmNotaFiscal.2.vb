@@ -24,17 +24,14 @@ Partial Public Class FrmNotaFiscal
     InitializeComponent()
 
     ' Adicione qualquer inicialização após a chamada InitializeComponent().
-    ' Mono's ComboBox raises no TextChanged when an item is chosen, and keeps its old choice when a
-    ' record shows an empty value: write the choice to the record, and drop the old one.
+    ' Mono needs each bound list's choice written to the record (EscolhaDaLista).
     Dim pilha As New Stack(Of Control)({Me})
     While pilha.Count > 0
       For Each controle As Control In pilha.Pop().Controls
         pilha.Push(controle)
         Dim lista = TryCast(controle, ComboBox)
         If lista Is Nothing OrElse lista.DataBindings.Count = 0 Then Continue For
-        Dim escolha = lista.DataBindings(0)
-        AddHandler lista.SelectedIndexChanged, Sub() If lista.SelectedIndex <> -1 Then escolha.WriteValue()
-        AddHandler lista.TextChanged, Sub() If lista.Text = "" AndAlso lista.SelectedIndex <> -1 Then lista.SelectedIndex = -1
+        GravaEscolha(lista)
       Next
     End While
 

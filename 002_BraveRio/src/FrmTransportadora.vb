@@ -28,6 +28,8 @@ Public Class FrmTransportadora
         Me.BtnGravar.Enabled = False
     End Sub
     Private Sub FrmTransportadora_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Mono needs the choice of these lists written to the record (EscolhaDaLista).
+        GravaEscolha(UFCadTranspComboBox)
         Me.Transportadora_NFeTableAdapter.Fill(Me.DadosNFeDataSet.Transportadora_NFe)
         ' Fill changes the bound name text, whose TextChanged enables Gravar, so it is disabled
         ' afterwards.
@@ -70,17 +72,5 @@ Public Class FrmTransportadora
                 Me.Close()
             Case Else
         End Select
-    End Sub
-
-    ' Mono's ComboBox raises no TextChanged when an item is chosen in an empty box, and keeps its old choice when a
-    ' record shows an empty value: write the choice to the record, and drop the old one.
-    Private Sub Lista_SelectedIndexChanged(sender As Object, e As EventArgs) Handles UFCadTranspComboBox.SelectedIndexChanged
-        Dim lista As ComboBox = sender
-        If lista.SelectedIndex <> -1 Then lista.DataBindings(0).WriteValue()
-    End Sub
-
-    Private Sub Lista_TextChanged(sender As Object, e As EventArgs) Handles UFCadTranspComboBox.TextChanged
-        Dim lista As ComboBox = sender
-        If lista.Text = "" AndAlso lista.SelectedIndex <> -1 Then lista.SelectedIndex = -1
     End Sub
 End Class
