@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 Imports BraveRio
 
-' Issue 10: the tools the invoice window opens (ERP sales, the IBGE table) and the customer
+' Issue 10: the tools the invoice window opens (ERP sales, the NCM lookup, the IBGE table) and the customer
 ' register's Receita Federal lookup, driven as the user does.
 <Collection("DadosNFe sozinho")>
 Public Class FerramentasNotaTests
@@ -58,6 +58,29 @@ Public Class FerramentasNotaTests
                 nota.ButtonBuscarVendas.PerformClick()
             End Sub)
         Assert.Contains(cliente, clientes)
+    End Sub
+
+    ' Two NCMs without Ex, as most are. A search by description shows one; the other's code, typed next,
+    ' matches no description, so the window searches by code, and Enter on the grid puts that code on the item.
+    <Fact>
+    Public Sub NcmFoundByCodeAfterADescriptionSearchGoesOnTheItem()
+        Dim marca = Janelas.Marca()
+        Janelas.Consulta("INSERT INTO IBPTAX_NFe (Codigo, Tipo, Descricao, NacionalFederal, ImportadosFederal, Estadual, Municipal) VALUES (87654321, 0, @p0, 13.45, 15.45, 18, 0), (87654322, 0, @p1, 13.45, 15.45, 18, 0)", "NCM A" & marca, "NCM B" & marca)
+        AbreNota("44555666000177", "NFe1", "10")
+        nota.NCMItensNFeTextBox.Text = ""
+        Dim fechou = False
+        Janelas.Durante(Of FrmNCM)(DialogResult.OK,
+            Sub(busca)
+                busca.TextBox1.Text = "NCM B" & marca
+                busca.TextBox1.Text = "87654321"
+                Janelas.Tecla(busca.IBPTAX_NFeDataGridView, Keys.Return)
+                ' A close refused would leave ShowDialog waiting: it fails the test instead.
+                fechou = Not busca.Visible
+                If Not fechou Then busca.DialogResult = DialogResult.Cancel
+            End Sub,
+            Sub() Janelas.Tecla(nota.NCMItensNFeTextBox, Keys.Enter))
+        Assert.True(fechou)
+        Assert.Equal("87654321", nota.NCMItensNFeTextBox.Text)
     End Sub
 
     <Fact>
