@@ -14,6 +14,8 @@ Partial Public Class FrmCadastroProdutos
         Me.Validate()
         Me.CadastroItensNFeBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.DadosNFeDataSet)
+        ' Mono's bindings miss the number the insert gives the new row; show the saved row again.
+        Me.CadastroItensNFeBindingSource.ResetBindings(False)
         BtnGravar.Enabled = False
     End Sub
 

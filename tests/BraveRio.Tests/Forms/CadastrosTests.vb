@@ -67,6 +67,9 @@ Public Class CadastrosTests
         Janelas.Digita(cadastro.NomeProdutoCadItensNFeTextBox, nome)
         Janelas.Respondendo(DialogResult.OK, Sub() cadastro.BtnGravar.PerformClick())
         Assert.Equal(String.Format("{0:7890000000000}", CInt(codigo)), Janelas.Consulta("SELECT cEANCadItensNFe FROM CadastroItens_NFe WHERE NomeProdutoCadItensNFe = @p0 AND cProdutoCadItensNFe = @p1", nome, CStr(codigo)))
+        ' The next Novo follows the number the saved product was given.
+        cadastro.BtnNovo.PerformClick()
+        Assert.Equal(CStr(CInt(Janelas.Consulta("SELECT ControleCadItensNFe FROM CadastroItens_NFe WHERE NomeProdutoCadItensNFe = @p0", nome)) + 1), cadastro.CProdutoCadItensNFeTextBox.Text)
         cadastro.BtnSair.PerformClick()
         Assert.True(cadastro.IsDisposed)
     End Sub
