@@ -145,7 +145,7 @@ Partial Public Class FrmCadastroProdutos
     Private Sub BtnLocalizar_Click(sender As Object, e As EventArgs) Handles BtnLocalizar.Click
         ' ShowDialog blocks until the search form is hidden; Close then disposes the default
         ' instance so the next search builds a fresh form.
-        FrmConsultaProdutos.ShowDialog()
+        FrmConsultaProdutos.ShowDialog(Me)
         FrmConsultaProdutos.Close()
     End Sub
 

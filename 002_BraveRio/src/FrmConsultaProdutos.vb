@@ -13,7 +13,8 @@ Partial Public Class FrmConsultaProdutos
     ' The hidden, disabled Panel1 text boxes share the grid's BindingSource, so they hold the
     ' current row's values; the invoice (LançarItemNFe) reads them from there.
     Private Sub SelecionaProduto()
-        If FrmNotaFiscal.Visible = False Then
+        If CadastroItens_NFeBindingSource.Count = 0 Then Return
+        If TypeOf Owner Is FrmCadastroProdutos Then
             FrmCadastroProdutos.CadastroItensNFeBindingSource.Position = FrmCadastroProdutos.CadastroItensNFeBindingSource.Find("ControleCadItensNFe", ControleCadItensNFeTextBox.Text)
             FrmCadastroProdutos.LabelNomeProd.Text = CProdutoCadItensNFeTextBox.Text & "   " & NomeProdutoCadItensNFeTextBox.Text
         Else

@@ -56,9 +56,13 @@ Public Class BuscasTests
         Janelas.Digita(cadastro.NomeProdutoCadItensNFeTextBox, nome)
         Janelas.Respondendo(DialogResult.OK, Sub() cadastro.BtnGravar.PerformClick())
 
+        ' Opened again from the invoice window on a newer product, Localizar brings this one into the register.
         Janelas.Fecha(cadastro)
+        Janelas.Consulta("INSERT INTO CadastroItens_NFe (NomeProdutoCadItensNFe) VALUES ('OUTRO')")
+        Dim nota = Janelas.Padrao(Of FrmNotaFiscal)()
+        Janelas.Respondendo(DialogResult.OK, Sub() nota.Show())
+        nota.CadastroDeProdutosToolStripMenuItem.PerformClick()
         cadastro = Janelas.Padrao(Of FrmCadastroProdutos)()
-        cadastro.Show()
         Dim linhas = 0
         Janelas.Durante(Of FrmConsultaProdutos)(DialogResult.OK,
             Sub(busca)
@@ -70,6 +74,8 @@ Public Class BuscasTests
         Assert.Equal(1, linhas)
         Assert.Equal(nome, cadastro.NomeProdutoCadItensNFeTextBox.Text)
         Janelas.Fecha(cadastro)
+        Janelas.Respondendo(DialogResult.No, Sub() Janelas.Fecha(nota))
+        Janelas.Fecha(Janelas.Padrao(Of FrmPrincipalNFe)())
     End Sub
 
     <Fact>
@@ -145,6 +151,10 @@ Public Class BuscasTests
             nota.TextBoxProdutoFB.Text = nome
             Janelas.Durante(Of FrmConsultaProdutos)(DialogResult.OK,
                 Sub(busca)
+                    ' A search that finds nothing adds nothing.
+                    busca.TextBoxPesquisa.Text = "ZZZ" & nome
+                    Janelas.Tecla(busca.CadastroItens_NFeDataGridView, Keys.Return)
+                    Assert.Equal("", nota.NomeProdutoItensNFeTextBox.Text)
                     busca.TextBoxPesquisa.Text = nome.Substring(8)
                     Janelas.Tecla(busca.CadastroItens_NFeDataGridView, Keys.Return)
                 End Sub,
