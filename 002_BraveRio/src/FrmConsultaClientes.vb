@@ -9,6 +9,7 @@ Public Class FrmConsultaClientes
     ' row's values; the invoice (LancarCliente) reads them from there.
     Private Sub SelecionaCliente()
         If FrmNotaFiscal.Visible = False Then
+            FrmClientes.TAB_CLIENTETableAdapter.Fill(FrmClientes.DadosNFeDataSet.TAB_CLIENTE)
             FrmClientes.TABCLIENTEBindingSource.Position = FrmClientes.TABCLIENTEBindingSource.Find("ControleCliente", ControleClienteTextBox.Text)
             FrmClientes.LabelNomeDest.Text = ControleClienteTextBox.Text & "   " & NomeClienteTextBox.Text
         Else

@@ -30,10 +30,11 @@ Public Class BuscasTests
         Janelas.Digita(clientes.CNPJCadDestMaskedTextBox, "11222333000181")
         clientes.BtnGravar.PerformClick()
 
-        ' Opened again on the first record, Localizar finds the customer by name and Enter brings it back.
-        Janelas.Fecha(clientes)
-        clientes = Janelas.Padrao(Of FrmClientes)()
-        clientes.Show()
+        ' Moved by Pesquisa onto another customer, Localizar finds this one by name and Enter brings it back.
+        Dim outro = "OUTRO " & Janelas.Marca()
+        Janelas.Consulta("INSERT INTO TAB_CLIENTE (NomeCliente) VALUES (@p0)", outro)
+        clientes.TextBox1.Text = outro
+        clientes.Button1.PerformClick()
         Dim linhas = 0
         Janelas.Durante(Of FrmConsultaClientes)(DialogResult.OK,
             Sub(busca)
