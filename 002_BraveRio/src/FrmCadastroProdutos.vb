@@ -14,6 +14,8 @@ Partial Public Class FrmCadastroProdutos
         Me.Validate()
         Me.CadastroItensNFeBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.DadosNFeDataSet)
+        ' Mono's bindings miss the number the insert gives the new row; show the saved row again.
+        Me.CadastroItensNFeBindingSource.ResetBindings(False)
         BtnGravar.Enabled = False
     End Sub
 
@@ -143,7 +145,7 @@ Partial Public Class FrmCadastroProdutos
     Private Sub BtnLocalizar_Click(sender As Object, e As EventArgs) Handles BtnLocalizar.Click
         ' ShowDialog blocks until the search form is hidden; Close then disposes the default
         ' instance so the next search builds a fresh form.
-        FrmConsultaProdutos.ShowDialog()
+        FrmConsultaProdutos.ShowDialog(Me)
         FrmConsultaProdutos.Close()
     End Sub
 
