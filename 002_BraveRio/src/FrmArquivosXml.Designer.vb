@@ -324,6 +324,7 @@ Partial Class FrmArquivosXml
         Me.Controls.Add(Me.CnpjEmitenteMaskedTextBox)
         Me.Controls.Add(CnpjEmitenteLabel)
         Me.Font = New System.Drawing.Font("Segoe UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.KeyPreview = True
         Me.Name = "FrmArquivosXml"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Gerar Arquivos Contábeis"

@@ -839,6 +839,7 @@ Partial Class FrmCCe
         Me.Controls.Add(Me.TextoCorrecaoRichTextBox)
         Me.Controls.Add(Me.ControleCCeTextBox)
         Me.Font = New System.Drawing.Font("Segoe UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.KeyPreview = True
         Me.Name = "FrmCCe"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "FrmCCe"

@@ -685,6 +685,7 @@ Partial Class FrmConsultaDestinatarios
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.TextBoxPesquisa)
         Me.Font = New System.Drawing.Font("Segoe UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.KeyPreview = True
         Me.Name = "FrmConsultaDestinatarios"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "ConsultaDestinatarios"

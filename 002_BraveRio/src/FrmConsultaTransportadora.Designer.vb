@@ -634,6 +634,7 @@ Partial Class FrmConsultaTransportadora
         Me.Controls.Add(Me.Transportadora_NFeDataGridView)
         Me.Controls.Add(Me.Panel1)
         Me.Font = New System.Drawing.Font("Segoe UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.KeyPreview = True
         Me.Name = "FrmConsultaTransportadora"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "FrmConsultaTransportadora"

@@ -313,6 +313,7 @@ Partial Class FrmEnviaEmail
         Me.Controls.Add(Me.ComboBoxEnvEmail)
         Me.Controls.Add(Me.Panel4)
         Me.Controls.Add(Me.CnpjEmitenteMaskedTextBox)
+        Me.KeyPreview = True
         Me.Name = "FrmEnviaEmail"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "FrmEnviaEmail"

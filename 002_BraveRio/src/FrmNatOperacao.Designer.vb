@@ -285,6 +285,7 @@ Partial Class FrmNatOperacao
         Me.Controls.Add(Me.Panel4)
         Me.Controls.Add(Me.MenuStrip1)
         Me.Font = New System.Drawing.Font("Segoe UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.KeyPreview = True
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "FrmNatOperacao"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
