@@ -303,6 +303,9 @@ Partial Public Class FrmNotaFiscal
             If NCMItensNFeTextBox.Text = "" Then
                 FrmNCM.ShowDialog()
                 FrmNCM.Close()
+                ' Mono gives the box no focus back when the picker closes, so leaving it would not
+                ' look the picked NCM's rates up nor compute the item's taxes (LostFocus).
+                NCMItensNFeTextBox.Focus()
             End If
 
             KeyPreview = True

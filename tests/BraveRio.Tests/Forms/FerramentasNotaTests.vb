@@ -26,12 +26,14 @@ Public Class FerramentasNotaTests
         Threading.Thread.CurrentThread.CurrentCulture = cultura
     End Sub
 
-    ' The invoice window open on a new invoice of a new emitter (CNPJ given), as the user leaves it.
-    Private Function AbreNota(cnpj As String, id As String, total As String) As FrmNotaFiscal
+    ' The invoice window open on a new invoice of a new emitter (CNPJ given), as the user leaves it; with a
+    ' value, on its one item of that value.
+    Private Function AbreNota(cnpj As String, id As String, total As String, Optional item As Decimal = 0) As FrmNotaFiscal
         Dim nome = "EMPRESA " & Janelas.Marca()
         Janelas.Consulta("INSERT INTO Emitente_NFe (CnpjEmitente, NomeEmitente, UFEmitente, RegimeContabilCRTEmitente, IdCertEmitente) VALUES (@p0, @p1, 'PA', '3', '')", cnpj, nome)
         Dim emitente = CInt(Janelas.Consulta("SELECT ControleEmitente FROM Emitente_NFe WHERE NomeEmitente = @p0", nome))
         Janelas.Consulta("INSERT INTO Cabecalho_NFe (NumeroNFeCab, IdNFeCab, ControleEmitNFeCab, NomeDestNFeCab, ModFreteTranspNFeCab, TipoAmbienteNFeCab, PendenteNFeCab, AutorizadaNFeCab, vNotaFiscalNFeCab) VALUES (1, @p0, @p1, 'CLIENTE', '9 - Sem Frete.', '2 - HOMOLOGAÇÃO', 1, 0, @p2)", id, emitente, total)
+        If item > 0 Then Janelas.Consulta("INSERT INTO Itens_NFe (ControleNFeCabItensNFe, nItemNFe, vProdutosItensNFe) SELECT ControleNFeCab, 1, @p1 FROM Cabecalho_NFe WHERE IdNFeCab = @p0", id, item)
         Global.BraveRio.My.MySettings.Default.EmitenteUltimo = emitente
         nota = Janelas.Padrao(Of FrmNotaFiscal)()
         Janelas.Respondendo(DialogResult.OK, Sub() nota.Show())
@@ -81,6 +83,25 @@ Public Class FerramentasNotaTests
             Sub() Janelas.Tecla(nota.NCMItensNFeTextBox, Keys.Enter))
         Assert.True(fechou)
         Assert.Equal("87654321", nota.NCMItensNFeTextBox.Text)
+    End Sub
+
+    ' Issue 22: leaving the NCM box after the pick gives the item the taxes of that NCM's rates, here the
+    ' state's 18% (the last rate the settings count) of 593,67.
+    <Fact>
+    Public Sub NcmPickedGivesTheItemItsTaxesOnLeavingTheBox()
+        Dim marca = Janelas.Marca()
+        Janelas.Consulta("INSERT INTO IBPTAX_NFe (Codigo, Tipo, Descricao, NacionalFederal, ImportadosFederal, Estadual, Municipal) VALUES (61091000, 0, @p0, 13.45, 15.45, 18, 0)", "CAMISETAS " & marca)
+        AbreNota("44555666000177", "NFe" & marca, "593,67", 593.67D)
+        nota.CheckBoxGeraTributo.Checked = True
+        nota.NCMItensNFeTextBox.Focus()
+        Janelas.Durante(Of FrmNCM)(DialogResult.OK,
+            Sub(busca)
+                busca.TextBox1.Text = "CAMISETAS " & marca
+                Janelas.Tecla(busca.IBPTAX_NFeDataGridView, Keys.Return)
+            End Sub,
+            Sub() Janelas.Tecla(nota.NCMItensNFeTextBox, Keys.Enter))
+        nota.VTotalTribItensNFeTextBox.Focus()
+        Assert.Equal(106.86D, CDec(CType(nota.Itens_NFeBindingSource.Current, Data.DataRowView)("vTotalTribItensNFe")))
     End Sub
 
     <Fact>
