@@ -428,6 +428,9 @@ Partial Public Class FrmNotaFiscal
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        ' Ler Xml Direto leaves the window open but hidden, and Mono's ShowDialog disables every open window, the
+        ' dialog too when it is one of them: closing it first shows a fresh one, as Ler Xml Direto does.
+        LerXml.Close()
         LerXml.ShowDialog()
         LerXml.Close()
 

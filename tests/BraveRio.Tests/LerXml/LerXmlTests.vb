@@ -3,6 +3,7 @@ Imports BraveRio
 
 ' Issue 10: "Ler Xml Direto" in the invoice window reads the invoice's signed XML in LerXml; when its total
 ' differs from the invoice's, Ok in MensagemDivergencia puts the XML's totals on the invoice, and Gravar saves them.
+' Issue 17: after Cancelar there, Ler Xml opens the window enabled.
 <Collection("DadosNFe")>
 Public Class LerXmlTests
 
@@ -22,6 +23,14 @@ Public Class LerXmlTests
         Try
             FechaMensagens.Durante(Sub() tela.Show())
             Janelas.NaFrente(tela.Button6)
+            Janelas.Durante(Of MensagemDivergencia)(DialogResult.OK, Sub(aviso) aviso.Button2.PerformClick(), Sub() tela.Button6.PerformClick())
+            Dim habilitada = False
+            Janelas.Durante(Of LerXml)(DialogResult.OK,
+                Sub(ler)
+                    habilitada = ler.Enabled
+                    ler.DialogResult = DialogResult.Cancel
+                End Sub, Sub() tela.Button5.PerformClick())
+            Assert.True(habilitada)
             Janelas.Durante(Of MensagemDivergencia)(DialogResult.OK, Sub(aviso) aviso.Button1.PerformClick(), Sub() tela.Button6.PerformClick())
             FechaMensagens.Durante(Sub() tela.BtnGravar.PerformClick())
         Finally
