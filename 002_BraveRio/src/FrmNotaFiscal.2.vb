@@ -57,8 +57,10 @@ Partial Public Class FrmNotaFiscal
     CarregaDadosAtual()
     ConsultaDestinatario()
     ConsultaProdutos()
-    ' Under Mono the searches above, opened while the options window is hidden, leave this window disabled.
+    ' Mono's ShowDialog disables every open window and enables them again only when the dialog is closed; the
+    ' options window ends hidden, so this window and the main one stay disabled.
     Me.Enabled = True
+    FrmPrincipalNFe.Enabled = True
   End Sub
   Private Sub AbreOpçõesNota()
     FrmOpcoesTipoNota.ShowDialog()

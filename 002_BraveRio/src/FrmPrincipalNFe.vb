@@ -1,12 +1,13 @@
 ''' <summary>
-''' Main window: shows the current company (the last one used, My.Settings.EmitenteUltimo) and
-''' opens the other windows from its menu. The child windows read the company from
+''' Main window: shows the current company (the last one used, My.Settings.EmitenteUltimo, read
+''' again each time the window shows, as the invoice window may have changed it) and opens the other
+''' windows from its menu. The child windows read the company from
 ''' CnpjEmitenteMaskedTextBox and ControleEmitenteTextBox, and FrmConsultaNFe reads
 ''' PictureBox12.Enabled: enabled opens the chosen invoice, disabled starts a correction letter.
 ''' </summary>
 Public Class FrmPrincipalNFe
 
-    Private Sub FrmPrincipalNFe_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmPrincipalNFe_Load(sender As Object, e As EventArgs) Handles MyBase.Load, MyBase.VisibleChanged
         Try
             Me.Emitente_NFeTableAdapter.FillControle(Me.DadosNFeDataSet.Emitente_NFe, My.Settings.EmitenteUltimo)
         Catch ex As Exception
