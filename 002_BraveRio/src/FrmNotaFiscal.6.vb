@@ -121,6 +121,7 @@ Partial Public Class FrmNotaFiscal
             'especificando tipo de leitura quando houver acento.
             'gravando arquivo em PDF no HD
 
+            Directory.CreateDirectory(FilePdf & "\Pdf\")
             Dim writeStream As New System.IO.FileStream(FilePdf & "\Pdf\" & IdNFeCabTextBox.Text & ".Pdf",
                                                         IO.FileMode.Create, IO.FileAccess.Write)
             ReadWriteStream(reader.BaseStream, writeStream)

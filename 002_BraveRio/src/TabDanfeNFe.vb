@@ -31,7 +31,7 @@ Public Class TabDanfeNFe
         ' Resolved against the current working directory, so the folder depends on where the
         ' process was started.
         Dim File As String = System.IO.Directory.GetCurrentDirectory & "\" & Cnpj & "\"
-        Dim FilePdf As String = File & "PDF\"
+        Dim FilePdf As String = File & "Pdf\"
         Try
             Dim lr As LocalReport = Me.ReportViewer1.LocalReport
             Dim deviceInfo As String = ""
@@ -41,8 +41,8 @@ Public Class TabDanfeNFe
             Dim streams As String() = Nothing
             Dim Warnings As Warning() = Nothing
             Dim bytes As Byte() = lr.Render("PDF", deviceInfo, mimeType, encoding, filenameExtension, streams, Warnings)
-            ' The PDF folder must already exist. FileMode.Create overwrites any earlier file with
-            ' the same access key.
+            ' FileMode.Create overwrites any earlier file with the same access key.
+            Directory.CreateDirectory(FilePdf)
             Using fs As New System.IO.FileStream(FilePdf & "\" & FrmNotaFiscal.ChaveNFeInfoProtTextBox.Text & ".Pdf", IO.FileMode.Create)
                 fs.Write(bytes, 0, bytes.Length)
                 Dim caminhoPdfDanfe As String = FilePdf & "\" & FrmNotaFiscal.ChaveNFeInfoProtTextBox.Text & ".Pdf"

@@ -51,7 +51,7 @@ Public Class RelatoriosTests
     <Fact>
     Public Sub DanfePdfIsSavedUnderTheCompanysPdfFolder()
         Dim pasta = Path.Combine(Path.GetTempPath(), "danfe-" & nota.Marca)
-        Directory.CreateDirectory(Path.Combine(pasta, NotaDeTeste.Cnpj, "PDF"))
+        Directory.CreateDirectory(pasta)
         Dim antes = Directory.GetCurrentDirectory()
         Directory.SetCurrentDirectory(pasta)
         Try
@@ -69,7 +69,7 @@ Public Class RelatoriosTests
             Directory.SetCurrentDirectory(antes)
         End Try
 
-        Dim pdf = TextoDoPdf(Path.Combine(pasta, NotaDeTeste.Cnpj, "PDF", nota.Chave & ".Pdf"))
+        Dim pdf = TextoDoPdf(Path.Combine(pasta, NotaDeTeste.Cnpj, "Pdf", nota.Chave & ".Pdf"))
         Directory.Delete(pasta, True)
         Assert.Contains("NomeEmitente: Empresa " & nota.Marca, pdf)
         Assert.Contains("nProtocoloInfoProt: " & nota.Protocolo, pdf)
@@ -101,11 +101,10 @@ Public Class RelatoriosTests
 
     <Fact>
     Public Sub WebDanfePdfIsMadeFromTheAuthorizedXml()
-        ' The authorized nfeProc where the authorization leaves it (AutorizacaoNFe), and the company's Pdf folder.
+        ' The authorized nfeProc where the authorization leaves it (AutorizacaoNFe).
         Dim pasta = Path.Combine(Path.GetTempPath(), "webdanfe-" & nota.Marca)
         Dim autorizadas = Path.Combine(pasta, NotaDeTeste.Cnpj, "Xml", "5 - Autorizadas", "Mês " & Date.Now.ToString("MM-yyyy"))
         Directory.CreateDirectory(autorizadas)
-        Directory.CreateDirectory(Path.Combine(pasta, NotaDeTeste.Cnpj, "Pdf"))
         File.WriteAllText(Path.Combine(autorizadas, "NFe" & nota.Chave & ".xml"),
             "<?xml version=""1.0"" encoding=""UTF-8""?><nfeProc versao=""4.00"" xmlns=""http://www.portalfiscal.inf.br/nfe""><NFe><infNFe Id=""NFe" & nota.Chave &
             """ versao=""4.00""><ide><natOp>Venda</natOp><mod>55</mod><serie>1</serie><nNF>" & nota.Numero & "</nNF></ide><emit><CNPJ>" & NotaDeTeste.Cnpj &
