@@ -84,7 +84,7 @@ Public Class FrmArquivosXml
             Dim Mes_Ano As String = mes + "-" + ano
             Dim Caminho As String = diretorio + "Xml" + "\" & Me.ComboBoxXmls.Text & "\" & "Mês" & " " & Mes_Ano
             ' The folder path opens in the shell. Any failure is ignored silently.
-            Process.Start(Caminho)
+            Abre(Caminho)
         Catch ex As Exception
 
         End Try

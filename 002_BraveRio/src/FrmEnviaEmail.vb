@@ -155,7 +155,7 @@ Public Class FrmEnviaEmail
             ' With this setting off the button does nothing.
             If My.Settings.ImprimirDanfeDoPdf = True Then
                 CaminhoPdf = CaminhoAplicacao + "\Pdf\" & IdNFeCabTextBox.Text & ".Pdf"
-                System.Diagnostics.Process.Start(CaminhoPdf)
+                Abre(CaminhoPdf)
 
             End If
 

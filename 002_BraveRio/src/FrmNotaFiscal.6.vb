@@ -738,7 +738,7 @@ Partial Public Class FrmNotaFiscal
             ' Paths are relative to the process's current directory and the emitter's CNPJ, so
             ' they depend on where the program was started.
             Dim Diretorios As String = System.IO.Directory.GetCurrentDirectory & "\" & cnpj & "\"
-            System.Diagnostics.Process.Start(Diretorios & "Xml\4 - Enviados" & IdNFeCabTextBox.Text & ".Xml")
+            Abre(Diretorios & "Xml\4 - Enviados" & IdNFeCabTextBox.Text & ".Xml")
         Catch ex As Exception
             ' Any failure to open the file is reported as the invoice not having been sent yet.
             MessageBox.Show("Nota ainda não Enviada " & ex.Message, "Mensagem!", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -749,14 +749,14 @@ Partial Public Class FrmNotaFiscal
     Private Sub PastaDoXmlToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PastaDoXmlToolStripMenuItem.Click
         Dim cnpj As String = CnpjEmitenteTextBox.Text
         Dim Diretorios As String = System.IO.Directory.GetCurrentDirectory & "\" & cnpj & "\"
-        System.Diagnostics.Process.Start(Diretorios & "Xml\")
+        Abre(Diretorios & "Xml\")
 
     End Sub
 
     Private Sub PastaDoPdfToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PastaDoPdfToolStripMenuItem.Click
         Dim cnpj As String = CnpjEmitenteTextBox.Text
         Dim Diretorios As String = System.IO.Directory.GetCurrentDirectory & "\" & cnpj & "\"
-        System.Diagnostics.Process.Start(Diretorios & "Pdf\")
+        Abre(Diretorios & "Pdf\")
 
     End Sub
 

@@ -87,7 +87,7 @@ Partial Public Class FrmNotaFiscal
     Private Sub ImprimirDanfeOnlineToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ImprimirDanfeOnlineToolStripMenuItem.Click
         ' The site is opened before the key goes to the clipboard. Clipboard.SetText throws on an
         ' empty key or a busy clipboard, and the catch ignores this so the browser still opens.
-        Process.Start("https://www.fsist.com.br/")
+        Abre("https://www.fsist.com.br/")
         ' copia para area de transferencia para colar onde quiser
         Try
 

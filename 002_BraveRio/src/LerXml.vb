@@ -894,7 +894,7 @@ Public Class LerXml
 
         ' The shell opens the file with the program associated with .xml. The path is built
         ' exactly as in the readers.
-        Process.Start(Processar_xml & "Xml\" & "3 - Gerados Assinados e Validados\" & FrmNotaFiscal.IdNFeCabTextBox.Text & "\LineAss.xml")
+        Abre(Processar_xml & "Xml\" & "3 - Gerados Assinados e Validados\" & FrmNotaFiscal.IdNFeCabTextBox.Text & "\LineAss.xml")
 
     End Sub
 
@@ -918,7 +918,7 @@ Public Class LerXml
         Dim Processar_xml As String = Diretorio & "\" & CnpjEmitente & "\"
 
         ' Passing a folder path to the shell opens that folder in a window.
-        Process.Start(Processar_xml & "Xml\" & "3 - Gerados Assinados e Validados\" & FrmNotaFiscal.IdNFeCabTextBox.Text)
+        Abre(Processar_xml & "Xml\" & "3 - Gerados Assinados e Validados\" & FrmNotaFiscal.IdNFeCabTextBox.Text)
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click

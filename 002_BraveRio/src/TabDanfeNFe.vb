@@ -46,7 +46,7 @@ Public Class TabDanfeNFe
             Using fs As New System.IO.FileStream(FilePdf & "\" & FrmNotaFiscal.ChaveNFeInfoProtTextBox.Text & ".Pdf", IO.FileMode.Create)
                 fs.Write(bytes, 0, bytes.Length)
                 Dim caminhoPdfDanfe As String = FilePdf & "\" & FrmNotaFiscal.ChaveNFeInfoProtTextBox.Text & ".Pdf"
-                Process.Start(caminhoPdfDanfe)
+                Abre(caminhoPdfDanfe)
                 Me.Close()
             End Using
         Catch ex As Exception

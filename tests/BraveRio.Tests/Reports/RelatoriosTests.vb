@@ -62,7 +62,7 @@ Public Class RelatoriosTests
             Dim tela = Padrao(Of TabDanfeNFe)()
             Assert.True(tela.Visible)
             Dim visto = Mostra(tela)
-            FechaMensagens.Durante(Sub() Campo(Of Button)(tela, "Button1").PerformClick())
+            Assert.Empty(FechaMensagens.Durante(Sub() Campo(Of Button)(tela, "Button1").PerformClick()))
             If Not tela.IsDisposed Then tela.Close()
             Assert.Equal(nota.Protocolo, visto("Status").Single()("nProtocoloInfoProt"))
         Finally
