@@ -261,7 +261,7 @@ Partial Class FrmCCe
         '
         Me.DadosNFeDataSet.DataSetName = "DadosNFeDataSet"
         Me.DadosNFeDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
-        'Mono's Close validates every bound box, disabled ones too, and a blank number or date box cancels it: the number and date boxes a record may leave blank are bound through DataBindings.Add(..., formattingEnabled, OnPropertyChanged) (Mono's Binding constructor drops formattingEnabled), so a blank is left unparsed.
+        'Mono's Close validates every bound box, disabled ones too, and a blank number box cancels it: the number boxes a record may leave blank are bound through DataBindings.Add(..., formattingEnabled, OnPropertyChanged) (Mono's Binding constructor drops formattingEnabled), so a blank is left unparsed. The date box stays bound on validation: Mono reads a blank date as 0001-01-01, which on change it would write into the new letter that Novo clears it for.
         '
         'ControleCCeTextBox
         '
@@ -519,7 +519,7 @@ Partial Class FrmCCe
         '
         'DhRecbtoCCeMaskedTextBox
         '
-        Me.DhRecbtoCCeMaskedTextBox.DataBindings.Add("Text", Me.CCe_NFeBindingSource, "DhRecbtoCCe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged)
+        Me.DhRecbtoCCeMaskedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CCe_NFeBindingSource, "DhRecbtoCCe", True))
         Me.DhRecbtoCCeMaskedTextBox.Location = New System.Drawing.Point(131, 68)
         Me.DhRecbtoCCeMaskedTextBox.Name = "DhRecbtoCCeMaskedTextBox"
         Me.DhRecbtoCCeMaskedTextBox.Size = New System.Drawing.Size(116, 23)

@@ -90,6 +90,8 @@ Partial Public Class FrmConsultaNFe
                 Else
                     ' This is reached only when none of the five status buttons above is checked.
                     FrmCCe.Show()
+                    ' A new letter (Novo): the one filled below, which Gravar and Enviar keep and send.
+                    FrmCCe.ButtonNovaNFe.PerformClick()
                     FrmCCe.ControleNFeCabCCeTextBox.Text = ControleNFeCabTextBox.Text
                     ' The event sequence number is always set to 1 here.
                     FrmCCe.SeqEventoCCeTextBox.Text = 1

@@ -188,6 +188,7 @@ Public Class NotaFiscalSefazTests
                 For Each texto In {"Peso bruto correto: 12,5 kg", "Volumes corretos: 3 caixas"}
                     Clica(carta, "ButtonNovaNFe")
                     NaJanela(Of RichTextBox)(carta, "TextoCorrecaoRichTextBox").Text = texto
+                    Clica(carta, "BtnGravar")
                     textos.AddRange(Mensagens.Respondendo(Sub() Clica(carta, "BtnEnviar")))
                 Next
             End Sub)
@@ -203,7 +204,8 @@ Public Class NotaFiscalSefazTests
         Assert.Equal(2, Arquivos("9 - CCe").Count(Function(f) f.Contains(Chave)))
     End Sub
 
-    ' The same job from the main window: its menu opens the invoice list, Enter on the invoice opens FrmCCe.
+    ' The same job from the main window: its menu opens the invoice list, Enter on the invoice opens FrmCCe on a
+    ' letter filled for it; the letter sent is kept and printed.
     <Fact>
     Public Sub CartaDeCorrecaoPeloMenuPrincipal()
         Nota(True, aberta:=False)
@@ -214,9 +216,9 @@ Public Class NotaFiscalSefazTests
         lista.Cabecalho_NFeBindingSource.Position = lista.Cabecalho_NFeBindingSource.Find("ControleNFeCab", Controle)
         Janelas.Tecla(lista.Cabecalho_NFeDataGridView, Keys.Enter)
         Dim carta As FrmCCe = Padrao("FrmCCe")
-        Clica(carta, "ButtonNovaNFe")
         carta.TextoCorrecaoRichTextBox.Text = "Peso bruto correto: 12,5 kg"
         Dim textos = Mensagens.Respondendo(Sub() Clica(carta, "BtnEnviar"))
+        Dim impressa = Mostrado(Sub() Clica(carta, "Button1"))
         carta.Dispose()
         principal.Dispose()
 
@@ -229,6 +231,7 @@ Public Class NotaFiscalSefazTests
         Assert.Equal({"1", "135", Controle.ToString(), TesteSefaz.Cnpj}, {salva(0).ToString(), salva(1).ToString(), salva(2).ToString(), salva(3).ToString()})
         Assert.NotEqual("", salva(4).ToString())
         Assert.Single(Arquivos("9 - CCe"), Function(f) f.Contains(Chave))
+        Assert.Equal({"NFe" & Chave, "Peso bruto correto: 12,5 kg"}, {impressa("CabNFe").Single()("IdNFeCab"), impressa("CCeNFe").Single()("TextoCorrecao")})
     End Sub
 
     <Fact>
