@@ -2346,8 +2346,8 @@ Partial Class FrmConsultaNFe
         '
         'Itens_NFeBindingSource
         '
-        Me.Itens_NFeBindingSource.DataMember = "Cabecalho_NFe_Itens_NFe"
         Me.Itens_NFeBindingSource.DataSource = Me.Cabecalho_NFeBindingSource
+        Me.Itens_NFeBindingSource.DataMember = "Cabecalho_NFe_Itens_NFe"
         '
         'Itens_NFeDataGridView
         '

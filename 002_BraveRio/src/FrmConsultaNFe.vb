@@ -62,6 +62,8 @@ Partial Public Class FrmConsultaNFe
             Me.Emitente_NFeTableAdapter.FillControle(Me.DadosNFeDataSet.Emitente_NFe, My.Settings.EmitenteUltimo)
             Me.Cabecalho_NFeTableAdapter.FillControleeMITENTE(Me.DadosNFeDataSet.Cabecalho_NFe, My.Settings.EmitenteUltimo)
             Me.Itens_NFeTableAdapter.Fill(Me.DadosNFeDataSet.Itens_NFe)
+            ' Mono maps a grid's columns only when it is bound: bind the items grid again now that its list holds rows.
+            Itens_NFeDataGridView.DataSource = Nothing : Itens_NFeDataGridView.DataSource = Itens_NFeBindingSource
             ' This reads a bound text box, so it must come after the fills that populate it.
             LabelEmpresa.Text = NomeEmitNFeCabTextBox.Text
         Catch ex As Exception

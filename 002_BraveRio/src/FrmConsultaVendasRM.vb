@@ -29,6 +29,8 @@ Partial Public Class FrmConsultaVendasRM
         Me.TAB_VENDA_PRODUTOSTableAdapter.Fill(Me.DadosNFeDataSet.TAB_VENDA_PRODUTOS)
         Me.TAB_VENDATableAdapter.Fill(Me.DadosNFeDataSet.TAB_VENDA)
         TAB_VENDABindingSource.ResetBindings(True)
+        ' Mono maps a grid's columns only when it is bound: bind the items grid again now that its list holds rows.
+        TAB_VENDA_PRODUTOSDataGridView.DataSource = Nothing : TAB_VENDA_PRODUTOSDataGridView.DataSource = TAB_VENDA_PRODUTOSBindingSource
 
     End Sub
 

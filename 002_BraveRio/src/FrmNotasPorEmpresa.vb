@@ -21,6 +21,8 @@ Public Class FrmNotasPorEmpresa
         Emitente_NFeTableAdapter.Fill(DadosNFeDataSet.Emitente_NFe)
         Cabecalho_NFeTableAdapter.Fill(DadosNFeDataSet.Cabecalho_NFe)
         Itens_NFeTableAdapter.Fill(DadosNFeDataSet.Itens_NFe)
+        ' Mono maps a grid's columns only when it is bound: bind the invoices grid again now that its list holds rows.
+        Cabecalho_NFeDataGridView.DataSource = Nothing : Cabecalho_NFeDataGridView.DataSource = Cabecalho_NFeBindingSource
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click

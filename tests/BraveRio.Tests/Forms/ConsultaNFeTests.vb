@@ -34,4 +34,32 @@ Public Class ConsultaNFeTests
         End Try
     End Sub
 
+    ' Issue 19: the items grid shows the items of the invoice chosen.
+    <Fact>
+    Public Sub ItemsGridShowsTheChosenInvoicesItems()
+        Call New SQLServer2014().criarTabelaeCampos()
+        Janelas.Consulta("INSERT INTO Emitente_NFe (CnpjEmitente, NomeEmitente) VALUES ('44555666000177', @p0)", "EMITENTE " & Janelas.Marca())
+        Dim emitente = CInt(Janelas.Consulta("SELECT MAX(ControleEmitente) FROM Emitente_NFe"))
+        For Each produto In {"PRODUTO A", "PRODUTO B"}
+            Janelas.Consulta("INSERT INTO Cabecalho_NFe (ControleEmitNFeCab, NomeDestNFeCab, vNotaFiscalNFeCab, PendenteNFeCab, AutorizadaNFeCab, DenegadaNFeCab, RejeitadaNFeCab, CanceladaNFeCab, InultilizadaNFeCab) VALUES (@p0, @p1, 1, 1, 0, 0, 0, 0, 0)", emitente, produto)
+            Janelas.Consulta("INSERT INTO Itens_NFe (ControleNFeCabItensNFe, NomeProdutoItensNFe) VALUES ((SELECT MAX(ControleNFeCab) FROM Cabecalho_NFe), @p0)", produto)
+        Next
+        Dim anterior = Global.BraveRio.My.MySettings.Default.EmitenteUltimo
+        Global.BraveRio.My.MySettings.Default.EmitenteUltimo = emitente
+        Try
+            Dim consulta = Janelas.Padrao(Of FrmConsultaNFe)()
+            consulta.Show()
+            For Each produto In {"PRODUTO A", "PRODUTO B"}
+                consulta.Cabecalho_NFeBindingSource.Position = consulta.Cabecalho_NFeBindingSource.Find("NomeDestNFeCab", produto)
+                Assert.Equal(produto, consulta.Itens_NFeDataGridView.Rows(0).Cells(consulta.DataGridViewTextBoxColumn28.Index).Value)
+            Next
+            Janelas.Fecha(consulta)
+        Finally
+            Global.BraveRio.My.MySettings.Default.EmitenteUltimo = anterior
+            Janelas.Consulta("DELETE FROM Itens_NFe WHERE ControleNFeCabItensNFe IN (SELECT ControleNFeCab FROM Cabecalho_NFe WHERE ControleEmitNFeCab = @p0)", emitente)
+            Janelas.Consulta("DELETE FROM Cabecalho_NFe WHERE ControleEmitNFeCab = @p0", emitente)
+            Janelas.Consulta("DELETE FROM Emitente_NFe WHERE ControleEmitente = @p0", emitente)
+        End Try
+    End Sub
+
 End Class

@@ -38,15 +38,22 @@ Public Class FerramentasNotaTests
         Return nota
     End Function
 
+    ' Each sale chosen shows its items (issue 19).
     <Fact>
-    Public Sub ErpSalesListShowsTheSales()
-        Dim cliente = "CLIENTE " & Janelas.Marca()
-        Janelas.Consulta("INSERT INTO TAB_VENDA (NomeCliVenda, ItemVenda) VALUES (@p0, 1)", cliente)
+    Public Sub ErpSalesListShowsTheSalesAndTheirItems()
+        Dim clientes = {"CLIENTE A" & Janelas.Marca(), "CLIENTE B" & Janelas.Marca()}
+        For Each cliente In clientes
+            Janelas.Consulta("INSERT INTO TAB_VENDA (NomeCliVenda, ItemVenda) VALUES (@p0, 1)", cliente)
+            Janelas.Consulta("INSERT INTO TAB_VENDA_PRODUTOS (PedidoVendaProduto, ProdutoProd, QuantidadeProd) VALUES ((SELECT MAX(PedidoVenda) FROM TAB_VENDA), @p0, 1)", cliente)
+        Next
         AbreNota("44555666000177", "NFe2", "10")
-        Dim clientes As New List(Of String)
+        Dim itens As New List(Of Object)
         Janelas.Durante(Of FrmConsultaVendasRM)(DialogResult.OK,
             Sub(vendas)
-                clientes.AddRange(vendas.DadosNFeDataSet.TAB_VENDA.Select(Function(v) v.NomeCliVenda))
+                For Each cliente In clientes
+                    vendas.TAB_VENDABindingSource.Position = vendas.TAB_VENDABindingSource.Find("NomeCliVenda", cliente)
+                    itens.Add(vendas.TAB_VENDA_PRODUTOSDataGridView.Rows(0).Cells(vendas.DataGridViewTextBoxColumn41.Index).Value)
+                Next
                 ' Its Sair (Close) ends the dialog; a Close that Mono refuses raises no FormClosed.
                 Dim fechou = False
                 AddHandler vendas.FormClosed, Sub() fechou = True
@@ -57,7 +64,7 @@ Public Class FerramentasNotaTests
                 Janelas.NaFrente(nota.ButtonBuscarVendas)
                 nota.ButtonBuscarVendas.PerformClick()
             End Sub)
-        Assert.Contains(cliente, clientes)
+        Assert.Equal(clientes, itens)
     End Sub
 
     ' Two NCMs without Ex, as most are. A search by description shows one; the other's code, typed next,

@@ -25,4 +25,29 @@ Public Class NotasPorEmpresaTests
         End Try
     End Sub
 
+    ' Issue 19: the invoices grid shows the invoices of the company chosen.
+    <Fact>
+    Public Sub InvoicesGridShowsTheChosenCompanysInvoices()
+        Call New SQLServer2014().criarTabelaeCampos()
+        Dim nomes = {"EMPRESA A" & Janelas.Marca(), "EMPRESA B" & Janelas.Marca()}
+        For Each nome In nomes
+            Janelas.Consulta("INSERT INTO Emitente_NFe (CnpjEmitente, NomeEmitente) VALUES ('44555666000177', @p0)", nome)
+            Janelas.Consulta("INSERT INTO Cabecalho_NFe (ControleEmitNFeCab, NomeDestNFeCab) VALUES ((SELECT MAX(ControleEmitente) FROM Emitente_NFe), @p0)", nome)
+        Next
+        Try
+            Dim janela = Janelas.Padrao(Of FrmNotasPorEmpresa)()
+            janela.Show()
+            For Each nome In nomes
+                janela.Emitente_NFeBindingSource.Position = janela.Emitente_NFeBindingSource.Find("NomeEmitente", nome)
+                Assert.Equal(nome, janela.Cabecalho_NFeDataGridView.Rows(0).Cells(janela.DataGridViewTextBoxColumn62.Index).Value)
+            Next
+            Janelas.Fecha(janela)
+        Finally
+            For Each nome In nomes
+                Janelas.Consulta("DELETE FROM Cabecalho_NFe WHERE NomeDestNFeCab = @p0", nome)
+                Janelas.Consulta("DELETE FROM Emitente_NFe WHERE NomeEmitente = @p0", nome)
+            Next
+        End Try
+    End Sub
+
 End Class
