@@ -8,7 +8,7 @@ Module ModuleFTP
 
     Public usuarioftp As String = "ftpuser1"
     Public senhaftp As String = "YOUR_FTP_PASSWORD"
-    Public ftp_root As String = "ftp://ftp.updates.example/"
+    Public ftp_root As String = System.Configuration.ConfigurationManager.AppSettings("UrlFtpAtualizacao")
     Public download_dir As String = Application.StartupPath
 
     Private WithEvents WClient As New WebClient

@@ -24,7 +24,6 @@ Public Class AtualizacaoFtpTests
         File.WriteAllText(Path.Combine(RaizFtp, "ExtrairZipRMNFe.exe"), "exe " & marca)
         Dim pasta = Path.Combine(Path.GetTempPath(), "atualiza" & marca)
         Directory.CreateDirectory(pasta)
-        ModuleFTP.ftp_root = "ftp://127.0.0.1:2121"
         ModuleFTP.download_dir = pasta
 
         Dim atualizar = Janelas.Padrao(Of AtualizarNFe)()
