@@ -3,7 +3,8 @@ Imports System.Windows.Forms
 Imports BraveRio
 
 ' A choice the user makes in the invoice window is kept in My.Settings (Save, then Reload) and read back by
-' the program's next start, without losing the settings the user did not touch.
+' the program's next start, without losing the settings the user did not touch; those and the connection string
+' keep what the .config says (here the tests' App.config).
 <Collection("DadosNFe")>
 Public Class AjustesTests
 
@@ -35,6 +36,8 @@ Public Class AjustesTests
             Assert.Equal(uf, lidos.UF)
             Assert.Equal(ambiente, lidos.Ambiente)
             Assert.Equal(uf, ajustes.UF)
+            Assert.Equal("NF-e (testes)", lidos.EmailSubject)
+            Assert.EndsWith("Application Name=BraveRio.Tests", tela.Emitente_NFeTableAdapter.Connection.ConnectionString)
         Finally
             ajustes.EmitenteUltimo = anterior
             caixa.Checked = marcado
