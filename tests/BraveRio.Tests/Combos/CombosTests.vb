@@ -5,18 +5,7 @@ Imports BraveRio
 ' list item must get it too (Mono raised no change, and the column stayed empty).
 <Collection("DadosNFe")>
 Public Class CombosTests
-    Implements IDisposable
-
-    Private ReadOnly cultura As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
-
-    Public Sub New()
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
-        Call New SQLServer2014().criarTabelaeCampos()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Threading.Thread.CurrentThread.CurrentCulture = cultura
-    End Sub
+    Inherits TesteEmPortugues
 
     <Fact>
     Public Sub SecondCarrierInARowKeepsTheUfPickedFromTheList()

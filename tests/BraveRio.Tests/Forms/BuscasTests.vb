@@ -5,19 +5,12 @@ Imports BraveRio
 ' after the other windows' tests: their modal windows leave the default instances as the user would).
 <Collection("DadosNFe sozinho")>
 Public Class BuscasTests
-    Implements IDisposable
+    Inherits TesteEmPortugues
 
-    Private ReadOnly cultura As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
-
-    Public Sub New()
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
-        Call New SQLServer2014().criarTabelaeCampos()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
+    Public Overrides Sub Dispose()
         ' The searches look at FrmNotaFiscal.Visible, which makes its default instance: left hidden.
         Janelas.Fecha(Janelas.Padrao(Of FrmNotaFiscal)())
-        Threading.Thread.CurrentThread.CurrentCulture = cultura
+        MyBase.Dispose()
     End Sub
 
     <Fact>

@@ -4,19 +4,7 @@ Imports BraveRio
 ' Issue 10: the registers and the tables tool, driven as the user does, against the database.
 <Collection("DadosNFe")>
 Public Class CadastrosTests
-    Implements IDisposable
-
-    ' The program runs on Brazilian machines: its code writes decimals with a comma.
-    Private ReadOnly cultura As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
-
-    Public Sub New()
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
-        Call New SQLServer2014().criarTabelaeCampos()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Threading.Thread.CurrentThread.CurrentCulture = cultura
-    End Sub
+    Inherits TesteEmPortugues
 
     <Fact>
     Public Sub CustomerSavedInItsRegisterIsFoundByName()

@@ -5,25 +5,19 @@ Imports BraveRio
 ' register's Receita Federal lookup, driven as the user does.
 <Collection("DadosNFe sozinho")>
 Public Class FerramentasNotaTests
-    Implements IDisposable
+    Inherits TesteEmPortugues
 
-    Private ReadOnly cultura As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
     Private ReadOnly anterior As Integer = Global.BraveRio.My.MySettings.Default.EmitenteUltimo
     Private nota As FrmNotaFiscal
 
-    Public Sub New()
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
-        Call New SQLServer2014().criarTabelaeCampos()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
+    Public Overrides Sub Dispose()
         Global.BraveRio.My.MySettings.Default.EmitenteUltimo = anterior
         If nota IsNot Nothing Then
             Janelas.Respondendo(DialogResult.No, Sub() Janelas.Fecha(nota))
             Janelas.Fecha(Janelas.Padrao(Of FrmPrincipalNFe)())
         End If
         Call New SQLServer2014().criarTabelaeCampos()
-        Threading.Thread.CurrentThread.CurrentCulture = cultura
+        MyBase.Dispose()
     End Sub
 
     ' The invoice window open on a new invoice of a new emitter (CNPJ given), as the user leaves it; with a

@@ -109,3 +109,21 @@ Public Module Janelas
     End Function
 
 End Module
+
+' What the window test classes share: the program runs on Brazilian machines (its code writes and reads decimals
+' with a comma), so each test runs under pt-BR, on the program's tables; the culture is given back afterwards.
+Public MustInherit Class TesteEmPortugues
+    Implements IDisposable
+
+    Private ReadOnly cultura As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+
+    Protected Sub New()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
+        Call New SQLServer2014().criarTabelaeCampos()
+    End Sub
+
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        Threading.Thread.CurrentThread.CurrentCulture = cultura
+    End Sub
+
+End Class
