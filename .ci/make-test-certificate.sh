@@ -18,11 +18,18 @@ serial_mono=455453455445464E   # the same serial as certmgr -list prints it (byt
 mkdir -p "$out"
 cd "$out"
 if [[ ! -f teste.pfx ]]; then
-  openssl req -x509 -newkey rsa:2048 -nodes -sha256 -days 3650 -set_serial 0x$serial \
+  # Mono 6.8 loses a private key whose private exponent is shorter than its modulus (OpenSSL's d, taken modulo
+  # lcm(p-1, q-1), is a byte short a few times in a hundred): the certificate then has no key and nothing can be
+  # signed. So a key is made until d has the modulus's 256 bytes.
+  until [[ -f teste.key ]] && openssl rsa -in teste.key -noout -text 2>/dev/null |
+      awk '/^privateExponent/{f=1; next} /^prime1/{f=0} f{gsub(/[ :]/, ""); d=d $0} END{sub(/^00/, "", d); exit length(d) != 512}'; do
+    openssl genrsa -out teste.key 2048 2>/dev/null
+  done
+  openssl req -x509 -key teste.key -sha256 -days 3650 -set_serial 0x$serial \
     -subj "/C=BR/O=ICP-Brasil/OU=Teste/CN=EMPRESA TESTE:$cnpj" \
     -addext "keyUsage=critical,digitalSignature,nonRepudiation,keyEncipherment,keyCertSign" \
     -addext "extendedKeyUsage=clientAuth,emailProtection" \
-    -keyout teste.key -out teste.pem 2>/dev/null
+    -out teste.pem 2>/dev/null
   openssl x509 -in teste.pem -outform DER -out teste.cer
   # Mono 6.8 reads only the older PKCS#12 ciphers (3DES, SHA-1 MAC), not OpenSSL 3's AES default.
   openssl pkcs12 -export -in teste.pem -inkey teste.key -out teste.pfx -passout "pass:$pw" \
