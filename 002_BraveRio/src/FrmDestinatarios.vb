@@ -27,6 +27,8 @@ Public Class FrmDestinatarios
         Me.Validate()
         Me.Destinatario_NFeBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.DadosNFeDataSet)
+        ' Mono's bindings miss the number the insert gives the new row; show the saved row again.
+        Me.Destinatario_NFeBindingSource.ResetBindings(False)
         BtnGravar.Enabled = False
         BtnNovo.Enabled = True
 

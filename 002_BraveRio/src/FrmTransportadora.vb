@@ -25,6 +25,8 @@ Public Class FrmTransportadora
         Me.Validate()
         Me.Transportadora_NFeBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.DadosNFeDataSet)
+        ' Mono's bindings miss the number the insert gives the new row; show the saved row again.
+        Me.Transportadora_NFeBindingSource.ResetBindings(False)
         Me.BtnGravar.Enabled = False
     End Sub
     Private Sub FrmTransportadora_Load(sender As Object, e As EventArgs) Handles MyBase.Load

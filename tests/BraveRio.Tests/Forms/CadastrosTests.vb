@@ -85,6 +85,7 @@ Public Class CadastrosTests
         Janelas.Digita(destinatarios.CNPJCadDestMaskedTextBox, "11222333000181")
         Janelas.Respondendo(DialogResult.OK, Sub() destinatarios.BtnGravar.PerformClick())
         Assert.Equal(1, CInt(Janelas.Consulta("SELECT COUNT(*) FROM Destinatario_NFe WHERE NomeCadDest = @p0 AND CNPJCadDest = '11222333000181'", nome)))
+        Assert.Equal(CStr(Janelas.Consulta("SELECT ControleCadDest FROM Destinatario_NFe WHERE NomeCadDest = @p0", nome)), destinatarios.ControleCadDestTextBox.Text)
         Janelas.Fecha(destinatarios)
     End Sub
 
@@ -97,6 +98,7 @@ Public Class CadastrosTests
         Janelas.Digita(transportadoras.NomeCadTranspTextBox, nome)
         Janelas.Respondendo(DialogResult.OK, Sub() transportadoras.BtnGravar.PerformClick())
         Assert.Equal(1, CInt(Janelas.Consulta("SELECT COUNT(*) FROM Transportadora_NFe WHERE NomeCadTransp = @p0", nome)))
+        Assert.Equal(CStr(Janelas.Consulta("SELECT ControleCadTransp FROM Transportadora_NFe WHERE NomeCadTransp = @p0", nome)), transportadoras.ControleCadTranspTextBox.Text)
         transportadoras.BtnSair.PerformClick()
         Assert.True(transportadoras.IsDisposed)
     End Sub
