@@ -27,6 +27,13 @@ Public Class FrmNatOperacao
     End Sub
 
     Private Sub TextBoxPesquisa_TextChanged(sender As Object, e As EventArgs) Handles TextBoxPesquisa.TextChanged
+        Try
+            ' One box searches by description or by the code's first digits (a number column, so
+            ' compared as text), filtering the loaded rows on every keystroke.
+            Dim Texto As String = TextBoxPesquisa.Text.Replace("'", "''")
+            CFOP_NFeBindingSource.Filter = "DescricaoCFOP LIKE '%" & Texto & "%' OR Convert(CodCFOP, 'System.String') LIKE '" & Texto & "%'"
+        Catch ex As Exception
 
+        End Try
     End Sub
 End Class
