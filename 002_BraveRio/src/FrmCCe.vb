@@ -16,6 +16,14 @@ Public Class FrmCCe
         ' the next sequence: 1, 2, 3...
         SeqEventoCCeTextBox.Text = CCe_NFeBindingSource.Count
         CNPJEmpresaCCeTextBox.Text = FrmNotaFiscal.CnpjEmitenteTextBox.Text
+        LigaGrades()
+    End Sub
+
+    ' Mono maps a grid's columns only when it is bound, and lists a letter added since twice: both grids are bound
+    ' again after loading and after Novo.
+    Private Sub LigaGrades()
+        CCe_NFeDataGridView.DataSource = Nothing : CCe_NFeDataGridView.DataSource = CCe_NFeBindingSource
+        DataGridView1.DataSource = Nothing : DataGridView1.DataSource = CCe_NFeBindingSource
     End Sub
 
 #End Region
@@ -51,6 +59,7 @@ Public Class FrmCCe
         End If
         Me.CCe_NFeTableAdapter.Fill(Me.DadosNFeDataSet.CCe_NFe)
         Cabecalho_NFeBindingSource.ResetBindings(True)
+        LigaGrades()
 
         ' Writes into the current correction row, if one is listed.
         ChaveNFeCCeTextBox.Text = FrmNotaFiscal.ChaveNFeInfoProtTextBox.Text

@@ -124,6 +124,11 @@ Public Class NotaFiscalSefazTests
         Return lidos
     End Function
 
+    ' A grid's rows as its first two cells, the rows joined by ";".
+    Private Shared Function Linhas(grade As DataGridView) As String
+        Return String.Join(";", grade.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).FormattedValue & " " & r.Cells(1).FormattedValue))
+    End Function
+
     Private Function Marcada(campo As String) As Boolean
         Return CBool(DadosNFeTests.Executa("SELECT " & campo & " FROM Cabecalho_NFe WHERE ControleNFeCab = " & Controle))
     End Function
@@ -182,6 +187,7 @@ Public Class NotaFiscalSefazTests
         Dim janela = Nota(True)
         ' FrmCCe opens as a dialog; its answers come in message boxes of their own.
         Dim textos As New List(Of String)
+        Dim grades As String() = Nothing
         Mensagens.Respondendo(
             Sub() NaJanela(Of ToolStripMenuItem)(janela, "CartaDeCorreçãoToolStripMenuItem").PerformClick(),
             Sub(carta)
@@ -191,10 +197,13 @@ Public Class NotaFiscalSefazTests
                     Clica(carta, "BtnGravar")
                     textos.AddRange(Mensagens.Respondendo(Sub() Clica(carta, "BtnEnviar")))
                 Next
+                grades = {Linhas(NaJanela(Of DataGridView)(carta, "CCe_NFeDataGridView")), Linhas(NaJanela(Of DataGridView)(carta, "DataGridView1"))}
             End Sub)
         janela.Dispose()
 
         Assert.Equal(2, textos.Where(Function(t) t = "Mensagem CCe!: 135 - Evento registrado e vinculado a NF-e").Count())
+        ' One row per letter in both grids: its sequence and text, its sequence and status.
+        Assert.Equal({"1 Peso bruto correto: 12,5 kg;2 Volumes corretos: 3 caixas", "1 135;2 135"}, grades)
         Dim cartas As New Data.DataTable()
         Using leitor As New SqlClient.SqlDataAdapter("SELECT SeqEventoCCe, cStatusCCe, ProtocoloCCe, ControleNFeCabCCe FROM CCe_NFe WHERE ChaveNFeCCe = '" & Chave & "' ORDER BY SeqEventoCCe", DadosNFeTests.ConexaoDoPrograma)
             leitor.Fill(cartas)
@@ -218,11 +227,13 @@ Public Class NotaFiscalSefazTests
         Dim carta As FrmCCe = Padrao("FrmCCe")
         carta.TextoCorrecaoRichTextBox.Text = "Peso bruto correto: 12,5 kg"
         Dim textos = Mensagens.Respondendo(Sub() Clica(carta, "BtnEnviar"))
+        Dim grades = {Linhas(carta.CCe_NFeDataGridView), Linhas(carta.DataGridView1)}
         Dim impressa = Mostrado(Sub() Clica(carta, "Button1"))
         carta.Dispose()
         principal.Dispose()
 
         Assert.Equal({"Mensagem CCe!: 135 - Evento registrado e vinculado a NF-e"}, textos)
+        Assert.Equal({"1 Peso bruto correto: 12,5 kg", "1 135"}, grades)
         Dim cartas As New Data.DataTable()
         Using leitor As New SqlClient.SqlDataAdapter("SELECT SeqEventoCCe, cStatusCCe, ControleNFeCabCCe, CNPJEmpresaCCe, ProtocoloCCe FROM CCe_NFe WHERE ChaveNFeCCe = '" & Chave & "'", DadosNFeTests.ConexaoDoPrograma)
             leitor.Fill(cartas)
