@@ -275,7 +275,12 @@ Partial Public Class FrmNotaFiscal
 
     Private Sub BtnImprimirDanfe_Click(sender As Object, e As EventArgs) Handles BtnImprimirDanfe.Click
         Try
-
+            If My.Settings.ImprimirDanfeDoPdf = True Then
+                Abre(Directory.GetCurrentDirectory() & "\" & CnpjEmitenteTextBox.Text & "\Pdf\" & IdNFeCabTextBox.Text & ".Pdf")
+            Else
+                DanfeRetratoNFe.ShowDialog()
+                DanfeRetratoNFe.Close()
+            End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Mensagem Impressão Danfe!", MessageBoxButtons.OK, MessageBoxIcon.Error)
 

@@ -126,4 +126,35 @@ Public Class RelatoriosTests
         Assert.Contains("Emitente: Empresa " & nota.Marca, pdf)
         Assert.Contains("Protocolo de autorização: " & nota.Protocolo, pdf)
     End Sub
+
+    <Fact>
+    Public Sub ImprimirDanfeOpensTheInvoicesPdfWithImprimirDanfeDoPdf()
+        ' The desktop's "open" (xdg-open, AbreNoSistema) stood in for by a script that writes down what it is handed.
+        Dim pasta = Path.Combine(Path.GetTempPath(), "imprimir-" & nota.Marca)
+        Dim pdf = Path.Combine(pasta, NotaDeTeste.Cnpj, "Pdf", "NFe" & nota.Chave & ".Pdf")
+        Directory.CreateDirectory(Path.GetDirectoryName(pdf))
+        File.WriteAllText(pdf, "%PDF-1.4")
+        File.WriteAllText(Path.Combine(pasta, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" > """ & pasta & "/aberto""" & vbLf)
+        Process.Start("chmod", "+x " & Path.Combine(pasta, "xdg-open")).WaitForExit()
+        Dim ajustes = GetType(FrmNotaFiscal).Assembly.GetType("BraveRio.My.MySettings").GetProperty("Default").GetValue(Nothing)
+        Dim antes = Directory.GetCurrentDirectory(), caminho = Environment.GetEnvironmentVariable("PATH")
+        Directory.SetCurrentDirectory(pasta)
+        Environment.SetEnvironmentVariable("PATH", pasta & ":" & caminho)
+        ajustes.ImprimirDanfeDoPdf = True
+        Campo(Of TabControl)(nf, "TabControl1").SelectedTab = Campo(Of TabPage)(nf, "TabPage6")
+        Try
+            Assert.Empty(FechaMensagens.Durante(Sub() Campo(Of Button)(nf, "BtnImprimirDanfe").PerformClick()))
+            Dim aberto = Path.Combine(pasta, "aberto")
+            For i = 1 To 50
+                If File.Exists(aberto) Then Exit For
+                Threading.Thread.Sleep(100)
+            Next
+            Assert.Equal(Path.GetFullPath(pdf), Path.GetFullPath(File.ReadAllText(aberto).Trim()))
+        Finally
+            ajustes.ImprimirDanfeDoPdf = False
+            Environment.SetEnvironmentVariable("PATH", caminho)
+            Directory.SetCurrentDirectory(antes)
+            Directory.Delete(pasta, True)
+        End Try
+    End Sub
 End Class
