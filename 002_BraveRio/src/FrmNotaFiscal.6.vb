@@ -125,7 +125,7 @@ Partial Public Class FrmNotaFiscal
             Dim writeStream As New System.IO.FileStream(FilePdf & "\Pdf\" & IdNFeCabTextBox.Text & ".Pdf",
                                                         IO.FileMode.Create, IO.FileAccess.Write)
             ReadWriteStream(reader.BaseStream, writeStream)
-            BtnImprimirDanfe.PerformClick()
+            BtnImprimirDanfe_Click(BtnImprimirDanfe, EventArgs.Empty) ' the button may sit on a tab not in front, where it takes no click
         End If
         wait.WaitStop()
         wait = Nothing
