@@ -198,6 +198,8 @@ Partial Public Class FrmNotaFiscal
     Private Sub TextBoxNumNFe_KeyDown(sender As Object, e As KeyEventArgs) Handles TextBoxNumNFe.KeyDown
 
         If e.KeyCode = Keys.Enter Then
+            ' Mono leaves the bound boxes on the last row shown when a search finds nothing; start the number blank.
+            NumeroNFeCabTextBox.Text = ""
             Me.Cabecalho_NFeTableAdapter.FillNumNFe(Me.DadosNFeDataSet.Cabecalho_NFe, CInt(TextBoxNumNFe.Text))
             ' An empty number box after the fill is taken to mean no invoice matched.
             If NumeroNFeCabTextBox.Text = "" Then
