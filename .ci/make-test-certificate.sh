@@ -18,11 +18,12 @@ serial_mono=455453455445464E   # the same serial as certmgr -list prints it (byt
 mkdir -p "$out"
 cd "$out"
 if [[ ! -f teste.pfx ]]; then
-  # Mono 6.8 loses a private key whose private exponent is shorter than its modulus (OpenSSL's d, taken modulo
-  # lcm(p-1, q-1), is a byte short a few times in a hundred): the certificate then has no key and nothing can be
-  # signed. So a key is made until d has the modulus's 256 bytes.
+  # Mono 6.8 loses a private key one of whose numbers is a byte shorter than its full length (OpenSSL's d, taken
+  # modulo lcm(p-1, q-1), a few times in a hundred; dP, dQ or InverseQ now and then): the certificate then has no
+  # key and nothing can be signed. So a key is made until d has the modulus's 256 bytes and dP, dQ, InverseQ 128.
   until [[ -f teste.key ]] && openssl rsa -in teste.key -noout -text 2>/dev/null |
-      awk '/^privateExponent/{f=1; next} /^prime1/{f=0} f{gsub(/[ :]/, ""); d=d $0} END{sub(/^00/, "", d); exit length(d) != 512}'; do
+      awk '/^[a-zA-Z]/{n=$1; next} {gsub(/[ :]/, ""); v[n]=v[n] $0} END{for (k in v) sub(/^00/, "", v[k])
+        exit length(v["privateExponent:"]) != 512 || length(v["exponent1:"]) != 256 || length(v["exponent2:"]) != 256 || length(v["coefficient:"]) != 256}'; do
     openssl genrsa -out teste.key 2048 2>/dev/null
   done
   openssl req -x509 -key teste.key -sha256 -days 3650 -set_serial 0x$serial \
