@@ -57,10 +57,12 @@ Public Class ConsultaCadastro
     End Property
 
     ''' <summary>
-    ''' _erros is never cleared here, so a message from an earlier call survives a later
-    ''' success.
+    ''' Errors and results from an earlier call are cleared at the start of each call.
     ''' </summary>
     Public Sub EnviarSefaz()
+        _erros = String.Empty
+        _xmlRetornoConsCad = Nothing
+        _retornoConsCad = Nothing
 
         Try
 
