@@ -117,11 +117,12 @@ Public Class DownloadXmlNFe
 
                 If itemDocZip.schema.Contains("procNFe") Then
                     _xmlProcNFe = _docXml
+                    _erros = String.Empty
                     ' The first procNFe document is kept; the documents after it are ignored.
                     Exit Sub
                 End If
 
-                _erros = _resp.cStat & " " & _resp.xMotivo
+                If _xmlProcNFe Is Nothing Then _erros = _resp.cStat & " " & _resp.xMotivo
             Next
 
         Catch ex As Exception
@@ -139,7 +140,7 @@ Public Class DownloadXmlNFe
                     .ChaveNFe = _parametros.ChaveNFe,
                    .CnpjEmpresa = _parametros.CnpjEmpresa,
                    .UF = _parametros.UF,
-                   .CodUF = "15",
+                   .CodUF = _parametros.CodUF,
                      .TipoAmbiente = _parametros.TipoAmbiente,
                     .VersaoDados = _parametros.VersaoDados,
                      .Timeout = _parametros.Timeout,
