@@ -90,7 +90,11 @@ Public Module Funcoes
     End Function
 
     Public Function RandomNumber(ByVal MaxNumber As Integer, Optional ByVal MinNumber As Integer = 0) As Integer
-        Dim rnd As New Random(DateTime.Now.Millisecond)
+        Dim seed(3) As Byte
+        Using rng As System.Security.Cryptography.RandomNumberGenerator = System.Security.Cryptography.RandomNumberGenerator.Create()
+            rng.GetBytes(seed)
+        End Using
+        Dim rnd As New Random(BitConverter.ToInt32(seed, 0))
 
         If MinNumber > MaxNumber Then
             Dim t = MinNumber
