@@ -249,7 +249,7 @@ Namespace NFE.BaseNF.Informacoes.Detalhes.Tributacao
         ''' modBC string is left out here instead of being written as an empty tag.
         ''' </summary>
         Public Function ShouldSerializemodBC() As Boolean
-            Return (Me.modBC.Length <> 0)
+            Return Not String.IsNullOrEmpty(Me.modBC)
         End Function
 
         ''' <summary>
