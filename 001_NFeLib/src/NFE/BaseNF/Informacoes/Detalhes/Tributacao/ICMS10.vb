@@ -194,9 +194,17 @@ Namespace NFE.BaseNF.Informacoes.Detalhes.Tributacao
         End Property
 
         ''' <summary>
-        ''' vFCPST is stored exactly as given, with no rounding, unlike the other FCP fields.
+        ''' vFCPST is rounded to 2 decimals, like the other FCP fields.
         ''' </summary>
+        Private _vFcpst As Nullable(Of Decimal)
         Public Property vFCPST As Nullable(Of Decimal)
+            Get
+                Return FunctionNFe.RoundDecimal(_vFcpst, 2)
+            End Get
+            Set(value As Nullable(Of Decimal))
+                _vFcpst = FunctionNFe.RoundDecimal(value, 2)
+            End Set
+        End Property
         Public ReadOnly Property vFCPSTSpecified As Boolean
             Get
                 Return vFCPST.HasValue
