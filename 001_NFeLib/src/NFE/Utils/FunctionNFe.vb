@@ -119,9 +119,9 @@ Namespace NFE.Utils
             ByVal numLote As Integer,
             ByVal versao As String) As XmlDocument
 
-            ' On a parse failure DeserializeXml returns an empty evento instead of throwing, and
-            ' that empty event is what gets wrapped.
-            Dim _evento As evento = DeserializeXml(Of evento)(xmlEventos.OuterXml)
+            ' On a parse failure DeserializarNFe throws to the caller, so no empty event is
+            ' wrapped.
+            Dim _evento As evento = DeserializarNFe(Of evento)(xmlEventos.OuterXml)
 
             ' idLote is padded to 15 digits: 42 becomes "000000000000042".
             Dim envEvento1 = New envEvento() With {
