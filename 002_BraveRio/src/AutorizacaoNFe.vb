@@ -48,8 +48,7 @@ Module AutorizacaoNFe
 
         Try
 
-            ' A failed load is only logged. The send below still uses XmlDocAssinadoValidado
-            ' as it stands.
+            ' A failed load is logged and ends the send.
             XmlDocAssinadoValidado.Load(DiretorioXmlNFe & "\3 - Gerados Assinados e Validados" & "\" & Form.IdNFeCabTextBox.Text & ".Xml")
             FrmProc.listBoxMsg.Items.Add("---------------------Xml Localizado-----------------------81%-----------")
             FrmProc.ProgressBar1.Value = 81
@@ -57,6 +56,7 @@ Module AutorizacaoNFe
             FrmProc.Refresh()
         Catch ex As Exception
             FrmProc.listBoxMsg.Items.Add(ex.Message + " Erro ao localizar Xml na Pasta")
+            Exit Sub
         End Try
 
 
@@ -165,7 +165,6 @@ Module AutorizacaoNFe
             ' Only a protocol status of exactly "100" builds and saves the authorized XML and
             ' updates the form. Any other status stops after the logging above.
             If _NFeAutorizacao.RetornoSefaz.protNFe.infProt.cStat = "100" Then
-                FrmProc.Close()
 
 
                 FrmProc.listBoxMsg.Items.Add("---------------------GARMEREL Sistemas NFe Autorizada Com Sucesso-----------------------100%-----------")
@@ -183,7 +182,7 @@ Module AutorizacaoNFe
                 XmlDocAssinadoValidadoEnviado = Serializar(NfeProcResults, Nothing)
 
                 'Copia a tag NFe do documento assinado para dentro da tag nfeProc
-                XmlDocAssinadoValidadoEnviado.DocumentElement.AppendChild(XmlDocAssinadoValidadoEnviado.ImportNode(XmlDocAssinadoValidado.FirstChild, True))
+                XmlDocAssinadoValidadoEnviado.DocumentElement.AppendChild(XmlDocAssinadoValidadoEnviado.ImportNode(XmlDocAssinadoValidado.DocumentElement, True))
 
                 'Alimenta o documento "final" com as informações do protocolo de autorização
                 'do documento eletrônico
