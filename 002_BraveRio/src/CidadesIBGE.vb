@@ -21,10 +21,17 @@ Public Class CidadesIBGE
         If e.KeyCode = Keys.Enter Then
             ' The bound text boxes follow the grid's current row, so they hold the highlighted
             ' city.
-            My.Forms.FrmNotaFiscal.MunicipioDestNFeCabTextBox.Text = CidadeTextBox.Text
-            My.Forms.FrmNotaFiscal.CodMunDestNFeCabTextBox.Text = CodigoTextBox.Text
-            Me.Close()
-            My.Forms.FrmNotaFiscal.CepDestNFeCabTextBox.Focus()
+            If My.Forms.FrmNotaFiscal.Visible = True Then
+                My.Forms.FrmNotaFiscal.MunicipioDestNFeCabTextBox.Text = CidadeTextBox.Text
+                My.Forms.FrmNotaFiscal.CodMunDestNFeCabTextBox.Text = CodigoTextBox.Text
+                Me.Close()
+                My.Forms.FrmNotaFiscal.CepDestNFeCabTextBox.Focus()
+            Else
+                My.Forms.FrmClientes.CodMunCadDestTextBox.Text = CodigoTextBox.Text
+                My.Forms.FrmClientes.MunicipioCadDestTextBox.Text = CidadeTextBox.Text
+                Me.Close()
+                My.Forms.FrmClientes.MunicipioCadDestTextBox.Focus()
+            End If
         End If
 
 
@@ -49,7 +56,7 @@ Public Class CidadesIBGE
             My.Forms.FrmClientes.CodMunCadDestTextBox.Text = CodigoTextBox.Text
             My.Forms.FrmClientes.MunicipioCadDestTextBox.Text = CidadeTextBox.Text
             Me.Close()
-            My.Forms.FrmNotaFiscal.CepDestNFeCabTextBox.Focus()
+            My.Forms.FrmClientes.MunicipioCadDestTextBox.Focus()
         End If
 
     End Sub
