@@ -105,6 +105,8 @@ Public Class FrmArquivosXml
 #End Region
 
     Public Sub EnviaEmail()
+        Dim Email As System.Net.Mail.MailMessage = Nothing
+        Dim smtp As System.Net.Mail.SmtpClient = Nothing
         Try
             Me.BtnZipar.Enabled = False
             Dim cnpjEmitente As String = Me.CnpjEmitenteMaskedTextBox.Text
@@ -116,7 +118,7 @@ Public Class FrmArquivosXml
 
             Dim Arquivos As String = Caminho + "\" & "Arquivos Xml" & " " & "Mês" & " " & Mes_Ano & ".Zip"
 
-            Dim Email As System.Net.Mail.MailMessage = New System.Net.Mail.MailMessage
+            Email = New System.Net.Mail.MailMessage
 
             'define o assunto da mensagem
             Email.Subject = My.Settings.EmailSubject
@@ -131,7 +133,7 @@ Public Class FrmArquivosXml
             Email.Body = My.Settings.EmailBody
 
             'define o servidor de SMTP
-            Dim smtp As System.Net.Mail.SmtpClient = New System.Net.Mail.SmtpClient(My.Settings.EmailSMTP)
+            smtp = New System.Net.Mail.SmtpClient(My.Settings.EmailSMTP)
             smtp.EnableSsl = My.Settings.EmailSMTP_SSL
 
             Dim Msg As String
@@ -164,6 +166,9 @@ Public Class FrmArquivosXml
             End If
             Processo = Nothing
             MessageBox.Show(ex.Message, "Mensagem!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If Email IsNot Nothing Then Email.Dispose()
+            If smtp IsNot Nothing Then smtp.Dispose()
         End Try
         Me.BtnZipar.Enabled = True
     End Sub
