@@ -57,7 +57,7 @@ Public Class FrmCadProdutos
             Me.TAB_ESTOQUETableAdapter.Fill(Me.DadosNFeDataSet.TAB_ESTOQUE)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Mensagem!", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         ' Seeds the code counter from the current row's control field after filling.
         Label3.Text = ControleCadItensNFeTextBox.Text
@@ -66,7 +66,11 @@ Public Class FrmCadProdutos
     Private Sub VUnComercializacaoCadItensNFeTextBox_TextChanged(sender As Object, e As EventArgs) Handles VUnComercializacaoCadItensNFeTextBox.TextChanged
 
         VUnTributacaoCadItensNFeTextBox.Text = VUnComercializacaoCadItensNFeTextBox.Text
-        ' The tax quantity is copied only when the price changes.
+        ' The tax quantity is copied when the price changes and when the quantity changes.
+        QTributacaoCadItensNFeTextBox.Text = QComercializacaoCadItensNFeTextBox.Text
+    End Sub
+
+    Private Sub QComercializacaoCadItensNFeTextBox_TextChanged(sender As Object, e As EventArgs) Handles QComercializacaoCadItensNFeTextBox.TextChanged
         QTributacaoCadItensNFeTextBox.Text = QComercializacaoCadItensNFeTextBox.Text
     End Sub
 
