@@ -131,7 +131,8 @@ Partial Public Class FrmCadastroProdutos
             MessageBox.Show("Item com nome Vazio!", "Mensagem!", MessageBoxButtons.OK, MessageBoxIcon.Information)
             NomeProdutoCadItensNFeTextBox.Focus()
         Else
-            Salvar(MessageBox.Show("Gravado", "Mensagem!", MessageBoxButtons.OK, MessageBoxIcon.Information))
+            Salvar("Gravado")
+            MessageBox.Show("Gravado", "Mensagem!", MessageBoxButtons.OK, MessageBoxIcon.Information)
             BtnNovo.Enabled = True
             BtnExcluir.Enabled = True
         End If
