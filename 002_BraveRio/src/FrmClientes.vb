@@ -63,10 +63,12 @@ Public Class FrmClientes
         Result = MessageBox.Show("Excluir Destinatário?", "Mensagem!", MessageBoxButtons.YesNo, MessageBoxIcon.Information)
 
         If Result = DialogResult.Yes Then
-            ' RemoveCurrent only marks the row deleted in the dataset; the Update in SalvarDest
+            ' RemoveCurrent only marks the row deleted in the dataset; the Update below
             ' sends the delete to the database.
             TABCLIENTEBindingSource.RemoveCurrent()
-            SalvarDest()
+            Me.TAB_CLIENTETableAdapter.Update(Me.DadosNFeDataSet.TAB_CLIENTE)
+            BtnGravar.Enabled = False
+            BtnNovo.Enabled = True
             BtnExcluir.Enabled = False
         End If
     End Sub
@@ -116,12 +118,12 @@ Public Class FrmClientes
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Try
-            ' ClearBeforeFill is True, so the search replaces the loaded rows. On error nothing is
-            ' shown and the group stays as it was.
+            ' ClearBeforeFill is True, so the search replaces the loaded rows. On error the message
+            ' is shown and the group stays as it was.
             Me.TAB_CLIENTETableAdapter.FillNomeLikeCliente(Me.DadosNFeDataSet.TAB_CLIENTE, TextBox1.Text)
             GroupBox1.Enabled = True
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -133,6 +135,7 @@ Public Class FrmClientes
         Dim Consulta As New ConsultaCNPJ.frmConsultaCNPJ
         Consulta.ShowDialog()
         Consulta.Close()
+        Consulta.Dispose()
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
