@@ -17,7 +17,8 @@ Public Class FrmEnviaEmail
     ''' box.
     ''' </summary>
     Public Sub EnviaEmail()
-
+        Dim ObjEmail As MailMessage = Nothing
+        Dim SmtpServer As SmtpClient = Nothing
         Try
 
             Dim cnpjEmitente As String
@@ -49,7 +50,7 @@ Public Class FrmEnviaEmail
             CaminhoPdf = CaminhoAplicacao + "\Pdf\" & IdNFeCabTextBox.Text & ".Pdf"
             CaminhoXmlEnviado = CaminhoXml5 + "\" & IdNFeCabTextBox.Text & ".Xml"
 
-            Dim ObjEmail As New MailMessage
+            ObjEmail = New MailMessage
             ObjEmail.Subject = My.Settings.EmailSubject
             ' A malformed recipient or sender address throws here, before the user is asked to
             ' confirm.
@@ -59,7 +60,7 @@ Public Class FrmEnviaEmail
             ObjEmail.Body = My.Settings.EmailBody
 
 
-            Dim SmtpServer As New SmtpClient(My.Settings.EmailSMTP)
+            SmtpServer = New SmtpClient(My.Settings.EmailSMTP)
             SmtpServer.EnableSsl = My.Settings.EmailSMTP_SSL
 
             Dim Body As String
@@ -74,9 +75,12 @@ Public Class FrmEnviaEmail
             If SimNao = vbYes Then
                 Processo = New ProcessoForm
                 Processo.WaitStart()
-                SmtpServer.Send(ObjEmail)
-                Processo.WaitStop()
-                Processo = Nothing
+                Try
+                    SmtpServer.Send(ObjEmail)
+                Finally
+                    Processo.WaitStop()
+                    Processo = Nothing
+                End Try
                 ' Set only after Send returns without an exception. Answering No sends nothing and
                 ' shows nothing.
                 My.Settings.EmailArquivosEnviados = True
@@ -85,6 +89,9 @@ Public Class FrmEnviaEmail
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Mensagem!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If ObjEmail IsNot Nothing Then ObjEmail.Dispose()
+            If SmtpServer IsNot Nothing Then SmtpServer.Dispose()
         End Try
 
     End Sub
@@ -133,7 +140,12 @@ Public Class FrmEnviaEmail
         If e.KeyCode = Keys.Enter Then
             ' Enter looks the invoice up and then sends at once, still through the confirmation
             ' prompt. The box must hold an integer.
-            Me.Cabecalho_NFeTableAdapter.FillNumNFe(Me.DadosNFeDataSet.Cabecalho_NFe, CInt(TextBoxNumNFe.Text))
+            Try
+                Me.Cabecalho_NFeTableAdapter.FillNumNFe(Me.DadosNFeDataSet.Cabecalho_NFe, CInt(TextBoxNumNFe.Text))
+            Catch ex As Exception
+                MessageBox.Show(ex.Message, "Mensagem!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End Try
             btnOk.PerformClick()
         End If
 

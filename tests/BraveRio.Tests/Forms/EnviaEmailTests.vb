@@ -26,6 +26,9 @@ Public Class EnviaEmailTests
         Dim antes = If(Directory.Exists(novas), Directory.GetFiles(novas), {})
 
         janela.ComboBoxEnvEmail.Text = "destinatario@localhost"
+        ' Enter with no number: an error message, no exception.
+        janela.TextBoxNumNFe.Text = ""
+        Assert.Single(Janelas.Respondendo(DialogResult.OK, Sub() Janelas.Tecla(janela.TextBoxNumNFe, Keys.Enter)))
         janela.TextBoxNumNFe.Text = numero.ToString()
         Dim mensagens = Janelas.Respondendo(DialogResult.Yes, Sub() Janelas.Tecla(janela.TextBoxNumNFe, Keys.Enter))
 
