@@ -304,6 +304,8 @@ Partial Public Class FrmNotaFiscal
         If RegimeContabilCRTEmitenteComboBox.Text <> 1 Then
             For i = 0 To Itens_NFeDataGridView.RowCount - 1
 
+                Itens_NFeDataGridView.Rows(i).Cells(11).Value = CDbl(Itens_NFeDataGridView.Rows(i).Cells(9).Value) * CDbl(Itens_NFeDataGridView.Rows(i).Cells(10).Value)
+
                 ' icms cst 00
                 Itens_NFeDataGridView.Rows(i).Cells(36).Value = Itens_NFeDataGridView.Rows(i).Cells(11).Value
                 Itens_NFeDataGridView.Rows(i).Cells(37).Value = My.Settings.PercIcmsPadrao
@@ -348,11 +350,6 @@ Partial Public Class FrmNotaFiscal
                 VCOFINS = Itens_NFeDataGridView.Rows(i).Cells(69).Value.ToString.ToDecimal
 
 
-
-                ' Cell 11 is rebuilt from cells 9 and 10 only after the four taxes above were
-                ' based on it, so each tax uses the total the row had before this pass. Moving
-                ' this line up would base the taxes on the new total.
-                Itens_NFeDataGridView.Rows(i).Cells(11).Value = CDbl(Itens_NFeDataGridView.Rows(i).Cells(9).Value) * CDbl(Itens_NFeDataGridView.Rows(i).Cells(10).Value)
 
 
                 ' Commits any pending cell edit so the grid holds the values just written.
