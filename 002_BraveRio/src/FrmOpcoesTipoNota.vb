@@ -46,6 +46,7 @@ Public Class FrmOpcoesTipoNota
         ' This click only marks the in-state return as chosen and asks for the key. The invoice is
         ' built later by the Ok button, once a 44-character key is typed.
         BtnNotaDevolucao1.Enabled = False
+        BtnNotaDevolucao2.Enabled = True
         MessageBox.Show("Informar chave de 44 dígitos da NFe de Origem!")
         TextBox1.Focus()
 
@@ -99,6 +100,7 @@ Public Class FrmOpcoesTipoNota
         ' Same as the in-state return, but marks the out-of-state variant for the Ok button to
         ' read.
         BtnNotaDevolucao2.Enabled = False
+        BtnNotaDevolucao1.Enabled = True
         MessageBox.Show("Informar chave de 44 dígitos da NFe de Origem!")
         TextBox1.Focus()
 
@@ -108,9 +110,8 @@ Public Class FrmOpcoesTipoNota
     End Sub
 
     ''' <summary>
-    ''' The chosen return type is read from which return button is disabled, not passed in. If both
-    ''' are disabled, both presets run in order and the out-of-state values are the ones left on the
-    ''' invoice form.
+    ''' The chosen return type is read from which return button is disabled, not passed in. Each
+    ''' return button enables the other, so only the last one chosen runs.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         If TextBox1.Text.Length < 44 Then
@@ -123,8 +124,8 @@ Public Class FrmOpcoesTipoNota
             If BtnNotaDevolucao2.Enabled = False Then
                 devoluçãoforadoestado()
             End If
+            Me.Hide()
         End If
-        Me.Hide()
     End Sub
 
     Private Sub ButtonSimplesRemessaDentroUF_Click(sender As Object, e As EventArgs) Handles ButtonSimplesRemessaDentroUF.Click
@@ -182,7 +183,7 @@ Public Class FrmOpcoesTipoNota
         If TextBox1.Text.Length < 44 Then
             MessageBox.Show("Informar chave de 44 dígitos da NFe de Origem!")
         Else
-            Button2VendaMadeiraForaEstado.Enabled = False
+            ButtonRetornoNotaForaestado.Enabled = False
             Entradadevoluçãoforadoestado()
             Me.Hide()
         End If
@@ -225,6 +226,7 @@ Public Class FrmOpcoesTipoNota
     Private Sub ButtonRemessForaEstado_Click(sender As Object, e As EventArgs) Handles ButtonRemessForaEstado.Click
         FrmNotaFiscal.NovaNFe()
         FrmNotaFiscal.NatOperacNFeCabComboBox.Text = "REMESSA P/ BENEFICIAMENTO FORA ESTADO"
+        FrmNotaFiscal.IdDestNFeCabComboBox.Text = "2"
         FrmNotaFiscal.FinalidadeNFeCabComboBox.Text = "1 - NF-e normal;"
         FrmNotaFiscal.IndConsFinalNFeCabComboBox.Text = "1 - Sim;"
         Me.Hide()
