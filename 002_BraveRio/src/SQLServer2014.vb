@@ -21,6 +21,8 @@ Partial Public Class SQLServer2014
             ' reported nowhere.
             cmd.ExecuteNonQuery()
         Catch ex As SqlException
+        Finally
+            conn.Close()
         End Try
     End Sub
     Private Sub ExecuteSQLStmtSQL2019(ByVal sql As String)
@@ -36,6 +38,8 @@ Partial Public Class SQLServer2014
         Catch ex As SqlException
             ' Failures are shown to the user, not raised to the caller.
             MessageBox.Show(ex.Message.ToString())
+        Finally
+            conn.Close()
         End Try
     End Sub
 
