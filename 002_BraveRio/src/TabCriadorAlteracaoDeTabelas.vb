@@ -35,6 +35,9 @@ Public Class TabCriadorAlteracaoDeTabelas
         Catch ex As SqlException
 
             MessageBox.Show(ex.Message.ToString)
+        Finally
+            cmd.Dispose()
+            conn.Dispose()
         End Try
     End Sub
 
