@@ -120,10 +120,11 @@ Public Module CertificadoDigital
         End If
       End If
 
-      store.Close()
       Return ch
     Catch ex As Exception
       Throw New Exception(ex.Message)
+    Finally
+      store.Close()
     End Try
 
   End Function
