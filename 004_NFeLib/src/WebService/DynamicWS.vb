@@ -238,6 +238,9 @@ Public Class DynamicWS
         Catch ex As SoapException
             msgErros = ex.Message
             Return Nothing
+        Catch ex As TargetInvocationException When TypeOf ex.InnerException Is SoapException
+            msgErros = ex.InnerException.Message
+            Return Nothing
         End Try
     End Function
 
@@ -277,7 +280,17 @@ Public Class DynamicWS
                 Dim references() As String = {"System.dll", "System.Xml.dll", "System.Web.Services.dll", "System.Data.dll"}
                 Dim parameters As New CompilerParameters(references)
                 Dim results As CompilerResults = compiler.CompileAssemblyFromDom(parameters, codeUnit)
-                assemblyWS = results
+                If results.Errors.HasErrors Then
+                    assemblyWS = Nothing
+                    For Each erro As CompilerError In results.Errors
+                        If Not erro.IsWarning Then
+                            msgErros = erro.ErrorText
+                            Exit For
+                        End If
+                    Next
+                Else
+                    assemblyWS = results
+                End If
             Else
                 assemblyWS = Nothing
                 msgErros = importWarnings.ToString
