@@ -43,6 +43,7 @@ Public Class frmReport
                                     Else
                                         MessageBox.Show("Selecione uma impressora válida!!!", "Atenção", MessageBoxButtons.OK, MessageBoxIcon.Hand)
                                     End If
+                                    dlgPrint.Dispose()
                                 End Sub
         toolBar.Items.Add(botao)
 
@@ -76,6 +77,7 @@ Public Class frmReport
                                         doc.PrinterSettings.PrinterName = "Bullzip PDF Printer"
                                         doc.Print()
                                     End If
+                                    pasta.Dispose()
                                 End Sub
         toolBar.Items.Add(botao)
 
