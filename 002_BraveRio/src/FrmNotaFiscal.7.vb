@@ -200,7 +200,12 @@ Partial Public Class FrmNotaFiscal
         If e.KeyCode = Keys.Enter Then
             ' Mono leaves the bound boxes on the last row shown when a search finds nothing; start the number blank.
             NumeroNFeCabTextBox.Text = ""
-            Me.Cabecalho_NFeTableAdapter.FillNumNFe(Me.DadosNFeDataSet.Cabecalho_NFe, CInt(TextBoxNumNFe.Text))
+            Try
+                Me.Cabecalho_NFeTableAdapter.FillNumNFe(Me.DadosNFeDataSet.Cabecalho_NFe, CInt(TextBoxNumNFe.Text))
+            Catch ex As Exception
+                MessageBox.Show(ex.Message, "Mensagem!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End Try
             ' An empty number box after the fill is taken to mean no invoice matched.
             If NumeroNFeCabTextBox.Text = "" Then
                 MessageBox.Show("Numeração NFe não Existe! ", "Mensagem!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
