@@ -67,9 +67,10 @@ Partial Public Class FrmConsultaNFe
             ' This reads a bound text box, so it must come after the fills that populate it.
             LabelEmpresa.Text = NomeEmitNFeCabTextBox.Text
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Mensagem!", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         ' This runs outside the Try, so the grid is still painted and totalled when a fill fails
-        ' and the error is ignored.
+        ' and the error is shown.
         PINTARGRID()
     End Sub
 
