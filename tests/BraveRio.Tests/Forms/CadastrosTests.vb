@@ -21,6 +21,13 @@ Public Class CadastrosTests
         clientes.Button1.PerformClick()
         Assert.Equal(1, clientes.DadosNFeDataSet.TAB_CLIENTE.Count)
         Assert.Equal(nome, clientes.NomeCadDestTextBox.Text)
+
+        ' Excluir deletes the customer shown; the other one the search loaded stays as it was saved.
+        Janelas.Consulta("INSERT INTO TAB_CLIENTE (NomeCliente, CGCCliente, CpfCliente, IdEmpresaCliente) VALUES (@p0, '44555666000177', '12345678909', 99)", nome & " B")
+        clientes.Button1.PerformClick()
+        Janelas.Respondendo(DialogResult.Yes, Sub() clientes.BtnExcluir.PerformClick())
+        Assert.Equal(0, CInt(Janelas.Consulta("SELECT COUNT(*) FROM TAB_CLIENTE WHERE NomeCliente = @p0", nome)))
+        Assert.Equal(1, CInt(Janelas.Consulta("SELECT COUNT(*) FROM TAB_CLIENTE WHERE NomeCliente = @p0 AND CpfCliente = '12345678909' AND IdEmpresaCliente = 99", nome & " B")))
         clientes.BtnSair.PerformClick()
         Assert.True(clientes.IsDisposed)
     End Sub
@@ -36,6 +43,17 @@ Public Class CadastrosTests
             Sub(lista)
                 lista.TextBox1.Text = cidade.Substring(7)
                 lista.Button1.PerformClick()
+            End Sub,
+            Sub() clientes.Button2.PerformClick())
+        Assert.Equal(cidade, clientes.MunicipioCadDestTextBox.Text)
+        Assert.Equal("1599999", clientes.CodMunCadDestTextBox.Text)
+        ' Enter in the list's grid takes the highlighted city the same way.
+        clientes.MunicipioCadDestTextBox.Text = ""
+        clientes.CodMunCadDestTextBox.Text = ""
+        Janelas.Durante(Of CidadesIBGE)(DialogResult.OK,
+            Sub(lista)
+                lista.TextBox1.Text = cidade.Substring(7)
+                Janelas.Tecla(lista.Cad_Cidade_IBGEDataGridView, Keys.Enter)
             End Sub,
             Sub() clientes.Button2.PerformClick())
         Assert.Equal(cidade, clientes.MunicipioCadDestTextBox.Text)
