@@ -274,9 +274,7 @@ Module AutorizacaoNFe
 
                 Dim Resposta As Integer
                 Resposta = MessageBox.Show("Nota Fiscal Autorizada pela Sefaz, pressione Ctrl + V no site que vai abrir no navegador e consulta a NFe", "Mensagem NFe Autorizada!", MessageBoxButtons.YesNo, MessageBoxIcon.Asterisk)
-                ' 6 is the value of DialogResult.Yes. Any other answer skips opening the
-                ' online query.
-                If Resposta = 6 Then
+                If Resposta = DialogResult.Yes Then
                     'Carrega o site da consulta da NFe
                     Form.ButtonDanfeOnline.PerformClick()
 

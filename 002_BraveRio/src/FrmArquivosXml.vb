@@ -145,9 +145,7 @@ Public Class FrmArquivosXml
             smtp.Port = CInt(My.Settings.EmailSMTPPorta)
 
             Dim Resp As Integer = MessageBox.Show("Confirma o envio dos arquivos para o email" & " " & My.Settings.EmailToAdd, "Mensagem!", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            ' Six is the value of DialogResult.Yes, so the mail is sent only when the user answers
-            ' Yes.
-            If Resp = 6 Then
+            If Resp = DialogResult.Yes Then
                 Processo = New ProcessoForm
                 Processo.WaitStart()
                 smtp.Send(Email)
