@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 Imports BraveRio
 
-' Issue 10: list boxes of the registers under Mono. A new record after one that holds the same
+' List boxes of the registers under Mono. A new record after one that holds the same
 ' list item must get it too (Mono raised no change, and the column stayed empty).
 <Collection("DadosNFe")>
 Public Class CombosTests

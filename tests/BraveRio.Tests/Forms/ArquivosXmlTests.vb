@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 Imports BraveRio
 
-' Issue 10: the month's XML files are listed, zipped and mailed to the accountant through the SMTP server
+' The month's XML files are listed, zipped and mailed to the accountant through the SMTP server
 ' on 127.0.0.1:2525 (aiosmtpd from Debian, storing what it receives in a maildir).
 <Collection("DadosNFe")>
 Public Class ArquivosXmlTests

@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 Imports BraveRio
 
-' Issue 10: the program's update by FTP (ModuleFTP, AtualizarNFe) against the FTP server on
+' The program's update by FTP (ModuleFTP, AtualizarNFe) against the FTP server on
 ' 127.0.0.1:2121 (vsftpd from Debian, user ftpuser1; its local root is BRAVERIO_FTP_ROOT).
 <Collection("DadosNFe")>
 Public Class AtualizacaoFtpTests

@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 Imports BraveRio
 
-' Issue 10: the search windows find a record by name and bring it back into its register (run alone,
+' The search windows find a record by name and bring it back into its register (run alone,
 ' after the other windows' tests: their modal windows leave the default instances as the user would).
 <Collection("DadosNFe sozinho")>
 Public Class BuscasTests

@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 Imports BraveRio
 
-' Issue 10: the registers and the tables tool, driven as the user does, against the database.
+' The registers and the tables tool, driven as the user does, against the database.
 <Collection("DadosNFe")>
 Public Class CadastrosTests
     Inherits TesteEmPortugues

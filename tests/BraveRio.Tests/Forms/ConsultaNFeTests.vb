@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 Imports BraveRio
 
-' Issue 10: the invoice list of the last company, its rows totalled by status; issue 19: the items grid shows the
+' The invoice list of the last company, its rows totalled by status; the items grid shows the
 ' items of the invoice chosen.
 <Collection("DadosNFe")>
 Public Class ConsultaNFeTests

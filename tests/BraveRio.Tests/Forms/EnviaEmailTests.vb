@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 Imports BraveRio
 
-' Issue 10: one authorized invoice's XML is mailed to its recipient through the SMTP server on
+' One authorized invoice's XML is mailed to its recipient through the SMTP server on
 ' 127.0.0.1:2525 (aiosmtpd, maildir BRAVERIO_SMTP_MAILDIR).
 <Collection("DadosNFe")>
 Public Class EnviaEmailTests

@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 Imports BraveRio
 
-' Issue 10: the tools the invoice window opens (ERP sales, the NCM lookup, the IBGE table) and the customer
+' The tools the invoice window opens (ERP sales, the NCM lookup, the IBGE table) and the customer
 ' register's Receita Federal lookup, driven as the user does.
 <Collection("DadosNFe sozinho")>
 Public Class FerramentasNotaTests
@@ -34,7 +34,7 @@ Public Class FerramentasNotaTests
         Return nota
     End Function
 
-    ' Each sale chosen shows its items (issue 19).
+    ' Each sale chosen shows its items.
     <Fact>
     Public Sub ErpSalesListShowsTheSalesAndTheirItems()
         Dim clientes = {"CLIENTE A" & Janelas.Marca(), "CLIENTE B" & Janelas.Marca()}
@@ -86,7 +86,7 @@ Public Class FerramentasNotaTests
         Assert.Equal("87654321", nota.NCMItensNFeTextBox.Text)
     End Sub
 
-    ' Issue 22: leaving the NCM box after the pick gives the item the taxes of that NCM's rates, here the
+    ' Leaving the NCM box after the pick gives the item the taxes of that NCM's rates, here the
     ' state's 18% (the last rate the settings count) of 593,67.
     <Fact>
     Public Sub NcmPickedGivesTheItemItsTaxesOnLeavingTheBox()

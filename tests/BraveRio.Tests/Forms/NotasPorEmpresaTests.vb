@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 Imports BraveRio
 
-' Issue 10: the company's name is stamped on each of its invoices.
+' The company's name is stamped on each of its invoices.
 <Collection("DadosNFe")>
 Public Class NotasPorEmpresaTests
 
@@ -18,7 +18,7 @@ Public Class NotasPorEmpresaTests
             janela.Emitente_NFeBindingSource.Position = janela.Emitente_NFeBindingSource.Find("ControleEmitente", emitente)
             janela.Button1.PerformClick()
             Assert.Equal(nome, Janelas.Consulta("SELECT NomeEmitNFeCab FROM Cabecalho_NFe WHERE ControleEmitNFeCab = @p0", emitente))
-            ' Issue 27: ARQUIVO > Sair closes the window.
+            ' ARQUIVO > Sair closes the window.
             janela.SairToolStripMenuItem.PerformClick()
             Assert.True(janela.IsDisposed)
         Finally
@@ -27,7 +27,7 @@ Public Class NotasPorEmpresaTests
         End Try
     End Sub
 
-    ' Issue 19: the invoices grid shows the invoices of the company chosen; issue 27: the items grid the chosen invoice's items.
+    ' The invoices grid shows the invoices of the company chosen; the items grid the chosen invoice's items.
     <Fact>
     Public Sub InvoicesGridShowsTheChosenCompanysInvoices()
         Call New SQLServer2014().criarTabelaeCampos()
@@ -59,7 +59,7 @@ Public Class NotasPorEmpresaTests
                     Next
                 Next
             Next
-            ' Issue 27: Sair closes the window.
+            ' Sair closes the window.
             janela.Button2.PerformClick()
             Assert.True(janela.IsDisposed)
         Finally

@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 Imports BraveRio
 
-' Issue 12: the main window opens (on an empty database too) and each menu item opens its window
+' The main window opens (on an empty database too) and each menu item opens its window
 ' (the DANFE one shows the invoice open in FrmNotaFiscal: the report tests open it so).
 <Collection("DadosNFe")>
 Public Class PrincipalTests
@@ -50,7 +50,7 @@ Public Class PrincipalTests
         Janelas.Fecha(principal)
     End Sub
 
-    ' Issue 17: a company with one authorized invoice (number 900); the codes of both.
+    ' A company with one authorized invoice (number 900); the codes of both.
     Private Shared Function Empresa(cnpj As String) As Integer()
         Call New SQLServer2014().criarTabelaeCampos()
         Dim codigo = CInt(Janelas.Consulta("INSERT INTO Emitente_NFe (CnpjEmitente, NomeEmitente, UFEmitente) VALUES (@p0, @p1, 'PA'); SELECT SCOPE_IDENTITY()", cnpj, "EMPRESA " & Janelas.Marca()))

@@ -1,9 +1,9 @@
 Imports System.Windows.Forms
 Imports BraveRio
 
-' Issue 10: "Ler Xml Direto" in the invoice window reads the invoice's signed XML in LerXml; when its total
+' "Ler Xml Direto" in the invoice window reads the invoice's signed XML in LerXml; when its total
 ' differs from the invoice's, Ok in MensagemDivergencia puts the XML's totals on the invoice, and Gravar saves them.
-' Issue 17: after Cancelar there, Ler Xml opens the window enabled.
+' After Cancelar there, Ler Xml opens the window enabled.
 <Collection("DadosNFe")>
 Public Class LerXmlTests
 
