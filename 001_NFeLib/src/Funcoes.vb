@@ -263,8 +263,7 @@ Public Module Funcoes
         ' Strips xmlns and xmlns:prefix declarations and any xsi or xsi:name attribute. Prefixes
         ' on element names stay.
         Dim Regex = "xmlns(:\w+)?=""([^""]+)""|xsi(:\w+)?=""([^""]+)"""
-        Dim _resp = System.Text.RegularExpressions.Regex.Replace(xml, Regex, "")
-        Return _resp
+        Return System.Text.RegularExpressions.Regex.Replace(xml, Regex, "")
     End Function
 
     Public Function DecompressGZip(textBase64 As String) As String

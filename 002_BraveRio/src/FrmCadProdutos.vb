@@ -98,10 +98,8 @@ Public Class FrmCadProdutos
 
     Private Sub BtnExcluir_Click(sender As Object, e As EventArgs) Handles BtnExcluir.Click
         Dim Result As Integer
-        Dim vYes As Integer
         Result = MessageBox.Show("Excluir Item?", "Mensagem", MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
-        vYes = vbYes
-        If Result = vYes Then
+        If Result = vbYes Then
             excluir()
         End If
     End Sub

@@ -78,8 +78,7 @@ Partial Public Class FrmNotaFiscal
             'definir
             Dim diretorios As String = CnpjEmitenteTextBox.Text & "\Xml\5 - Autorizadas\" & "Mês " & Environments
             Dim reader As StreamReader = New StreamReader(diretorios & "\" & IdNFeCabTextBox.Text & ".Xml", System.Text.Encoding.GetEncoding("UTF-8"))
-            Dim data As String = reader.ReadToEnd()
-            Return data
+            Return reader.ReadToEnd()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Mensagem criar Pdf!", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -193,7 +192,7 @@ Partial Public Class FrmNotaFiscal
     'quando sair ou obtiver os dados de qualquer grid faz somas
     Private Sub SomarTotalNFe()
 
-        ' These are running sums over all item rows. NF12 is never assigned.
+        ' These are running sums over all item rows.
         Dim NF1 As Double
         Dim NF2 As Double
         Dim NF3 As Double
@@ -205,7 +204,6 @@ Partial Public Class FrmNotaFiscal
         Dim NF9 As Double
         Dim NF10 As Double
         Dim NF11 As Double
-        Dim NF12 As Double
 
         For Each row As DataGridViewRow In Itens_NFeDataGridView.Rows
 

@@ -1,7 +1,6 @@
 Public Class NumeracaoNFe
     Public Shared Function GerarNumeroNFe(ByVal NumeroNFe As Integer) As Integer
-        Dim Numero As Integer = NumeroNFe + 1
-        Return Numero
+        Return NumeroNFe + 1
     End Function
 
 End Class

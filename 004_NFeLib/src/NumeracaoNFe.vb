@@ -3,8 +3,7 @@ Public Class NumeracaoNFe
     ''' Returns NumeroNFe + 1, e.g. 41 gives 42; nothing is stored.
     ''' </summary>
     Public Shared Function GerarNumeroNFe(ByVal NumeroNFe As Integer) As Integer
-        NumeroNFe = NumeroNFe + 1
-        Return NumeroNFe
+        Return NumeroNFe + 1
     End Function
 
 End Class
