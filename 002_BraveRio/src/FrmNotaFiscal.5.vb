@@ -11,21 +11,21 @@ Partial Public Class FrmNotaFiscal
         Dim i As Integer
         ' These hold the header totals; they are filled from the total text boxes just before
         ' GravarNFe runs.
-        Dim Att As Double
-        Dim Bct As Double
-        Dim CTS As Double
-        Dim Sbt As Double
-        Dim Tpr As Double
-        Dim Vfr As Double
-        Dim Scr As Double
-        Dim Dcn As Double
-        Dim pII As Double
-        Dim pIPI As Double
-        Dim pPIS As Double
-        Dim pCFs As Double
-        Dim vro As Double
-        Dim vfnn As Double
-        Dim vTrT As Double
+        Dim totBC As Double
+        Dim totICMS As Double
+        Dim totBCST As Double
+        Dim totST As Double
+        Dim totProd As Double
+        Dim totFrete As Double
+        Dim totSeg As Double
+        Dim totDesc As Double
+        Dim totII As Double
+        Dim totIPI As Double
+        Dim totPIS As Double
+        Dim totCOFINS As Double
+        Dim totOutro As Double
+        Dim totNF As Double
+        Dim totTrib As Double
 
         Dim vAno As String
 
@@ -1094,46 +1094,46 @@ Partial Public Class FrmNotaFiscal
         frmProc.listBoxMsg.Items.Add("Verificando Formato Xml")
         frmProc.Refresh()
         'definindo totais da nota!!!
-        Att = VBaseCalcNFeCabTextBox.Text
-        Bct = VICMSNFeCabTextBox.Text
-        CTS = VBCSTNFeCabTextBox.Text
-        Sbt = VSubsTribNFeCabTextBox.Text
-        Tpr = VProdutosNFeCabTextBox.Text
-        Vfr = VFreteNFeCabTextBox.Text
-        Scr = VSeguroNFeCabTextBox.Text
-        Dcn = VDescontoNFeCabTextBox.Text
-        pII = VIINFeCabTextBox.Text
-        pIPI = VIPINFeCabTextBox.Text
-        pPIS = VPISNFeCabTextBox.Text
-        pCFs = VConfinsNFeCabTextBox.Text
-        vro = VOutroNFeCabTextBox.Text
-        vfnn = VNotaFiscalNFeCabTextBox.Text
-        vTrT = VTotalTributosNFeCabTextBox.Text
+        totBC = VBaseCalcNFeCabTextBox.Text
+        totICMS = VICMSNFeCabTextBox.Text
+        totBCST = VBCSTNFeCabTextBox.Text
+        totST = VSubsTribNFeCabTextBox.Text
+        totProd = VProdutosNFeCabTextBox.Text
+        totFrete = VFreteNFeCabTextBox.Text
+        totSeg = VSeguroNFeCabTextBox.Text
+        totDesc = VDescontoNFeCabTextBox.Text
+        totII = VIINFeCabTextBox.Text
+        totIPI = VIPINFeCabTextBox.Text
+        totPIS = VPISNFeCabTextBox.Text
+        totCOFINS = VConfinsNFeCabTextBox.Text
+        totOutro = VOutroNFeCabTextBox.Text
+        totNF = VNotaFiscalNFeCabTextBox.Text
+        totTrib = VTotalTributosNFeCabTextBox.Text
         ' GravarNFe runs after the totals have been copied into locals, so any change it makes to
         ' those text boxes does not reach this XML.
         GravarNFe()
 
         DiretorioPublico.TotaisNFe.ICMSTot = New Global.RM.MontarXml.ICMSTot()
-        DiretorioPublico.TotaisNFe.ICMSTot.vBC = String.Format(My.Settings.CasasDecimais, Att)
-        DiretorioPublico.TotaisNFe.ICMSTot.vICMS = String.Format(My.Settings.CasasDecimais, Bct)
+        DiretorioPublico.TotaisNFe.ICMSTot.vBC = String.Format(My.Settings.CasasDecimais, totBC)
+        DiretorioPublico.TotaisNFe.ICMSTot.vICMS = String.Format(My.Settings.CasasDecimais, totICMS)
         ' vICMSDeson and vFCPST are always sent as zero, whatever the items contain.
         DiretorioPublico.TotaisNFe.ICMSTot.vICMSDeson = New Decimal?(String.Format(My.Settings.CasasDecimais, 0))
-        DiretorioPublico.TotaisNFe.ICMSTot.vBCST = String.Format(My.Settings.CasasDecimais, CTS)
-        DiretorioPublico.TotaisNFe.ICMSTot.vST = String.Format(My.Settings.CasasDecimais, Sbt)
+        DiretorioPublico.TotaisNFe.ICMSTot.vBCST = String.Format(My.Settings.CasasDecimais, totBCST)
+        DiretorioPublico.TotaisNFe.ICMSTot.vST = String.Format(My.Settings.CasasDecimais, totST)
 
         DiretorioPublico.TotaisNFe.ICMSTot.vFCPST = String.Format(My.Settings.CasasDecimais, 0)
 
-        DiretorioPublico.TotaisNFe.ICMSTot.vProd = String.Format(My.Settings.CasasDecimais, Tpr)
-        DiretorioPublico.TotaisNFe.ICMSTot.vFrete = String.Format(My.Settings.CasasDecimais, Vfr)
-        DiretorioPublico.TotaisNFe.ICMSTot.vSeg = String.Format(My.Settings.CasasDecimais, Scr)
-        DiretorioPublico.TotaisNFe.ICMSTot.vDesc = String.Format(My.Settings.CasasDecimais, Dcn)
-        DiretorioPublico.TotaisNFe.ICMSTot.vII = String.Format(My.Settings.CasasDecimais, pII)
-        DiretorioPublico.TotaisNFe.ICMSTot.vIPI = String.Format(My.Settings.CasasDecimais, pIPI)
-        DiretorioPublico.TotaisNFe.ICMSTot.vPIS = String.Format(My.Settings.CasasDecimais, pPIS)
-        DiretorioPublico.TotaisNFe.ICMSTot.vCOFINS = String.Format(My.Settings.CasasDecimais, pCFs)
-        DiretorioPublico.TotaisNFe.ICMSTot.vOutro = String.Format(My.Settings.CasasDecimais, vro)
-        DiretorioPublico.TotaisNFe.ICMSTot.vNF = String.Format(My.Settings.CasasDecimais, vfnn)
-        DiretorioPublico.TotaisNFe.ICMSTot.vTotTrib = String.Format(My.Settings.CasasDecimais, vTrT)
+        DiretorioPublico.TotaisNFe.ICMSTot.vProd = String.Format(My.Settings.CasasDecimais, totProd)
+        DiretorioPublico.TotaisNFe.ICMSTot.vFrete = String.Format(My.Settings.CasasDecimais, totFrete)
+        DiretorioPublico.TotaisNFe.ICMSTot.vSeg = String.Format(My.Settings.CasasDecimais, totSeg)
+        DiretorioPublico.TotaisNFe.ICMSTot.vDesc = String.Format(My.Settings.CasasDecimais, totDesc)
+        DiretorioPublico.TotaisNFe.ICMSTot.vII = String.Format(My.Settings.CasasDecimais, totII)
+        DiretorioPublico.TotaisNFe.ICMSTot.vIPI = String.Format(My.Settings.CasasDecimais, totIPI)
+        DiretorioPublico.TotaisNFe.ICMSTot.vPIS = String.Format(My.Settings.CasasDecimais, totPIS)
+        DiretorioPublico.TotaisNFe.ICMSTot.vCOFINS = String.Format(My.Settings.CasasDecimais, totCOFINS)
+        DiretorioPublico.TotaisNFe.ICMSTot.vOutro = String.Format(My.Settings.CasasDecimais, totOutro)
+        DiretorioPublico.TotaisNFe.ICMSTot.vNF = String.Format(My.Settings.CasasDecimais, totNF)
+        DiretorioPublico.TotaisNFe.ICMSTot.vTotTrib = String.Format(My.Settings.CasasDecimais, totTrib)
         ' Only the exact text "9 - Sem Frete." maps to "9" and skips the whole transport group.
         ' Otherwise the code is SelectedIndex, so the list order must follow codes from 0.
         If Me.ModFreteTranspNFeCabComboBox.Text = "9 - Sem Frete." Then
@@ -1219,8 +1219,8 @@ Partial Public Class FrmNotaFiscal
                 .detPag = New Global.RM.MontarXml.DetPag
             }
         ' The payment amount is read again from the invoice total text box, separately from the
-        ' vfnn value used in ICMSTot.
-        Dim vfrr As Double = VNotaFiscalNFeCabTextBox.Text
+        ' totNF value used in ICMSTot.
+        Dim ValorPag As Double = VNotaFiscalNFeCabTextBox.Text
 
         ' Values 3 and 4 come from FinalidadeNFeCabComboBox index + 1. These invoices get payment
         ' type "90" with no vPag or vTroco. All others get "01" for the full invoice value.
@@ -1228,7 +1228,7 @@ Partial Public Class FrmNotaFiscal
             DiretorioPublico.PagNFe.detPag.tPag = "90"
         Else
             DiretorioPublico.PagNFe.detPag.tPag = "01"
-            DiretorioPublico.PagNFe.detPag.vPag = FormatNumber(vfrr)
+            DiretorioPublico.PagNFe.detPag.vPag = FormatNumber(ValorPag)
             DiretorioPublico.PagNFe.vTroco = "0"
         End If
         DiretorioPublico.ListPag.Add(DiretorioPublico.PagNFe)
