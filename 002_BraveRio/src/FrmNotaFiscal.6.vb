@@ -193,17 +193,17 @@ Partial Public Class FrmNotaFiscal
     Private Sub SomarTotalNFe()
 
         ' These are running sums over all item rows.
-        Dim NF1 As Double
-        Dim NF2 As Double
-        Dim NF3 As Double
-        Dim NF4 As Double
-        Dim NF5 As Double
-        Dim NF6 As Double
-        Dim NF7 As Double
-        Dim NF8 As Double
-        Dim NF9 As Double
-        Dim NF10 As Double
-        Dim NF11 As Double
+        Dim totFrete As Double
+        Dim totSeg As Double
+        Dim totDesc As Double
+        Dim totOutro As Double
+        Dim totBC As Double
+        Dim totICMS As Double
+        Dim totPIS As Double
+        Dim totIPI As Double
+        Dim totCOFINS As Double
+        Dim totProd As Double
+        Dim totTrib As Double
 
         For Each row As DataGridViewRow In Itens_NFeDataGridView.Rows
 
@@ -222,38 +222,38 @@ Partial Public Class FrmNotaFiscal
             Dim VTotal As Double = String.Format(My.Settings.CasasDecimais, row.Cells("DataGridViewTextBoxColumn36").Value.ToString().ToDecimal())
             Dim VTribT As Double = String.Format(My.Settings.CasasDecimais, row.Cells("VTotalTribItensNFe").Value.ToString().ToDecimal())
 
-            NF1 += VFrete
-            NF2 += VSeguro
-            NF3 += VDesconto
-            NF4 += VOutro
-            NF5 += VBCICMS
-            NF6 += VICMS
-            NF7 += VPIS
-            NF8 += VIPI
-            NF9 += VCONFIS
-            NF10 += VTotal
-            NF11 += VTribT
+            totFrete += VFrete
+            totSeg += VSeguro
+            totDesc += VDesconto
+            totOutro += VOutro
+            totBC += VBCICMS
+            totICMS += VICMS
+            totPIS += VPIS
+            totIPI += VIPI
+            totCOFINS += VCONFIS
+            totProd += VTotal
+            totTrib += VTribT
 
             ' The header boxes, GravarItens and the formatting run once per row, so the values
             ' left at the end are the totals over all rows. If the grid has no rows, the header
             ' keeps its old values and GravarNFe still runs.
-            VFreteNFeCabTextBox.Text = NF1
-            VSeguroNFeCabTextBox.Text = NF2
-            VDescontoNFeCabTextBox.Text = NF3
-            VOutroNFeCabTextBox.Text = NF4
-            VBaseCalcNFeCabTextBox.Text = NF5
-            VICMSNFeCabTextBox.Text = NF6
-            VPISNFeCabTextBox.Text = NF7
-            VIPINFeCabTextBox.Text = NF8
-            VConfinsNFeCabTextBox.Text = NF9
+            VFreteNFeCabTextBox.Text = totFrete
+            VSeguroNFeCabTextBox.Text = totSeg
+            VDescontoNFeCabTextBox.Text = totDesc
+            VOutroNFeCabTextBox.Text = totOutro
+            VBaseCalcNFeCabTextBox.Text = totBC
+            VICMSNFeCabTextBox.Text = totICMS
+            VPISNFeCabTextBox.Text = totPIS
+            VIPINFeCabTextBox.Text = totIPI
+            VConfinsNFeCabTextBox.Text = totCOFINS
 
-            VProdutosNFeCabTextBox.Text = NF10
+            VProdutosNFeCabTextBox.Text = totProd
             ' The invoice value is products + freight + insurance - discount + other + PIS + IPI +
             ' COFINS + ST. ICMS and its base are not added. For example, 100 + 10 - 5 + 5 IPI
             ' gives 110. The ST header box is converted implicitly and must hold a number.
-            VNotaFiscalNFeCabTextBox.Text = NF10 + NF1 + NF2 - NF3 + NF4 + NF7 +
-                NF8 + NF9 + VSubsTribNFeCabTextBox.Text
-            VTotalTributosNFeCabTextBox.Text = NF11
+            VNotaFiscalNFeCabTextBox.Text = totProd + totFrete + totSeg - totDesc + totOutro + totPIS +
+                totIPI + totCOFINS + VSubsTribNFeCabTextBox.Text
+            VTotalTributosNFeCabTextBox.Text = totTrib
 
             GravarItens()
 
