@@ -48,7 +48,7 @@ Public Class FrmClientes
         BtnNovo.Enabled = True
     End Sub
 
-    Private Sub SalvarDestrECEITA()
+    Private Sub SalvarDestReceita()
 
         MaskedTextBoxCPF.Text = CNPJCadDestMaskedTextBox.Text ' campo de cpf
         IdEmpresaClienteTextBox.Text = FrmPrincipalNFe.ControleEmitenteTextBox.Text
@@ -131,7 +131,7 @@ Public Class FrmClientes
 
         '' salva os dados do destinatário para ser consultado
         '' na receita federal
-        SalvarDestrECEITA()
+        SalvarDestReceita()
         Dim Consulta As New ConsultaCNPJ.frmConsultaCNPJ
         Consulta.ShowDialog()
         Consulta.Close()

@@ -40,7 +40,7 @@ Partial Public Class FrmNotaFiscal
         TabControl1.SelectedTab = TabPage5
         TabControl1.SelectedTab = TabPage4
         '...............................................................................
-        VerificaCodigosMUnicipios()
+        VerificaCodigosMunicipios()
 
         SomarTributosGrid()
 

@@ -580,7 +580,7 @@ Partial Public Class FrmNotaFiscal
         FrmEnviaEmail.Close()
     End Sub
 
-    Private Sub vERIFICAcODIGOSmUNICIPIOS()
+    Private Sub VerificaCodigosMunicipios()
         ' Matching needs exact upper-case, unaccented text. Any other name leaves the current code
         ' unchanged.
         If MunicipioDestNFeCabTextBox.Text = "TUCURUI" Then
