@@ -73,7 +73,7 @@ Public Class FrmClientes
         End If
     End Sub
 
-    Private Sub FrmDestinatarios_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmClientes_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Me.TAB_CLIENTETableAdapter.Fill(Me.DadosNFeDataSet.TAB_CLIENTE)
         Catch ex As Exception
