@@ -48,7 +48,7 @@ Public Class FrmClientes
         BtnNovo.Enabled = True
     End Sub
 
-    Private Sub SalvarDestrECEITA()
+    Private Sub SalvarDestReceita()
 
         MaskedTextBoxCPF.Text = CNPJCadDestMaskedTextBox.Text ' campo de cpf
         IdEmpresaClienteTextBox.Text = FrmPrincipalNFe.ControleEmitenteTextBox.Text
@@ -73,7 +73,7 @@ Public Class FrmClientes
         End If
     End Sub
 
-    Private Sub FrmDestinatarios_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmClientes_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Me.TAB_CLIENTETableAdapter.Fill(Me.DadosNFeDataSet.TAB_CLIENTE)
         Catch ex As Exception
@@ -131,7 +131,7 @@ Public Class FrmClientes
 
         '' salva os dados do destinatário para ser consultado
         '' na receita federal
-        SalvarDestrECEITA()
+        SalvarDestReceita()
         Dim Consulta As New ConsultaCNPJ.frmConsultaCNPJ
         Consulta.ShowDialog()
         Consulta.Close()
