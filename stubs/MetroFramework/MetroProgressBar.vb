@@ -1,5 +1,5 @@
 ' Stand-in for MetroFramework: the styled progress bar of the wait window (FrmWait.MetroProgressBar1,
-' whose Value FrmNotaFiscal.3.vb sets from 10 to 100). A plain Windows Forms progress bar.
+' whose Value FrmNotaFiscal.CarregaDadosLancarItem.vb sets from 10 to 100). A plain Windows Forms progress bar.
 
 Namespace Controls
 
