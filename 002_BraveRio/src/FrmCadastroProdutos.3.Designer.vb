@@ -1,4 +1,0 @@
-Partial Class FrmCadastroProdutos
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class FrmConsultaVendasRM
-    Inherits System.Windows.Forms.Form
-
-End Class

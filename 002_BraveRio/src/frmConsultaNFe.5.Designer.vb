@@ -1,4 +1,0 @@
-Partial Class FrmConsultaNFe
-    Inherits System.Windows.Forms.Form
-
-End Class
