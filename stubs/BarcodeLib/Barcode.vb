@@ -1,4 +1,4 @@
-' Stand-in for BarcodeLib: the barcode image that 004's landscape DANFE (Danfes/danfePaisagem.vb)
+' Stand-in for BarcodeLib: the barcode image that NFeLib's landscape DANFE (Danfes/danfePaisagem.vb)
 ' draws for the NF-e access key, Code 128 subset C. The encoding is ZXing.Net's; this class paints
 ' the bars into an image of the asked size and colours, aligned as asked.
 

@@ -1,4 +1,4 @@
-' Stand-in for Bullzip.PdfWriter: the settings of a PDF printer's next job, which 004's DANFE preview
+' Stand-in for Bullzip.PdfWriter: the settings of a PDF printer's next job, which NFeLib's DANFE preview
 ' (Danfes/Danfe.vb and frmReport.vb, the "Exportar" button) writes before it prints the previewed
 ' document to that printer. No PDF printer can be had here, so WriteSettings itself writes the
 ' document of the open print preview, page by page, as the PDF named by the "Output" setting.

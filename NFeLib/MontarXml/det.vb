@@ -20,7 +20,7 @@ Namespace Global.RM.MontarXml
     End Class
 
     ''' <summary>
-    ''' Taxes of an item. The ICMS and COFINS containers are 001's; a group left Nothing is not
+    ''' Taxes of an item. The ICMS and COFINS containers are NFeLib's; a group left Nothing is not
     ''' written.
     ''' </summary>
     Public Class imposto

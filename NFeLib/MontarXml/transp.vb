@@ -3,7 +3,7 @@ Imports NFeLib
 Namespace Global.RM.MontarXml
 
     ''' <summary>
-    ''' Transport group: freight mode, then carrier, vehicle and volumes (004's classes). A part left
+    ''' Transport group: freight mode, then carrier, vehicle and volumes (NFeLib's classes). A part left
     ''' Nothing is not written, so "9" (no freight) goes out alone.
     ''' </summary>
     Public Class transp
