@@ -20,18 +20,8 @@ Public Class CidadesIBGE
     Private Sub Cad_Cidade_IBGEDataGridView_KeyDown(sender As Object, e As KeyEventArgs) Handles Cad_Cidade_IBGEDataGridView.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' The bound text boxes follow the grid's current row, so they hold the highlighted
-            ' city.
-            If My.Forms.FrmNotaFiscal.Visible = True Then
-                My.Forms.FrmNotaFiscal.MunicipioDestNFeCabTextBox.Text = CidadeTextBox.Text
-                My.Forms.FrmNotaFiscal.CodMunDestNFeCabTextBox.Text = CodigoTextBox.Text
-                Me.Close()
-                My.Forms.FrmNotaFiscal.CepDestNFeCabTextBox.Focus()
-            Else
-                My.Forms.FrmClientes.CodMunCadDestTextBox.Text = CodigoTextBox.Text
-                My.Forms.FrmClientes.MunicipioCadDestTextBox.Text = CidadeTextBox.Text
-                Me.Close()
-                My.Forms.FrmClientes.MunicipioCadDestTextBox.Focus()
-            End If
+            ' city; it goes where the button sends it.
+            Button1_Click(sender, e)
         End If
 
 
