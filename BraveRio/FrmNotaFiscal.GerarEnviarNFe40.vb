@@ -332,12 +332,12 @@ Partial Public Class FrmNotaFiscal
                 Dim vBCST As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(42).Value.ToString.ToDecimal
                 Dim pICMSST As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(43).Value.ToString.ToDecimal
                 Dim vICMSST As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(44).Value.ToString.ToDecimal
-                Dim vBC_FCPST As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(51).Value.ToString.ToDecimal
-                Dim pFCPST As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(52).Value.ToString.ToDecimal
-                Dim vFCPST As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(53).Value.ToString.ToDecimal
-                Dim vBCFCPUFDest As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(56).Value.ToString.ToDecimal
-                Dim pFCPUFDest As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(57).Value.ToString.ToDecimal
-                Dim vFCPUFDest As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(58).Value.ToString.ToDecimal
+                Dim vBC_IPI As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(51).Value.ToString.ToDecimal
+                Dim pIPI As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(52).Value.ToString.ToDecimal
+                Dim vIPI As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(53).Value.ToString.ToDecimal
+                Dim vBC_PIS As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(56).Value.ToString.ToDecimal
+                Dim pPIS As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(57).Value.ToString.ToDecimal
+                Dim vPIS As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(58).Value.ToString.ToDecimal
                 Dim vBCSTRet As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(67).Value.ToString.ToDecimal
                 Dim pST As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(68).Value.ToString.ToDecimal
                 Dim vICMSSTRet As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(69).Value.ToString.ToDecimal
@@ -378,12 +378,12 @@ Partial Public Class FrmNotaFiscal
                     Dim vBCST90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(42).Value.ToString.ToDecimal
                     Dim pICMSST90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(43).Value.ToString.ToDecimal
                     Dim vICMSST90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(44).Value.ToString.ToDecimal
-                    Dim vBC_FCPST90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(51).Value.ToString.ToDecimal
-                    Dim pFCPST90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(52).Value.ToString.ToDecimal
-                    Dim vFCPST90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(53).Value.ToString.ToDecimal
-                    Dim vBCFCPUFDest90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(56).Value.ToString.ToDecimal
-                    Dim pFCPUFDest90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(57).Value.ToString.ToDecimal
-                    Dim vFCPUFDest90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(58).Value.ToString.ToDecimal
+                    Dim vBC_IPI90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(51).Value.ToString.ToDecimal
+                    Dim pIPI90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(52).Value.ToString.ToDecimal
+                    Dim vIPI90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(53).Value.ToString.ToDecimal
+                    Dim vBC_PIS90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(56).Value.ToString.ToDecimal
+                    Dim pPIS90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(57).Value.ToString.ToDecimal
+                    Dim vPIS90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(58).Value.ToString.ToDecimal
                     Dim vBCSTRet90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(67).Value.ToString.ToDecimal
                     Dim pST90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(68).Value.ToString.ToDecimal
                     Dim vICMSSTRet90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(69).Value.ToString.ToDecimal
@@ -440,12 +440,12 @@ Partial Public Class FrmNotaFiscal
                         Dim vBCSTNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(42).Value.ToString.ToDecimal
                         Dim pICMSSTNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(43).Value.ToString.ToDecimal
                         Dim vICMSSTNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(44).Value.ToString.ToDecimal
-                        Dim vBC_FCPSTNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(51).Value.ToString.ToDecimal
-                        Dim pFCPSTNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(52).Value.ToString.ToDecimal
-                        Dim vFCPSTNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(53).Value.ToString.ToDecimal
-                        Dim vBCFCPUFDestNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(56).Value.ToString.ToDecimal
-                        Dim pFCPUFDestNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(57).Value.ToString.ToDecimal
-                        Dim vFCPUFDestNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(58).Value.ToString.ToDecimal
+                        Dim vBC_IPINT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(51).Value.ToString.ToDecimal
+                        Dim pIPINT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(52).Value.ToString.ToDecimal
+                        Dim vIPINT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(53).Value.ToString.ToDecimal
+                        Dim vBC_PISNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(56).Value.ToString.ToDecimal
+                        Dim pPISNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(57).Value.ToString.ToDecimal
+                        Dim vPISNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(58).Value.ToString.ToDecimal
                         Dim vBCSTRetNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(67).Value.ToString.ToDecimal
                         Dim pSTNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(68).Value.ToString.ToDecimal
                         Dim vICMSSTRetNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(69).Value.ToString.ToDecimal
@@ -474,9 +474,9 @@ Partial Public Class FrmNotaFiscal
                                 .qSelo = "0",
                                 .IPITrib = New Global.RM.MontarXml.IPITrib With {
                                     .CST = CSTIPIImpItensNFeTextBox.Text,
-                                    .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBC_FCPSTNT)),
-                                    .pIPI = CDec(String.Format(My.Settings.CasasDecimais, pFCPSTNT)),
-                                    .vIPI = CDec(String.Format(My.Settings.CasasDecimais, vFCPSTNT))
+                                    .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBC_IPINT)),
+                                    .pIPI = CDec(String.Format(My.Settings.CasasDecimais, pIPINT)),
+                                    .vIPI = CDec(String.Format(My.Settings.CasasDecimais, vIPINT))
                                 }
                             },
                             .PIS = New Global.RM.MontarXml.PIS With {
@@ -510,12 +510,12 @@ Partial Public Class FrmNotaFiscal
                             Dim vBCSTNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(42).Value.ToString.ToDecimal
                             Dim pICMSSTNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(43).Value.ToString.ToDecimal
                             Dim vICMSSTNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(44).Value.ToString.ToDecimal
-                            Dim vBC_FCPSTNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(51).Value.ToString.ToDecimal
-                            Dim pFCPSTNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(52).Value.ToString.ToDecimal
-                            Dim vFCPSTNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(53).Value.ToString.ToDecimal
-                            Dim vBCFCPUFDestNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(56).Value.ToString.ToDecimal
-                            Dim pFCPUFDestNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(57).Value.ToString.ToDecimal
-                            Dim vFCPUFDestNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(58).Value.ToString.ToDecimal
+                            Dim vBC_IPINT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(51).Value.ToString.ToDecimal
+                            Dim pIPINT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(52).Value.ToString.ToDecimal
+                            Dim vIPINT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(53).Value.ToString.ToDecimal
+                            Dim vBC_PISNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(56).Value.ToString.ToDecimal
+                            Dim pPISNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(57).Value.ToString.ToDecimal
+                            Dim vPISNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(58).Value.ToString.ToDecimal
                             Dim vBCSTRetNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(67).Value.ToString.ToDecimal
                             Dim pSTNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(68).Value.ToString.ToDecimal
                             Dim vICMSSTRetNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(69).Value.ToString.ToDecimal
@@ -540,16 +540,16 @@ Partial Public Class FrmNotaFiscal
                                     .qSelo = "0",
                                     .IPITrib = New Global.RM.MontarXml.IPITrib With {
                                         .CST = CSTIPIImpItensNFeTextBox.Text,
-                                        .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBC_FCPSTNT)),
-                                        .pIPI = CDec(String.Format(My.Settings.CasasDecimais, pFCPSTNT)),
-                                        .vIPI = CDec(String.Format(My.Settings.CasasDecimais, vFCPSTNT))
+                                        .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBC_IPINT)),
+                                        .pIPI = CDec(String.Format(My.Settings.CasasDecimais, pIPINT)),
+                                        .vIPI = CDec(String.Format(My.Settings.CasasDecimais, vIPINT))
                                     }},
                                 .PIS = New Global.RM.MontarXml.PIS With {
                                     .PISAliq = New Global.RM.MontarXml.PISAliq With {
                                         .CST = "01",
-                                        .pPIS = CDec(String.Format(My.Settings.CasasDecimais, pFCPUFDestNT)),
-                                        .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBCFCPUFDestNT)),
-                                        .vPIS = CDec(String.Format(My.Settings.CasasDecimais, vFCPUFDestNT))
+                                        .pPIS = CDec(String.Format(My.Settings.CasasDecimais, pPISNT)),
+                                        .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBC_PISNT)),
+                                        .vPIS = CDec(String.Format(My.Settings.CasasDecimais, vPISNT))
                                     }
                                 },
                                 .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {
@@ -574,19 +574,19 @@ Partial Public Class FrmNotaFiscal
                 Dim vBCST60 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(42).Value.ToString.ToDecimal
                 Dim pICMSST60 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(43).Value.ToString.ToDecimal
                 Dim vICMSST60 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(44).Value.ToString.ToDecimal
-                Dim vBC_FCPST60 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(51).Value.ToString.ToDecimal
-                Dim pFCPST60 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(52).Value.ToString.ToDecimal
-                Dim vFCPST60 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(53).Value.ToString.ToDecimal
-                Dim vBCFCPUFDest60 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(56).Value.ToString.ToDecimal
-                Dim pFCPUFDest60 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(57).Value.ToString.ToDecimal
-                Dim vFCPUFDest60 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(58).Value.ToString.ToDecimal
+                Dim vBC_IPI60 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(51).Value.ToString.ToDecimal
+                Dim pIPI60 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(52).Value.ToString.ToDecimal
+                Dim vIPI60 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(53).Value.ToString.ToDecimal
+                Dim vBC_PIS60 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(56).Value.ToString.ToDecimal
+                Dim pPIS60 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(57).Value.ToString.ToDecimal
+                Dim vPIS60 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(58).Value.ToString.ToDecimal
                 Dim vBCSTRet60 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(67).Value.ToString.ToDecimal
                 Dim pST60 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(68).Value.ToString.ToDecimal
                 Dim vICMSSTRet60 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(69).Value.ToString.ToDecimal
                 Dim vTotTrib60 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(81).Value.ToString.ToDecimal
                 ' In CST 60, pPIS takes the value of cell 57 while the PIS base and value are
                 ' fixed at "0".
-                DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib60, .ICMS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS With {.ICMS60 = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS60 With {.CST = "60", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .PIS = New Global.RM.MontarXml.PIS With {.PISAliq = New Global.RM.MontarXml.PISAliq With {.CST = "01", .pPIS = CDec(String.Format(My.Settings.CasasDecimais, pFCPUFDest60)), .vBC = "0", .vPIS = "0"}}, .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {.COFINSAliq = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINSAliq With {.CST = "01"}}}
+                DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib60, .ICMS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS With {.ICMS60 = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS60 With {.CST = "60", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .PIS = New Global.RM.MontarXml.PIS With {.PISAliq = New Global.RM.MontarXml.PISAliq With {.CST = "01", .pPIS = CDec(String.Format(My.Settings.CasasDecimais, pPIS60)), .vBC = "0", .vPIS = "0"}}, .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {.COFINSAliq = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINSAliq With {.CST = "01"}}}
             End If
 
             'CST 51'
@@ -608,12 +608,12 @@ Partial Public Class FrmNotaFiscal
                 Dim vBCST00 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(42).Value
                 Dim pICMSST00 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(43).Value
                 Dim vICMSST00 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(44).Value
-                Dim vBC_FCPST00 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(51).Value
-                Dim pFCPST00 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(52).Value
-                Dim vFCPST00 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(53).Value
-                Dim vBCFCPUFDest00 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(56).Value
-                Dim pFCPUFDest00 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(57).Value
-                Dim vFCPUFDest00 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(58).Value
+                Dim vBC_IPI00 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(51).Value
+                Dim pIPI00 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(52).Value
+                Dim vIPI00 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(53).Value
+                Dim vBC_PIS00 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(56).Value
+                Dim pPIS00 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(57).Value
+                Dim vPIS00 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(58).Value
                 Dim vBCSTRet00 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(67).Value
                 Dim pST00 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(68).Value
                 Dim vICMSSTRet00 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(69).Value
@@ -639,16 +639,16 @@ Partial Public Class FrmNotaFiscal
                             .qSelo = "0",
                             .IPITrib = New Global.RM.MontarXml.IPITrib With {
                                 .CST = CSTIPIImpItensNFeTextBox.Text,
-                                .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBC_FCPST00)),
-                                .pIPI = CDec(String.Format(My.Settings.CasasDecimais, pFCPST00)),
-                                .vIPI = CDec(String.Format(My.Settings.CasasDecimais, vFCPST00))
+                                .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBC_IPI00)),
+                                .pIPI = CDec(String.Format(My.Settings.CasasDecimais, pIPI00)),
+                                .vIPI = CDec(String.Format(My.Settings.CasasDecimais, vIPI00))
                             }},
                         .PIS = New Global.RM.MontarXml.PIS With {
                             .PISAliq = New Global.RM.MontarXml.PISAliq With {
                                 .CST = "01",
-                                .pPIS = CDec(String.Format(My.Settings.CasasDecimais, pFCPUFDest00)),
-                                .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBCFCPUFDest00)),
-                                .vPIS = CDec(String.Format(My.Settings.CasasDecimais, vFCPUFDest00))
+                                .pPIS = CDec(String.Format(My.Settings.CasasDecimais, pPIS00)),
+                                .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBC_PIS00)),
+                                .vPIS = CDec(String.Format(My.Settings.CasasDecimais, vPIS00))
                             }
                         },
                         .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {
@@ -679,16 +679,16 @@ Partial Public Class FrmNotaFiscal
                             .qSelo = "0",
                             .IPITrib = New Global.RM.MontarXml.IPITrib With {
                                 .CST = CSTIPIImpItensNFeTextBox.Text,
-                                .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBC_FCPST00)),
-                                .pIPI = CDec(String.Format(My.Settings.CasasDecimais, pFCPST00)),
-                                .vIPI = CDec(String.Format(My.Settings.CasasDecimais, vFCPST00))
+                                .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBC_IPI00)),
+                                .pIPI = CDec(String.Format(My.Settings.CasasDecimais, pIPI00)),
+                                .vIPI = CDec(String.Format(My.Settings.CasasDecimais, vIPI00))
                             }},
                         .PIS = New Global.RM.MontarXml.PIS With {
                             .PISAliq = New Global.RM.MontarXml.PISAliq With {
                                 .CST = "01",
-                                .pPIS = CDec(String.Format(My.Settings.CasasDecimais, pFCPUFDest00)),
-                                .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBCFCPUFDest00)),
-                                .vPIS = CDec(String.Format(My.Settings.CasasDecimais, vFCPUFDest00))
+                                .pPIS = CDec(String.Format(My.Settings.CasasDecimais, pPIS00)),
+                                .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBC_PIS00)),
+                                .vPIS = CDec(String.Format(My.Settings.CasasDecimais, vPIS00))
                             }
                         },
                         .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {
@@ -721,16 +721,16 @@ Partial Public Class FrmNotaFiscal
                             .qSelo = "0",
                             .IPITrib = New Global.RM.MontarXml.IPITrib With {
                                 .CST = CSTIPIImpItensNFeTextBox.Text,
-                                .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBC_FCPST00)),
-                                .pIPI = CDec(String.Format(My.Settings.CasasDecimais, pFCPST00)),
-                                .vIPI = CDec(String.Format(My.Settings.CasasDecimais, vFCPST00))
+                                .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBC_IPI00)),
+                                .pIPI = CDec(String.Format(My.Settings.CasasDecimais, pIPI00)),
+                                .vIPI = CDec(String.Format(My.Settings.CasasDecimais, vIPI00))
                             }},
                         .PIS = New Global.RM.MontarXml.PIS With {
                             .PISAliq = New Global.RM.MontarXml.PISAliq With {
                                 .CST = "01",
-                                .pPIS = CDec(String.Format(My.Settings.CasasDecimais, pFCPUFDest00)),
-                                .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBCFCPUFDest00)),
-                                .vPIS = CDec(String.Format(My.Settings.CasasDecimais, vFCPUFDest00))
+                                .pPIS = CDec(String.Format(My.Settings.CasasDecimais, pPIS00)),
+                                .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBC_PIS00)),
+                                .vPIS = CDec(String.Format(My.Settings.CasasDecimais, vPIS00))
                             }
                         },
                         .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {
@@ -764,12 +764,12 @@ Partial Public Class FrmNotaFiscal
                 Dim vBCST20 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(42).Value.ToString.ToDecimal
                 Dim pICMSST20 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(43).Value.ToString.ToDecimal
                 Dim vICMSST20 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(44).Value.ToString.ToDecimal
-                Dim vBC_FCPST20 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(51).Value.ToString.ToDecimal
-                Dim pFCPST20 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(52).Value.ToString.ToDecimal
-                Dim vFCPST20 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(53).Value.ToString.ToDecimal
-                Dim vBCFCPUFDest20 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(56).Value.ToString.ToDecimal
-                Dim pFCPUFDest20 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(57).Value.ToString.ToDecimal
-                Dim vFCPUFDest20 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(58).Value.ToString.ToDecimal
+                Dim vBC_IPI20 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(51).Value.ToString.ToDecimal
+                Dim pIPI20 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(52).Value.ToString.ToDecimal
+                Dim vIPI20 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(53).Value.ToString.ToDecimal
+                Dim vBC_PIS20 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(56).Value.ToString.ToDecimal
+                Dim pPIS20 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(57).Value.ToString.ToDecimal
+                Dim vPIS20 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(58).Value.ToString.ToDecimal
                 Dim vBCSTRet20 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(67).Value.ToString.ToDecimal
                 Dim pST20 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(68).Value.ToString.ToDecimal
                 Dim vICMSSTRet20 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(69).Value.ToString.ToDecimal
@@ -795,9 +795,9 @@ Partial Public Class FrmNotaFiscal
                             .PIS = New Global.RM.MontarXml.PIS With {
                                 .PISAliq = New Global.RM.MontarXml.PISAliq With {
                                     .CST = "01",
-                                    .pPIS = CDec(String.Format(My.Settings.CasasDecimais, pFCPUFDest20)),
-                                    .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBCFCPUFDest20)),
-                                    .vPIS = CDec(String.Format(My.Settings.CasasDecimais, vFCPUFDest20))
+                                    .pPIS = CDec(String.Format(My.Settings.CasasDecimais, pPIS20)),
+                                    .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBC_PIS20)),
+                                    .vPIS = CDec(String.Format(My.Settings.CasasDecimais, vPIS20))
                                 }
                             },
                             .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {
@@ -826,9 +826,9 @@ Partial Public Class FrmNotaFiscal
                             .PIS = New Global.RM.MontarXml.PIS With {
                                 .PISAliq = New Global.RM.MontarXml.PISAliq With {
                                     .CST = "01",
-                                    .pPIS = CDec(String.Format(My.Settings.CasasDecimais, pFCPUFDest20)),
-                                    .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBCFCPUFDest20)),
-                                    .vPIS = CDec(String.Format(My.Settings.CasasDecimais, vFCPUFDest20))
+                                    .pPIS = CDec(String.Format(My.Settings.CasasDecimais, pPIS20)),
+                                    .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBC_PIS20)),
+                                    .vPIS = CDec(String.Format(My.Settings.CasasDecimais, vPIS20))
                                 }
                             },
                             .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {
@@ -859,9 +859,9 @@ Partial Public Class FrmNotaFiscal
                                 .PIS = New Global.RM.MontarXml.PIS With {
                                     .PISAliq = New Global.RM.MontarXml.PISAliq With {
                                         .CST = "01",
-                                        .pPIS = CDec(String.Format(My.Settings.CasasDecimais, pFCPUFDest20)),
-                                        .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBCFCPUFDest20)),
-                                        .vPIS = CDec(String.Format(My.Settings.CasasDecimais, vFCPUFDest20))
+                                        .pPIS = CDec(String.Format(My.Settings.CasasDecimais, pPIS20)),
+                                        .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBC_PIS20)),
+                                        .vPIS = CDec(String.Format(My.Settings.CasasDecimais, vPIS20))
                                     }
                                 },
                                 .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {
@@ -900,12 +900,12 @@ Partial Public Class FrmNotaFiscal
                     Dim vBCST90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(42).Value.ToString.ToDecimal
                     Dim pICMSST90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(43).Value.ToString.ToDecimal
                     Dim vICMSST90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(44).Value.ToString.ToDecimal
-                    Dim vBC_FCPST90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(51).Value.ToString.ToDecimal
-                    Dim pFCPST90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(52).Value.ToString.ToDecimal
-                    Dim vFCPST90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(53).Value.ToString.ToDecimal
-                    Dim vBCFCPUFDest90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(56).Value.ToString.ToDecimal
-                    Dim pFCPUFDest90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(57).Value.ToString.ToDecimal
-                    Dim vFCPUFDest90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(58).Value.ToString.ToDecimal
+                    Dim vBC_IPI90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(51).Value.ToString.ToDecimal
+                    Dim pIPI90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(52).Value.ToString.ToDecimal
+                    Dim vIPI90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(53).Value.ToString.ToDecimal
+                    Dim vBC_PIS90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(56).Value.ToString.ToDecimal
+                    Dim pPIS90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(57).Value.ToString.ToDecimal
+                    Dim vPIS90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(58).Value.ToString.ToDecimal
                     Dim vBCSTRet90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(67).Value.ToString.ToDecimal
                     Dim pST90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(68).Value.ToString.ToDecimal
                     Dim vICMSSTRet90 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(69).Value.ToString.ToDecimal
@@ -963,12 +963,12 @@ Partial Public Class FrmNotaFiscal
                         Dim vBCSTNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(42).Value.ToString.ToDecimal
                         Dim pICMSSTNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(43).Value.ToString.ToDecimal
                         Dim vICMSSTNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(44).Value.ToString.ToDecimal
-                        Dim vBC_FCPSTNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(51).Value.ToString.ToDecimal
-                        Dim pFCPSTNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(52).Value.ToString.ToDecimal
-                        Dim vFCPSTNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(53).Value.ToString.ToDecimal
-                        Dim vBCFCPUFDestNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(56).Value.ToString.ToDecimal
-                        Dim pFCPUFDestNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(57).Value.ToString.ToDecimal
-                        Dim vFCPUFDestNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(58).Value.ToString.ToDecimal
+                        Dim vBC_IPINT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(51).Value.ToString.ToDecimal
+                        Dim pIPINT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(52).Value.ToString.ToDecimal
+                        Dim vIPINT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(53).Value.ToString.ToDecimal
+                        Dim vBC_PISNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(56).Value.ToString.ToDecimal
+                        Dim pPISNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(57).Value.ToString.ToDecimal
+                        Dim vPISNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(58).Value.ToString.ToDecimal
                         Dim vBCSTRetNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(67).Value.ToString.ToDecimal
                         Dim pSTNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(68).Value.ToString.ToDecimal
                         Dim vICMSSTRetNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(69).Value.ToString.ToDecimal
@@ -994,9 +994,9 @@ Partial Public Class FrmNotaFiscal
                                 .qSelo = "0",
                                 .IPITrib = New Global.RM.MontarXml.IPITrib With {
                                     .CST = CSTIPIImpItensNFeTextBox.Text,
-                                    .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBC_FCPSTNT)),
-                                    .pIPI = CDec(String.Format(My.Settings.CasasDecimais, pFCPSTNT)),
-                                    .vIPI = CDec(String.Format(My.Settings.CasasDecimais, vFCPSTNT))
+                                    .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBC_IPINT)),
+                                    .pIPI = CDec(String.Format(My.Settings.CasasDecimais, pIPINT)),
+                                    .vIPI = CDec(String.Format(My.Settings.CasasDecimais, vIPINT))
                                 }
                             },
                             .PIS = New Global.RM.MontarXml.PIS With {
@@ -1029,12 +1029,12 @@ Partial Public Class FrmNotaFiscal
                             Dim vBCSTNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(42).Value.ToString.ToDecimal
                             Dim pICMSSTNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(43).Value.ToString.ToDecimal
                             Dim vICMSSTNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(44).Value.ToString.ToDecimal
-                            Dim vBC_FCPSTNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(51).Value.ToString.ToDecimal
-                            Dim pFCPSTNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(52).Value.ToString.ToDecimal
-                            Dim vFCPSTNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(53).Value.ToString.ToDecimal
-                            Dim vBCFCPUFDestNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(56).Value.ToString.ToDecimal
-                            Dim pFCPUFDestNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(57).Value.ToString.ToDecimal
-                            Dim vFCPUFDestNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(58).Value.ToString.ToDecimal
+                            Dim vBC_IPINT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(51).Value.ToString.ToDecimal
+                            Dim pIPINT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(52).Value.ToString.ToDecimal
+                            Dim vIPINT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(53).Value.ToString.ToDecimal
+                            Dim vBC_PISNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(56).Value.ToString.ToDecimal
+                            Dim pPISNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(57).Value.ToString.ToDecimal
+                            Dim vPISNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(58).Value.ToString.ToDecimal
                             Dim vBCSTRetNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(67).Value.ToString.ToDecimal
                             Dim pSTNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(68).Value.ToString.ToDecimal
                             Dim vICMSSTRetNT As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(69).Value.ToString.ToDecimal
@@ -1060,17 +1060,17 @@ Partial Public Class FrmNotaFiscal
                                 .qSelo = "0",
                                 .IPITrib = New Global.RM.MontarXml.IPITrib With {
                                     .CST = CSTIPIImpItensNFeTextBox.Text,
-                                    .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBC_FCPSTNT)),
-                                    .pIPI = CDec(String.Format(My.Settings.CasasDecimais, pFCPSTNT)),
-                                    .vIPI = CDec(String.Format(My.Settings.CasasDecimais, vFCPSTNT))
+                                    .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBC_IPINT)),
+                                    .pIPI = CDec(String.Format(My.Settings.CasasDecimais, pIPINT)),
+                                    .vIPI = CDec(String.Format(My.Settings.CasasDecimais, vIPINT))
                                 }
                             },
                             .PIS = New Global.RM.MontarXml.PIS With {
                                 .PISAliq = New Global.RM.MontarXml.PISAliq With {
                                     .CST = "01",
-                                    .pPIS = CDec(String.Format(My.Settings.CasasDecimais, pFCPUFDestNT)),
-                                    .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBCFCPUFDestNT)),
-                                    .vPIS = CDec(String.Format(My.Settings.CasasDecimais, vFCPUFDestNT))
+                                    .pPIS = CDec(String.Format(My.Settings.CasasDecimais, pPISNT)),
+                                    .vBC = CDec(String.Format(My.Settings.CasasDecimais, vBC_PISNT)),
+                                    .vPIS = CDec(String.Format(My.Settings.CasasDecimais, vPISNT))
                                 }
                             },
                             .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {
@@ -1116,7 +1116,7 @@ Partial Public Class FrmNotaFiscal
         DiretorioPublico.TotaisNFe.ICMSTot = New Global.RM.MontarXml.ICMSTot()
         DiretorioPublico.TotaisNFe.ICMSTot.vBC = String.Format(My.Settings.CasasDecimais, totBC)
         DiretorioPublico.TotaisNFe.ICMSTot.vICMS = String.Format(My.Settings.CasasDecimais, totICMS)
-        ' vICMSDeson and vFCPST are always sent as zero, whatever the items contain.
+        ' vICMSDeson and vIPI are always sent as zero, whatever the items contain.
         DiretorioPublico.TotaisNFe.ICMSTot.vICMSDeson = New Decimal?(String.Format(My.Settings.CasasDecimais, 0))
         DiretorioPublico.TotaisNFe.ICMSTot.vBCST = String.Format(My.Settings.CasasDecimais, totBCST)
         DiretorioPublico.TotaisNFe.ICMSTot.vST = String.Format(My.Settings.CasasDecimais, totST)
