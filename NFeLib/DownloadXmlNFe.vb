@@ -122,7 +122,7 @@ Public Class DownloadXmlNFe
                     Exit Sub
                 End If
 
-                If _xmlProcNFe Is Nothing Then _erros = _resp.cStat & " " & _resp.xMotivo
+                _erros = _resp.cStat & " " & _resp.xMotivo
             Next
 
         Catch ex As Exception
