@@ -1,7 +1,7 @@
 #!/usr/bin/env bash
 # The mail and FTP servers of runs and tests, real servers from Debian's packages on loopback:
 #   SMTP 127.0.0.1:2525  aiosmtpd (python3-aiosmtpd), every message kept in the maildir $BRAVERIO_SMTP_MAILDIR
-#   FTP  127.0.0.1:2121  vsftpd, local user ftpuser1 with the program's FTP password (ModuleFTP), root $BRAVERIO_FTP_ROOT
+#   FTP  127.0.0.1:2121  vsftpd, local user ftpuser1 with the program's FTP password (app.config: SenhaFtpAtualizacao), root $BRAVERIO_FTP_ROOT
 # Installs the two packages when missing, starts both in the background and waits for their ports.
 # Usage: .ci/start-smtp-ftp.sh   (prints the pids of the two servers; defaults /tmp/braverio-smtp, /tmp/braverio-ftp)
 set -euo pipefail

@@ -573,7 +573,7 @@ Partial Public Class FrmNotaFiscal
             Dim Mensagem As String
             Mensagem = My.Settings.EmailBody & Chr(10)
 
-            Smtp_Server.Credentials = New System.Net.NetworkCredential("avisos@sistema.example", "SENHA_AQUI")
+            Smtp_Server.Credentials = New System.Net.NetworkCredential("avisos@sistema.example", System.Configuration.ConfigurationManager.AppSettings("SenhaEmailAvisos"))
             Smtp_Server.Port = My.Settings.EmailSMTPPorta
             MessageBox.Show("Enviado!", "Mensagem!", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception

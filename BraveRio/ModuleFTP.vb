@@ -6,8 +6,8 @@ Imports System.Threading
 Module ModuleFTP
     Dim FrmAtualiza As AtualizarNFe
 
-    Public usuarioftp As String = "ftpuser1"
-    Public senhaftp As String = "YOUR_FTP_PASSWORD"
+    Public usuarioftp As String = System.Configuration.ConfigurationManager.AppSettings("UsuarioFtpAtualizacao")
+    Public senhaftp As String = System.Configuration.ConfigurationManager.AppSettings("SenhaFtpAtualizacao")
     Public ftp_root As String = System.Configuration.ConfigurationManager.AppSettings("UrlFtpAtualizacao")
     Public download_dir As String = Application.StartupPath
 

@@ -51,6 +51,8 @@ Namespace NFE.Processos
             iWebServices.Timeout = If(Me.Timeout = 0, 60000, Me.Timeout)
             Me.RetornoSefaz = iWebServices.NFeAutorizacao(xmlEnviNFe)
             Me.XmlRetornoSefaz = iWebServices.XmlRetornoSefaz
+            ' The web service's errors come first, so a message GerarXmlProcessado stores below is kept.
+            Me.GetErros = iWebServices.GetErros
 
             ' The conditions short-circuit in order, so protNFe is read only when a response
             ' exists, no error was reported and the reply holds one (a lot-level reply has none).
@@ -61,11 +63,6 @@ Namespace NFE.Processos
                 (Me.RetornoSefaz.protNFe.infProt.cStat = 100) Then
                 Me.GerarXmlProcessado()
             End If
-
-
-            ' This overwrites any message GerarXmlProcessado stored in GetErros with the web
-            ' service's errors.
-            Me.GetErros = iWebServices.GetErros
 
         End Sub
 
