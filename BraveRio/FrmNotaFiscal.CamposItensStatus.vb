@@ -597,11 +597,11 @@ Partial Public Class FrmNotaFiscal
             CodMunDestNFeCabTextBox.Text = "1504703"
 
         ElseIf MunicipioDestNFeCabTextBox.Text = "GOIANESIA" Then
-            CodMunDestNFeCabTextBox.Text = "1504703"
+            CodMunDestNFeCabTextBox.Text = "1503093"
 
         ElseIf MunicipioDestNFeCabTextBox.Text = "BELEM" Then
             CodMunDestNFeCabTextBox.Text = "1501402"
-        ElseIf MunicipioDestNFeCabTextBox.Text = "SAO JOSE" And UFDestNFeCabComboBox.Text = "PA" Then
+        ElseIf MunicipioDestNFeCabTextBox.Text = "SAO JOSE" And UFDestNFeCabComboBox.Text = "SC" Then
             CodMunDestNFeCabTextBox.Text = "4216602"
 
         End If

@@ -141,6 +141,7 @@ Public Class NotaFiscalSefazTests
             File.Copy(xsd, Path.Combine(Environment.CurrentDirectory, "Xsd40", Path.GetFileName(xsd)))
         Next
         Dim janela = Nota(False, True)
+        NaJanela(Of ComboBox)(janela, "MunicipioDestNFeCabTextBox").Text = "GOIANESIA"
         Dim textos = Mensagens.Respondendo(Sub() Clica(janela, "BtnGerarEnviarNFe"))
         janela.Dispose()
         Assert.True(Marcada("AutorizadaNFeCab"), String.Join(" | ", textos))
@@ -150,6 +151,8 @@ Public Class NotaFiscalSefazTests
         Dim proc As New Xml.XmlDocument()
         proc.Load(Arquivos("5 - Autorizadas").Single(Function(f) f.EndsWith("NFe" & Chave & ".xml")))
         Assert.Equal("nfeProc", proc.DocumentElement.LocalName)
+        ' The recipient's city code, set from its name.
+        Assert.Equal("1503093", proc.GetElementsByTagName("enderDest")(0)("cMun").InnerText)
     End Sub
 
     <Fact>
