@@ -411,9 +411,10 @@ Partial Public Class FrmNotaFiscal
         End If
 
 
-        ' Setting each radio in turn fires CheckedChanged, which enables BtnGravar again after the
-        ' branches above disabled it. From here on the label text is the only record of the
-        ' status.
+        ' Setting each radio in turn fires CheckedChanged, which enables BtnGravar; the state the
+        ' branches above chose is kept and put back below. From here on the label text is the only
+        ' record of the status.
+        Dim gravarHabilitado As Boolean = BtnGravar.Enabled
         PendenteNFeCabRadioButton.Checked = True
         SemRetornoNFeCabRadioButton.Checked = True
         AutorizadaNFeCabRadioButton.Checked = True
@@ -457,6 +458,7 @@ Partial Public Class FrmNotaFiscal
             ComboboxFalse()
 
         End If
+        BtnGravar.Enabled = gravarHabilitado
         GravarNFe()
 
     End Sub
