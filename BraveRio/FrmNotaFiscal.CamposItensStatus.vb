@@ -10,10 +10,14 @@ Partial Public Class FrmNotaFiscal
     Private Sub TextBoxBuscaCodDest_KeyDown(sender As Object, e As KeyEventArgs) Handles TextBoxBuscaCodDest.KeyDown
 
         If e.KeyCode = Keys.Enter Then
-            ' The typed code must be numeric, because CInt raises on empty or non-numeric text.
-            ' The table is filled before the copies below, which read the recipient fields after
-            ' the fill.
-            Me.Destinatario_NFeTableAdapter.FillControleDest(Me.DadosNFeDataSet.Destinatario_NFe, CInt(TextBoxBuscaCodDest.Text))
+            ' An empty or non-numeric code shows CInt's error and copies nothing. The table is
+            ' filled before the copies below, which read the recipient fields after the fill.
+            Try
+                Me.Destinatario_NFeTableAdapter.FillControleDest(Me.DadosNFeDataSet.Destinatario_NFe, CInt(TextBoxBuscaCodDest.Text))
+            Catch ex As Exception
+                MessageBox.Show(ex.Message, "Mensagem!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End Try
 
             CNPJDestNFeCabMaskedTextBox.Text = CNPJCadDestMaskedTextBox.Text
             ' Only the name is upper-cased, trimmed and run through LimparTexto. The other fields
