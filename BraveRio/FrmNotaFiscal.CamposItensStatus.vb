@@ -10,10 +10,14 @@ Partial Public Class FrmNotaFiscal
     Private Sub TextBoxBuscaCodDest_KeyDown(sender As Object, e As KeyEventArgs) Handles TextBoxBuscaCodDest.KeyDown
 
         If e.KeyCode = Keys.Enter Then
-            ' The typed code must be numeric, because CInt raises on empty or non-numeric text.
-            ' The table is filled before the copies below, which read the recipient fields after
-            ' the fill.
-            Me.Destinatario_NFeTableAdapter.FillControleDest(Me.DadosNFeDataSet.Destinatario_NFe, CInt(TextBoxBuscaCodDest.Text))
+            ' An empty or non-numeric code shows CInt's error and copies nothing. The table is
+            ' filled before the copies below, which read the recipient fields after the fill.
+            Try
+                Me.Destinatario_NFeTableAdapter.FillControleDest(Me.DadosNFeDataSet.Destinatario_NFe, CInt(TextBoxBuscaCodDest.Text))
+            Catch ex As Exception
+                MessageBox.Show(ex.Message, "Mensagem!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End Try
 
             CNPJDestNFeCabMaskedTextBox.Text = CNPJCadDestMaskedTextBox.Text
             ' Only the name is upper-cased, trimmed and run through LimparTexto. The other fields
@@ -411,9 +415,10 @@ Partial Public Class FrmNotaFiscal
         End If
 
 
-        ' Setting each radio in turn fires CheckedChanged, which enables BtnGravar again after the
-        ' branches above disabled it. From here on the label text is the only record of the
-        ' status.
+        ' Setting each radio in turn fires CheckedChanged, which enables BtnGravar; the state the
+        ' branches above chose is kept and put back below. From here on the label text is the only
+        ' record of the status.
+        Dim gravarHabilitado As Boolean = BtnGravar.Enabled
         PendenteNFeCabRadioButton.Checked = True
         SemRetornoNFeCabRadioButton.Checked = True
         AutorizadaNFeCabRadioButton.Checked = True
@@ -457,6 +462,7 @@ Partial Public Class FrmNotaFiscal
             ComboboxFalse()
 
         End If
+        BtnGravar.Enabled = gravarHabilitado
         GravarNFe()
 
     End Sub
@@ -597,11 +603,11 @@ Partial Public Class FrmNotaFiscal
             CodMunDestNFeCabTextBox.Text = "1504703"
 
         ElseIf MunicipioDestNFeCabTextBox.Text = "GOIANESIA" Then
-            CodMunDestNFeCabTextBox.Text = "1504703"
+            CodMunDestNFeCabTextBox.Text = "1503093"
 
         ElseIf MunicipioDestNFeCabTextBox.Text = "BELEM" Then
             CodMunDestNFeCabTextBox.Text = "1501402"
-        ElseIf MunicipioDestNFeCabTextBox.Text = "SAO JOSE" And UFDestNFeCabComboBox.Text = "PA" Then
+        ElseIf MunicipioDestNFeCabTextBox.Text = "SAO JOSE" And UFDestNFeCabComboBox.Text = "SC" Then
             CodMunDestNFeCabTextBox.Text = "4216602"
 
         End If
