@@ -94,7 +94,7 @@ Partial Public Class FrmNotaFiscal
 
         Dim request As HttpWebRequest = HttpWebRequest.Create(My.Settings.UrlWebDanfe)
         Dim xml = GetXml()
-        Dim data As String = "arquivoXml=" & xml
+        Dim data As String = "arquivoXml=" & WebUtility.UrlEncode(xml)
         ' Create a new encoding.
         Dim myEncoding As Encoding = Encoding.UTF8
         Dim sourceBytes As [Byte]() = myEncoding.GetBytes(data)

@@ -51,15 +51,13 @@ Module Program
         End Try
     End Sub
 
-    ''' <summary>The XML of the form field arquivoXml. The program posts the XML as it is, not URL-encoded, so a
-    ''' value that already starts with "&lt;" is taken whole (its &amp; and + belong to the XML); an encoded
-    ''' value is decoded.</summary>
+    ''' <summary>The XML of the form field arquivoXml, decoded as a form server does: the value runs up to the next
+    ''' &amp; and is URL-decoded.</summary>
     Private Function CampoXml(corpo As String) As String
         Const Campo = "arquivoXml="
         Dim inicio = corpo.IndexOf(Campo, StringComparison.Ordinal)
         If inicio < 0 Then Throw New ArgumentException("form field arquivoXml missing")
         Dim valor = corpo.Substring(inicio + Campo.Length)
-        If valor.TrimStart().StartsWith("<") Then Return valor.Trim()
         Dim fim = valor.IndexOf("&"c)
         If fim >= 0 Then valor = valor.Substring(0, fim)
         Return WebUtility.UrlDecode(valor)

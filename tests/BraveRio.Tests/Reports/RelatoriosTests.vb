@@ -101,14 +101,15 @@ Public Class RelatoriosTests
 
     <Fact>
     Public Sub WebDanfePdfIsMadeFromTheAuthorizedXml()
-        ' The authorized nfeProc where the authorization leaves it (AutorizacaoNFe).
+        ' The authorized nfeProc where the authorization leaves it (AutorizacaoNFe); the issuer's name holds a "+",
+        ' as a signature's base64 values do, which reaches the PDF only if the form field is URL-encoded.
         Dim pasta = Path.Combine(Path.GetTempPath(), "webdanfe-" & nota.Marca)
         Dim autorizadas = Path.Combine(pasta, NotaDeTeste.Cnpj, "Xml", "5 - Autorizadas", "Mês " & Date.Now.ToString("MM-yyyy"))
         Directory.CreateDirectory(autorizadas)
         File.WriteAllText(Path.Combine(autorizadas, "NFe" & nota.Chave & ".xml"),
             "<?xml version=""1.0"" encoding=""UTF-8""?><nfeProc versao=""4.00"" xmlns=""http://www.portalfiscal.inf.br/nfe""><NFe><infNFe Id=""NFe" & nota.Chave &
             """ versao=""4.00""><ide><natOp>Venda</natOp><mod>55</mod><serie>1</serie><nNF>" & nota.Numero & "</nNF></ide><emit><CNPJ>" & NotaDeTeste.Cnpj &
-            "</CNPJ><xNome>Empresa " & nota.Marca & "</xNome></emit><det nItem=""1""><prod><cProd>P1</cProd><xProd>Produto 1 " & nota.Marca &
+            "</CNPJ><xNome>Empresa " & nota.Marca & " A+B</xNome></emit><det nItem=""1""><prod><cProd>P1</cProd><xProd>Produto 1 " & nota.Marca &
             "</xProd><qCom>1.0000</qCom><vUnCom>10.25</vUnCom><vProd>10.25</vProd></prod></det><total><ICMSTot><vNF>10.25</vNF></ICMSTot></total></infNFe></NFe>" &
             "<protNFe versao=""4.00""><infProt><chNFe>" & nota.Chave & "</chNFe><nProt>" & nota.Protocolo & "</nProt><cStat>100</cStat></infProt></protNFe></nfeProc>",
             New UTF8Encoding(False))
@@ -123,7 +124,7 @@ Public Class RelatoriosTests
         Dim pdf = TextoDoPdf(Path.Combine(pasta, NotaDeTeste.Cnpj, "Pdf", "NFe" & nota.Chave & ".Pdf"))
         Directory.Delete(pasta, True)
         Assert.Contains("Chave de acesso: " & nota.Chave, pdf)
-        Assert.Contains("Emitente: Empresa " & nota.Marca, pdf)
+        Assert.Contains("Emitente: Empresa " & nota.Marca & " A+B", pdf)
         Assert.Contains("Protocolo de autorização: " & nota.Protocolo, pdf)
     End Sub
 
