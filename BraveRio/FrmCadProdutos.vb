@@ -59,8 +59,8 @@ Public Class FrmCadProdutos
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Mensagem!", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
-        ' Seeds the code counter from the current row's control field after filling.
-        Label3.Text = ControleCadItensNFeTextBox.Text
+        ' Seeds the code counter from the highest control field after filling.
+        Label3.Text = Me.DadosNFeDataSet.TAB_ESTOQUE.Compute("MAX(ControleEstoque)", "").ToString
     End Sub
 
     Private Sub VUnComercializacaoCadItensNFeTextBox_TextChanged(sender As Object, e As EventArgs) Handles VUnComercializacaoCadItensNFeTextBox.TextChanged

@@ -83,9 +83,13 @@ Public Class CadastrosTests
     <Fact>
     Public Sub StockProductSavedWithItsDefaults()
         Dim nome = "ESTOQUE " & Janelas.Marca()
+        ' With products already saved, Novo numbers on from the highest one, not from the first row the window shows.
+        Janelas.Consulta("INSERT INTO TAB_ESTOQUE (ProdutoEstoque) VALUES (@p0)", nome & " A")
+        Janelas.Consulta("INSERT INTO TAB_ESTOQUE (ProdutoEstoque) VALUES (@p0)", nome & " B")
         Dim cadastro = Janelas.Padrao(Of FrmCadProdutos)()
         cadastro.Show()
         cadastro.BtnNovo.PerformClick()
+        Assert.Equal(CStr(CInt(Janelas.Consulta("SELECT MAX(ControleEstoque) FROM TAB_ESTOQUE")) + 1), cadastro.CProdutoCadItensNFeTextBox.Text)
         Janelas.Digita(cadastro.NomeProdutoCadItensNFeTextBox, nome)
         Janelas.Respondendo(DialogResult.Yes, Sub() cadastro.BtnGravar.PerformClick())
         Assert.Equal("00000000", Janelas.Consulta("SELECT NCMSHEstoque FROM TAB_ESTOQUE WHERE ProdutoEstoque = @p0", nome))
