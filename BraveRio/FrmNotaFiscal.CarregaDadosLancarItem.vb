@@ -514,9 +514,8 @@ Partial Public Class FrmNotaFiscal
         UComercializacaoItensNFeTextBox.Text = FrmConsultaProdutos.UComercializacaoCadItensNFeComboBox.Text
         QComercializacaoItensNFeTextBox.Text = FrmConsultaProdutos.QComercializacaoCadItensNFeTextBox.Text
         VUnComercializacaoItensNFeTextBox.Text = FrmConsultaProdutos.VUnComercializacaoCadItensNFeTextBox.Text
-        ' The product total takes the lookup's unit price without multiplying by the quantity from
-        ' the lookup.
-        VProdutosItensNFeTextBox.Text = FrmConsultaProdutos.VUnComercializacaoCadItensNFeTextBox.Text
+        ' The product total is the lookup's quantity times its unit price.
+        VProdutosItensNFeTextBox.Text = CDec(QComercializacaoItensNFeTextBox.Text) * CDec(VUnComercializacaoItensNFeTextBox.Text)
 
         CEANTributacaoItensNFeTextBox.Text = FrmConsultaProdutos.CEANTributacaoCadItensNFeTextBox.Text
         UTributacaoItensNFeTextBox.Text = FrmConsultaProdutos.UTributacaoCadItensNFeComboBox.Text
