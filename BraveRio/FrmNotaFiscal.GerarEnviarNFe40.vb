@@ -223,11 +223,9 @@ Partial Public Class FrmNotaFiscal
                 ' cEnq 999, and PIS/COFINS as CST 01 with zero rate and values.
                 DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib101, .ICMS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS With {.ICMSSN101 = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMSSN101 With {.CSOSN = "101", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .IPI = New Global.RM.MontarXml.IPI With {.cEnq = "999", .IPITrib = New Global.RM.MontarXml.IPITrib With {.CST = "50"}}, .PIS = New Global.RM.MontarXml.PIS With {.PISAliq = New Global.RM.MontarXml.PISAliq With {.CST = "01", .pPIS = "0", .vBC = "0", .vPIS = "0"}}, .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {.COFINSAliq = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINSAliq With {.CST = "01"}}}
             End If
-            ' These IBS/CBS values use a fixed base of 15.20 and fixed 2% rates, whatever the item
-            ' is. Each share is Math.Round(15.2 * 2 / 100, 2) = 0.304, which rounds to 0.30. vIBS
-            ' is 0.30 + 0.30 = 0.60. They are computed for every row but reach the XML only in the
-            ' 102 branch with PIS CST 49.
-            Dim vBcIbsCbs As Decimal = 15.2D
+            ' These IBS/CBS values take the item's product value as base, with fixed 2% rates. They
+            ' are computed for every row but reach the XML only in the 102 branch with PIS CST 49.
+            Dim vBcIbsCbs As Decimal = ProdItem.vProd
             Dim _pIBSUF As Decimal = 2
             Dim vIBSUF As Decimal = Math.Round(((vBcIbsCbs * _pIBSUF) / 100), 2)
             Dim _pIBSMUN As Decimal = 2
@@ -276,8 +274,7 @@ Partial Public Class FrmNotaFiscal
                 If Me.Itens_NFeDataGridView.Rows.Item(i).Cells(33).Value.ToString.ToDecimal = "102" And RegimeContabilCRTEmitenteComboBox.Text = "1" And Me.Itens_NFeDataGridView.Rows.Item(i).Cells(66).Value.ToString.ToDecimal = "49" Then
                     Dim vTotTrib102 As Double = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(81).Value.ToString.ToDecimal
                     ' Only this branch sends the IBSCBS group, with CST "000" and cClassTrib
-                    ' "000001" fixed. vCBS repeats the 2% formula inline: 15.2 * 2 / 100 = 0.304,
-                    ' which rounds to 0.30.
+                    ' "000001" fixed. vCBS repeats the 2% formula inline on the same base.
                     DiretorioPublico.ItensDetNFe.imposto = New Global.RM.MontarXml.imposto With {.vTotTrib = vTotTrib102, .ICMS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMS With {.ICMSSN102 = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.ICMSSN102 With {.CSOSN = "102", .orig = Me.Itens_NFeDataGridView.Rows.Item(i).Cells(31).Value.ToString.ToDecimal}}, .PIS = New Global.RM.MontarXml.PIS With {.PISOutr = New Global.RM.MontarXml.PISOutr With {.CST = "49"}}, .COFINS = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINS With {.COFINSOutr = New Global.NFeLib.NFE.BaseNF.Informacoes.Detalhes.Tributacao.COFINSOutr With {.CST = "49"}}, .IBSCBS = New Global.RM.MontarXml.IBSCBS With {.CST = "000", .cClassTrib = "000001", .gIBSCBS = New Global.RM.MontarXml.gIBSCBS With {.vBC = D2(vBcIbsCbs), .gIBSUF = New Global.RM.MontarXml.gIBSUF With {.pIBSUF = _pIBSUF, .vIBSUF = D2(vIBSUF)}, .gIBSMun = New Global.RM.MontarXml.gIBSMun With {.pIBSMun = _pIBSMUN, .vIBSMun = D2(vIBSMUN)}, .vIBS = D2(vIBS), .gCBS = New Global.RM.MontarXml.gCBS With {.pCBS = 2, .vCBS = Math.Round(((vBcIbsCbs * 2) / 100), 2)}}}}
                 End If
 

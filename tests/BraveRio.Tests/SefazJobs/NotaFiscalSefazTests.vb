@@ -59,7 +59,7 @@ Public Class NotaFiscalSefazTests
             item.ControleNFeCabItensNFe = Controle : item.NumeroNFeCabItensNFe = cab.NumeroNFeCab : item.nItemNFe = 1 : item.cProdutoItensNFe = "1"
             item.cEANItensNFe = "SEM GTIN" : item.NomeProdutoItensNFe = "PRODUTO" : item.NCMItensNFe = "84713012" : item.CFOPItensNFe = 5102
             item.uComercializacaoItensNFe = "UN" : item.qComercializacaoItensNFe = 1D : item.vUnComercializacaoItensNFe = 100D : item.vProdutosItensNFe = 100D
-            item.IndicadorTotal = 1 : item.OrigemImpItensNFe = "0" : item.CSTImpItensNFe = "102" : item.CSTPISImpItensNFe = "01" : item.CSTCofinsImpItensNFe = "01"
+            item.IndicadorTotal = 1 : item.OrigemImpItensNFe = "0" : item.CSTImpItensNFe = "102" : item.CSTPISImpItensNFe = "49" : item.CSTCofinsImpItensNFe = "49"
             Preenche(item)
             ds.Itens_NFe.AddItens_NFeRow(item)
             Call New Itens_NFeTableAdapter().Update(ds.Itens_NFe)
@@ -150,6 +150,8 @@ Public Class NotaFiscalSefazTests
         Dim proc As New Xml.XmlDocument()
         proc.Load(Arquivos("5 - Autorizadas").Single(Function(f) f.EndsWith("NFe" & Chave & ".xml")))
         Assert.Equal("nfeProc", proc.DocumentElement.LocalName)
+        ' CSOSN 102 with PIS/COFINS CST 49: the IBS/CBS base is the item's value.
+        Assert.Equal("100.00", proc.GetElementsByTagName("gIBSCBS")(0)("vBC").InnerText)
     End Sub
 
     <Fact>
