@@ -64,9 +64,9 @@ Partial Public Class FrmNotaFiscal
   End Sub
   Private Sub AbreOpçõesNota()
     FrmOpcoesTipoNota.ShowDialog()
-    ' This is the form's default instance. Its TextBoxNumero stays readable after Close and is
-    ' read later by PreencheCamposIDe.
-    FrmOpcoesTipoNota.Close()
+    ' This is the form's default instance. Hide keeps it alive (Close would dispose it), so its
+    ' TextBoxNumero is still there when PreencheCamposIDe reads it later.
+    FrmOpcoesTipoNota.Hide()
   End Sub
   Public Sub PreencheCamposIDe()
 
