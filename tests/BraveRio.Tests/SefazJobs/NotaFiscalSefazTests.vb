@@ -59,7 +59,7 @@ Public Class NotaFiscalSefazTests
             item.ControleNFeCabItensNFe = Controle : item.NumeroNFeCabItensNFe = cab.NumeroNFeCab : item.nItemNFe = 1 : item.cProdutoItensNFe = "1"
             item.cEANItensNFe = "SEM GTIN" : item.NomeProdutoItensNFe = "PRODUTO" : item.NCMItensNFe = "84713012" : item.CFOPItensNFe = 5102
             item.uComercializacaoItensNFe = "UN" : item.qComercializacaoItensNFe = 1D : item.vUnComercializacaoItensNFe = 100D : item.vProdutosItensNFe = 100D
-            item.IndicadorTotal = 1 : item.OrigemImpItensNFe = "0" : item.CSTImpItensNFe = "102" : item.CSTPISImpItensNFe = "01" : item.CSTCofinsImpItensNFe = "01"
+            item.IndicadorTotal = 1 : item.OrigemImpItensNFe = "0" : item.CSTImpItensNFe = "102" : item.CSTPISImpItensNFe = "49" : item.CSTCofinsImpItensNFe = "49"
             Preenche(item)
             ds.Itens_NFe.AddItens_NFeRow(item)
             Call New Itens_NFeTableAdapter().Update(ds.Itens_NFe)
@@ -153,6 +153,8 @@ Public Class NotaFiscalSefazTests
         Assert.Equal("nfeProc", proc.DocumentElement.LocalName)
         ' The recipient's city code, set from its name.
         Assert.Equal("1503093", proc.GetElementsByTagName("enderDest")(0)("cMun").InnerText)
+        ' CSOSN 102 with PIS/COFINS CST 49: the IBS/CBS base is the item's value.
+        Assert.Equal("100.00", proc.GetElementsByTagName("gIBSCBS")(0)("vBC").InnerText)
     End Sub
 
     <Fact>
