@@ -26,8 +26,9 @@ Partial Public Class FrmNotaFiscal
 
         End If
         ' Quantity is reset to 1 before the tax update runs, so the update always works from a
-        ' quantity of 1, not whatever the previous item had.
+        ' quantity of 1, not whatever the previous item had; the total follows it.
         QComercializacaoItensNFeTextBox.Text = 1
+        VProdutosItensNFeTextBox.Text = VUnComercializacaoItensNFeTextBox.Text
         AtualizaImpostosToolStripMenuItem.PerformClick()
 
     End Sub

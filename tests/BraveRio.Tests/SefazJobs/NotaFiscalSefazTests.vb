@@ -142,7 +142,11 @@ Public Class NotaFiscalSefazTests
         Next
         Dim janela = Nota(False, True)
         NaJanela(Of ComboBox)(janela, "MunicipioDestNFeCabTextBox").Text = "GOIANESIA"
+        ' Sent under pt-BR, as on the program's machines, where a decimal written by the culture has a comma.
+        Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
         Dim textos = Mensagens.Respondendo(Sub() Clica(janela, "BtnGerarEnviarNFe"))
+        Threading.Thread.CurrentThread.CurrentCulture = cultura
         janela.Dispose()
         Assert.True(Marcada("AutorizadaNFeCab"), String.Join(" | ", textos))
         Dim protocolo = Protocolos().Single()
@@ -155,6 +159,7 @@ Public Class NotaFiscalSefazTests
         Assert.Equal("1503093", proc.GetElementsByTagName("enderDest")(0)("cMun").InnerText)
         ' CSOSN 102 with PIS/COFINS CST 49: the IBS/CBS base is the item's value.
         Assert.Equal("100.00", proc.GetElementsByTagName("gIBSCBS")(0)("vBC").InnerText)
+        Assert.Equal("2.00", proc.GetElementsByTagName("gCBS")(0)("vCBS").InnerText)
     End Sub
 
     <Fact>
