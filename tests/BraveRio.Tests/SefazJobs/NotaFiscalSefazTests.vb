@@ -9,6 +9,7 @@ Imports NFeLib
 ' authorized at the stand-in (key and protocol stored as the send stores them) or pending; the window opens on it.
 <Collection("DadosNFe")>
 Public Class NotaFiscalSefazTests
+    Inherits TesteEmPortugues
 
     Private Controle As Integer
     Private Chave As String
@@ -142,11 +143,7 @@ Public Class NotaFiscalSefazTests
         Next
         Dim janela = Nota(False, True)
         NaJanela(Of ComboBox)(janela, "MunicipioDestNFeCabTextBox").Text = "GOIANESIA"
-        ' Sent under pt-BR, as on the program's machines, where a decimal written by the culture has a comma.
-        Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
         Dim textos = Mensagens.Respondendo(Sub() Clica(janela, "BtnGerarEnviarNFe"))
-        Threading.Thread.CurrentThread.CurrentCulture = cultura
         janela.Dispose()
         Assert.True(Marcada("AutorizadaNFeCab"), String.Join(" | ", textos))
         Dim protocolo = Protocolos().Single()
